@@ -1,0 +1,335 @@
+Namespace ChangeGDataSetTableAdapters
+    
+    Partial Public Class TmpachatTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert( _
+                    ByVal Opération As Global.System.Nullable(Of Double),  _
+                    ByVal NumBorderau As Global.System.Nullable(Of Double),  _
+                    ByVal Client As String,  _
+                    ByVal Pièce As String,  _
+                    ByVal NatureDevise As String,  _
+                    ByVal NatureDotation As String,  _
+                    ByVal MontantDevise As Global.System.Nullable(Of Double),  _
+                    ByVal CoursAppliqué As Global.System.Nullable(Of Double),  _
+                    ByVal ContreValDH As Global.System.Nullable(Of Double),  _
+                    ByVal MontantAcheté As Global.System.Nullable(Of Double),  _
+                    ByVal Total As Global.System.Nullable(Of Double),  _
+                    ByVal Cédants As String,  _
+                    ByVal NatDotation As String,  _
+                    ByVal Codecedant As String,  _
+                    ByVal MontantVendu As Global.System.Nullable(Of Double),  _
+                    ByVal DateO As Global.System.Nullable(Of Date),  _
+                    ByVal Ordre As Global.System.Nullable(Of Byte),  _
+                    ByVal Caisse As Global.System.Nullable(Of Double),  _
+                    ByVal Caisseinit As Global.System.Nullable(Of Double),  _
+                    ByVal Lieu As String,  _
+                    ByVal Autorite As String,  _
+                    ByVal Nationalite As String,  _
+                    ByVal Pays As String,  _
+                    ByVal Utilisateur As String,  _
+                    ByVal Vendu As String,  _
+                    ByVal DateV As Global.System.Nullable(Of Date),  _
+                    ByVal Rachat As String,  _
+                    ByVal Heure As Global.System.Nullable(Of Date),  _
+                    ByVal CoursV As Global.System.Nullable(Of Double),  _
+                    ByVal CoursA As Global.System.Nullable(Of Double),  _
+                    ByVal NID As String,  _
+                    ByVal DImpN As String,  _
+                    ByVal DImpD As Global.System.Nullable(Of Date),  _
+                    ByVal NumBT As String,  _
+                    ByVal NatureMR As String,  _
+                    ByVal CodePays As String,  _
+                    ByVal Adresse As String,  _
+                    ByVal CodeD As String,  _
+                    ByVal Err As Boolean,  _
+                    ByVal AdressEtab As String,  _
+                    ByVal NomEtab As String,  _
+                    ByVal NumAutorise As String,  _
+                    ByVal VilleEtab As String,  _
+                    ByVal Tél As String,  _
+                    ByVal Fax As String,  _
+                    ByVal RC As String,  _
+                    ByVal _IF As String,  _
+                    ByVal ICE As String,  _
+                    ByVal Patente As String,  _
+                    ByVal CNSS As String,  _
+                    ByVal Compte As String,  _
+                    ByVal Capital As Global.System.Nullable(Of Double)) As Integer
+            If (Opération.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(CType(Opération.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (NumBorderau.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(CType(NumBorderau.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (Client Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(2).Value = CType(Client,String)
+            End If
+            If (Pièce Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(3).Value = CType(Pièce,String)
+            End If
+            If (NatureDevise Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(4).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(4).Value = CType(NatureDevise,String)
+            End If
+            If (NatureDotation Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(5).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(5).Value = CType(NatureDotation,String)
+            End If
+            If (MontantDevise.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(6).Value = CType(CType(MontantDevise.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(6).Value = Global.System.DBNull.Value
+            End If
+            If (CoursAppliqué.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(7).Value = CType(CType(CoursAppliqué.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(7).Value = Global.System.DBNull.Value
+            End If
+            If (ContreValDH.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(8).Value = CType(CType(ContreValDH.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(8).Value = Global.System.DBNull.Value
+            End If
+            If (MontantAcheté.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(9).Value = CType(CType(MontantAcheté.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(9).Value = Global.System.DBNull.Value
+            End If
+            If (Total.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(10).Value = CType(CType(Total.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(10).Value = Global.System.DBNull.Value
+            End If
+            If (Cédants Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(11).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(11).Value = CType(Cédants,String)
+            End If
+            If (NatDotation Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(12).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(12).Value = CType(NatDotation,String)
+            End If
+            If (Codecedant Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(13).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(13).Value = CType(Codecedant,String)
+            End If
+            If (MontantVendu.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(14).Value = CType(CType(MontantVendu.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(14).Value = Global.System.DBNull.Value
+            End If
+            If (DateO.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(15).Value = CType(DateO.Value,Date)
+            Else
+                Me.Adapter.InsertCommand.Parameters(15).Value = Global.System.DBNull.Value
+            End If
+            If (Ordre.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(16).Value = CType(Ordre.Value,Byte)
+            Else
+                Me.Adapter.InsertCommand.Parameters(16).Value = Global.System.DBNull.Value
+            End If
+            If (Caisse.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(17).Value = CType(CType(Caisse.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(17).Value = Global.System.DBNull.Value
+            End If
+            If (Caisseinit.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(18).Value = CType(CType(Caisseinit.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(18).Value = Global.System.DBNull.Value
+            End If
+            If (Lieu Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(19).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(19).Value = CType(Lieu,String)
+            End If
+            If (Autorite Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(20).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(20).Value = CType(Autorite,String)
+            End If
+            If (Nationalite Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(21).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(21).Value = CType(Nationalite,String)
+            End If
+            If (Pays Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(22).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(22).Value = CType(Pays,String)
+            End If
+            If (Utilisateur Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(23).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(23).Value = CType(Utilisateur,String)
+            End If
+            If (Vendu Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(24).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(24).Value = CType(Vendu,String)
+            End If
+            If (DateV.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(25).Value = CType(DateV.Value,Date)
+            Else
+                Me.Adapter.InsertCommand.Parameters(25).Value = Global.System.DBNull.Value
+            End If
+            If (Rachat Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(26).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(26).Value = CType(Rachat,String)
+            End If
+            If (Heure.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(27).Value = CType(Heure.Value,Date)
+            Else
+                Me.Adapter.InsertCommand.Parameters(27).Value = Global.System.DBNull.Value
+            End If
+            If (CoursV.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(28).Value = CType(CType(CoursV.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(28).Value = Global.System.DBNull.Value
+            End If
+            If (CoursA.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(29).Value = CType(CType(CoursA.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(29).Value = Global.System.DBNull.Value
+            End If
+            If (NID Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(30).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(30).Value = CType(NID,String)
+            End If
+            If (DImpN Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(31).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(31).Value = CType(DImpN,String)
+            End If
+            If (DImpD.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(32).Value = CType(DImpD.Value,Date)
+            Else
+                Me.Adapter.InsertCommand.Parameters(32).Value = Global.System.DBNull.Value
+            End If
+            If (NumBT Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(33).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(33).Value = CType(NumBT,String)
+            End If
+            If (NatureMR Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(34).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(34).Value = CType(NatureMR,String)
+            End If
+            If (CodePays Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(35).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(35).Value = CType(CodePays,String)
+            End If
+            If (Adresse Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(36).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(36).Value = CType(Adresse,String)
+            End If
+            If (CodeD Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(37).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(37).Value = CType(CodeD,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(38).Value = CType(Err,Boolean)
+            If (AdressEtab Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(39).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(39).Value = CType(AdressEtab,String)
+            End If
+            If (NomEtab Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(40).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(40).Value = CType(NomEtab,String)
+            End If
+            If (NumAutorise Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(41).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(41).Value = CType(NumAutorise,String)
+            End If
+            If (VilleEtab Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(42).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(42).Value = CType(VilleEtab,String)
+            End If
+            If (Tél Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(43).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(43).Value = CType(Tél,String)
+            End If
+            If (Fax Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(44).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(44).Value = CType(Fax,String)
+            End If
+            If (RC Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(45).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(45).Value = CType(RC,String)
+            End If
+            If (_IF Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(46).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(46).Value = CType(_IF,String)
+            End If
+            If (ICE Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(47).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(47).Value = CType(ICE,String)
+            End If
+            If (Patente Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(48).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(48).Value = CType(Patente,String)
+            End If
+            If (CNSS Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(49).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(49).Value = CType(CNSS,String)
+            End If
+            If (Compte Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(50).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(50).Value = CType(Compte,String)
+            End If
+            If (Capital.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(51).Value = CType(CType(Capital.Value,Double),Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(51).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+    End Class
+    
+End Namespace

@@ -1,0 +1,5 @@
+''' <summary>
+''' Declares no members, fields or methods of its own.
+''' </summary>
+Class Demo
+End Class

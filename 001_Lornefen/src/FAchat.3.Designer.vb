@@ -1,0 +1,65 @@
+Partial Class FAchat
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents RGain As System.Windows.Forms.RadioButton
+    Friend WithEvents RAutre As System.Windows.Forms.RadioButton
+    Friend WithEvents RRCession As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpays As System.Windows.Forms.GroupBox
+    Friend WithEvents RRègle As System.Windows.Forms.RadioButton
+    Friend WithEvents ChangeGDataSet As Lornefen.ChangeGDataSet
+    Friend WithEvents DeviseBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DeviseTableAdapter As Lornefen.ChangeGDataSetTableAdapters.deviseTableAdapter
+    Friend WithEvents TableAdapterManager As Lornefen.ChangeGDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents DeviseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DeviseBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DeviseDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TmpAchatDataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents AchatDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents TAdresseC As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Protected WithEvents TDate As System.Windows.Forms.TextBox
+    Protected WithEvents ContreValDHTextBox As System.Windows.Forms.TextBox
+    Private WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents CIdentifiant As System.Windows.Forms.ComboBox
+    Friend WithEvents TIdentifiant As System.Windows.Forms.TextBox
+    Friend WithEvents TNDDI As System.Windows.Forms.TextBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents RPerson2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RPerson1 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents CB2B As System.Windows.Forms.CheckBox
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents RCais1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RCais2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RCais3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn56 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn57 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn58 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn47 As System.Windows.Forms.DataGridViewTextBoxColumn
+
+End Class

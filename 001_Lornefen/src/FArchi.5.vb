@@ -1,0 +1,9 @@
+Partial Public Class FArchi
+    Inherits System.Windows.Forms.Form
+
+    Private Sub CBan_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Overwrites whatever is in Tan with the combo's current text.
+        Tan.Text = CBan.Text
+    End Sub
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class FMenu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Bcommis As System.Windows.Forms.Button
+    Friend WithEvents BImprimM As System.Windows.Forms.Button
+    Friend WithEvents Bsociete As System.Windows.Forms.Button
+    Friend WithEvents PQuit As System.Windows.Forms.PictureBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Public WithEvents BDevise As System.Windows.Forms.Button
+    Public WithEvents BAchat As System.Windows.Forms.Button
+    Public WithEvents BVente As System.Windows.Forms.Button
+    Public WithEvents BBanque As System.Windows.Forms.Button
+    Public WithEvents BJournal As System.Windows.Forms.Button
+    Public WithEvents Bcaisse As System.Windows.Forms.Button
+    Public WithEvents BSCuisse As System.Windows.Forms.Button
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents GestionErreurToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ErreurAchatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaisieToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConsultationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ErreurVenteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaisieToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConsultationToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuitterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GrtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DéfaultToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerifToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents OrdreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerifCaisseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArchivesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GRTToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrdBJToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConsulterArchiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArchiverSiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CaisseduJourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CaisseAnnuelleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RécupererToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class
