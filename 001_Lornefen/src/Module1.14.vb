@@ -1,7 +1,7 @@
 Imports System.Data
 Imports System.Data.OleDb
 Imports System.IO
-Module Module1
+Partial Module Module1
 
     Public cnx As OleDbConnection
     Public cmd As OleDbCommand
@@ -14,9 +14,9 @@ Module Module1
     Public cmdb1 As OleDbCommandBuilder
     Public cmdb2 As OleDbCommandBuilder
 
-    Public dts As DataSet
-    Public dts1 As DataSet
-    Public dts2 As DataSet
+    Public dts As New DataSet
+    Public dts1 As New DataSet
+    Public dts2 As New DataSet
     Public dtt As DataTable
     Public dtt1 As DataTable
     Public dtt2 As DataTable

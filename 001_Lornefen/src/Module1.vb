@@ -4,26 +4,13 @@ Imports System.Data.OleDb
 ''' Every routine shares this state. cnx, dts and dts1 must exist, and tabDevise, tabCrsA, tabCrsV
 ''' and tabCrsB must be sized to 16 elements before any call.
 ''' </summary>
-Module Module1
-    Public cnx As OleDbConnection
-    Public cmd As OleDbCommand
-    Public cmd1 As OleDbCommand
-    Public dta As OleDbDataAdapter
-    Public dta1 As OleDbDataAdapter
-    Public cmdb As OleDbCommandBuilder
-    Public cmdb1 As OleDbCommandBuilder
-    Public dts As DataSet
-    Public dts1 As DataSet
-    Public dtt As DataTable
-    Public dtt1 As DataTable
-    Public sql As String
+Partial Module Module1
     Public n1, xordre As Object
     Public xdevise As String
     Public tabCrsA(), tabCrsV(), tabCrsB() As Object
     Public xcode As String
     Public xmontant As Double
     Public tabDevise() As String
-    Public nb As Object
     Public Sub verifOrd()
         Dim t1(15) As Object
         ' Any failing statement is skipped, so the routine still reaches Update and the message.
