@@ -332,6 +332,9 @@ Partial Public Class ChangeGDataSet
             Me.columnBHD = MyBase.Columns("BHD")
             Me.columnYEN = MyBase.Columns("YEN")
             Me.columnROman = MyBase.Columns("ROman")
+            Me.columnNum = MyBase.Columns("Num")
+            Me.columnOrdre = MyBase.Columns("Ordre")
+            Me.columnUtilisat = MyBase.Columns("Utilisat")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -385,6 +388,12 @@ Partial Public Class ChangeGDataSet
             MyBase.Columns.Add(Me.columnYEN)
             Me.columnROman = New Global.System.Data.DataColumn("ROman", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnROman)
+            Me.columnNum = New Global.System.Data.DataColumn("Num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNum)
+            Me.columnOrdre = New Global.System.Data.DataColumn("Ordre", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOrdre)
+            Me.columnUtilisat = New Global.System.Data.DataColumn("Utilisat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUtilisat)
             Me.columnutilisat1.MaxLength = 50
             Me.columnutilisat2.MaxLength = 50
             Me.columnutilisat3.MaxLength = 50

@@ -1,4 +1,4 @@
-Partial Public Class ChangeGDataSet1
+Partial Public Class ChangeGDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class JournalErrRow

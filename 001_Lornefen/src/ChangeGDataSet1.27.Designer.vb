@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class ChangeGDataSet1
+Partial Public Class ChangeGDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class ReleveARow

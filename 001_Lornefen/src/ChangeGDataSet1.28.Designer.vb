@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class ChangeGDataSet1
+Partial Public Class ChangeGDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class ReleveBnkRow
@@ -286,8 +286,6 @@ Partial Public Class ChangeGDataSet1
     '''</summary>
     Partial Public Class ReleveVRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableReleveV As ReleveVDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -5,9 +5,9 @@ Option Explicit On
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true),  _
  Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("ChangeGDataSet1"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("ChangeGDataSet"),  _
  Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
-Partial Public Class ChangeGDataSet1
+Partial Public Class ChangeGDataSet
     Inherits Global.System.Data.DataSet
     
     Private tableAchat As AchatDataTable

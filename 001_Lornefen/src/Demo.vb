@@ -2,4 +2,5 @@
 ''' Declares no members, fields or methods of its own.
 ''' </summary>
 Class Demo
+    Inherits FConsA
 End Class

@@ -8,8 +8,6 @@ Imports xcel = Microsoft.Office.Interop.Excel
 Partial Public Class FAchat
     Inherits System.Windows.Forms.Form
 
-    Private Declare Unicode Function BitBlt Lib "gdi32.DLL" (ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
-
     ''' <summary>
     ''' Runs on every activation, not only on first load, so the rates are read again each time the
     ''' form gets focus back.

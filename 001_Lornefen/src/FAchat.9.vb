@@ -181,7 +181,7 @@ Partial Public Class FAchat
             ImpDrct = True
             If defDord = 1 Then FPA.Show()
             If defDord = 2 Then FPAP.Show()
-            If defDord = 3 Then FPP1B.Show()
+            If defDord = 3 Then FPA1B.Show()
             If defDord = 4 Then FPAP1B.Show()
         End If
 

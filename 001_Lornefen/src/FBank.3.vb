@@ -1,8 +1,6 @@
 Partial Public Class FBank
     Inherits System.Windows.Forms.Form
 
-    Dim MTPass, Num As Object
-
     Private Sub MontantVenduTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MontantVenduTextBox.TextChanged
         ' Errors from the conversions and assignments below are skipped, so typing in the field
         ' never raises.
@@ -198,7 +196,8 @@ Partial Public Class FBank
         cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
         dta1.Update(dts1, "Nbre")
         BnkB22()
-        passG = True
+        ' In "Plusieurs Devises" mode the slip stays open (same NumBnk) until Button2 closes it.
+        If RB1.Checked = True Then passG = True
         BanqueDataGridView.Refresh()
 
         ' The grid is detached before the refill so that it rebinds to the reloaded rows.
@@ -230,6 +229,8 @@ Partial Public Class FBank
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Dim i As Object, j, k As Integer
+        ' Button1 has already written each line to Banque and Devise, so only the slip is closed here.
+        GoTo fin
         sql = "select * from Banque"
         dts1.Clear()
         cmd1 = New OleDb.OleDbCommand(sql)
@@ -280,7 +281,7 @@ Partial Public Class FBank
 
         cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
         dta1.Update(dts1, "Devise")
-
+fin:
         dts1.Clear()
         sql = "select * from Nbre"
         cmd1 = New OleDb.OleDbCommand(sql)
@@ -330,5 +331,99 @@ Partial Public Class FBank
 
     Private Sub TPassDH_TextChanged(sender As System.Object, e As System.EventArgs) Handles TPassDH.TextChanged
         MTPass = Val(TPassDH.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The chosen bank (CodeBnk.Nom) gives xcodebnk, its Sigle, which Button1 writes to Banque.Client
+    ''' and Pièce (the bank statement matches on it), and xnom, written to tmpBanque.Client.
+    ''' </summary>
+    Private Sub TBanque_TextChanged(sender As System.Object, e As System.EventArgs) Handles TBanque.TextChanged
+        On Error Resume Next
+        sql = "select * from CodeBnk where Nom=?"
+        dts1.Clear()
+        cmd1 = New OleDb.OleDbCommand(sql)
+        cmd1.Parameters.AddWithValue("?", TBanque.Text)
+        dta1 = New OleDb.OleDbDataAdapter(cmd1)
+        cmd1.Connection = cnx
+        dta1.Fill(dts1, "CodeBnk")
+        dtt1 = dts1.Tables("CodeBnk")
+        If dtt1.Rows.Count > 0 Then
+            xcodebnk = dtt1.Rows(0).Item("Sigle")
+            xnom = TBanque.Text
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Consulter: shows the Banque lines of one slip number; an empty answer shows them all.
+    ''' </summary>
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        rep = InputBox("Donnez le N° de Bordereau: ", "Consulter")
+        If Val(rep) > 0 Then
+            BanqueBindingSource.Filter = "NumBorderau=" & Val(rep)
+        Else
+            BanqueBindingSource.RemoveFilter()
+        End If
+        BanqueDataGridView.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Supprimer: deletes the selected Banque line and gives its amount back to the currency till
+    ''' and its counter-value back out of the DH till.
+    ''' </summary>
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        If BanqueBindingSource.Current Is Nothing Then Exit Sub
+        rep = MsgBox("Voulez-vraiment supprimer ce Bon?", vbYesNo + vbQuestion + vbDefaultButton2, "Confirmation")
+        If rep = vbYes Then
+            xcodeD = BanqueBindingSource.Current("CodeD")
+            xmontantAch = BanqueBindingSource.Current("MontantVendu")
+            xcontrvalDH = BanqueBindingSource.Current("ContreValDH")
+            BanqueBindingSource.RemoveCurrent()
+            BanqueTableAdapter.Update(Me.ChangeGDataSet.Banque)
+
+            dts1.Clear()
+            sql = "select * from Devise"
+            cmd1 = New OleDb.OleDbCommand(sql)
+            dta1 = New OleDb.OleDbDataAdapter(cmd1)
+            cmd1.Connection = cnx
+            dta1.Fill(dts1, "Devise")
+            dtt1 = dts1.Tables("Devise")
+            For i = 0 To dtt1.Rows.Count - 1
+                If dtt1.Rows(i).Item("Code") = xcodeD Then dtt1.Rows(i).Item("Caisse") = dtt1.Rows(i).Item("Caisse") + xmontantAch
+                If Trim(dtt1.Rows(i).Item("Code")) = "DH" Then dtt1.Rows(i).Item("Caisse") = dtt1.Rows(i).Item("Caisse") - xcontrvalDH
+            Next
+            cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
+            dta1.Update(dts1, "Devise")
+            DeviseTableAdapter.Fill(Me.ChangeGDataSet.devise)
+            initC()
+            MsgBox("Bon Supprimé!")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Refresh: reloads the Banque grid from the database and shows every line.
+    ''' </summary>
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
+        BanqueBindingSource.RemoveFilter()
+        BanqueDataGridView.DataSource = Nothing
+        BanqueTableAdapter.Fill(Me.ChangeGDataSet.Banque)
+        BanqueDataGridView.DataSource = BanqueBindingSource
+        BanqueBindingSource.MoveLast()
+        BanqueDataGridView.Refresh()
+    End Sub
+
+    Private Sub BanqueDataGridView_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles BanqueDataGridView.CellContentClick
+
+    End Sub
+
+    Private Sub BanqueDataGridView_Click(sender As System.Object, e As System.EventArgs) Handles BanqueDataGridView.Click
+
+    End Sub
+
+    Private Sub BanqueDataGridView_DoubleClick(sender As System.Object, e As System.EventArgs) Handles BanqueDataGridView.DoubleClick
+
+    End Sub
+
+    Private Sub BanqueDataGridView_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles BanqueDataGridView.MouseDown
+
     End Sub
 End Class

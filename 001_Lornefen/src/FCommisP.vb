@@ -68,9 +68,9 @@ Public Class FCommisP
         mess.Subject = sujet
         mess.Body = dest
 
-        Dim leserveurSMTP As New SmtpClient("mail44.lwspanel.com")
-        leserveurSMTP.Port = 587
-        leserveurSMTP.EnableSsl = True
+        Dim leserveurSMTP As New SmtpClient(My.Settings.SmtpServeur)
+        leserveurSMTP.Port = My.Settings.SmtpPort
+        leserveurSMTP.EnableSsl = My.Settings.SmtpSsl
 
         fich1 = fic
         Dim att1 As New System.Net.Mail.Attachment(CType(fich1, String))
@@ -111,9 +111,9 @@ Public Class FCommisP
         mess.Subject = sujet
         mess.Body = dest
 
-        Dim leserveurSMTP As New SmtpClient("mail44.lwspanel.com")
-        leserveurSMTP.Port = 587
-        leserveurSMTP.EnableSsl = True
+        Dim leserveurSMTP As New SmtpClient(My.Settings.SmtpServeur)
+        leserveurSMTP.Port = My.Settings.SmtpPort
+        leserveurSMTP.EnableSsl = My.Settings.SmtpSsl
 
         FichTR = Application.StartupPath & "\" & trimestre & ".pdf"
         Dim fichTrouve As String

@@ -32,10 +32,10 @@ Public Class FComp1
         smessages.To.Add(ds)
         smessages.Subject = msubject
         smessages.Body = mbody
-        Dim SmtpClnt As New SmtpClient("mail44.lwspanel.com")
+        Dim SmtpClnt As New SmtpClient(My.Settings.SmtpServeur)
         ' With EnableSsl on port 587, SmtpClient upgrades the connection through STARTTLS.
-        SmtpClnt.Port = 587
-        SmtpClnt.EnableSsl = True
+        SmtpClnt.Port = My.Settings.SmtpPort
+        SmtpClnt.EnableSsl = My.Settings.SmtpSsl
         fich1 = fic
         atc = New Attachment(fic)
         smessages.Attachments.Add(atc)
@@ -52,7 +52,7 @@ Public Class FComp1
         Dim q1 As Object
         q1 = qa
         Dim sFrom As Object = "expediteur"
-        Dim sSMTPServer As String = "mail44.lwspanel.com"
+        Dim sSMTPServer As String = My.Settings.SmtpServeur
         Dim sEMailLogin As String = "expediteur"
         Dim sEMailPWD As String = "YOUR_SMTP_PASSWORD"
         Dim sTo As String = "expediteur@company.example"
@@ -61,10 +61,10 @@ Public Class FComp1
         Dim smtp As SmtpClient
 
         Try
-            smtp = New SmtpClient(sSMTPServer, 587)
+            smtp = New SmtpClient(sSMTPServer, My.Settings.SmtpPort)
             smtp.UseDefaultCredentials = False
             smtp.Credentials = New Net.NetworkCredential(sEMailLogin, sEMailPWD)
-            smtp.EnableSsl = True
+            smtp.EnableSsl = My.Settings.SmtpSsl
             Dim atc As System.Net.Mail.Attachment
 
             atc = New Attachment(q1)

@@ -19,7 +19,7 @@ Public Class FConsA
         On Error Resume Next
         Me.AchatTableAdapter.Fill(Me.ChangeGDataSet.Achat)
         Dim i As Integer
-        tmpA()
+        FMenu.tmpA()
         sql = "select * from tmpachat order by Heure"
         dts.Clear()
         cmd = New OleDb.OleDbCommand(sql)

@@ -7,7 +7,7 @@ Public Class FConsErrA
         Me.ReportViewer1.RefreshReport()
     End Sub
 
-    Private Sub ReportViewer1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReportViewer1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportViewer1.Load
 
     End Sub
 End Class

@@ -17,7 +17,7 @@ Public Class FConsV
     Private Sub FConsV_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Any failure in this handler is skipped silently and the next line still runs.
         On Error Resume Next
-        Call TmpV()
+        Call FMenu.TmpV()
 
         sql = "select * from tmpvente order by Heure"
         cmd = New OleDb.OleDbCommand(sql)

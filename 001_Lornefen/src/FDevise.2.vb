@@ -46,7 +46,7 @@ Partial Public Class FDevise
             oapp.Worksheets(2).Name = "Feuil2"
 
             '========================================première feuil
-            With oapp.Worksheets(1).QueryTables.Add(Connection:="URL;http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-des-billets-de-banque-etrangers", destination:=oapp.Worksheets(1).Range("$A$1"))
+            With oapp.Worksheets(1).QueryTables.Add(Connection:="URL;" & My.Settings.UrlBkamBillets, destination:=oapp.Worksheets(1).Range("$A$1"))
                 .Name = "http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-des-billets-de-banque-etrangers"
                 .FieldNames = True
                 .RowNumbers = False
@@ -68,7 +68,7 @@ Partial Public Class FDevise
                 .Refresh(BackgroundQuery:=False)
             End With
             '================================= deuxième feuille
-            With oapp.Worksheets(2).QueryTables.Add(Connection:="URL;http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-de-reference", destination:=oapp.Worksheets(2).Range("$A$1"))
+            With oapp.Worksheets(2).QueryTables.Add(Connection:="URL;" & My.Settings.UrlBkamReference, destination:=oapp.Worksheets(2).Range("$A$1"))
                 .Name = "http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-de-reference"
                 .FieldNames = True
                 .RowNumbers = False

@@ -40,7 +40,7 @@ Partial Public Class FDevise
             Dim oQT As Object
             'Crée un objet QT dans la collection QT et importe 
             'une requete Web pointant l'adresse URL spécifiée 
-            oQT = xls.Worksheets(1).QueryTables.Add(Connection:="URL;http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-des-billets-de-banque-etrangers", destination:=xls.Worksheets(1).Range("$A$1"))
+            oQT = xls.Worksheets(1).QueryTables.Add(Connection:="URL;" & My.Settings.UrlBkamBillets, destination:=xls.Worksheets(1).Range("$A$1"))
             With oQT
                 'Récupère les données dans la colonne A
                 .Name = "http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-des-billets-de-banque-etrangers"

@@ -34,7 +34,7 @@ Partial Public Class FDevise
         xls.Worksheets(1).Name = "Feuil1"
 
         xls.Worksheets(2).Name = "Feuil2"
-        With xls.Worksheets(1).QueryTables.Add("URL;http://www.assaref.ma", xls.Worksheets(1).range("$A$1"))
+        With xls.Worksheets(1).QueryTables.Add("URL;" & My.Settings.UrlAssaref, xls.Worksheets(1).range("$A$1"))
             .Name = "www.assaref.ma"
             .FieldNames = True
             .RowNumbers = False
@@ -166,7 +166,7 @@ Partial Public Class FDevise
         xls.Worksheets(1).Name = "Feuil1"
 
         xls.Worksheets(2).Name = "Feuil2"
-        With xls.Worksheets(1).QueryTables.Add(Connection:="URL;http://www.assaref.ma", destination:=xls.Worksheets(1).range("$A$1"))
+        With xls.Worksheets(1).QueryTables.Add(Connection:="URL;" & My.Settings.UrlAssaref, destination:=xls.Worksheets(1).range("$A$1"))
             .Name = "www.assaref.ma"
             .FieldNames = True
             .RowNumbers = False

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FDevise
     Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
 
     'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
@@ -827,7 +843,7 @@ Partial Class FDevise
         Me.WebBrowser1.ScriptErrorsSuppressed = True
         Me.WebBrowser1.Size = New System.Drawing.Size(136, 46)
         Me.WebBrowser1.TabIndex = 204
-        Me.WebBrowser1.Url = New System.Uri("https://attijarinet.attijariwafa.com/particulier/public/coursdevise", System.UriKind.Absolute)
+        Me.WebBrowser1.Url = New System.Uri(My.Settings.UrlAttijari, System.UriKind.Absolute)
         Me.WebBrowser1.Visible = False
         '
         'TextBox2
@@ -1056,4 +1072,61 @@ Partial Class FDevise
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents DeviseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DeviseBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents S8 As System.Windows.Forms.Label
+    Friend WithEvents S7 As System.Windows.Forms.Label
+    Friend WithEvents S6 As System.Windows.Forms.Label
+    Friend WithEvents S5 As System.Windows.Forms.Label
+    Friend WithEvents S4 As System.Windows.Forms.Label
+    Friend WithEvents S3 As System.Windows.Forms.Label
+    Friend WithEvents S2 As System.Windows.Forms.Label
+    Friend WithEvents S1 As System.Windows.Forms.Label
+    Friend WithEvents T8 As System.Windows.Forms.Label
+    Friend WithEvents T7 As System.Windows.Forms.Label
+    Friend WithEvents T6 As System.Windows.Forms.Label
+    Friend WithEvents T5 As System.Windows.Forms.Label
+    Friend WithEvents T4 As System.Windows.Forms.Label
+    Friend WithEvents T3 As System.Windows.Forms.Label
+    Friend WithEvents T2 As System.Windows.Forms.Label
+    Friend WithEvents T1 As System.Windows.Forms.Label
+    Friend WithEvents L8 As System.Windows.Forms.Label
+    Friend WithEvents L7 As System.Windows.Forms.Label
+    Friend WithEvents L6 As System.Windows.Forms.Label
+    Friend WithEvents L5 As System.Windows.Forms.Label
+    Friend WithEvents L4 As System.Windows.Forms.Label
+    Friend WithEvents L3 As System.Windows.Forms.Label
+    Friend WithEvents L2 As System.Windows.Forms.Label
+    Friend WithEvents L1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
 End Class

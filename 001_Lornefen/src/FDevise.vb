@@ -95,4 +95,29 @@ Partial Public Class FDevise
 
     Private Sub DeviseDataGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DeviseDataGridView.CellEndEdit
     End Sub
+
+    ''' <summary>
+    ''' Actualise le cadre des cours : les huit premières devises de CoursJ (L), leur cours C1 (T)
+    ''' et l'écart EUI (S).
+    ''' </summary>
+    Sub actu()
+        Dim L() As Label = {L1, L2, L3, L4, L5, L6, L7, L8}
+        Dim T() As Label = {T1, T2, T3, T4, T5, T6, T7, T8}
+        Dim S() As Label = {S1, S2, S3, S4, S5, S6, S7, S8}
+        sql = "select * from CoursJ order by ordre"
+        dts1.Clear()
+        cmd1 = New OleDbCommand(sql)
+        dta1 = New OleDbDataAdapter(cmd1)
+        cmd1.Connection = cnx
+        dta1.Fill(dts1, "CoursJ")
+        dtt1 = dts1.Tables("CoursJ")
+        nb1 = dtt1.Rows.Count
+        For i = 0 To 7
+            If i < nb1 Then
+                L(i).Text = dtt1.Rows(i).Item("Devises") & ""
+                T(i).Text = dtt1.Rows(i).Item("C1") & ""
+                S(i).Text = dtt1.Rows(i).Item("EUI") & ""
+            End If
+        Next
+    End Sub
 End Class

@@ -121,7 +121,7 @@ Partial Public Class FFA
         End If
 
         If defDord = 3 Then
-            FPP1B.Show()
+            FPA1B.Show()
         End If
 
         If defDord = 4 Then
@@ -261,7 +261,7 @@ Partial Public Class FFA
                 End If
 
                 If defDord = 3 Then
-                    FPP1B.Show()
+                    FPA1B.Show()
                 End If
 
                 If defDord = 4 Then

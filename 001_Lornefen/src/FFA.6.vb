@@ -104,7 +104,7 @@ Partial Public Class FFA
                 FPAP.Show()
             End If
             If defDord = 3 Then
-                FPP1B.Show()
+                FPA1B.Show()
             End If
             If defDord = 4 Then
                 FPAP1B.Show()

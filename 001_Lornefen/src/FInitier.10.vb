@@ -446,10 +446,10 @@ Partial Public Class FInitier
         dateJr = Today
         ' From 20 December the desk is reminded to sell its currencies and print documents and
         ' commissions before the year ends.
-        If Day(dateJr) >= 20 And Month(dateJr) = 12 Then
+        If DateAndTime.Day(dateJr) >= 20 And Month(dateJr) = 12 Then
             MsgBox("Céder les devises avant le nouveau an et Imprimer les documents et les commissions avant la fin du mois ! لا تتركوا بيع العملات للسنة القادمة ")
         End If
-        If Day(dateJr) = 1 And Month(dateJr) = 1 Then
+        If DateAndTime.Day(dateJr) = 1 And Month(dateJr) = 1 Then
             MsgBox("Bonne année avec grand succé  سنة سعيدة مملوءة بالنجاح ")
         End If
 

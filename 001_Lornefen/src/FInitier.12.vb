@@ -342,8 +342,8 @@ Partial Public Class FInitier
         Me.Hide()
         ' From 20 December on, reminds users to sell their currencies and print documents before
         ' the year change.
-        If Day(Today) >= 20 And Month(Today) = 12 Then MsgBox("Céder les devises avant le nouveau an et Imprimer les documents et les commissions avant la fin du mois ! لا تتركوا بيع العملات للسنة القادمة ")
-        If Day(Today) = 1 And Month(Today) = 1 Then MsgBox("Bonne année avec grand succé  سنة سعيدة مملوءة بالنجاح ")
+        If DateAndTime.Day(Today) >= 20 And Month(Today) = 12 Then MsgBox("Céder les devises avant le nouveau an et Imprimer les documents et les commissions avant la fin du mois ! لا تتركوا بيع العملات للسنة القادمة ")
+        If DateAndTime.Day(Today) = 1 And Month(Today) = 1 Then MsgBox("Bonne année avec grand succé  سنة سعيدة مملوءة بالنجاح ")
         FMenu.Show()
     End Sub
 End Class

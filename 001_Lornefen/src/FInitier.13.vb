@@ -95,7 +95,6 @@ Partial Public Class FInitier
 
 
 
-    Public Property Timeout As Integer
 
     ''' <summary>
     ''' Starts an asynchronous upload through Client for the progress bar, then writes the same
@@ -201,7 +200,7 @@ fin:
         xan = xan - 1
     End Sub
 
-    Private Sub TextBox2_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub TextBox2_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox2.TextChanged
     End Sub
 
     ''' <summary>
@@ -233,7 +232,7 @@ fin:
 
     End Function
 
-    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         Timer1.Enabled = True
 
         Source = "c:\" & "ABC" & ".csv"

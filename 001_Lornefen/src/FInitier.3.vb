@@ -128,6 +128,7 @@ Partial Public Class FInitier
         Dim warez As Boolean
         warez = False
         Dim val1, val4 As Integer
+        Dim j As Integer
         val4 = 18
 
 
@@ -312,7 +313,7 @@ Partial Public Class FInitier
 
 
         Dim date1 As String
-        date1 = Day(Today) & "-" & Month(Today) & "-" & Year(Today)
+        date1 = DateAndTime.Day(Today) & "-" & Month(Today) & "-" & Year(Today)
 
         fich1 = System.Windows.Forms.Application.StartupPath & "\" & date1 & "\"
         fich2 = "ftp://203.0.113.10/G19/*.*"

@@ -34,14 +34,14 @@ Partial Public Class FInitier
         envoiA = 2
 
         ValEnvoi = True
-        xURLOC = "ftp://203.0.113.10/"
+        xURLOC = My.Settings.FtpEnvoi
 
         Try
 
             ' Upload the file  
             Dim request As FtpWebRequest = DirectCast(WebRequest.Create(New Uri(xURLOC & fichG)), FtpWebRequest)
             'Affecte le nom d'utilisateur et le mot de passe à l'objet request
-            request.Credentials = New NetworkCredential("utilisateur1", "<FTP_PASSWORD_1>")
+            request.Credentials = New NetworkCredential(My.Settings.FtpUtilisateur, My.Settings.FtpMotPasse)
             request.Method = WebRequestMethods.Ftp.UploadFile
             request.UseBinary = True
             request.UsePassive = False

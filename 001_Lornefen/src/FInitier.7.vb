@@ -7,11 +7,19 @@ Partial Public Class FInitier
     Public WithEvents Timer1 As System.Windows.Forms.Timer
 
     Public NumBT As String
-    Private dtt, xdt1, xdjr As Object
+    Private xdt1, xdjr As Object
     Private LaDate As Date
     Private xvalid As Object
     Private tab1() As Object
     Private Client As System.Net.WebClient
+    Private xURLOC As String
+    Private xcours2, InitPrg, EtatCI As Object
+    Private tabsrf(1, 34) As Object
+    Private dtsE As New DataSet
+    Private dtaE As OleDbDataAdapter
+    Private dttE As DataTable
+    Private cmdE As OleDbCommand
+    Private cmdbE As OleDbCommandBuilder
 
     Sub envoiGRTA()
         xdate = Today
@@ -44,7 +52,7 @@ Partial Public Class FInitier
         dtt1 = dts1.Tables("tmpachat")
         nb1 = dtt1.Rows.Count
         'nrjma li lqina rahi myada hiden
-        For a = 0 To nb1 - 1
+        For a As Integer = 0 To nb1 - 1
             ' Rows are only marked deleted here, and the Update below sends the DELETEs. This
             ' empties tmpachat before the Achat rows are copied in.
             dtt1.Rows(a).Delete()
@@ -126,7 +134,7 @@ Partial Public Class FInitier
         nb = dtt1.Rows.Count
         xdjr = Today
         i = 0
-        For a = 0 To nb - 1
+        For a As Integer = 0 To nb - 1
             xvalid = "O"
             xvalid = dtt1.Rows(a)(4)
             xdt1 = Today

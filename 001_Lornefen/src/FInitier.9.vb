@@ -8,6 +8,23 @@ Partial Public Class FInitier
         Dim i As Integer
         Dim m As Boolean
 
+        ' AnFin is the year of Nbre's DateInit, année the system year: they drive the monthly
+        ' queue and the year check below. C30j is loaded into dts for the snapshot and the trim.
+        année = Year(DateAndTime.Today)
+        sql = "select * from Nbre"
+        dts.Clear()
+        cmd = New OleDb.OleDbCommand(sql)
+        dta = New OleDb.OleDbDataAdapter(cmd)
+        cmd.Connection = cnx
+        dta.Fill(dts, "Nbre")
+        AnFin = Year(dts.Tables("Nbre").Rows(0)("DateInit"))
+        sql = "select * from C30j order by dateO"
+        cmd = New OleDb.OleDbCommand(sql)
+        dta = New OleDb.OleDbDataAdapter(cmd)
+        cmd.Connection = cnx
+        dta.Fill(dts, "C30j")
+        dtt = dts.Tables("C30j")
+
         ' Cash stock is saved only on or after this date; the string is converted to a date with
         ' the current regional settings.
         If DateAndTime.Today >= "01/01/2014" Then
@@ -95,6 +112,7 @@ Partial Public Class FInitier
             ValEnvoi = True
 
             i = 0
+            ReDim tab1(nb)
             For d = 0 To nb - 1
                 xvalid = dtt1.Rows(d)("Valid")
                 xdt1 = dtt1.Rows(d)("DateJ")
@@ -181,6 +199,7 @@ Partial Public Class FInitier
             i = 0
             Dim titab As Integer
             titab = 0
+            ReDim tab1(nb)
 
             For d = 0 To nb - 1
                 xvalid = "O"
@@ -361,10 +380,10 @@ Partial Public Class FInitier
 
         Dim dat1 As Date = DateAndTime.Today
         ' The reminder shows every day from 20 December to the end of the year.
-        If Day(dat1) >= 20 And Month(dat1) = 12 Then
+        If DateAndTime.Day(dat1) >= 20 And Month(dat1) = 12 Then
             MsgBox("Céder les devises avant le nouveau an et Imprimer les documents et les commissions avant la fin du mois ! لا تتركوا بيع العملات للسنة القادمة ")
         End If
-        If Day(dat1) = 1 And Month(dat1) = 1 Then
+        If DateAndTime.Day(dat1) = 1 And Month(dat1) = 1 Then
             MsgBox("Bonne année avec grand succé  سنة سعيدة مملوءة بالنجاح ")
         End If
         nActiv = False

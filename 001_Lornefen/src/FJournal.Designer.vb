@@ -28,7 +28,7 @@ Partial Class FJournal
         Me.ChangeGDataSet = New Lornefen.ChangeGDataSet()
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
         Me.TmpachatTableAdapter = New Lornefen.ChangeGDataSetTableAdapters.TmpachatTableAdapter()
-        Me.ChangeGDataSet1 = New Lornefen.ChangeGDataSet1()
+        Me.ChangeGDataSet1 = New Lornefen.ChangeGDataSet()
         CType(Me.TmpachatBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ChangeGDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ChangeGDataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -62,7 +62,7 @@ Partial Class FJournal
         '
         'ChangeGDataSet1
         '
-        Me.ChangeGDataSet1.DataSetName = "ChangeGDataSet1"
+        Me.ChangeGDataSet1.DataSetName = "ChangeGDataSet"
         Me.ChangeGDataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'FJournal
@@ -84,5 +84,5 @@ Partial Class FJournal
     Friend WithEvents TmpachatBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ChangeGDataSet As Lornefen.ChangeGDataSet
     Friend WithEvents TmpachatTableAdapter As Lornefen.ChangeGDataSetTableAdapters.TmpachatTableAdapter
-    Friend WithEvents ChangeGDataSet1 As Lornefen.ChangeGDataSet1
+    Friend WithEvents ChangeGDataSet1 As Lornefen.ChangeGDataSet
 End Class

@@ -25,9 +25,9 @@ Partial Class FJournal23
         Me.components = New System.ComponentModel.Container()
         Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
-        Me.ChangeGDataSet1 = New Lornefen.ChangeGDataSet1()
+        Me.ChangeGDataSet1 = New Lornefen.ChangeGDataSet()
         Me.TmpachatBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TmpachatTableAdapter = New Lornefen.ChangeGDataSet1TableAdapters.TmpachatTableAdapter()
+        Me.TmpachatTableAdapter = New Lornefen.ChangeGDataSetTableAdapters.TmpachatTableAdapter()
         CType(Me.ChangeGDataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TmpachatBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -46,7 +46,7 @@ Partial Class FJournal23
         '
         'ChangeGDataSet1
         '
-        Me.ChangeGDataSet1.DataSetName = "ChangeGDataSet1"
+        Me.ChangeGDataSet1.DataSetName = "ChangeGDataSet"
         Me.ChangeGDataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'TmpachatBindingSource
@@ -74,6 +74,6 @@ Partial Class FJournal23
     End Sub
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
     Friend WithEvents TmpachatBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ChangeGDataSet1 As Lornefen.ChangeGDataSet1
-    Friend WithEvents TmpachatTableAdapter As Lornefen.ChangeGDataSet1TableAdapters.TmpachatTableAdapter
+    Friend WithEvents ChangeGDataSet1 As Lornefen.ChangeGDataSet
+    Friend WithEvents TmpachatTableAdapter As Lornefen.ChangeGDataSetTableAdapters.TmpachatTableAdapter
 End Class

@@ -28,11 +28,12 @@ Partial Public Class FMenu
         mymail.Body = EmailText
 
 
-        Dim client As New SmtpClient("mail44.lwspanel.com")
+        Dim client As New SmtpClient(My.Settings.SmtpServeur)
 
-        ' Port 587 with EnableSsl upgrades the connection with STARTTLS.
-        client.Port = 587
-        client.EnableSsl = True
+        ' Port 587 with EnableSsl upgrades the connection with STARTTLS (server, port and SSL from
+        ' the settings).
+        client.Port = My.Settings.SmtpPort
+        client.EnableSsl = My.Settings.SmtpSsl
 
         ' The quarterly PDF must already exist beside the executable. The Attachment constructor
         ' is outside the Try, so a missing file throws to the caller.
@@ -57,10 +58,10 @@ Partial Public Class FMenu
 
     End Sub
 
-    Private Sub FMenu_Disposed(sender As Object, e As EventArgs)
+    Private Sub FMenu_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         deconnect()
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Numcircul = 0
         crd1 = 586
         crd2 = 10
@@ -155,8 +156,8 @@ Partial Public Class FMenu
         dta.Fill(dts, "Devise")
         dtt = dts.Tables("Devise")
         n1 = dtt.Rows.Count
-        ' Devise must hold at least 16 rows, or this indexing throws.
-        For i = 0 To 15
+        ' Devise must hold at least 17 rows, or this indexing throws.
+        For i = 0 To 16
             tabDevise(i) = dtt.Rows(i)("Code")
         Next
 

@@ -223,7 +223,7 @@ Partial Public Class FMenu
 
             If xordre = 6 Or xordre = 7 Or xordre = 8 Then
                 xcoursA = xcoursA / 100
-                xcoursV = xcoursA / 100
+                xcoursV = xcoursV / 100
                 CoursV = CoursV / 100
                 xcommis = xcommis / 100
             End If

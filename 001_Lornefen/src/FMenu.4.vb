@@ -71,11 +71,11 @@ Partial Public Class FMenu
     End Sub
 
     Private Sub ArchiverSiteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArchiverSiteToolStripMenuItem.Click
-        ' Fpat18 stays visible only while envoiGRT18 runs and is hidden as soon as the send
-        ' returns.
-        Fpat18.Show()
+        ' The wait screen FPtpt stays visible only while envoiGRT18 runs and is hidden as soon as
+        ' the send returns.
+        FPtpt.Show()
         envoiGRT18()
-        Fpat18.Hide()
+        FPtpt.Hide()
     End Sub
 
     Private Sub CaisseduJourToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CaisseduJourToolStripMenuItem.Click

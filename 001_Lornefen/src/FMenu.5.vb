@@ -36,7 +36,7 @@ Partial Public Class FMenu
             app.Worksheets(1).Name = "Feuil1"
             app.Worksheets(2).Name = "Feuil2"
             Dim qt As Object = app.Worksheets(1).QueryTables. _
-                Add(Connection:=("URL;http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-des-billets-de-banque-etrangers") _
+                Add(Connection:=("URL;" & My.Settings.UrlBkamBillets) _
                     , destination:=app.Worksheets(1).Range("$A$1"))
             With qt
                 .Name = _
@@ -62,7 +62,7 @@ Partial Public Class FMenu
             End With
 
             Dim qt1 As Object = app.Worksheets(2).QueryTables. _
-                Add(Connection:=("URL;http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-de-reference") _
+                Add(Connection:=("URL;" & My.Settings.UrlBkamReference) _
                     , destination:=app.Worksheets(2).Range("$A$1"))
 
             With qt1

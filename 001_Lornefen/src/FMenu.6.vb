@@ -20,7 +20,7 @@ Partial Public Class FMenu
         xls_app.Workbooks.Add()
         xls_app.Worksheets(1).Name = "Feuil1"
         xls_app.Worksheets(2).Name = "Feuil2"
-        Dim result = xls_app.Worksheets(1).QueryTables.Add(Connection:="URL;http://www.assaref.ma", destination:=xls_app.Worksheets(1).Range("$A$1"))
+        Dim result = xls_app.Worksheets(1).QueryTables.Add(Connection:="URL;" & My.Settings.UrlAssaref, destination:=xls_app.Worksheets(1).Range("$A$1"))
         With result
             .Name = "www.assaref.ma"
             .FieldNames = True
@@ -160,7 +160,7 @@ Partial Public Class FMenu
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
-        Process.Start("https://www.exchange-office.example")
+        Process.Start(My.Settings.UrlSiteWeb)
     End Sub
     ''' <summary>
     ''' Any exception from GetResponse gives False, including an HTTP error status from a reachable

@@ -90,7 +90,7 @@ Partial Public Class FMenu
         End If
     End Sub
 
-    Private Sub FMenu_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FMenu_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         FDevise.Timer1.Enabled = False
         FInitier.WindowState = vbMinimized
         FInitier.Hide()

@@ -71,6 +71,7 @@ Partial Public Class FModifV
             ' With 3 sale lines, nb1 is 2 and i runs from 0 to 1. With fewer than 2 lines the loop
             ' body never runs, so Rows(1) exists whenever it is read.
             nb1 = dtt2.Rows.Count - 1
+            ReDim TABT(1, 1) : ReDim tabvente(nb1, 38)
 
             For i = 0 To nb1 - 1
                 TABT(0, 0) = dtt2.Rows(0)("Ordre")

@@ -106,4 +106,5 @@ Partial Class FModifV
     ''' Being Public, any code holding the form can read it or replace it.
     ''' </summary>
     Public TABT(,)
+    Public tabvente(,)
 End Class

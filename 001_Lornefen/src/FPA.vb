@@ -51,9 +51,7 @@ Public Class FPA
     sourceDC = sourceGraphic.GetHdc()
     destinDC = destinGraphic.GetHdc()
 
-    BitBlt(destinDC, 0, 0, Me.ClientRectangle.Width, _
-         Me.ClientRectangle.Height, sourceDC, 0, 0, _
-         &HCC0020)
+    Graphics.FromImage(destinationImage).CopyFromScreen(Me.PointToScreen(Point.Empty), Point.Empty, Me.ClientRectangle.Size)
 
     ' Both device contexts must be released before the bitmap is drawn with again.
     sourceGraphic.ReleaseHdc(sourceDC)

@@ -14,7 +14,7 @@ Public Class FPvente
 
 
 
-    Private Sub FPV_Load(sender As Object, e As EventArgs)
+    Private Sub FPV_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.TmpAchatTableAdapter.Fill(Me.ChangeGDataSet.Tmpachat)
         nb = 0
         nb1 = 0

@@ -6,6 +6,7 @@ Public Class FUtilis
     End Sub
 
     Private Sub FUtilis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        connect17()
         Me.UtilisatTableAdapter.Fill(Me.ChangeGDataSet.utilisat)
         sql = "select * from utilisat "
         ' Clears the shared set first so a reload does not add the rows twice.
@@ -35,6 +36,7 @@ Public Class FUtilis
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Any non-empty text passes, including a name typed into TextBox1.
         If TextBox1.Text <> "" Then
+            xutilis = TextBox1.Text
             Me.Hide()
             FInitier.Show()
         Else

@@ -83,8 +83,8 @@ Partial Public Class FVente
             Exit Sub
 
         End If
-        ' For order 14, the test is on xsomme, not on the amount sold.
-        xzz = xsomme Mod 1000
+        ' Order 14 needs multiples of 1000.
+        xzz = xmontantAch Mod 1000
         If xzz <> 0 And (xordre = 14) Then
             rep = MsgBox("Corriger la somme !!", MsgBoxStyle.Exclamation, "Confirmation")
             Exit Sub
@@ -478,7 +478,7 @@ Partial Public Class FVente
             dtr1("rachat") = xrachat
             If CRachat.Checked = True Then
                 xautorit = TJRacha.Text
-                dtr("NatureDotation") = xautorit
+                dtr1("NatureDotation") = xautorit
 
             End If
 
@@ -786,6 +786,8 @@ Partial Public Class FVente
             dts.Tables("tmpvente").Rows.Add(dtr)
             cmdb = New OleDb.OleDbCommandBuilder(dta)
             dta.Update(dts, "tmpvente")
+            ' Button2 writes the client record from these, as the single sale does above.
+            xCIN = TCNI.Text : xpass = TPass.Text : xadresse = TAdresse.Text : xnom = ClientTextBox.Text
 
             passG = False
             nb3 += 1

@@ -65,8 +65,7 @@ Partial Public Class FVente
         Dim k, L As Integer
         ' Stock and drawers are saved after each sale line rather than once at the end.
         For k = 0 To dtt.Rows.Count - 1
-            ' Only the first 16 Devise rows are scanned, so the table must hold at least 16 rows.
-            For i = 0 To 15
+            For i = 0 To nb2 - 1
                 If dtt1.Rows(i).Item("Code") = dtt.Rows(k).Item("CodeD") Then
                     ' Example: VenteJ 100, Caisse 500, line sells 20, giving VenteJ 120 and Caisse
                     ' 480.
@@ -81,7 +80,7 @@ Partial Public Class FVente
             Next
             ' The dirham counter-value goes into the DH stock and into one drawer. Every user
             ' other than "Caissier1" is booked on Caisse2.
-            For L = 0 To 15
+            For L = 0 To nb2 - 1
                 If dtt1.Rows(L).Item("Code") = "DH" Then
                     dtt1.Rows(L).Item("Caisse") = dtt1.Rows(L).Item("Caisse") + dtt.Rows(k).Item("ContreValDH")
                     If xutilis = "Caissier1" Then
@@ -230,7 +229,6 @@ Partial Public Class FVente
             dta.Fill(dts, "tmpvente")
             dtt = dts.Tables("tmpvente")
 
-            dtt.Reset()
             If dtt.Rows.Count > 0 Then
                 For i = 0 To dtt.Rows.Count - 1
                     dtt.Rows(i).Delete()
@@ -423,19 +421,19 @@ Partial Public Class FVente
         FMenu.Show()
     End Sub
 
-    Private Sub RPass_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RPass_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RPass.CheckedChanged
         If RPass.Checked Then
             xnid = "PASS"
         End If
     End Sub
 
-    Private Sub RCNI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RCNI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RCNI.CheckedChanged
         If RCNI.Checked Then
             xnid = "CNI"
         End If
     End Sub
 
-    Private Sub RCIM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RCIM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RCIM.CheckedChanged
         If RCIM.Checked Then
             xnid = "CIM"
         End If

@@ -133,19 +133,19 @@ Partial Public Class FVente
             End If
         End If
     End Sub
-    Private Sub ListClient_ChangeUICues(sender As Object, e As System.Windows.Forms.UICuesEventArgs)
+    Private Sub ListClient_ChangeUICues(sender As Object, e As System.Windows.Forms.UICuesEventArgs) Handles ListClient.ChangeUICues
 
     End Sub
-    Private Sub ListClient_DoubleClick(sender As Object, e As System.EventArgs)
+    Private Sub ListClient_DoubleClick(sender As Object, e As System.EventArgs) Handles ListClient.DoubleClick
         choi = 1
 
     End Sub
-    Private Sub ListClient_RightToLeftChanged(sender As Object, e As System.EventArgs)
+    Private Sub ListClient_RightToLeftChanged(sender As Object, e As System.EventArgs) Handles ListClient.RightToLeftChanged
     End Sub
     ''' <summary>
     ''' choi ends as 3 when the list has exactly one entry, otherwise as 1.
     ''' </summary>
-    Private Sub ListClient_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub ListClient_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListClient.SelectedIndexChanged
         choi = 1
         If (ListClient.Items.Count = 1) Then
             choi = 3
@@ -291,7 +291,7 @@ Partial Public Class FVente
     ''' <summary>
     ''' Deletes every Client row, then rebuilds the table from the vente table.
     ''' </summary>
-    Private Sub Button6_Click(sender As Object, e As System.EventArgs)
+    Private Sub Button6_Click(sender As Object, e As System.EventArgs) Handles Button6.Click
         Dim m As Integer
         ' Holds indices 0 to 6223, so more than 6224 clients raise an index error here.
         Dim b(6223) As String  ' stocker les CNI
@@ -375,7 +375,7 @@ Partial Public Class FVente
         MsgBox("ok")
 
     End Sub
-    Private Sub ListClient_SelectedValueChanged(sender As Object, e As System.EventArgs)
+    Private Sub ListClient_SelectedValueChanged(sender As Object, e As System.EventArgs) Handles ListClient.SelectedValueChanged
 
 
     End Sub

@@ -233,8 +233,8 @@ Partial Public Class FVente
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        sav24()
     End Sub
 
     Private Sub TPays_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -386,5 +386,41 @@ Partial Public Class FVente
         If Val(ContreValDHTextBox.Text) > 0 Then
             Button1.Enabled = True
         End If
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+
+    End Sub
+
+    Private Sub CSIR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSIR.CheckedChanged
+
+    End Sub
+
+    Private Sub ClientTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientTextBox.TextChanged
+
+    End Sub
+
+    Private Sub LCLI_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LCLI.TextChanged
+
+    End Sub
+
+    Private Sub TAdresse_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TAdresse.KeyPress
+
+    End Sub
+
+    Private Sub TAdresse_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAdresse.TextChanged
+
+    End Sub
+
+    Private Sub TDate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TDate.TextChanged
+
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+
+    End Sub
+
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+
     End Sub
 End Class

@@ -87,7 +87,7 @@ Partial Public Class FInitier
 
     Public Function IsConnectionAvailable() As Boolean
 
-        Dim objUrl As New System.Uri("http://www.google.fr")
+        Dim objUrl As New System.Uri(My.Settings.UrlConnexion)
 
         Dim objWebReq As System.Net.WebRequest
         objWebReq = System.Net.WebRequest.Create(objUrl)

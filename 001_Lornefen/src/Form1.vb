@@ -560,7 +560,7 @@ Public Class Form1
         TextBox1.Text = ""
         TextBox2.Text = ""
 
-        FJourR.Show()
+        FJournal.Show()
         deconnect()
     End Sub
     Public Sub deconnect()

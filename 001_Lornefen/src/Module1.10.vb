@@ -7,7 +7,7 @@ Imports System.Net.Mail
 Imports Microsoft.Office.Interop
 
 Partial Module Module1
-    Public tab2d(,) As String
+    Public tab2d(1, 32) As String
 
 
     Public Sub CoursBKM()

@@ -95,7 +95,7 @@ Partial Module Module1
             End If
         Next
         cmdb1 = New OleDbCommandBuilder(dta1)
-        dta1.Update(dts1, "Journal")
+        dta1.Update(dts1, "JournalErr")
 
         sql = "select * from venteErr"
         dts.Clear()
@@ -209,7 +209,7 @@ Partial Module Module1
 
         'Fichiers 
         Dim ch10 As String
-        Dim xmoisStr As String = Str(xmois1)
+        Dim xmoisStr As String = Trim(Str(xmois1))
         ' Months below 10 get a leading zero, so 3 becomes "03".
         If xmois1 < 10 Then xmoisStr = "0" & xmois1
         ch10 = "Recap-" & xmoisStr & "-" & année & "-" & codetablis1 & ".csv"

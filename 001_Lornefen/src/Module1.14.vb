@@ -29,6 +29,40 @@ Partial Module Module1
     Public xtotal As Double
     Public xdate, xdat1, xdat2 As Date
     Public nb, nb1 As Object
+    ' the state the screens share: slips and counters
+    Public numbon, NumBTV, xnbon, nb2, nb3, nb4, n3, rownum, Ligne As Object
+    Public xcas, xnbre, xnbre1 As Integer
+    Public tabM(4, 1) As Object
+    Public totD As Double
+    ' print and default settings (Defaut)
+    Public defImp, defNbre, defDord, NbreB As Integer
+    Public defClient, defpays, defPay, defBank As String
+    Public ImpDrct As Boolean
+    Public XEmailS, xEmailC, fich11 As Object
+    ' till and rates
+    Public CaisseGen As Double
+    Public CaisseU1, CaisseU2, xcaisse As Object
+    Public xcours, xcours1, xcoursA, xcoursV, xcoursMoy As Object
+    Public COUREUR, COURUSD, COURGBP, COURCHF As Object
+    ' client and sale fields
+    Public xnom, xpiece, xCIN, xadresse, xcodeD, xcodeOP, xcodpays, xcedant, xcédant, xCND, xcodDot As Object
+    Public xnid, xID, xpays, xdotation, xrachat, xmineur, xNatureMR, xnationalite, xcodebnk, xutilis As Object
+    Public xmontantAch, xmontantVent, xcontrvalDH, xsomme, xcommis As Double
+    ' the office's details (etablis)
+    Public xEtablis, AdressEtab, xvilleE, xTel, xFax, xRC, xIF, xICE, xCNSS, xPatente, xCompte As String
+    Public XCapital As Object
+    ' statements, sending and archives
+    Public trimestre, FichTR As String
+    Public Numcircul, crd1, crd2 As Integer
+    Public tab1(128), tab2(128), tab3(128) As Object
+    Public AnFin, xan, xan1, xan2, xan3, xmois As Object
+    Public moisenv As Integer
+    Public xdat3, xdat4 As Date
+    Public EnvCompt, Carchi, ValEnvoi, PassEnvoiG, EnvJ, EnvM, EnvoiDork As Boolean
+    Public envoiA As Integer
+    Public CommisGM, ModCommis As Double
+    Public var111, fich3, Enregistrement, conn As Object
+    Public dtr2 As DataRow
     ''' <summary>
     ''' Writes one line per row of dtt1, separated by ";". The caller must fill dtt1 and set nb1 to
     ''' its row count first.
@@ -358,6 +392,171 @@ Partial Module Module1
 
 
         MsgBox("C'est Vérifié !!")
+    End Sub
+
+    ''' <summary>
+    ''' Opens cnx on ChangeG.mdb beside the program. It is called before most jobs, so an open
+    ''' connection is kept as it is.
+    ''' </summary>
+    Public Sub connect17()
+        If cnx Is Nothing OrElse cnx.State <> ConnectionState.Open Then
+            conn = "provider = microsoft.jet.oledb.4.0 ; data source = " & Application.StartupPath & "\ChangeG.mdb;"
+            cnx = New OleDbConnection
+            cnx.ConnectionString = conn
+            cnx.Open()
+        End If
+    End Sub
+    Public Sub deconnect()
+        dts.Clear()
+        dts1.Clear()
+        If cnx IsNot Nothing Then cnx.Close()
+        cnx = Nothing
+    End Sub
+    ''' <summary>
+    ''' Opens cnx1 on the rates database Bureaux.mdb (table CoursJ20).
+    ''' </summary>
+    Public Sub connect20()
+        conn1 = "provider = microsoft.jet.oledb.4.0 ; data source = " & Application.StartupPath & "\Bureaux.mdb;"
+        cnx1 = New OleDbConnection
+        cnx1.ConnectionString = conn1
+        cnx1.Open()
+    End Sub
+    Public Sub deconnect20()
+        If cnx1 IsNot Nothing Then cnx1.Close()
+        cnx1 = Nothing
+        conn1 = Nothing
+    End Sub
+    ''' <summary>
+    ''' Opens cnx1 on the archive of year an, StartupPath\an\ChangeG.mdb; the current year is read
+    ''' from ChangeG.mdb beside the program.
+    ''' </summary>
+    Public Sub connectAncien(ByVal an)
+        If an <> Year(Today) Then
+            If Dir(Application.StartupPath & "\" & an & "\ChangeG.mdb", FileAttribute.Normal) = "" Then
+                MsgBox("Archive non Trouvé !!")
+                Exit Sub
+            End If
+            conn1 = "provider = microsoft.jet.oledb.4.0 ; data source = " & Application.StartupPath & "\" & an & "\ChangeG.mdb;"
+        Else
+            conn1 = "provider = microsoft.jet.oledb.4.0 ; data source = " & Application.StartupPath & "\ChangeG.mdb;"
+        End If
+        cnx1 = New OleDbConnection
+        cnx1.ConnectionString = conn1
+        cnx1.Open()
+    End Sub
+    Public Sub deconAncien()
+        If cnx1 IsNot Nothing Then cnx1.Close()
+        cnx1 = Nothing
+        conn1 = Nothing
+    End Sub
+    ''' <summary>
+    ''' The office's details, row 0 of etablis, into the globals the slips and statements print.
+    ''' </summary>
+    Public Sub Etab()
+        Dim dsE As New DataSet
+        Dim cmdE As OleDbCommand
+        Dim dtaE As OleDbDataAdapter
+        Dim rE As DataRow
+        connect17()
+        cmdE = New OleDbCommand("select * from etablis")
+        cmdE.Connection = cnx
+        dtaE = New OleDbDataAdapter(cmdE)
+        dtaE.Fill(dsE, "etablis")
+        rE = dsE.Tables("etablis").Rows(0)
+        xEtablis = rE("nometab") & ""
+        AdressEtab = rE("Adresse") & ""
+        xvilleE = rE("ville") & ""
+        xTel = rE("téléphone") & ""
+        xFax = rE("faxe") & ""
+        codEtablis = rE("numautorise") & ""
+        xPatente = rE("patente") & ""
+        xCNSS = rE("CNSS") & ""
+        xRC = rE("RC") & ""
+        xIF = rE("IF") & ""
+        XCapital = rE("Capital")
+        xCompte = rE("Compte") & ""
+        xICE = rE("ICE") & ""
+    End Sub
+    ''' <summary>
+    ''' The office's code as it goes into file names: codEtablis with "/" turned into "-".
+    ''' </summary>
+    Public Sub codEtablisse()
+        codetablis1 = Replace(codEtablis & "", "/", "-")
+    End Sub
+    ''' <summary>
+    ''' The defaults set in FDefaut: bank, client and country of a new slip, the print mode
+    ''' (PRC, "Impr-direct"), the purchase and sale slip layouts (Bord-A, Bord-V), the number of
+    ''' copies and the two e-mail addresses.
+    ''' </summary>
+    Public Sub Defaut()
+        Dim dsD As New DataSet
+        Dim cmdD As OleDbCommand
+        Dim dtaD As OleDbDataAdapter
+        Dim rD As DataRow
+        connect17()
+        cmdD = New OleDbCommand("select * from Defaut ")
+        cmdD.Connection = cnx
+        dtaD = New OleDbDataAdapter(cmdD)
+        dtaD.Fill(dsD, "Defaut")
+        rD = dsD.Tables("Defaut").Rows(0)
+        defBank = rD("Banque") & ""
+        defClient = rD("Client") & ""
+        defpays = rD("Pays") & ""
+        defPay = defpays
+        defImp = Val(rD("PRC") & "")
+        defDord = Val(rD("Bord") & "")
+        defNbre = Val(rD("Print") & "")
+        NbreB = Val(rD("NbreB") & "")
+        XEmailS = rD("EmailS") & ""
+        xEmailC = rD("EmailC") & ""
+    End Sub
+    ''' <summary>
+    ''' What the menu needs at its start: the office's code, the till total of its banner and the
+    ''' date attijari stamps on the rates it fetches.
+    ''' </summary>
+    Public Sub inifmenu()
+        codEtablisse()
+        caisse2500005()
+        dateAttijari = Today
+    End Sub
+    ''' <summary>
+    ''' CaisseGen, the value in DH of every currency in the till; above 500 000 DH the menu's
+    ''' banner asks for a bank deposit.
+    ''' </summary>
+    Public Sub caisse2500005()
+        Dim dsC As New DataSet
+        Dim cmdC As OleDbCommand
+        Dim dtaC As OleDbDataAdapter
+        Dim dttC As DataTable
+        Dim d As Integer
+        connect17()
+        cmdC = New OleDbCommand("select * from Devise order by ordre")
+        cmdC.Connection = cnx
+        dtaC = New OleDbDataAdapter(cmdC)
+        dtaC.Fill(dsC, "Devise")
+        dttC = dsC.Tables("Devise")
+        CaisseGen = 0
+        For d = 0 To dttC.Rows.Count - 1
+            If dttC.Rows(d)("Caisse") > 0 And dttC.Rows(d)("code") <> "DH" Then
+                If (dttC.Rows(d)("ordre") <> 6) And (dttC.Rows(d)("ordre") <> 7) And (dttC.Rows(d)("ordre") <> 8) Then
+                    CaisseGen = CaisseGen + dttC.Rows(d)("Caisse") * dttC.Rows(d)("AchatClientèle")
+                Else
+                    CaisseGen = CaisseGen + (dttC.Rows(d)("Caisse") * dttC.Rows(d)("AchatClientèle")) / 100
+                End If
+            End If
+        Next d
+    End Sub
+    ''' <summary>
+    ''' Menu "Verif": the purchases' currency code, order and value in DH checked against Devise.
+    ''' </summary>
+    Public Sub verifD()
+        verifOrd()
+    End Sub
+    ''' <summary>
+    ''' End of a statement print: what is left of Excel is closed.
+    ''' </summary>
+    Public Sub FinRel()
+        fermexcel()
     End Sub
 
 End Module

@@ -9,8 +9,8 @@ Partial Module Module1
     Public I, q As Integer
     Public chemin
     Public passG As Boolean
-    Public tabl1(,) As Object
-    Public tabl2(,) As Object
+    Public tabl1(15, 16) As Object
+    Public tabl2(8, 16) As Object
     Public jour1
     Public Sub Quitter()
 
@@ -248,7 +248,7 @@ Partial Module Module1
 
             Dim objTemp As Object
 
-            objTemp = .Add(Connection:="URL;https://bpnet.gbp.ma/Public/FinaServices/ExchangeRate", destination:=xls.Worksheets(1).Range("$A$1"))
+            objTemp = .Add(Connection:="URL;" & My.Settings.UrlBcp, destination:=xls.Worksheets(1).Range("$A$1"))
 
             objTemp.Name = "https://bpnet.gbp.ma/Public/FinaServices/ExchangeRate"
             objTemp.FieldNames = True

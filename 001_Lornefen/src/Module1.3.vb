@@ -25,7 +25,7 @@ Partial Module Module1
 
     Public dateAttijari
 
-    Public tabl3(,) As Object
+    Public tabl3(8, 52) As Object
 
 
 
@@ -43,7 +43,7 @@ Partial Module Module1
         xls.Workbooks.Add()
         xls.Worksheets(1).Name = "Feuil1"
         xls.Worksheets(2).Name = "Feuil2"
-        With xls.Worksheets(1).QueryTables.Add(Connection:="URL;https://attijarinet.attijariwafa.com/particulier/public/coursdevise", destination:=xls.Worksheets(1).Range("$A$2"))
+        With xls.Worksheets(1).QueryTables.Add(Connection:="URL;" & My.Settings.UrlAttijari, destination:=xls.Worksheets(1).Range("$A$2"))
 
             .Name = "https://attijarinet.attijariwafa.com/particulier/public/coursdevise"
             .FieldNames = True

@@ -1,7 +1,7 @@
 Imports Microsoft.Office.Interop
 Partial Module Module1
     Public zz As Object
-    Public tablXE(,) As Object
+    Public tablXE(8, 16) As Object
     Public aa As Object
     Public Sub invest()
         ' Errors in any step are ignored and execution moves to the next line, so failures pass

@@ -102,12 +102,12 @@ Partial Module Module1
         fichEnvoi = "A-" & V10 & "-" & codetablis1 & ".csv"
         Fviter = Application.StartupPath & "\" & fichEnvoi
 
-        fich_ftp = "ftp://upload.example/2025/" & codetablis1 & "/"
+        fich_ftp = My.Settings.FtpGRT & codetablis1 & "/"
         rcode = Dir(fich_ftp, vbNormal)
 
 
         Try
-            Dim request As FtpWebRequest = CType(WebRequest.Create("ftp://upload.example/2025/" & fichEnvoi), FtpWebRequest)
+            Dim request As FtpWebRequest = CType(WebRequest.Create(My.Settings.FtpGRT & fichEnvoi), FtpWebRequest)
             request.Credentials = New NetworkCredential("FTP_USER", "FTP_PASSWORD")
             request.Method = WebRequestMethods.Ftp.UploadFile
 
@@ -172,7 +172,7 @@ Partial Module Module1
         FEnvoi.Label1.Text = "Envoi des données au site "
         FEnvoi.Label3.Text = ""
         Try
-            Dim request As FtpWebRequest = CType(WebRequest.Create("ftp://upload.example/2025/" & fichEnvoi), FtpWebRequest)
+            Dim request As FtpWebRequest = CType(WebRequest.Create(My.Settings.FtpGRT & fichEnvoi), FtpWebRequest)
             request.Credentials = New NetworkCredential("FTP_USER", "FTP_PASSWORD")
             request.Method = WebRequestMethods.Ftp.UploadFile
 
@@ -234,7 +234,7 @@ Partial Module Module1
         FEnvoi.Label1.Text = "Envoi des données au site "
         FEnvoi.Label3.Text = ""
         Try
-            Dim request As FtpWebRequest = CType(WebRequest.Create("ftp://upload.example/2025/" & fichEnvoi), FtpWebRequest)
+            Dim request As FtpWebRequest = CType(WebRequest.Create(My.Settings.FtpGRT & fichEnvoi), FtpWebRequest)
             request.Credentials = New NetworkCredential("FTP_USER", "FTP_PASSWORD")
             request.Method = WebRequestMethods.Ftp.UploadFile
 

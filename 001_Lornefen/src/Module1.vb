@@ -7,10 +7,10 @@ Imports System.Data.OleDb
 Partial Module Module1
     Public n1, xordre As Object
     Public xdevise As String
-    Public tabCrsA(), tabCrsV(), tabCrsB() As Object
+    Public tabCrsA(16), tabCrsV(16), tabCrsB(16) As Object
     Public xcode As String
     Public xmontant As Double
-    Public tabDevise() As String
+    Public tabDevise(16) As String
     Public Sub verifOrd()
         Dim t1(15) As Object
         ' Any failing statement is skipped, so the routine still reaches Update and the message.
@@ -26,7 +26,7 @@ Partial Module Module1
         n1 = dtt1.Rows.Count
         For I = 0 To 16 - 1
             t1(I) = dtt1.Rows(I).Item("ordre")
-            tabDevise(I) = dtt1.Rows(I).Item("Utilisat")
+            tabDevise(I) = dtt1.Rows(I).Item("Code")
         Next
         sql = "select * from Achat"
         dts.Clear()
@@ -44,7 +44,7 @@ Partial Module Module1
                 If Trim(dtt1.Rows(j).Item("Devise")) = Trim(xdevise) Then
                     xordre = 0
                     xordre = dtt1.Rows(j).Item("ordre")
-                    xcode = dtt1.Rows(j).Item("Utilisat")
+                    xcode = dtt1.Rows(j).Item("Code")
                     Exit For
                 End If
             Next
@@ -83,7 +83,7 @@ Partial Module Module1
             tabDevise(i) = ""
         Next
         For i = 0 To 16 - 1
-            tabDevise(i) = dtt1.Rows(i).Item("Utilisat")
+            tabDevise(i) = dtt1.Rows(i).Item("Code")
         Next i
 
         sql = "select * from Achat"
@@ -192,7 +192,7 @@ Partial Module Module1
             tabDevise(i) = ""
         Next
         For i = 0 To 16 - 1
-            tabDevise(i) = dtt1.Rows(i).Item("Utilisat")
+            tabDevise(i) = dtt1.Rows(i).Item("Code")
         Next i
 
         sql = "select * from Achat"
