@@ -174,13 +174,13 @@ Partial Public Class FArchi
         ' defImp 0 opens the form chosen by defNbre 1 to 4, and any other defNbre opens nothing.
         If defImp = 0 Then
             ImpDrct = True
-            If defNbre = 1 Then FPA.Show()
-            If defNbre = 2 Then FPAP.Show()
+            If defNbre = 1 Then FPA.ShowDialog()
+            If defNbre = 2 Then FPAP.ShowDialog()
             If (defNbre = 3) Then
-                FPA1B.Show()
+                FPA1B.ShowDialog()
             End If
             If (defNbre = 4) Then
-                FPAP1B.Show()
+                FPAP1B.ShowDialog()
             End If
         End If
         If defImp = 1 Then FAchat.Impach()

@@ -81,10 +81,10 @@ Partial Public Class FArchi
         ' nothing.
         If defImp = 0 Then
             ImpDrct = True
-            If defNbre = 1 Then My.Forms.FPV.Show()
-            If defNbre = 2 Then My.Forms.FPVP.Show()
-            If defNbre = 3 Then My.Forms.FPVB1.Show()
-            If defNbre = 4 Then My.Forms.FPVP1B.Show()
+            If defNbre = 1 Then My.Forms.FPV.ShowDialog()
+            If defNbre = 2 Then My.Forms.FPVP.ShowDialog()
+            If defNbre = 3 Then My.Forms.FPVB1.ShowDialog()
+            If defNbre = 4 Then My.Forms.FPVP1B.ShowDialog()
         End If
         If defImp = 1 Then My.Forms.FVente.ImpVente()
     End Sub

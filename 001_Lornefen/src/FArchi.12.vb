@@ -109,6 +109,7 @@ Partial Public Class FArchi
             copyV(2018)
         End If
 
+        cnx.Close() : connect17()
         MsgBox("Archives récupérés !")
     End Sub
 

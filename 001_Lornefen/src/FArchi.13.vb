@@ -211,7 +211,7 @@ Partial Public Class FArchi
             Etab()
 
 
-            tmpA()
+            FMenu.tmpA()
             sql = "select * from tmpachat order by Heure"
             dts1.Clear()
             cmd1 = New OleDbCommand(sql)
@@ -281,7 +281,7 @@ Partial Public Class FArchi
             End If
 
             If defDord = 3 Then
-                FPP1B.Show()
+                FPA1B.Show()
             End If
             If defDord = 4 Then
                 FPAP1B.Show()

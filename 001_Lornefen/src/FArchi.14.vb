@@ -163,7 +163,7 @@ Partial Public Class FArchi
 
             Etab()
 
-            tmpA()
+            FMenu.tmpA()
 
             sql = "select * from tmpachat"
             dts1.Clear()

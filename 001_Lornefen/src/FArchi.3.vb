@@ -2,6 +2,11 @@ Imports System.Data.OleDb
 
 Partial Public Class FArchi
     Inherits Form
+    Private dtsBnk As New DataSet
+    Private dtaBnk As OleDbDataAdapter
+    Private dttBnk As DataTable
+    Private cmdBnk As OleDbCommand
+    Private cmdbBnk As OleDbCommandBuilder
 
     Public Sub com25()
         Dim tabMul(4, 16) As Object
@@ -90,6 +95,7 @@ Partial Public Class FArchi
         ' rows. If the end date is before the start date, nbre is negative and only the blank
         ' row at the end is written.
         nbre = DateDiff("d", xdat1, xdat2)
+        NbreJ = 0
 
         xdat3 = xdat1
         For x = 0 To nbre

@@ -326,7 +326,7 @@ Partial Public Class FArchi
         dta.Fill(dts, "tmpD")
         dtt = dts.Tables("tmpD")
         If Carchi Then
-            My.Forms.FCommisArch.Show()
+            My.Forms.FComp1.Show()
         Else
             My.Forms.FCommisP.Show()
         End If

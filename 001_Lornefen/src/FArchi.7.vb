@@ -96,7 +96,7 @@ Partial Public Class FArchi
         sql = "select * from Devise order by ordre "
         cmd1 = New OleDbCommand(sql)
         dta1 = New OleDbDataAdapter(cmd1)
-        cmd1.Connection = cnx
+        cmd1.Connection = cnx1
         dts1.Clear()
         dta1.Fill(dts1, "Devise")
         dtt1 = dts1.Tables("Devise")
@@ -112,7 +112,7 @@ Partial Public Class FArchi
         sql = "select * from Achat"
         cmd1 = New OleDbCommand(sql)
         dta1 = New OleDbDataAdapter(cmd1)
-        cmd1.Connection = cnx
+        cmd1.Connection = cnx1
         dts1.Clear()
         dta1.Fill(dts1, "Achat")
         dtt1 = dts1.Tables("Achat")
@@ -159,7 +159,7 @@ dtt1.Rows(j)("DateO") >= xdat1 And dtt1.Rows(j)("DateO") <= xdat2 And xordre <> 
         sql = "select * from Vente "
         cmd1 = New OleDbCommand(sql)
         dta1 = New OleDbDataAdapter(cmd1)
-        cmd1.Connection = cnx
+        cmd1.Connection = cnx1
         dts1.Clear()
         dta1.Fill(dts1, "Vente")
         dtt1 = dts1.Tables("Vente")
@@ -200,7 +200,7 @@ dtt1.Rows(j)("DateO") >= xdat1 And dtt1.Rows(j)("DateO") <= xdat2 And xordre <> 
         sql = "select * from Banque "
         cmd1 = New OleDbCommand(sql)
         dta1 = New OleDbDataAdapter(cmd1)
-        cmd1.Connection = cnx
+        cmd1.Connection = cnx1
         dts1.Clear()
         dta1.Fill(dts1, "Banque")
         dtt1 = dts1.Tables("Banque")
@@ -303,7 +303,7 @@ dtt1.Rows(j)("DateO") >= xdat1 And dtt1.Rows(j)("DateO") <= xdat2 And xordre <> 
         Tan.Text = CStr(Year(Today) - 1)
     End Sub
 
-    Private Sub Tan_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Tan_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tan.TextChanged
         xan = Val(Tan.Text)
         ' Assigning these strings to Value converts them with the current culture, so a day-first
         ' culture is needed.
@@ -312,7 +312,7 @@ dtt1.Rows(j)("DateO") >= xdat1 And dtt1.Rows(j)("DateO") <= xdat2 And xordre <> 
         TDate1.Text = "01/01/" & xan
         TDate2.Text = "31/12/" & xan
     End Sub
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Errors from deconAncien are ignored, so the form still hides and the menu still shows.
         On Error Resume Next
         deconAncien()

@@ -1,13 +1,13 @@
 Partial Public Class FArchi
     Inherits System.Windows.Forms.Form
 
-    Private Sub DT1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DT1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DT1.ValueChanged
         ' The date is turned into text in the current culture, and dtail parses it back with
         ' DateValue.
         TDate1.Text = DT1.Value
     End Sub
 
-    Private Sub DT2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DT2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DT2.ValueChanged
         TDate2.Text = DT2.Value
     End Sub
 

@@ -20,6 +20,7 @@ Public Class FCours
     Public page As Object = ""
     Public xx As Object
     Dim nb As Double
+    Dim pass As Object = 0
 
     ''' <summary>
     ''' Inside this class, a call written as Right(text, n) reaches this property, not the string

@@ -106,8 +106,8 @@ Partial Public Class FDevise
         Dim S() As Label = {S1, S2, S3, S4, S5, S6, S7, S8}
         sql = "select * from CoursJ order by ordre"
         dts1.Clear()
-        cmd1 = New OleDbCommand(sql)
-        dta1 = New OleDbDataAdapter(cmd1)
+        cmd1 = New OleDb.OleDbCommand(sql)
+        dta1 = New OleDb.OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "CoursJ")
         dtt1 = dts1.Tables("CoursJ")

@@ -583,7 +583,6 @@ Partial Class FFA
         Me.TableAdapterManager.AchatErrTableAdapter = Nothing
         Me.TableAdapterManager.AchatTableAdapter = Nothing
         Me.TableAdapterManager.AttijaTableAdapter = Nothing
-        Me.TableAdapterManager.SeldetiaTableAdapter = Nothing
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.BanqueMarTableAdapter = Nothing
         Me.TableAdapterManager.BanqueTableAdapter = Nothing

@@ -16,6 +16,7 @@ Public Class FModDevise
     Dim bounds
     Dim g
     Dim img As System.Drawing.Image
+    Dim fich4, fich5, Lecteur, path As String
 
     Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, _
       ByVal dwFlags As Long, ByVal dwExtraInfo As Long)

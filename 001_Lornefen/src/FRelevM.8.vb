@@ -142,6 +142,7 @@ Partial Public Class FRelevM
                 End Select
             End If
         Next
+        For i = 4 To 40 : TT(1, i) = 0 : Next i
         For i = 0 To nb1 - 1
             xordre = dtt1.Rows(i).Item("ordre")
             ' Code 301 accumulates into slot 1, using the same ordre-to-column mapping as every

@@ -42,6 +42,10 @@ Partial Class FRelevM
 
     End Sub
 
+    Private Sub FRelevM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+
+    End Sub
+
     ''' <summary>
     ''' Rebuilds RelMensuelAch as a single row for month mm. The row holds per-currency purchase
     ''' totals of non-error Achat rows, plus the office identity fields.

@@ -4,6 +4,7 @@ Public Class FGRT
     ''' them and undo their effect on the cash balance.
     ''' </summary>
     Dim xmontant1, xcontrvaldh1 As Double
+    Dim xdevise1 As String
     Dim xordre1 As Byte
     ''' <summary>
     ''' Loads the purchase slip and reloads the currency list. trouve is True only when exactly one

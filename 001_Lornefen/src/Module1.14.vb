@@ -38,6 +38,7 @@ Partial Module Module1
     Public defImp, defNbre, defDord, NbreB As Integer
     Public defClient, defpays, defPay, defBank As String
     Public ImpDrct As Boolean
+    Public saisie As Boolean
     Public XEmailS, xEmailC, fich11 As Object
     ' till and rates
     Public CaisseGen As Double

@@ -85,6 +85,7 @@ Partial Module Module1
 
     Public Client As Net.WebClient
     Public K As Integer
+    Public l As Integer
     Public N As Integer
     Public fich1 As Object
 

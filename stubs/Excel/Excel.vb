@@ -238,12 +238,10 @@ Namespace Microsoft.Office.Interop.Excel
             End Set
         End Property
 
-        ''' <summary>A cell or block by its address ("A5", "$A$1", "A1:I17"), or the block from Cell1 to Cell2.</summary>
-        Public ReadOnly Property Range(Cell1 As Object, Optional Cell2 As Object = Nothing) As Range
+        ''' <summary>A cell or block by its address ("A5", "$A$1", "A1:I17").</summary>
+        Public ReadOnly Property Range(Cell1 As Object) As Range
             Get
-                Dim a = If(TypeOf Cell1 Is Range, CType(Cell1, Range).Address, CStr(Cell1).Replace("$", ""))
-                If Cell2 IsNot Nothing Then a &= ":" & If(TypeOf Cell2 Is Range, CType(Cell2, Range).Address, CStr(Cell2).Replace("$", ""))
-                Return New Range(Me, Sheet.Range(a))
+                Return New Range(Me, Sheet.Range(CStr(Cell1).Replace("$", "")))
             End Get
         End Property
 
@@ -328,12 +326,6 @@ Namespace Microsoft.Office.Interop.Excel
             Me.Rng = rng
             Me.byRows = byRows
         End Sub
-
-        Friend ReadOnly Property Address As String
-            Get
-                Return Rng.RangeAddress.ToStringRelative()
-            End Get
-        End Property
 
         ''' <summary>The first cell's value: Nothing when empty, else its text, number, date or boolean.</summary>
         Public Property Value As Object
