@@ -206,6 +206,9 @@ Partial Public Class FAchat
                 End If
             End If
         End If
+        ' The slip screen's Activated (Mono raises it only here, not inside Show) sees ImpDrct
+        ' and tmpachat before they are reset.
+        Application.DoEvents()
         ' Reset so that later prints do not inherit direct printing.
         ImpDrct = False
 

@@ -197,7 +197,7 @@ Partial Public Class FAchat
 
             RB1.Checked = True
 
-            DeviseBindingSource.Sort = "ordre"
+            DeviseBindingSource.Sort = "Ordre"
 
             AchatDataGridView.Refresh()
 

@@ -444,6 +444,9 @@ Partial Public Class FAchat
             End If
             ' The form is reset and hidden only after printing has been started, and the menu
             ' comes back.
+            ' Mono raises the slip screen's Activated (its Fill and timer) only once this click
+            ' handler lets messages through, not inside Show as Windows does.
+            Application.DoEvents()
             passG = True
             initAch()
             Me.Hide()

@@ -207,7 +207,9 @@ Partial Public Class FAchat
             FIA23.Show()
         End If
 
-
+        ' The slip screen's Activated (Mono raises it only here, not inside Show) runs before
+        ' tmpachat is emptied.
+        Application.DoEvents()
         passG = True
 
         initAch()

@@ -20,7 +20,7 @@ Partial Public Class FBank
         dtt1 = dts1.Tables("devise")
         nb1 = dtt1.Rows.Count
         xdevise = Me.NatureDeviseTextBox.Text
-        For i = 0 To nb1
+        For i = 0 To nb1 - 1
             If dtt1.Rows(i).Item("Devise") = xdevise Then
                 xcours = dtt1.Rows(i).Item("VenteClientèle")
                 xcoursA = dtt1.Rows(i).Item("AchatClientèle")
@@ -81,7 +81,7 @@ Partial Public Class FBank
 
             ' Sorting by Heure and moving to the last row selects the latest Banque entry by
             ' time.
-            Me.DeviseBindingSource.Sort = "ordre"
+            Me.DeviseBindingSource.Sort = "Ordre"
             Me.BanqueBindingSource.Sort = "Heure"
             Me.BanqueBindingSource.MoveLast()
 

@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 Public Class FCB
     Dim dtsP As New DataSet
 
-    Private Sub FCB_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub FCB_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load, Me.Activated
         Dim cnxP As New OleDbConnection("provider = microsoft.jet.oledb.4.0 ; data source = " & Application.StartupPath & "\Coursj.mdb;")
         cnxP.Open()
         sql = "select * from CoursJ18 order by Ordre"

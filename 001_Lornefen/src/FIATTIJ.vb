@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 Public Class FIATTIJ
     Dim dtsP As New DataSet
 
-    Private Sub FIATTIJ_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub FIATTIJ_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load, Me.Activated
         sql = "select * from Attija order by Ordre"
         dtsP.Clear()
         Dim cmdP As New OleDbCommand(sql)

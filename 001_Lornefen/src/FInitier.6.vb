@@ -61,7 +61,7 @@ Partial Public Class FInitier
             For offset = 0 To fileContents.Length Step 1024
                 taille_envoi = Math.Min(1024, fileContents.Length - offset)
                 requestStream.Write(fileContents, offset, taille_envoi)
-                FEnvoi.PBar1.Value = FEnvoi.PBar1.Value + 10
+                FEnvoi.PBar1.Value = Math.Min(FEnvoi.PBar1.Value + 10, FEnvoi.PBar1.Maximum)
                 If taille_envoi > 1024 Then
                     taille_envoi = 0
                 End If

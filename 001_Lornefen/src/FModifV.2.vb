@@ -109,13 +109,13 @@ Partial Public Class FModifV
             RB1.Checked = True
 
 
-            Me.DeviseBindingSource.Sort = "ordre"
-            Me.VenteBindingSource.Sort = "heure"
+            Me.DeviseBindingSource.Sort = "Ordre"
+            Me.VenteBindingSource.Sort = "Heure"
 
             Me.VenteDataGridView.Update()
             ' Setting DataSource to something else and then back makes the grid rebind to the
             ' re-sorted binding source.
-            Me.VenteDataGridView.DataSource = ""
+            Me.VenteDataGridView.DataSource = Nothing
             Me.VenteDataGridView.DataSource = Me.VenteBindingSource
             Me.VenteDataGridView.Refresh()
 

@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 Public Class FPrt
     Dim dtsP As New DataSet
 
-    Private Sub FPrt_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub FPrt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load, Me.Activated
         sql = "select * from CoursJ order by ordre"
         dtsP.Clear()
         Dim cmdP As New OleDbCommand(sql)

@@ -7,7 +7,7 @@ Imports System.Data.OleDb
 Public Class FSuivCais
     Dim dtsC As New DataSet
 
-    Private Sub FSuivCais_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub FSuivCais_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load, Me.Activated
         Dim cmdC As New OleDbCommand("select * from C30j order by DateO, Heure")
         Dim dtaC As New OleDbDataAdapter(cmdC)
         cmdC.Connection = cnx

@@ -89,10 +89,10 @@ Partial Public Class FVente
             Timer1.Enabled = True
             TDate.Text = Now
             RB1.Checked = True
-            DeviseBindingSource.Sort = "ordre"
-            VenteBindingSource.Sort = "heure"
+            DeviseBindingSource.Sort = "Ordre"
+            VenteBindingSource.Sort = "Heure"
             VenteDataGridView.Update()
-            VenteDataGridView.DataSource = ""
+            VenteDataGridView.DataSource = Nothing
             VenteDataGridView.DataSource = VenteBindingSource
             VenteDataGridView.Refresh()
             VenteBindingSource.MoveFirst()

@@ -1,0 +1,109 @@
+Imports System.Diagnostics
+Imports System.IO
+
+''' <summary>FArchi on a past year's database (&lt;folder&gt;\&lt;year&gt;\ChangeG.mdb): its journal, the curves of
+''' three years (FCourbe) and the reprint of a range of purchase slips.</summary>
+Public Class ArchiveTests
+    Private ReadOnly Forms As Lornefen.My.MyProject.MyForms = Lornefen.My.MyProject.Forms
+    Private ReadOnly LastYear As Integer = Year(Today) - 1
+
+    ''' <summary>A year's archive made anew from ChangeG.sql, with the given purchases (slip number, month,
+    ''' amount in DH) and one sale of 40 EUR in March.</summary>
+    Private Shared Sub Archive(y As Integer, ParamArray purchases As Integer()())
+        Dim dir = Path.Combine(Application.StartupPath, CStr(y))
+        If Directory.Exists(dir) Then Directory.Delete(dir, True)
+        Directory.CreateDirectory(dir)
+        Dim sh = Process.Start(New ProcessStartInfo("sh", "-c ""sqlite3 -bail '" & dir & "/ChangeG.mdb' < ChangeG.sql""") With {.UseShellExecute = False, .WorkingDirectory = Application.StartupPath})
+        sh.WaitForExit()
+        Assert.Equal(0, sh.ExitCode)
+        For Each p In purchases
+            Dim d = New Date(y, p(1), 10).ToString("yyyy-MM-dd")
+            Sql("insert into Achat (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH, Client, Cédants, Err) " &
+                "values (" & p(0) & ", 'A0000" & p(0) & "', '" & d & " 00:00:00', '" & d & " 10:0" & p(0) & ":00', 'EUR', 0, '1 Euro', " & p(2) \ 10 & ", 10, " & p(2) & ", 'CLIENT" & p(0) & "', 'MR', 0)", y & "/ChangeG.mdb")
+        Next
+        Sql("insert into Vente (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantVendu, CoursAppliqué, ContreValDH, Client, Cédants) " &
+            "values (1, 'V00001', '" & y & "-03-11 00:00:00', '" & y & "-03-11 11:00:00', 'EUR', 0, '1 Euro', 40, 11, 440, 'CLIENTV', 'MR')", y & "/ChangeG.mdb")
+    End Sub
+
+    ''' <summary>FArchi opened from the menu (which keeps the connection open), on year y.</summary>
+    Private Function Archi(y As Integer) As Lornefen.FArchi
+        Dim f = Forms.FArchi
+        Answering(Sub()
+                      Forms.FMenu.Show()
+                      Servers.Settle(300)
+                      Forms.FMenu.ArchivesToolStripMenuItem.PerformClick()
+                      Servers.Settle(200)
+                  End Sub)
+        f.CBan.SelectedItem = y
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub APastYearsJournalShowsThatYearsSlips()
+        FreshDatabases()
+        Archive(LastYear, {1, 3, 1000}, {2, 3, 500})
+        Sql("insert into Achat (NumBorderau, NumBT, DateO, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH) " &
+            "values (9, 'A00009', date('now', 'localtime') || ' 00:00:00', 'EUR', 0, '1 Euro', 30, 10, 300)")
+        Dim f = Archi(LastYear)
+        Assert.Equal(New Date(LastYear, 12, 31), f.DT2.Value.Date)
+        Answering(Sub()
+                      f.BJournal.PerformClick()
+                      Servers.Settle(300)
+                  End Sub)
+
+        Assert.Equal("A00001 A00002 V00001", Sql("select group_concat(NumBT, ' ') from (select NumBT from tmpachat order by NumBT)"))
+        Assert.True(Forms.FJournal23.Visible)
+        Assert.Equal(3, CType(Forms.FJournal23.ChangeGDataSet1, DataSet).Tables("Tmpachat").Rows.Count)
+        Assert.Equal("150|40", Sql("select printf('%g|%g', AchatJ, VenteJ) from TOTDVJ where Ordre = 0"))
+        Forms.FJournal23.Hide() : f.Hide() : Forms.FMenu.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub TheCurvesShowThreeYearsOfMonthlyTotals()
+        FreshDatabases()
+        Archive(LastYear - 1, {1, 2, 2000})
+        Archive(LastYear, {1, 3, 1000}, {2, 3, 500})
+        Sql("insert into Achat (NumBorderau, DateO, CodeD, Ordre, MontantAcheté, CoursAppliqué, ContreValDH) values (1, date('now', 'localtime', 'start of year') || ' 00:00:00', 'EUR', 0, 30, 10, 300)")
+        Dim f = Archi(LastYear)
+        Answering(Sub()
+                      f.Button2.PerformClick()
+                      Servers.Settle(300)
+                  End Sub)
+
+        Assert.Empty(Said)
+        Assert.Equal("2000|0|0", Sql("select printf('%g|%g|%g', Mois5, Mois9, Mois1) from Courbes where Mois = 2"))
+        Assert.Equal("0|1500|0|440", Sql("select printf('%g|%g|%g|%g', Mois5, Mois9, Mois1, Mois12) from Courbes where Mois = 3"))
+        Assert.Equal("0|0|300", Sql("select printf('%g|%g|%g', Mois5, Mois9, Mois1) from Courbes where Mois = 1"))
+        Dim c = Forms.FCourbe
+        Assert.True(c.Visible)
+        Assert.Equal({CStr(LastYear - 1), CStr(LastYear), CStr(LastYear + 1)}, c.Chart1.Series.Select(Function(s) s.LegendText).ToArray())
+        Assert.StartsWith("Achats  " & LastYear - 1 & " : 2000", c.Label1.Text)
+        Assert.StartsWith("Achats  " & LastYear & " : 1500", c.Label4.Text)
+        c.Hide() : f.Hide() : Forms.FMenu.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub ARangeOfTwoPurchaseSlipsReprintsBoth()
+        FreshDatabases()
+        Sql("update Defaut set PRC = 0, Print = 1")
+        Archive(LastYear, {1, 3, 1000}, {2, 3, 500}, {3, 3, 700})
+        Dim f = Archi(LastYear)
+        f.RBAch.Checked = True
+        f.TBonA.Text = "1" : f.TBonA1.Text = "2"
+        Dim shown As New List(Of String)
+        Dim watch As New Timer With {.Interval = 50}
+        AddHandler watch.Tick, Sub()
+                                   For Each p In Application.OpenForms.OfType(Of Lornefen.FPA)()
+                                       For Each r As DataRow In CType(p.ChangeGDataSet, DataSet).Tables("Tmpachat").Rows
+                                           If Not shown.Contains(CStr(r("NumBT"))) Then shown.Add(CStr(r("NumBT")))
+                                       Next
+                                   Next
+                               End Sub
+        watch.Start()
+        Answering(Sub() f.BIB.PerformClick())
+        watch.Stop()
+
+        Assert.Equal({"A00001", "A00002"}, shown)
+        f.Hide() : Forms.FMenu.Hide()
+    End Sub
+End Class

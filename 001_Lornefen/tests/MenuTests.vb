@@ -1,0 +1,144 @@
+Imports System.IO
+
+''' <summary>FMenu and the jobs it runs itself: its layout, "Vérif Caisse", the day's journal, the
+''' commissions (FCommis23, FCommisP's mail) and the till screen FCaisseJ.</summary>
+Public Class MenuTests
+    Private ReadOnly Forms As Lornefen.My.MyProject.MyForms = Lornefen.My.MyProject.Forms
+
+    ''' <summary>A slip of day d: a purchase (Achat) or a sale (Vente) of amount units at rate.</summary>
+    Private Shared Sub Slip(table As String, num As Integer, d As Date, code As String, ordre As Integer, amount As Double, rate As Double)
+        Dim day = d.ToString("yyyy-MM-dd")
+        Sql("insert into " & table & " (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, " &
+            If(table = "Achat", "MontantAcheté", "MontantVendu") & ", CoursAppliqué, ContreValDH, Client, Cédants) values (" &
+            num & ", '" & table.Substring(0, 1) & num.ToString("00000") & "', '" & day & " 00:00:00', '" & day & " 1" & num & ":00:00', '" &
+            code & "', " & ordre & ", (select Devise from Devise where Code = '" & code & "'), " & Str(amount) & ", " & Str(rate) & ", " &
+            Str(amount * rate) & ", 'CLIENT" & num & "', 'MR')")
+    End Sub
+
+    Private Function Menu() As Lornefen.FMenu
+        Answering(Sub()
+                      Forms.FMenu.Show()
+                      Servers.Settle(300)
+                  End Sub)
+        Return Forms.FMenu
+    End Function
+
+    <Fact>
+    Public Sub TheMenuOpensWithEveryButtonAndItemLabelled()
+        FreshDatabases()
+        Dim m = Menu()
+        Dim buttons = AllControls(m).OfType(Of Button)().ToList()
+        Assert.Equal(13, buttons.Count)
+        Assert.All(buttons, Sub(b) Assert.True(b.Visible AndAlso b.Text <> "" AndAlso b.Text <> b.Name, b.Name & " shows """ & b.Text & """"))
+        Dim items = AllItems(m.MenuStrip1.Items).ToList()
+        Assert.All(items, Sub(i) Assert.True(i.Text <> "" AndAlso i.Text <> i.Name, i.Name & " shows """ & i.Text & """"))
+        Assert.Contains(items, Function(i) i.Text = "Caisse du Jour" AndAlso i.OwnerItem Is m.VerifCaisseToolStripMenuItem)
+        Assert.Contains(items, Function(i) i.Text = "Saisie" AndAlso i.OwnerItem.Text = "Erreur Vente")
+        Assert.True(m.MenuStrip1.Visible AndAlso m.Label3.Visible AndAlso m.PQuit.Visible)
+        m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub VerifCaisseGivesTheDaysTillInDevise()
+        FreshDatabases()
+        Sql("update Devise set CaisseIni = 1000 where Code = 'EUR'")
+        Slip("Achat", 1, Today, "EUR", 0, 300, 10.5)
+        Slip("Achat", 2, Today.AddDays(-1), "EUR", 0, 999, 10.5)
+        Slip("Vente", 1, Today, "EUR", 0, 100, 10.9)
+        Sql("insert into Banque (DateO, CodeD, Ordre, MontantVendu, ContreValDH) values (date('now', 'localtime') || ' 00:00:00', 'EUR', 0, 50, 540)")
+        Dim m = Menu()
+        Answering(Sub() m.CaisseduJourToolStripMenuItem.PerformClick())
+        Assert.Equal({"Caisse vérifié !"}, Said)
+        Assert.Equal("300|100|1150", Sql("select printf('%g|%g|%g', AchatJ, VenteJ, Caisse) from Devise where Code = 'EUR'"))
+        m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub TheJournalOfADayListsItsSlipsAndTotalsPerCurrency()
+        FreshDatabases()
+        Sql("update Devise set AchatClientèle = 10.5, VenteClientèle = 10.9 where Code = 'EUR'")
+        Slip("Achat", 1, Today, "EUR", 0, 100, 10.5)
+        Slip("Achat", 2, Today, "USD", 1, 200, 9.8)
+        Slip("Vente", 1, Today, "EUR", 0, 40, 10.9)
+        Slip("Achat", 3, Today.AddDays(-1), "EUR", 0, 500, 10.4)
+        Dim m = Menu()
+        Answering(Sub()
+                      m.BJournal.PerformClick()
+                      Servers.Settle(300)
+                  End Sub, Today.ToString("dd/MM/yyyy"))
+
+        Assert.Equal("A00001 A00002 V00001", Sql("select group_concat(NumBT, ' ') from (select NumBT from tmpachat order by NumBT)"))
+        Assert.Equal(3, CType(Forms.FJournal.ChangeGDataSet, DataSet).Tables("Tmpachat").Rows.Count)
+        Assert.True(Forms.FJournal.Visible AndAlso Forms.FtotJ.Visible)
+        Assert.Equal("100|40", Sql("select printf('%g|%g', AchatJ, VenteJ) from TOTDVJ where Ordre = 0"))
+        Assert.Equal("200|0", Sql("select printf('%g|%g', AchatJ, VenteJ) from TOTDVJ where Ordre = 1"))
+        Assert.Equal("100|1050|40|436|16", Sql("select printf('%g|%g|%g|%g|%g', achat, TotAch, vente, TotVent, Commis) from tmpD where ordre = 0"))
+        Assert.Equal("200|1960", Sql("select printf('%g|%g', achat, TotAch) from tmpD where ordre = 1"))
+        Forms.FJournal.Hide() : Forms.FtotJ.Hide() : m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub CommissionsOfAMonthFillTmpDAndMailThePdf()
+        FreshDatabases()
+        Dim first = New Date(Today.Year, Today.Month, 1)
+        Slip("Achat", 1, first, "EUR", 0, 100, 10.5)
+        Slip("Vente", 1, first, "EUR", 0, 40, 10.9)
+        Slip("Vente", 2, first.AddMonths(-1), "EUR", 0, 60, 11)
+        Dim mailDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N"))
+        Dim port = Servers.FreePort()
+        Dim smtp = Servers.Serve(port, "-m aiosmtpd -n -l 127.0.0.1:" & port & " -c aiosmtpd.handlers.Mailbox " & mailDir)
+        Try
+            With Lornefen.My.MySettings.Default
+                .SmtpServeur = "127.0.0.1" : .SmtpPort = port : .SmtpSsl = False
+            End With
+            Dim m = Menu()
+            m.Bcommis.PerformClick()
+            Dim c = Forms.FCommis23
+            c.DT1.Value = first : c.DT2.Value = first.AddMonths(1).AddDays(-1)
+            Answering(Sub()
+                          c.BCommis.PerformClick()
+                          For i = 1 To 100
+                              Servers.Settle(100)
+                              If Directory.Exists(Path.Combine(mailDir, "new")) AndAlso Directory.GetFiles(Path.Combine(mailDir, "new")).Any() Then Exit For
+                          Next
+                      End Sub)
+
+            Assert.Equal("100|40|16", Sql("select printf('%g|%g|%g', achat, vente, Commis) from tmpD where ordre = 0"))
+            Dim mail = File.ReadAllText(Directory.GetFiles(Path.Combine(mailDir, "new")).First())
+            Assert.Contains("siege@example.com", mail)
+            Assert.Contains("Trimestre", mail)
+            Assert.Contains("JVBERi0", mail) ' the attached PDF, in base64
+            Forms.FCommisP.Hide() : m.Hide()
+        Finally
+            smtp.Kill()
+            If Directory.Exists(mailDir) Then Directory.Delete(mailDir, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CaisseShowsTheDaysTillPerCurrency()
+        FreshDatabases()
+        Sql("update Devise set Caisse = 1150 where Code = 'EUR'")
+        Sql("update Devise set Caisse = 320 where Code = 'USD'")
+        Dim m = Menu()
+        Answering(Sub()
+                      m.Bcaisse.PerformClick()
+                      Servers.Settle(300)
+                  End Sub)
+        Dim grid = Forms.FCaisseJ.DataGridView1
+        Assert.True(Forms.FCaisseJ.Visible)
+        Assert.Equal(18, grid.Rows.Count)
+        Dim till = grid.Rows.Cast(Of DataGridViewRow)().ToDictionary(Function(r) CStr(r.Cells("Code").Value), Function(r) CDbl(r.Cells("Caisse").Value))
+        Assert.Equal(1150.0, till("EUR"))
+        Assert.Equal(320.0, till("USD"))
+        Forms.FCaisseJ.Hide() : m.Hide()
+    End Sub
+
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    Private Shared Function AllItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return items.OfType(Of ToolStripMenuItem)().SelectMany(Function(x) {CType(x, ToolStripItem)}.Concat(AllItems(x.DropDownItems)))
+    End Function
+End Class

@@ -1,0 +1,192 @@
+Imports System.Diagnostics
+Imports System.IO
+
+''' <summary>Purchases from FMenu's "Achat" (FAchat), their slips, and their correction in FModifA.</summary>
+Public Class PurchaseTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Screens.CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub APurchaseOf200EurosIsSavedTheTillsMoveAndTheSlipPrints()
+        Screens.Counter(euroRate:=11, dh:=50000)
+        Sql("update Defaut set Bord = 1")
+        Dim pdfs = Screens.PrintedSlips()
+        Dim f = Screens.OpenPurchase()
+        Screens.EnterPurchase(f, "1 Euro", "200", "AB123")
+        Answering(Sub()
+                      f.Button1.PerformClick()
+                      Screens.Pump(1500)
+                  End Sub)
+        Assert.Equal("A00001/" & Format(Today, "yy"), Sql("select NumBT from Achat"))
+        Assert.Equal(200.0, Sql("select MontantAcheté from Achat"))
+        Assert.Equal(200.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+        Assert.Equal(50000.0 - 2200.0, Sql("select Caisse from Devise where Code = 'DH'"))
+        Assert.True(Screens.WaitFor(Function() Screens.PrintedSlips() > pdfs), "no slip printed")
+    End Sub
+
+    <Fact>
+    Public Sub ATwoCurrencySlipSavesBothLinesUnderOneNumber()
+        Screens.Counter(euroRate:=11, dh:=50000)
+        Sql("update Devise set AchatClientèle = 10 where Code = 'USD'")
+        Dim f = Screens.OpenPurchase()
+        f.RB2.Checked = True
+        Screens.EnterPurchase(f, "1 Euro", "200", "AB123")
+        Answering(Sub() f.Button1.PerformClick())
+        Screens.EnterPurchase(f, "1 Dollar U.S.A", "100", "AB123")
+        Answering(Sub() f.Button1.PerformClick())
+        Answering(Sub()
+                      f.Button2.PerformClick()
+                      Screens.Pump(300)
+                  End Sub)
+        Assert.Equal(2L, Sql("select count(*) from Achat where NumBT = 'A00001/" & Format(Today, "yy") & "' and NumBorderau = 1"))
+        Assert.Equal(100.0, Sql("select Caisse from Devise where Code = 'USD'"))
+        Assert.Equal(50000.0 - 2200.0 - 1000.0, Sql("select Caisse from Devise where Code = 'DH'"))
+    End Sub
+
+    <Fact>
+    Public Sub ABlacklistedCniIsRefused()
+        Screens.Counter(euroRate:=11, dh:=50000)
+        Sql("insert into ListeNoire (CIN) values ('ZZ999')")
+        Dim f = Screens.OpenPurchase()
+        Screens.EnterPurchase(f, "1 Euro", "200", "ZZ999")
+        Answering(Sub() f.Button1.PerformClick())
+        Assert.Contains("Cette personne est dans la liste Noire !!!", Said)
+        Assert.Equal(0L, Sql("select count(*) from Achat"))
+        Assert.Equal(0.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+        f.Hide()
+    End Sub
+
+    ''' <summary>Notes come in fixed sizes: euros by 5, Swedish crowns (per 100) by 10.</summary>
+    <Theory>
+    <InlineData("1 Euro", "123")>
+    <InlineData("100 Couronnes Suedoises", "15")>
+    Public Sub AnAmountNotInWholeNotesIsRefused(devise As String, amount As String)
+        Screens.Counter(euroRate:=11, dh:=50000)
+        Sql("update Devise set AchatClientèle = 120 where Code = 'SEK'")
+        Dim f = Screens.OpenPurchase()
+        Screens.EnterPurchase(f, devise, amount, "AB123")
+        Answering(Sub() f.Button1.PerformClick())
+        Assert.Contains("Corriger la somme !!", Said)
+        Assert.Equal(0L, Sql("select count(*) from Achat"))
+        f.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub ASlipCorrectedInFModifAMovesItsOldLineToAchatErr()
+        Screens.Counter(euroRate:=11, dh:=50000)
+        Dim f = Screens.OpenPurchase()
+        Screens.EnterPurchase(f, "1 Euro", "200", "AB123")
+        Answering(Sub() f.Button1.PerformClick())
+        Dim m = Lornefen.My.MyProject.Forms.FModif
+        Dim a = Lornefen.My.MyProject.Forms.FModifA
+        Answering(Sub()
+                      Screens.Menu().SaisieToolStripMenuItem.PerformClick()
+                      Screens.Pump(300)
+                      m.CBA.SelectedItem = "A00001/" & Format(Today, "yy")
+                      m.Button1.PerformClick()
+                      Screens.Pump(300)
+                  End Sub)
+        a.CDevise.SelectedItem = "1 Euro"
+        a.MontantAchetéTextBox.Text = "100"
+        Answering(Sub()
+                      a.Button1.PerformClick()
+                      Screens.Pump(300)
+                  End Sub)
+        Assert.Equal(200.0, Sql("select MontantAcheté from AchatErr"))
+        Assert.Equal(100.0, Sql("select MontantAcheté from Achat"))
+        Assert.Equal(100.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+    End Sub
+End Class
+
+''' <summary>What the tests of the counter's screens share: a counter set up, the menu shown, a purchase
+''' entered as a cashier does, time for the screens' timers.</summary>
+Friend Module Screens
+    ''' <summary>Fresh databases with the day's euro buying rate and DH in the till; no slip layout.</summary>
+    Sub Counter(euroRate As Double, dh As Double)
+        FreshDatabases()
+        Sql("update Devise set AchatClientèle = " & Str(euroRate) & ", VenteClientèle = " & Str(euroRate + 1) & " where Code = 'EUR'")
+        Sql("update Devise set Caisse = " & Str(dh) & " where Code = 'DH'")
+    End Sub
+
+    ''' <summary>A counter (euro at 11 to buy, 12 to sell; 50000 DH) whose till got 200 euros from a purchase.</summary>
+    Sub TillWith200Euros()
+        Counter(euroRate:=11, dh:=50000)
+        Dim f = OpenPurchase()
+        EnterPurchase(f, "1 Euro", "200", "AB123")
+        Answering(Sub() f.Button1.PerformClick())
+        Assert.Equal(200.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+    End Sub
+
+    ''' <summary>Every screen the test opened is disposed on this thread (left to the finalizer at the end
+    ''' of the run, Mono's toolstrips call X from the finalizer thread and the run dies).</summary>
+    Sub CloseAll()
+        Dim forms = Lornefen.My.MyProject.Forms
+        Answering(Sub()
+                      For Each fld In forms.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+                          Dim f = TryCast(fld.GetValue(forms), Form)
+                          If f IsNot Nothing AndAlso Not f.IsDisposed Then f.Dispose()
+                      Next
+                  End Sub)
+    End Sub
+
+    ''' <summary>Lets the screens run (their timers, activations) for ms milliseconds.</summary>
+    Sub Pump(ms As Integer)
+        Dim sw = Stopwatch.StartNew()
+        While sw.ElapsedMilliseconds < ms
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Pumps until the condition holds (at most 20 s).</summary>
+    Function WaitFor(condition As Func(Of Boolean)) As Boolean
+        Dim sw = Stopwatch.StartNew()
+        While Not condition() AndAlso sw.ElapsedMilliseconds < 20000
+            Pump(200)
+        End While
+        Return condition()
+    End Function
+
+    ''' <summary>The PDF files the default printer (cups-pdf) has written so far.</summary>
+    Function PrintedSlips() As Integer
+        Dim dir = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Return If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf").Length, 0)
+    End Function
+
+    ''' <summary>A control of a screen by its name (some are Private to their screen).</summary>
+    Function C(f As Form, name As String) As Control
+        Const all = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.IgnoreCase
+        Dim p = f.GetType().GetProperty(name, all)
+        If p IsNot Nothing Then Return CType(p.GetValue(f), Control)
+        Return CType(f.GetType().GetField(name, all).GetValue(f), Control)
+    End Function
+
+    ''' <summary>The menu, shown as the program shows it once started.</summary>
+    Function Menu() As Lornefen.FMenu
+        Dim m = Lornefen.My.MyProject.Forms.FMenu
+        m.Show()
+        Pump(200)
+        Return m
+    End Function
+
+    ''' <summary>FMenu's "Achat" clicked: the purchase screen, ready for a new slip.</summary>
+    Function OpenPurchase() As Lornefen.FAchat
+        Answering(Sub()
+                      Menu().BAchat.PerformClick()
+                      Pump(400)
+                  End Sub)
+        Return Lornefen.My.MyProject.Forms.FAchat
+    End Function
+
+    ''' <summary>A purchase line typed in: the currency picked (its day's rate comes up), client, CNI, amount.</summary>
+    Sub EnterPurchase(f As Lornefen.FAchat, devise As String, amount As String, cni As String)
+        f.CDevise.SelectedIndex = -1
+        f.CDevise.SelectedItem = devise
+        f.ClientTextBox.Text = "ALAMI"
+        f.TIdentifiant.Text = cni
+        f.MontantAchetéTextBox.Text = amount
+    End Sub
+End Module

@@ -1,0 +1,2 @@
+Public Class RatesTests
+End Class

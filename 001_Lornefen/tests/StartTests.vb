@@ -1,0 +1,152 @@
+Imports System.Diagnostics
+Imports System.IO
+
+''' <summary>The start: the cashier chosen in FUtilis, then FInitier's opening of the day, then FMenu.</summary>
+Public Class StartTests
+    Private ReadOnly Forms As Lornefen.My.MyProject.MyForms = Lornefen.My.MyProject.Forms
+
+    <Fact>
+    Public Sub ValiderWithACashierOpensTheDayOfflineAndShowsTheMenu()
+        FreshDatabases()
+        Sql("update Devise set Caisse = 700 where Code = 'EUR'")
+        ' 30 snapshots already kept (EUR = how many days old): today's makes 31, the oldest goes.
+        Sql("WITH RECURSIVE n(d) AS (SELECT 1 UNION ALL SELECT d + 1 FROM n WHERE d < 30) " &
+            "INSERT INTO C30j (DateO, Heure, EUR) SELECT date('now', 'localtime', '-' || d || ' day') || ' 00:00:00', date('now', 'localtime', '-' || d || ' day') || ' 08:00:00', d FROM n")
+        Lornefen.My.MySettings.Default.UrlConnexion = "http://127.0.0.1:" & Servers.FreePort() & "/"
+        Dim f = Forms.FUtilis
+        f.Show()
+        Assert.Equal({"Caissier1", "Caissier2"}, f.ComboBox1.Items.Cast(Of Object).Select(Function(x) CStr(x)).ToArray())
+        f.TextBox1.Text = ""
+        Answering(Sub() f.Button1.PerformClick())
+        Assert.Equal({"Choisir un utilisateur !!"}, Said)
+
+        f.ComboBox1.SelectedIndex = 1
+        Answering(Sub() f.Button1.PerformClick())
+
+        Assert.Equal("Caissier2", CStr(Lornefen.Module1.xutilis))
+        Assert.Equal("Pas d'internet", Said.First())
+        Assert.True(Forms.FMenu.Visible)
+        Assert.False(f.Visible)
+        Assert.Equal(700.0, Sql("select CaisseIni from Devise where Code = 'EUR'"))
+        Assert.Equal(700.0, Sql("select EUR from C30j where DateO = date('now', 'localtime') || ' 00:00:00'"))
+        Assert.Equal(30L, Sql("select count(*) from C30j"))
+        Assert.Equal(0L, Sql("select count(*) from C30j where EUR = 30"))
+        Servers.CloseStart()
+    End Sub
+
+    <Fact>
+    Public Sub WithTheCheckAndFtpAnsweringAPendingJournalDayIsUploadedAndMarkedSent()
+        FreshDatabases()
+        Dim day = Today.AddDays(-1), dayText = day.ToString("yyyy-MM-dd") & " 00:00:00"
+        Sql("delete from Ejournal where DateJ = '" & dayText & "'")
+        Sql("insert into Ejournal (DateJ, Valid) values ('" & dayText & "', 'N')")
+        Sql("insert into Achat (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH, Client, Cédants) " &
+            "values (7, 'A00007/26', '" & dayText & "', '" & day.ToString("yyyy-MM-dd") & " 10:15:00', 'EUR', 0, '1 Euro', 100, 10.5, 1050, 'ALAMI', 'MR')")
+        Dim ftpDir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ftp-" & Guid.NewGuid().ToString("N"))).FullName
+        Dim webPort = Servers.FreePort(), ftpPort = Servers.FreePort()
+        Dim web = Servers.Serve(webPort, "-m http.server " & webPort & " --bind 127.0.0.1", ftpDir)
+        Dim ftp = Servers.Serve(ftpPort, "-m pyftpdlib -i 127.0.0.1 -p " & ftpPort & " -w -d " & ftpDir & " -u caisse -P secret")
+        Try
+            With Lornefen.My.MySettings.Default
+                .UrlConnexion = "http://127.0.0.1:" & webPort & "/"
+                .FtpEnvoi = "ftp://127.0.0.1:" & ftpPort & "/"
+                .FtpUtilisateur = "caisse"
+                .FtpMotPasse = "secret"
+            End With
+            Lornefen.Module1.connect17()
+            Answering(Sub() Forms.FInitier.Show())
+
+            Assert.Contains("Journal du: " & day & "  Envoyé avec succé !", Said)
+            Assert.Equal("O", Sql("select Valid from Ejournal where DateJ = '" & dayText & "'"))
+            Assert.Contains("ALAMI", File.ReadAllText(Path.Combine(ftpDir, day.ToString("dd-MM-yyyy") & "-0000-v02.csv")))
+            Assert.True(File.Exists(Path.Combine(ftpDir, day.ToString("dd-MM-yyyy") & "-0000-err.csv")))
+            Assert.True(Forms.FMenu.Visible)
+        Finally
+            web.Kill() : ftp.Kill() : Directory.Delete(ftpDir, True)
+            Servers.CloseStart()
+        End Try
+    End Sub
+
+    ''' <summary>`End` stops the whole process, so the opening with a DateInit two years back runs in a child
+    ''' process (YearChild below) and this test reads what it said and what it left.</summary>
+    <Fact>
+    Public Sub AJumpOfTwoYearsSaysSetTheSystemDateAndStops()
+        FreshDatabases()
+        Sql("update Nbre set DateInit = date('now', 'localtime', 'start of year', '-2 years') || ' 00:00:00'")
+        Dim saidFile = Path.Combine(Application.StartupPath, "said.txt")
+        Dim lastYear = Path.Combine(Application.StartupPath, CStr(Year(Today) - 1))
+        File.Delete(saidFile)
+        If Directory.Exists(lastYear) Then Directory.Delete(lastYear, True)
+        Dim psi As New ProcessStartInfo("mono", "xunit.console.exe Lornefen.Tests.dll -noshadow -method Lornefen.Tests.StartTests.YearChild") With {
+            .UseShellExecute = False, .WorkingDirectory = Application.StartupPath, .RedirectStandardOutput = True}
+        psi.EnvironmentVariables("LORNEFEN_CHILD") = saidFile
+        Dim child = Process.Start(psi)
+        child.StandardOutput.ReadToEnd()
+        Assert.True(child.WaitForExit(120000))
+
+        Assert.Contains("régler la date système !!!", File.ReadAllLines(saidFile))
+        Assert.False(Directory.Exists(lastYear))
+        Assert.Equal(CStr(Year(Today) - 2), CStr(Sql("select substr(DateInit, 1, 4) from Nbre")))
+    End Sub
+
+    <ChildProcessFact>
+    Public Sub YearChild()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() File.WriteAllLines(Environment.GetEnvironmentVariable("LORNEFEN_CHILD"), Said)
+        Lornefen.My.MySettings.Default.UrlConnexion = "http://127.0.0.1:" & Servers.FreePort() & "/"
+        Lornefen.Module1.connect17()
+        Answering(Sub() Forms.FInitier.Show())
+    End Sub
+End Class
+
+''' <summary>A test that runs only in the child process another test starts (for code that ends with `End`).</summary>
+Public Class ChildProcessFactAttribute
+    Inherits FactAttribute
+    Public Sub New()
+        If Environment.GetEnvironmentVariable("LORNEFEN_CHILD") Is Nothing Then Skip = "runs in its own process, started by AJumpOfTwoYearsSaysSetTheSystemDateAndStops"
+    End Sub
+End Class
+
+''' <summary>Local stand-ins for the hosts the program talks to (python3 servers on free ports), and the
+''' start's screens put away so that the next test starts them afresh.</summary>
+Friend Module Servers
+    Function FreePort() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+    End Function
+
+    ''' <summary>Starts Debian's python3 with args and waits until it answers on port.</summary>
+    Function Serve(port As Integer, args As String, Optional dir As String = Nothing) As Process
+        Dim p = Process.Start(New ProcessStartInfo("/usr/bin/python3", args) With {.UseShellExecute = False,
+            .WorkingDirectory = If(dir, Path.GetTempPath()), .RedirectStandardError = True, .RedirectStandardOutput = True})
+        p.BeginErrorReadLine() : p.BeginOutputReadLine()
+        For i = 1 To 100
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", port)
+                    Return p
+                End Using
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        Throw New Exception("no server on port " & port & ": " & args)
+    End Function
+
+    ''' <summary>Lets the screens run (timers, activations) for ms milliseconds.</summary>
+    Sub Settle(ms As Integer)
+        Dim sw = Stopwatch.StartNew()
+        While sw.ElapsedMilliseconds < ms
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Disposes FUtilis, FInitier and FEnvoi (their Load runs again next time) and hides the menu.</summary>
+    Sub CloseStart()
+        With Lornefen.My.MyProject.Forms
+            .FUtilis = Nothing : .FInitier = Nothing : .FEnvoi = Nothing
+            .FMenu.Hide()
+        End With
+    End Sub
+End Module
