@@ -121,66 +121,6 @@ Partial Public Class FFA
         initAch()
 
     End Sub
-    Sub Impach()
-        Dim xlApp As Microsoft.Office.Interop.Excel.Application
-        Dim xlSheet As Microsoft.Office.Interop.Excel.Worksheet
-        xlApp = New Microsoft.Office.Interop.Excel.Application
-        xlApp.Visible = False
-        xlApp.Workbooks.Open(Application.StartupPath & "\Achatvente.xlsx")
-        xlSheet = xlApp.ActiveWorkbook.Worksheets("Achat")
-        Dim xlCell As Object = xlSheet.Range("A1").Value
-        xlSheet.Range("A5").Value = " Dénomination: " & xEtablis
-        xlSheet.Range("A6").Value = " Identifiant:" & codEtablis
-        xlSheet.Range("A7").Value = " Adresse: " & AdressEtab
-        ' The time is cut from characters 12 to 19 of the text written by Now, which assumes a
-        ' "dd/MM/yyyy HH:mm:ss" layout.
-        xlSheet.Range("A9").Value = "N°: " & TextBox1.Text & "  Date: " & Mid(DateValue(TDate.Text), 1, 10) & "  Heure: " & Mid(TDate.Text, 12, 8)
-        xlSheet.Range("A10").Value = "INFORMATION CLIENT"
-        If RPerson1.Checked = True Then
-            xlSheet.Range("A11").Value = "Personne Physique:  X  Personne morale: "
-        End If
-        If RPerson2.Checked = True Then
-            xlSheet.Range("A11").Value = "Personne Physique:    Personne morale:  X  "
-        End If
-        xlSheet.Range("A12").Value = "Qualité du cédant:" & xcode
-
-        xlSheet.Range("A13").Value = "IDENTIFICATION CLIENT"
-        xlSheet.Range("A14").Value = " Nom et Prénom ou Raison Sociale: " & ClientTextBox.Text
-
-        xlSheet.Range("A15").Value = " Adresse: " & xadresse
-        ' Only the first 12 characters of the identity paper number are printed.
-        xlSheet.Range("A16").Value = " Numéro du passeport: " & Mid(PièceTextBox.Text, 1, 12)
-
-        xlSheet.Range("A17").Value = " Identifiant : " & CIdentifiant.Text & " Numéro d'identification: " & TIdentifiant.Text
-
-
-        xlSheet.Range("A18").Value = " INFORMATION OPERATION"
-        xlSheet.Range("A19").Value = " Nature de l’Opération: " & xNatureMR
-
-
-        xlSheet.Range("A22").Value = NatureDeviseTextBox.Text
-        xlSheet.Range("D22").Value = Val(MontantAchetéTextBox.Text)
-        xlSheet.Range("E22").Value = xcours1
-        xlSheet.Range("F22").Value = Val(ContreValDHTextBox.Text)
-        xlSheet.Range("F23").Value = Val(ContreValDHTextBox.Text)
-        xlSheet.Range("C24").Value = "- N° de la déclaration douanière d’importation." & TNDDI.Text
-        xlSheet.Range("C25").Value = "Cachet et Signature de point de change"
-        xlSheet.Range("A34").Value = xEtablis & " Adresse: " & AdressEtab & " Ville: " & xvilleE
-        xlSheet.Range("A35").Value = "Num d'autorisation de l'office des changes: " & codEtablis
-        xlSheet.Range("A36").Value = "RC: " & xRC & " IF: " & xIF & " Patente: " & xPatente & " CNSS: " & xCNSS & " Capital: " & XCapital & " DH"
-        xlSheet.Range("A37").Value = "Téléphone: " & xTel & " Fax: " & xFax & "ICE: " & xICE
-        ' One copy of the sheet is printed.
-        xlSheet.PrintOut(, , 1)
-        ' Alerts are turned off before closing so Excel does not stop to ask about saving the
-        ' template.
-        xlApp.DisplayAlerts = False
-
-        xlApp.Workbooks.Application.SaveWorkspace()
-        xlApp.Workbooks.Close()
-        xlApp.Application.Quit()
-        Dim objExcel As Microsoft.Office.Interop.Excel.Application = Nothing
-        If objExcel IsNot Nothing Then objExcel.Quit()
-    End Sub
     Private Sub FAchat_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.DeviseTableAdapter.Fill(Me.ChangeGDataSet.devise)

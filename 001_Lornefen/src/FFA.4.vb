@@ -449,16 +449,16 @@ Partial Public Class FFA
             End If
 
             If defImp = 2 Then
-                Impach()
-                If NbreB = 2 Then Impach()
+                FAchat.Impach()
+                If NbreB = 2 Then FAchat.Impach()
                 If CB2B.Checked Then
-                    Impach()
+                    FAchat.Impach()
                 End If
             End If
 
             If defImp = 1 Then
                 ImpDrct = False
-                Impach()
+                FAchat.Impach()
 
             End If
 

@@ -775,7 +775,7 @@ Partial Class FModifA
         'Button5
         '
         Me.Button5.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button5.Location = New System.Drawing.Point(1170, 450)
+        Me.Button5.Location = New System.Drawing.Point(1222, 515)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(90, 50)
         Me.Button5.TabIndex = 189

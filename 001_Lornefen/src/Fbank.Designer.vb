@@ -431,6 +431,7 @@ Partial Class FBank
         '
         'DeviseDataGridView
         '
+        Me.DeviseDataGridView.AllowUserToAddRows = False
         Me.DeviseDataGridView.AllowUserToDeleteRows = False
         Me.DeviseDataGridView.AllowUserToOrderColumns = True
         Me.DeviseDataGridView.AutoGenerateColumns = False

@@ -27,6 +27,7 @@ Public Class BankTests
         Screens.TillWith200Euros()
         Dim b = OpenBank()
         EnterBankSale(b, "300")
+        Assert.Equal("0", b.MontantVenduTextBox.Text)
         Answering(Sub()
                       b.Button1.PerformClick()
                       Screens.Pump(300)

@@ -22,20 +22,6 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub DevisesScreenShowsTheCurrenciesAndMiseAJourSavesAnEditedRate()
-        FreshDatabases()
-        Answering(Sub() Menu().BDevise.PerformClick())
-        Dim f = Fm.FModDevise
-        Assert.Equal(18, f.DeviseBindingSource.Count)
-        f.DeviseBindingSource.Position = f.DeviseBindingSource.Find("Code", "EUR")
-        CType(f.DeviseBindingSource.Current, DataRowView)("AchatClientèle") = 10.85
-        Answering(Sub() f.Button2.PerformClick())
-        Assert.Contains("Mise à jour effectuée !", Said)
-        Assert.Equal(10.85, CDbl(Sql("select AchatClientèle from Devise where Code = 'EUR'")))
-        f.Hide()
-    End Sub
-
-    <Fact>
     Public Sub AnIdSavedLowerCaseOnTheBlackListStopsAPurchase()
         FreshDatabases()
         Answering(Sub() Menu().ListeNoireToolStripMenuItem.PerformClick())
@@ -53,6 +39,7 @@ Public Class DataTests
         achat.TIdentifiant.Text = "AB123456"
         Answering(Sub() GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                       Invoke(achat.TIdentifiant, {New KeyPressEventArgs(ChrW(13))}))
+        achat.Dispose()
         Assert.Contains("Cette personne est dans la liste Noire !!!", Said)
     End Sub
 

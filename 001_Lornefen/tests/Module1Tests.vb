@@ -1,23 +1,10 @@
 Imports System.IO
 
-''' <summary>The shared routines of Module1 that the jobs call. Quitter is left out: its daily copy into Sauv
-''' is followed by End, which would stop the test process.</summary>
+''' <summary>The shared routines of Module1 that the jobs call (VerifCaisse is in MenuTests). Quitter is left out: its
+''' daily copy into Sauv is followed by End, which would stop the test process.</summary>
 Public Class Module1Tests
     Private Shared ReadOnly T As String = Today.ToString("yyyy-MM-dd")
     Private Shared ReadOnly Y As String = Today.AddDays(-1).ToString("yyyy-MM-dd")
-
-    <Fact>
-    Public Sub VerifierCaisseRecomputesTheDayFromPurchasesSalesAndBankSales()
-        FreshDatabases()
-        Sql("update Devise set CaisseIni = 1000 where Code = 'EUR'")
-        Sql($"insert into Achat (DateO, CodeD, MontantAcheté) values ('{T} 00:00:00', 'EUR', 200), ('{Y} 00:00:00', 'EUR', 999), ('{T} 00:00:00', 'USD', 30)")
-        Sql($"insert into Vente (DateO, CodeD, MontantVendu) values ('{T} 00:00:00', 'EUR', 150)")
-        Sql($"insert into Banque (DateO, CodeD, MontantVendu) values ('{T} 00:00:00', 'EUR', 50)")
-        Answering(Sub() DataTests.Menu().CaisseduJourToolStripMenuItem.PerformClick())
-        Assert.Contains("Caisse vérifié !", Said)
-        Assert.Equal("200 150 1000", Sql("select cast(AchatJ as int) || ' ' || cast(VenteJ as int) || ' ' || cast(Caisse as int) from Devise where Code = 'EUR'"))
-        Assert.Equal("30 0 30", Sql("select cast(AchatJ as int) || ' ' || cast(VenteJ as int) || ' ' || cast(Caisse as int) from Devise where Code = 'USD'"))
-    End Sub
 
     <Fact>
     Public Sub JourCSVWritesTheDaysSlipsIntoTheDaysFile()

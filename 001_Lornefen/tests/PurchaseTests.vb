@@ -168,6 +168,7 @@ Friend Module Screens
     Function Menu() As Lornefen.FMenu
         Dim m = Lornefen.My.MyProject.Forms.FMenu
         m.Show()
+        m.Activate()
         Pump(200)
         Return m
     End Function

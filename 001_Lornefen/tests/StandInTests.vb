@@ -35,6 +35,7 @@ Public Class StandInTests
         f.MontantAchetéTextBox.Text = "250"
         Dim start = DateTime.Now
         f.Impach()
+        f.Dispose()
         Dim text = Printed(start, "CLIENT DU BORDEREAU")
         Assert.Contains("BUREAU DE CHANGE", text)
         Assert.Contains("1 Dollar U.S.A", text)
@@ -48,16 +49,19 @@ Public Class StandInTests
         Sql("insert into Tmpachat (Client) values ('ANCIEN')")
         ' recuperer ends with MsgBox("C Bon !!") then End, which would stop the tests: it runs on its own
         ' thread, and that thread is stopped while the message is on screen.
+        Dim failure As Exception = Nothing
         Dim job As New Thread(Sub()
                                   Try
                                       Lornefen.Module1.recuperer()
                                   Catch ex As ThreadAbortException
                                       Thread.ResetAbort()
+                                  Catch ex As Exception
+                                      failure = ex
                                   End Try
                               End Sub)
         job.Start()
         Dim sw = Stopwatch.StartNew()
-        While sw.Elapsed.TotalSeconds < 30 AndAlso Not Application.OpenForms.Cast(Of Form)().Any(Function(m) m.GetType().Name.Contains("MessageBox"))
+        While sw.Elapsed.TotalSeconds < 30 AndAlso job.IsAlive AndAlso Not Application.OpenForms.Cast(Of Form)().Any(Function(m) m.GetType().Name.Contains("MessageBox"))
             Thread.Sleep(100)
         End While
         job.Abort()
@@ -65,6 +69,8 @@ Public Class StandInTests
         For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(b) b.GetType().Name.Contains("MessageBox")).ToList()
             m.Dispose()
         Next
+        Lornefen.Module1.connect17()
+        Assert.Null(failure)
         Assert.Equal("BENALI Karim 100 10.85 EUR,DUPONT Marie 50 9.9 USD",
                      Sql("select group_concat(Client || ' ' || cast(MontantAcheté as int) || ' ' || CoursAppliqué || ' ' || CodeD, ',') from (select * from Tmpachat order by Num)"))
     End Sub

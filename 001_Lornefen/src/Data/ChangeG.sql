@@ -1447,7 +1447,7 @@ VALUES (0, 0, 0, 0, 0, '', 0, 0, strftime('%Y-01-01 00:00:00', 'now', 'localtime
 
 -- Defaults of the entry screens (FDefaut).
 INSERT INTO [Defaut] ([Banque], [Client], [Devise], [Pays], [PRC], [Bord], [Print], [NbreB], [EmailC], [EmailS])
-VALUES ('ATTIJARIWAFA BANK', 'MR', '1 Euro', 'MAROC', 0, 0, 0, 1, 'comptable@example.com', 'siege@example.com');
+VALUES ('ATTIJARIWAFA BANK', 'MR', '1 Euro', 'MAROC', 0, 1, 1, 1, 'comptable@example.com', 'siege@example.com');
 
 -- The office (placeholder details, set on FEtablis).
 INSERT INTO [etablis] ([nometab], [codetab], [delegation], [academie], [Adresse], [ville], [téléphone], [faxe],
