@@ -40,6 +40,7 @@ Public Class DataTests
         Answering(Sub() GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                       Invoke(achat.TIdentifiant, {New KeyPressEventArgs(ChrW(13))}))
         achat.Dispose()
+        Fm.FMenu.Hide()
         Assert.Contains("Cette personne est dans la liste Noire !!!", Said)
     End Sub
 
@@ -53,6 +54,7 @@ Public Class DataTests
             $"('{Yr}-03-11 00:00:00', 0, 'EUR', 20), ('{Yr}-03-09 00:00:00', 1, 'USD', 9)")
         Sql($"insert into Vente (DateO, Ordre, CodeD, MontantVendu, CoursAppliqué, CoursA) values ('{Yr}-03-10 00:00:00', 0, 'EUR', 100, 11.5, 0)")
         Answering(Sub() Menu().Button5.PerformClick())
+        Fm.FMenu.Hide()
         Assert.Equal(10.5, CDbl(Sql("select CoursA from Vente")))
         Assert.Equal(100.0, CDbl(Sql("select Total from Vente")))
     End Sub
@@ -66,6 +68,7 @@ Public Class DataTests
         Sql($"insert into Achat (DateO, NumBorderau, NumBT) values ('{t} 09:15:00', 7, 'A00007'), ('{y} 00:00:00', 3, 'A00003'), ('{t} 10:40:00', 9, 'A00009')")
         Sql($"insert into Vente (DateO, NumBorderau, NumBT) values ('{t} 00:00:00', 4, 'V00004'), ('{t} 11:00:00', 8, 'V00008')")
         Answering(Sub() Menu().OrdBJToolStripMenuItem.PerformClick())
+        Fm.FMenu.Hide()
         Assert.Contains("C bon!", Said)
         Dim suffix = "/" & Yr.Substring(2)
         Assert.Equal("7 A00007" & suffix & ",3 A00003,8 A00008" & suffix, Sql("select group_concat(cast(NumBorderau as int) || ' ' || NumBT, ',') from (select * from Achat order by Num)"))

@@ -175,10 +175,17 @@ Friend Module Screens
 
     ''' <summary>FMenu's "Achat" clicked: the purchase screen, ready for a new slip.</summary>
     Function OpenPurchase() As Lornefen.FAchat
+        Dim m = Menu()
         Answering(Sub()
-                      Menu().BAchat.PerformClick()
+                      m.BAchat.PerformClick()
                       Pump(400)
                   End Sub)
+        Dim c As Control = m.BAchat, chain = ""
+        While c IsNot Nothing
+            chain &= c.Name & "(" & c.Visible & "," & c.Enabled & ") "
+            c = c.Parent
+        End While
+        Assert.True(Lornefen.My.MyProject.Forms.FAchat.Visible, "DIAG FAchat not shown: " & chain & " said " & String.Join("|", Said) & " forms " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.Name & ":" & x.Visible & ":" & x.Enabled & ":" & x.Modal)))
         Return Lornefen.My.MyProject.Forms.FAchat
     End Function
 

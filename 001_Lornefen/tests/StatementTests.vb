@@ -26,6 +26,7 @@ Public Class StatementTests
                       DataTests.Menu().BImprimM.PerformClick()
                       DataTests.Pump(300)
                   End Sub, "12")
+        Fm.FMenu.Hide()
 
         Assert.Equal("300 3265", Sql("select cast(MAEuro as int) || ' ' || cast(ContValDH as int) from RelMensuelAch where CodeDot = '100'"))
         Assert.Equal(7L, Sql("select count(*) from RelMensuelAch"))
@@ -43,6 +44,7 @@ Public Class StatementTests
         FreshDatabases()
         Sql($"insert into Achat (DateO, Ordre, CodeD, Codecedant, MontantAcheté, ContreValDH) values ('{D}3 00:00:00', 0, 'EUR', '100', 100, 1085)")
         Answering(Sub() DataTests.Menu().BImprimM.PerformClick(), "13")
+        Fm.FMenu.Hide()
         Assert.Equal(0L, Sql("select count(*) from RelMensuelAch"))
         Assert.False(Fm.FRelAP.Visible)
     End Sub
