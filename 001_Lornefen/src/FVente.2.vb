@@ -698,7 +698,7 @@ Partial Public Class FVente
             ImpDrct = False
             passG = True
             initV()
-            VenteDataGridView.DataSource = ""
+            VenteDataGridView.DataSource = Nothing
             VenteDataGridView.DataSource = VenteBindingSource
             VenteDataGridView.Refresh()
 

@@ -189,7 +189,7 @@ Partial Public Class FVente
 
         initV()
         ' Clearing the DataSource before rebinding makes the grid reload from the binding source.
-        VenteDataGridView.DataSource = ""
+        VenteDataGridView.DataSource = Nothing
         VenteDataGridView.DataSource = VenteBindingSource
 
         VenteDataGridView.Refresh()

@@ -2,6 +2,10 @@
 Public Class BankTests
     Implements IDisposable
 
+    Public Sub New()
+        Screens.CloseAll()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Screens.CloseAll()
     End Sub

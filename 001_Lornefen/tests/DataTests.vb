@@ -68,7 +68,7 @@ Public Class DataTests
         Sql($"insert into Achat (DateO, NumBorderau, NumBT) values ('{t} 09:15:00', 7, 'A00007'), ('{y} 00:00:00', 3, 'A00003'), ('{t} 10:40:00', 9, 'A00009')")
         Sql($"insert into Vente (DateO, NumBorderau, NumBT) values ('{t} 00:00:00', 4, 'V00004'), ('{t} 11:00:00', 8, 'V00008')")
         Answering(Sub() Menu().OrdBJToolStripMenuItem.PerformClick())
-        Fm.FMenu.Hide()
+        Fm.FMenu.Hide() : Fm.FAchat.Dispose() : Fm.FVente.Dispose()
         Assert.Contains("C bon!", Said)
         Dim suffix = "/" & Yr.Substring(2)
         Assert.Equal("7 A00007" & suffix & ",3 A00003,8 A00008" & suffix, Sql("select group_concat(cast(NumBorderau as int) || ' ' || NumBT, ',') from (select * from Achat order by Num)"))

@@ -5,6 +5,10 @@ Imports System.IO
 Public Class PurchaseTests
     Implements IDisposable
 
+    Public Sub New()
+        Screens.CloseAll()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Screens.CloseAll()
     End Sub
@@ -104,7 +108,7 @@ End Class
 ''' <summary>What the tests of the counter's screens share: a counter set up, the menu shown, a purchase
 ''' entered as a cashier does, time for the screens' timers.</summary>
 Friend Module Screens
-    ''' <summary>Fresh databases with the day's euro buying rate and DH in the till; no slip layout.</summary>
+    ''' <summary>Fresh databases with the day's euro rates (buying euroRate, selling one more) and DH in the till.</summary>
     Sub Counter(euroRate As Double, dh As Double)
         FreshDatabases()
         Sql("update Devise set AchatClientèle = " & Str(euroRate) & ", VenteClientèle = " & Str(euroRate + 1) & " where Code = 'EUR'")
@@ -120,8 +124,9 @@ Friend Module Screens
         Assert.Equal(200.0, Sql("select Caisse from Devise where Code = 'EUR'"))
     End Sub
 
-    ''' <summary>Every screen the test opened is disposed on this thread (left to the finalizer at the end
-    ''' of the run, Mono's toolstrips call X from the finalizer thread and the run dies).</summary>
+    ''' <summary>Every screen is disposed on this thread, before and after each test: a test starts on fresh
+    ''' screens (none left disabled or half-way by another), and none is left to the finalizer at the end of
+    ''' the run (Mono's toolstrips then call X from the finalizer thread and the run dies).</summary>
     Sub CloseAll()
         Dim forms = Lornefen.My.MyProject.Forms
         Answering(Sub()
@@ -175,17 +180,10 @@ Friend Module Screens
 
     ''' <summary>FMenu's "Achat" clicked: the purchase screen, ready for a new slip.</summary>
     Function OpenPurchase() As Lornefen.FAchat
-        Dim m = Menu()
         Answering(Sub()
-                      m.BAchat.PerformClick()
+                      Menu().BAchat.PerformClick()
                       Pump(400)
                   End Sub)
-        Dim c As Control = m.BAchat, chain = ""
-        While c IsNot Nothing
-            chain &= c.Name & "(" & c.Visible & "," & c.Enabled & ") "
-            c = c.Parent
-        End While
-        Assert.True(Lornefen.My.MyProject.Forms.FAchat.Visible, "DIAG FAchat not shown: " & chain & " said " & String.Join("|", Said) & " forms " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.Name & ":" & x.Visible & ":" & x.Enabled & ":" & x.Modal)))
         Return Lornefen.My.MyProject.Forms.FAchat
     End Function
 

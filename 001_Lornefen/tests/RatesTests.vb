@@ -8,6 +8,10 @@ Imports System.Net.Sockets
 Public Class RatesTests
     Implements IDisposable
 
+    Public Sub New()
+        Screens.CloseAll()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Screens.CloseAll()
     End Sub
@@ -46,8 +50,9 @@ Public Class RatesTests
         d.PRCTextBox.Text = "3"
         Answering(Sub() d.Button1.PerformClick())
         BuyWithSlip()
-        Assert.True(OpenSlip(Of Lornefen.FPA1B)() IsNot Nothing, "FPA1B (layout 3) not shown; said: " & String.Join("|", Said) & "; achat " & Sql("select count(*) from Achat") & "; bord " & Sql("select Bord || PRC from Defaut") & "; forms " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.Name & x.Visible)))
+        Assert.True(OpenSlip(Of Lornefen.FPA1B)() IsNot Nothing, "FPA1B (layout 3) not shown")
         Assert.Null(OpenSlip(Of Lornefen.FPA)())
+        Assert.Equal(1L, Sql("select count(*) from Achat"))
     End Sub
 
     <Fact>

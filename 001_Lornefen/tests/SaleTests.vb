@@ -3,6 +3,10 @@
 Public Class SaleTests
     Implements IDisposable
 
+    Public Sub New()
+        Screens.CloseAll()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Screens.CloseAll()
     End Sub

@@ -11,6 +11,9 @@ Public Module TestSupport
 
     ''' <summary>Closes the program's connections and makes every database anew from its SQL.</summary>
     Public Sub FreshDatabases()
+        ' Statements the last test left behind are finalized while their connections still stand.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         If Lornefen.Module1.cnx IsNot Nothing Then Lornefen.Module1.cnx.Close()
         If Lornefen.Module1.cnx1 IsNot Nothing Then Lornefen.Module1.cnx1.Close()
         For Each db In {"ChangeG.mdb|ChangeG.sql", "BDA.mdb|ChangeG.sql", "Coursj.mdb|Coursj.sql", "Bureaux.mdb|Bureaux.sql"}
