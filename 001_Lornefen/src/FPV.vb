@@ -108,7 +108,7 @@ Public Class FPV
     Private Sub FPV_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Only direct-print mode starts the countdown. nnb is reset on every activation, so when
         ' the form regains focus the 1.8 s delay starts over.
-        If ImpDrct = True Then
+        If ImpDrct = True Or ll = 1 Then
             Timer1.Enabled = True : nnb = 0
         Else
             Timer1.Enabled = False : Timer1.Stop()
@@ -127,6 +127,9 @@ Public Class FPV
 
         Me.ReportViewer1.RefreshReport()
         nb = 0 : nb1 = 0
+        ' Show returns before the window is activated here, so direct print starts its count at Load
+        ' too; ll keeps that this form prints.
+        If ImpDrct = True Then Timer1.Enabled = True : nnb = 0 : ll = 1
     End Sub
 
     Private Sub ReportViewer1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportViewer1.Load

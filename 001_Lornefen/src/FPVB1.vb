@@ -86,9 +86,7 @@ Public Class FPVB1
     ''' Each activation resets the count, restarting the delay.
     ''' </summary>
     Private Sub FPA_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        ' The form is only hidden after printing, so a later Show must reload the current slip.
-        Me.TmpventeTableAdapter.Fill(Me.ChangeGDataSet.Tmpvente)
-        Me.ReportViewer1.RefreshReport()
+
         If ImpDrct Then
             Timer1.Enabled = True
 
@@ -118,7 +116,7 @@ Public Class FPVB1
             Timer1.Stop()
             Me.Hide()
             Me.Visible = False
-            Me.Hide()
+            Me.Close()
 
         End If
         If nnb = 12 Then
@@ -138,6 +136,8 @@ Public Class FPVB1
         nb = 0
         nb1 = 0
         Me.ReportViewer1.RefreshReport()
+        ' Show returns before the window is activated here, so direct print starts its count at Load too.
+        If ImpDrct = True Then Timer1.Enabled = True : nnb = 0
     End Sub
 
     Private Sub ReportViewer1_Load(sender As Object, e As EventArgs) Handles ReportViewer1.Load

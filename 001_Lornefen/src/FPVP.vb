@@ -114,6 +114,8 @@ Public Class FPVP
         nb = 0
         nb1 = 0
         Me.ReportViewer1.RefreshReport()
+        ' Show returns before the window is activated here, so direct print starts its count at Load too.
+        If ImpDrct = True Then Timer1.Enabled = True : nnb = 0
     End Sub
 
     Private Sub ReportViewer1_Load(sender As Object, e As EventArgs)

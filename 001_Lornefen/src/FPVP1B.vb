@@ -64,6 +64,7 @@ Public Class FPVP1B
         nb1 = 0
         Me.TmpventeTableAdapter.Fill(Me.ChangeGDataSet.Tmpvente)
         Me.ReportViewer1.RefreshReport()
+        If ImpDrct = True Then Timer1.Enabled = True : nnb = 0
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

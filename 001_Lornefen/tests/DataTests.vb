@@ -55,6 +55,7 @@ Public Class DataTests
         Sql($"insert into Vente (DateO, Ordre, CodeD, MontantVendu, CoursAppliqué, CoursA) values ('{Yr}-03-10 00:00:00', 0, 'EUR', 100, 11.5, 0)")
         Answering(Sub() Menu().Button5.PerformClick())
         Fm.FMenu.Hide()
+        Assert.Contains(" cours entregistré c bon   100  0  100", Said)
         Assert.Equal(10.5, CDbl(Sql("select CoursA from Vente")))
         Assert.Equal(100.0, CDbl(Sql("select Total from Vente")))
     End Sub

@@ -66,8 +66,9 @@ Public Class StandInTests
         End While
         job.Abort()
         job.Join()
-        For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(b) b.GetType().Name.Contains("MessageBox")).ToList()
-            m.Dispose()
+        ' The stopped message leaves its box open and the other windows disabled, as a modal box does while shown.
+        For Each m In Application.OpenForms.Cast(Of Form)().ToList()
+            If m.GetType().Name.Contains("MessageBox") Then m.Dispose() Else m.Enabled = True
         Next
         Lornefen.Module1.connect17()
         Assert.Null(failure)
