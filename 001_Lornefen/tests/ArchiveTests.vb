@@ -1,4 +1,3 @@
-Imports System.Diagnostics
 Imports System.IO
 
 ''' <summary>FArchi on a past year's database (&lt;folder&gt;\&lt;year&gt;\ChangeG.mdb): its journal, the curves of
@@ -13,9 +12,7 @@ Public Class ArchiveTests
         Dim dir = Path.Combine(Application.StartupPath, CStr(y))
         If Directory.Exists(dir) Then Directory.Delete(dir, True)
         Directory.CreateDirectory(dir)
-        Dim sh = Process.Start(New ProcessStartInfo("sh", "-c ""sqlite3 -bail '" & dir & "/ChangeG.mdb' < ChangeG.sql""") With {.UseShellExecute = False, .WorkingDirectory = Application.StartupPath})
-        sh.WaitForExit()
-        Assert.Equal(0, sh.ExitCode)
+        MakeDatabase(dir & "/ChangeG.mdb", "ChangeG.sql")
         For Each p In purchases
             Dim d = New Date(y, p(1), 10).ToString("yyyy-MM-dd")
             Sql("insert into Achat (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH, Client, Cédants, Err) " &

@@ -1,7 +1,4 @@
-Imports System.Diagnostics
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 
 ''' <summary>The rates and settings screens (FModDevise, FDefaut, FEtablis) seen through the next purchase,
 ''' and the rates of the day fetched through FMenu's "BKAM".</summary>
@@ -81,12 +78,12 @@ Public Class RatesTests
         Sql("update CoursJ set DateO = '2000-01-01 00:00:00'")
         Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "bkam-" & Guid.NewGuid().ToString("N")))
         File.WriteAllText(Path.Combine(dir.FullName, "cours.html"), RatePage())
-        Dim port = FreePort()
-        Dim server = Process.Start(New ProcessStartInfo("python3", "-m http.server " & port & " --bind 127.0.0.1 --directory " & dir.FullName) With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
+        Dim port = Servers.FreePort()
+        ' Serve waits until the rate page server answers on its port.
+        Dim server = Servers.Serve(port, "-m http.server " & port & " --bind 127.0.0.1", dir.FullName)
         Dim settings = Lornefen.My.MySettings.Default
         Dim saved = {settings.UrlBcp, settings.UrlBkamBillets, settings.UrlBkamReference}
         Try
-            Assert.True(Screens.WaitFor(Function() Listening(port)), "rate page server did not start")
             Dim url = "http://127.0.0.1:" & port & "/cours.html"
             settings.UrlBcp = url : settings.UrlBkamBillets = url : settings.UrlBkamReference = url
             Answering(Sub()
@@ -135,23 +132,5 @@ Public Class RatesTests
             html.Append("</tr>")
         Next
         Return html.Append("</table></body></html>").ToString()
-    End Function
-
-    Private Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return port
-    End Function
-
-    Private Shared Function Listening(port As Integer) As Boolean
-        Try
-            Using c As New TcpClient("127.0.0.1", port)
-                Return True
-            End Using
-        Catch ex As SocketException
-            Return False
-        End Try
     End Function
 End Class

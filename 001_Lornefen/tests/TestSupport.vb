@@ -18,11 +18,16 @@ Public Module TestSupport
         If Lornefen.Module1.cnx1 IsNot Nothing Then Lornefen.Module1.cnx1.Close()
         For Each db In {"ChangeG.mdb|ChangeG.sql", "BDA.mdb|ChangeG.sql", "Coursj.mdb|Coursj.sql", "Bureaux.mdb|Bureaux.sql"}
             Dim p = db.Split("|"c)
-            File.Delete(Path.Combine(Application.StartupPath, p(0)))
-            Dim sh = Process.Start(New ProcessStartInfo("sh", "-c ""sqlite3 -bail '" & p(0) & "' < '" & p(1) & "'""") With {.UseShellExecute = False, .WorkingDirectory = Application.StartupPath})
-            sh.WaitForExit()
-            Assert.Equal(0, sh.ExitCode)
+            MakeDatabase(p(0), p(1))
         Next
+    End Sub
+
+    ''' <summary>Makes a database anew (path relative to the tests' folder) from one of the program's SQL files.</summary>
+    Public Sub MakeDatabase(db As String, sqlFile As String)
+        File.Delete(Path.Combine(Application.StartupPath, db))
+        Dim sh = Process.Start(New ProcessStartInfo("sh", "-c ""sqlite3 -bail '" & db & "' < '" & sqlFile & "'""") With {.UseShellExecute = False, .WorkingDirectory = Application.StartupPath})
+        sh.WaitForExit()
+        Assert.Equal(0, sh.ExitCode)
     End Sub
 
     ''' <summary>Runs SQL straight on a database; returns the first column of the first row.</summary>
