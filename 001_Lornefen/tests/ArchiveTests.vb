@@ -16,10 +16,11 @@ Public Class ArchiveTests
         For Each p In purchases
             Dim d = New Date(y, p(1), 10).ToString("yyyy-MM-dd")
             Sql("insert into Achat (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH, Client, Cédants, Err) " &
-                "values (" & p(0) & ", 'A0000" & p(0) & "', '" & d & " 00:00:00', '" & d & " 10:0" & p(0) & ":00', 'EUR', 0, '1 Euro', " & p(2) \ 10 & ", 10, " & p(2) & ", 'CLIENT" & p(0) & "', 'MR', 0)", y & "/ChangeG.mdb")
+                "values (?, ?, ?, ?, 'EUR', 0, '1 Euro', ?, 10, ?, ?, 'MR', 0)", y & "/ChangeG.mdb",
+                {p(0), "A0000" & p(0), d & " 00:00:00", d & " 10:0" & p(0) & ":00", p(2) \ 10, p(2), "CLIENT" & p(0)})
         Next
         Sql("insert into Vente (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantVendu, CoursAppliqué, ContreValDH, Client, Cédants) " &
-            "values (1, 'V00001', '" & y & "-03-11 00:00:00', '" & y & "-03-11 11:00:00', 'EUR', 0, '1 Euro', 40, 11, 440, 'CLIENTV', 'MR')", y & "/ChangeG.mdb")
+            "values (1, 'V00001', ?, ?, 'EUR', 0, '1 Euro', 40, 11, 440, 'CLIENTV', 'MR')", y & "/ChangeG.mdb", {y & "-03-11 00:00:00", y & "-03-11 11:00:00"})
     End Sub
 
     ''' <summary>FArchi opened from the menu (which keeps the connection open), on year y.</summary>
@@ -27,9 +28,9 @@ Public Class ArchiveTests
         Dim f = Forms.FArchi
         Answering(Sub()
                       Forms.FMenu.Show()
-                      Servers.Settle(300)
+                      Pump(300)
                       Forms.FMenu.ArchivesToolStripMenuItem.PerformClick()
-                      Servers.Settle(200)
+                      Pump(200)
                   End Sub)
         f.CBan.SelectedItem = y
         Return f
@@ -45,7 +46,7 @@ Public Class ArchiveTests
         Assert.Equal(New Date(LastYear, 12, 31), f.DT2.Value.Date)
         Answering(Sub()
                       f.BJournal.PerformClick()
-                      Servers.Settle(300)
+                      Pump(300)
                   End Sub)
 
         Assert.Equal("A00001 A00002 V00001", Sql("select group_concat(NumBT, ' ') from (select NumBT from tmpachat order by NumBT)"))
@@ -64,7 +65,7 @@ Public Class ArchiveTests
         Dim f = Archi(LastYear)
         Answering(Sub()
                       f.Button2.PerformClick()
-                      Servers.Settle(300)
+                      Pump(300)
                   End Sub)
 
         Assert.Empty(Said)

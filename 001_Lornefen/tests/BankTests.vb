@@ -17,7 +17,7 @@ Public Class BankTests
         EnterBankSale(b, "100")
         Answering(Sub()
                       b.Button1.PerformClick()
-                      Screens.Pump(300)
+                      Pump(300)
                   End Sub)
         Assert.Contains("Opération enregistrée !", Said)
         Assert.Equal("CDM", Sql("select Client from Banque where MontantVendu = 100"))
@@ -34,7 +34,7 @@ Public Class BankTests
         Assert.Equal("0", b.MontantVenduTextBox.Text)
         Answering(Sub()
                       b.Button1.PerformClick()
-                      Screens.Pump(300)
+                      Pump(300)
                   End Sub)
         Assert.Equal(0L, Sql("select count(*) from Banque where MontantVendu > 0"))
         Assert.Equal(200.0, Sql("select Caisse from Devise where Code = 'EUR'"))
@@ -44,8 +44,8 @@ Public Class BankTests
     ''' <summary>FMenu's "Banque" clicked: the bank sale screen, ready for a new slip.</summary>
     Private Function OpenBank() As Lornefen.FBank
         Answering(Sub()
-                      Screens.Menu().BBanque.PerformClick()
-                      Screens.Pump(400)
+                      Menu().BBanque.PerformClick()
+                      Pump(400)
                   End Sub)
         Return Lornefen.My.MyProject.Forms.FBank
     End Function

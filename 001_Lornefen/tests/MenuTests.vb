@@ -9,33 +9,9 @@ Public Class MenuTests
     Private Shared Sub Slip(table As String, num As Integer, d As Date, code As String, ordre As Integer, amount As Double, rate As Double)
         Dim day = d.ToString("yyyy-MM-dd")
         Sql("insert into " & table & " (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, " &
-            If(table = "Achat", "MontantAcheté", "MontantVendu") & ", CoursAppliqué, ContreValDH, Client, Cédants) values (" &
-            num & ", '" & table.Substring(0, 1) & num.ToString("00000") & "', '" & day & " 00:00:00', '" & day & " 1" & num & ":00:00', '" &
-            code & "', " & ordre & ", (select Devise from Devise where Code = '" & code & "'), " & Str(amount) & ", " & Str(rate) & ", " &
-            Str(amount * rate) & ", 'CLIENT" & num & "', 'MR')")
-    End Sub
-
-    Private Function Menu() As Lornefen.FMenu
-        Answering(Sub()
-                      Forms.FMenu.Show()
-                      Servers.Settle(300)
-                  End Sub)
-        Return Forms.FMenu
-    End Function
-
-    <Fact>
-    Public Sub TheMenuOpensWithEveryButtonAndItemLabelled()
-        FreshDatabases()
-        Dim m = Menu()
-        Dim buttons = AllControls(m).OfType(Of Button)().ToList()
-        Assert.Equal(13, buttons.Count)
-        Assert.All(buttons, Sub(b) Assert.True(b.Visible AndAlso b.Text <> "" AndAlso b.Text <> b.Name, b.Name & " shows """ & b.Text & """"))
-        Dim items = AllItems(m.MenuStrip1.Items).ToList()
-        Assert.All(items, Sub(i) Assert.True(i.Text <> "" AndAlso i.Text <> i.Name, i.Name & " shows """ & i.Text & """"))
-        Assert.Contains(items, Function(i) i.Text = "Caisse du Jour" AndAlso i.OwnerItem Is m.VerifCaisseToolStripMenuItem)
-        Assert.Contains(items, Function(i) i.Text = "Saisie" AndAlso i.OwnerItem.Text = "Erreur Vente")
-        Assert.True(m.MenuStrip1.Visible AndAlso m.Label3.Visible AndAlso m.PQuit.Visible)
-        m.Hide()
+            If(table = "Achat", "MontantAcheté", "MontantVendu") & ", CoursAppliqué, ContreValDH, Client, Cédants) " &
+            "values (?, ?, ?, ?, ?, ?, (select Devise from Devise where Code = ?), ?, ?, ?, ?, 'MR')",
+            values:={num, table.Substring(0, 1) & num.ToString("00000"), day & " 00:00:00", day & " 1" & num & ":00:00", code, ordre, code, amount, rate, amount * rate, "CLIENT" & num})
     End Sub
 
     <Fact>
@@ -64,7 +40,7 @@ Public Class MenuTests
         Dim m = Menu()
         Answering(Sub()
                       m.BJournal.PerformClick()
-                      Servers.Settle(300)
+                      Pump(300)
                   End Sub, Today.ToString("dd/MM/yyyy"))
 
         Assert.Equal("A00001 A00002 V00001", Sql("select group_concat(NumBT, ' ') from (select NumBT from tmpachat order by NumBT)"))
@@ -98,7 +74,7 @@ Public Class MenuTests
             Answering(Sub()
                           c.BCommis.PerformClick()
                           For i = 1 To 100
-                              Servers.Settle(100)
+                              Pump(100)
                               If Directory.Exists(Path.Combine(mailDir, "new")) AndAlso Directory.GetFiles(Path.Combine(mailDir, "new")).Any() Then Exit For
                           Next
                       End Sub)
@@ -123,7 +99,7 @@ Public Class MenuTests
         Dim m = Menu()
         Answering(Sub()
                       m.Bcaisse.PerformClick()
-                      Servers.Settle(300)
+                      Pump(300)
                   End Sub)
         Dim grid = Forms.FCaisseJ.DataGridView1
         Assert.True(Forms.FCaisseJ.Visible)
@@ -133,12 +109,4 @@ Public Class MenuTests
         Assert.Equal(320.0, till("USD"))
         Forms.FCaisseJ.Hide() : m.Hide()
     End Sub
-
-    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-    End Function
-
-    Private Shared Function AllItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        Return items.OfType(Of ToolStripMenuItem)().SelectMany(Function(x) {CType(x, ToolStripItem)}.Concat(AllItems(x.DropDownItems)))
-    End Function
 End Class

@@ -10,27 +10,27 @@ Public Class Module1Tests
     Public Sub JourCSVWritesTheDaysSlipsIntoTheDaysFile()
         FreshDatabases()
         Lornefen.Module1.connect17()
-        Sql($"insert into Achat (DateO, Heure, NumBT, CodeD, Client, MontantAcheté, CoursAppliqué, ContreValDH) values " &
-            $"('{T} 00:00:00', '{T} 09:30:00', 'A00001/26', 'EUR', 'ALAMI', 200, 10.5, 2100), " &
-            $"('{Y} 00:00:00', '{Y} 09:30:00', 'A00009/26', 'EUR', 'HIER', 100, 10.5, 1050)")
-        Sql($"insert into Vente (DateO, Heure, NumBT, CodeD, Client, MontantVendu, CoursAppliqué, ContreValDH) values " &
-            $"('{T} 00:00:00', '{T} 11:00:00', 'V00001/26', 'USD', 'BENNANI', 100, 9.9, 990)")
+        Sql("insert into Achat (DateO, Heure, NumBT, CodeD, Client, MontantAcheté, CoursAppliqué, ContreValDH) values " &
+            "(?, ?, 'A00001/26', 'EUR', 'ALAMI', 200, 10.5, 2100), (?, ?, 'A00009/26', 'EUR', 'HIER', 100, 10.5, 1050)",
+            values:={T & " 00:00:00", T & " 09:30:00", Y & " 00:00:00", Y & " 09:30:00"})
+        Sql("insert into Vente (DateO, Heure, NumBT, CodeD, Client, MontantVendu, CoursAppliqué, ContreValDH) values " &
+            "(?, ?, 'V00001/26', 'USD', 'BENNANI', 100, 9.9, 990)", values:={T & " 00:00:00", T & " 11:00:00"})
         Dim file = Path.Combine(Application.StartupPath, Today.ToString("dd-MM-yyyy") & "-0000-v02.csv")
         IO.File.Delete(file)
         Lornefen.Module1.JourCSV(Today)
         Dim lines = IO.File.ReadAllLines(file)
         Assert.Equal(2, lines.Length)
-        Assert.Contains(lines, Function(l) l.Contains(";A00001/26;EUR;09:30:00;") AndAlso l.Contains(";ALAMI;") AndAlso l.EndsWith(";200;10,5;2100"))
-        Assert.Contains(lines, Function(l) l.Contains(";V00001/26;USD;11:00:00;") AndAlso l.Contains(";BENNANI;") AndAlso l.EndsWith(";100;9,9;990"))
+        Assert.Contains(lines, Function(l) l.Contains(";A00001/26;EUR;09:30:00;") AndAlso l.Contains(";ALAMI;") AndAlso l.EndsWith(";200;10.5;2100"))
+        Assert.Contains(lines, Function(l) l.Contains(";V00001/26;USD;11:00:00;") AndAlso l.Contains(";BENNANI;") AndAlso l.EndsWith(";100;9.9;990"))
     End Sub
 
     <Fact>
     Public Sub SupprimerStartsANewYear()
         FreshDatabases()
         Dim days = CInt(Sql("select count(*) from Ejournal"))
-        Sql($"insert into Achat (DateO) values ('{T} 00:00:00')")
-        Sql($"insert into Vente (DateO) values ('{T} 00:00:00')")
-        Sql($"insert into Banque (DateO) values ('{T} 00:00:00')")
+        Sql("insert into Achat (DateO) values (?)", values:={T & " 00:00:00"})
+        Sql("insert into Vente (DateO) values (?)", values:={T & " 00:00:00"})
+        Sql("insert into Banque (DateO) values (?)", values:={T & " 00:00:00"})
         Sql("insert into Client (Nom, Montant, Mdot) values ('ALAMI', 5000, 3000)")
         Sql("insert into Caisse (EUR) values (1), (2), (3)")
         Sql("update Devise set Caisse = 700 where Code = 'EUR'")

@@ -1,4 +1,3 @@
-Imports System.Diagnostics
 Imports System.IO
 
 ''' <summary>Purchases from FMenu's "Achat" (FAchat), their slips, and their correction in FModifA.</summary>
@@ -22,7 +21,7 @@ Public Class PurchaseTests
         Screens.EnterPurchase(f, "1 Euro", "200", "AB123")
         Answering(Sub()
                       f.Button1.PerformClick()
-                      Screens.Pump(1500)
+                      Pump(1500)
                   End Sub)
         Assert.Equal("A00001/" & Format(Today, "yy"), Sql("select NumBT from Achat"))
         Assert.Equal(200.0, Sql("select MontantAcheté from Achat"))
@@ -43,9 +42,9 @@ Public Class PurchaseTests
         Answering(Sub() f.Button1.PerformClick())
         Answering(Sub()
                       f.Button2.PerformClick()
-                      Screens.Pump(300)
+                      Pump(300)
                   End Sub)
-        Assert.Equal(2L, Sql("select count(*) from Achat where NumBT = 'A00001/" & Format(Today, "yy") & "' and NumBorderau = 1"))
+        Assert.Equal(2L, Sql("select count(*) from Achat where NumBT = ? and NumBorderau = 1", values:={"A00001/" & Format(Today, "yy")}))
         Assert.Equal(100.0, Sql("select Caisse from Devise where Code = 'USD'"))
         Assert.Equal(50000.0 - 2200.0 - 1000.0, Sql("select Caisse from Devise where Code = 'DH'"))
     End Sub
@@ -87,17 +86,17 @@ Public Class PurchaseTests
         Dim m = Lornefen.My.MyProject.Forms.FModif
         Dim a = Lornefen.My.MyProject.Forms.FModifA
         Answering(Sub()
-                      Screens.Menu().SaisieToolStripMenuItem.PerformClick()
-                      Screens.Pump(300)
+                      Menu().SaisieToolStripMenuItem.PerformClick()
+                      Pump(300)
                       m.CBA.SelectedItem = "A00001/" & Format(Today, "yy")
                       m.Button1.PerformClick()
-                      Screens.Pump(300)
+                      Pump(300)
                   End Sub)
         a.CDevise.SelectedItem = "1 Euro"
         a.MontantAchetéTextBox.Text = "100"
         Answering(Sub()
                       a.Button1.PerformClick()
-                      Screens.Pump(300)
+                      Pump(300)
                   End Sub)
         Assert.Equal(200.0, Sql("select MontantAcheté from AchatErr"))
         Assert.Equal(100.0, Sql("select MontantAcheté from Achat"))
@@ -111,8 +110,8 @@ Friend Module Screens
     ''' <summary>Fresh databases with the day's euro rates (buying euroRate, selling one more) and DH in the till.</summary>
     Sub Counter(euroRate As Double, dh As Double)
         FreshDatabases()
-        Sql("update Devise set AchatClientèle = " & Str(euroRate) & ", VenteClientèle = " & Str(euroRate + 1) & " where Code = 'EUR'")
-        Sql("update Devise set Caisse = " & Str(dh) & " where Code = 'DH'")
+        Sql("update Devise set AchatClientèle = ?, VenteClientèle = ? where Code = 'EUR'", values:={euroRate, euroRate + 1})
+        Sql("update Devise set Caisse = ? where Code = 'DH'", values:={dh})
     End Sub
 
     ''' <summary>A counter (euro at 11 to buy, 12 to sell; 50000 DH) whose till got 200 euros from a purchase.</summary>
@@ -137,15 +136,6 @@ Friend Module Screens
                   End Sub)
     End Sub
 
-    ''' <summary>Lets the screens run (their timers, activations) for ms milliseconds.</summary>
-    Sub Pump(ms As Integer)
-        Dim sw = Stopwatch.StartNew()
-        While sw.ElapsedMilliseconds < ms
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-    End Sub
-
     ''' <summary>Pumps until the condition holds (at most 20 s).</summary>
     Function WaitFor(condition As Func(Of Boolean)) As Boolean
         Dim sw = Stopwatch.StartNew()
@@ -167,15 +157,6 @@ Friend Module Screens
         Dim p = f.GetType().GetProperty(name, all)
         If p IsNot Nothing Then Return CType(p.GetValue(f), Control)
         Return CType(f.GetType().GetField(name, all).GetValue(f), Control)
-    End Function
-
-    ''' <summary>The menu, shown as the program shows it once started.</summary>
-    Function Menu() As Lornefen.FMenu
-        Dim m = Lornefen.My.MyProject.Forms.FMenu
-        m.Show()
-        m.Activate()
-        Pump(200)
-        Return m
     End Function
 
     ''' <summary>FMenu's "Achat" clicked: the purchase screen, ready for a new slip.</summary>

@@ -18,8 +18,8 @@ Public Class RatesTests
         Screens.Counter(euroRate:=11, dh:=50000)
         Dim d = Lornefen.My.MyProject.Forms.FModDevise
         Answering(Sub()
-                      Screens.Menu().BDevise.PerformClick()
-                      Screens.Pump(300)
+                      Menu().BDevise.PerformClick()
+                      Pump(300)
                   End Sub)
         Dim grid = d.DeviseDataGridView
         Dim euro = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(Column(grid, "Devise")).Value) = "1 Euro")
@@ -40,8 +40,8 @@ Public Class RatesTests
         Screens.Counter(euroRate:=11, dh:=50000)
         Dim d = Lornefen.My.MyProject.Forms.FDefaut
         Answering(Sub()
-                      Screens.Menu().DéfaultToolStripMenuItem.PerformClick()
-                      Screens.Pump(300)
+                      Menu().DéfaultToolStripMenuItem.PerformClick()
+                      Pump(300)
                   End Sub)
         d.BordA.Text = "3"
         d.PRCTextBox.Text = "3"
@@ -58,8 +58,8 @@ Public Class RatesTests
         Sql("update Defaut set Bord = 3, PRC = 3")
         Dim e = Lornefen.My.MyProject.Forms.FEtablis
         Answering(Sub()
-                      Screens.Menu().Bsociete.PerformClick()
-                      Screens.Pump(300)
+                      Menu().Bsociete.PerformClick()
+                      Pump(300)
                   End Sub)
         e.Button2.PerformClick()
         e.NometabTextBox.Text = "CHANGE ATLAS"
@@ -87,8 +87,8 @@ Public Class RatesTests
             Dim url = "http://127.0.0.1:" & port & "/cours.html"
             settings.UrlBcp = url : settings.UrlBkamBillets = url : settings.UrlBkamReference = url
             Answering(Sub()
-                          Screens.Menu().BKAMToolStripMenuItem.PerformClick()
-                          Screens.Pump(500)
+                          Menu().BKAMToolStripMenuItem.PerformClick()
+                          Pump(500)
                       End Sub)
             Assert.Equal(10.85, Sql("select C1 from CoursJ where Code = 'EUR'"))
             Assert.Equal(11.05, Sql("select VB from CoursJ where Code = 'EUR'"))
@@ -108,7 +108,7 @@ Public Class RatesTests
         Screens.EnterPurchase(f, "1 Euro", "200", "AB123")
         Answering(Sub()
                       f.Button1.PerformClick()
-                      Screens.Pump(500)
+                      Pump(500)
                   End Sub)
     End Sub
 

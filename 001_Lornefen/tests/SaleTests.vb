@@ -18,7 +18,7 @@ Public Class SaleTests
         EnterSale(v, "100")
         Answering(Sub()
                       v.Button1.PerformClick()
-                      Screens.Pump(300)
+                      Pump(300)
                   End Sub)
         Assert.Equal("V00001/" & Format(Today, "yy"), Sql("select NumBT from Vente"))
         Assert.Equal(100.0, Sql("select MontantVendu from Vente"))
@@ -59,17 +59,17 @@ Public Class SaleTests
         Dim m = Lornefen.My.MyProject.Forms.FModif
         Dim c = Lornefen.My.MyProject.Forms.FModifV
         Answering(Sub()
-                      Screens.Menu().SaisieToolStripMenuItem1.PerformClick()
-                      Screens.Pump(300)
+                      Menu().SaisieToolStripMenuItem1.PerformClick()
+                      Pump(300)
                       m.CBV.SelectedItem = "V00001/" & Format(Today, "yy")
                       m.Button2.PerformClick()
-                      Screens.Pump(300)
+                      Pump(300)
                   End Sub)
         c.CDevise.SelectedItem = "1 Euro"
         c.MontantVenduTextBox.Text = "50"
         Answering(Sub()
                       c.Button1.PerformClick()
-                      Screens.Pump(300)
+                      Pump(300)
                   End Sub)
         Assert.Equal(100.0, Sql("select MontantVendu from venteErr"))
         Assert.Equal(50.0, Sql("select MontantVendu from Vente"))
@@ -79,8 +79,8 @@ Public Class SaleTests
     ''' <summary>FMenu's "Vente" clicked: the sale screen, ready for a new slip.</summary>
     Private Function OpenSale() As Lornefen.FVente
         Answering(Sub()
-                      Screens.Menu().BVente.PerformClick()
-                      Screens.Pump(400)
+                      Menu().BVente.PerformClick()
+                      Pump(400)
                   End Sub)
         Return Lornefen.My.MyProject.Forms.FVente
     End Function

@@ -1,4 +1,3 @@
-Imports System.Diagnostics
 Imports System.IO
 
 ''' <summary>The start: the cashier chosen in FUtilis, then FInitier's opening of the day, then FMenu.</summary>
@@ -38,10 +37,10 @@ Public Class StartTests
     Public Sub WithTheCheckAndFtpAnsweringAPendingJournalDayIsUploadedAndMarkedSent()
         FreshDatabases()
         Dim day = Today.AddDays(-1), dayText = day.ToString("yyyy-MM-dd") & " 00:00:00"
-        Sql("delete from Ejournal where DateJ = '" & dayText & "'")
-        Sql("insert into Ejournal (DateJ, Valid) values ('" & dayText & "', 'N')")
+        Sql("delete from Ejournal where DateJ = ?", values:={dayText})
+        Sql("insert into Ejournal (DateJ, Valid) values (?, 'N')", values:={dayText})
         Sql("insert into Achat (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH, Client, Cédants) " &
-            "values (7, 'A00007/26', '" & dayText & "', '" & day.ToString("yyyy-MM-dd") & " 10:15:00', 'EUR', 0, '1 Euro', 100, 10.5, 1050, 'ALAMI', 'MR')")
+            "values (7, 'A00007/26', ?, ?, 'EUR', 0, '1 Euro', 100, 10.5, 1050, 'ALAMI', 'MR')", values:={dayText, day.ToString("yyyy-MM-dd") & " 10:15:00"})
         Dim ftpDir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ftp-" & Guid.NewGuid().ToString("N"))).FullName
         Dim webPort = Servers.FreePort(), ftpPort = Servers.FreePort()
         Dim web = Servers.Serve(webPort, "-m http.server " & webPort & " --bind 127.0.0.1", ftpDir)
@@ -57,7 +56,7 @@ Public Class StartTests
             Answering(Sub() Forms.FInitier.Show())
 
             Assert.Contains("Journal du: " & day & "  Envoyé avec succé !", Said)
-            Assert.Equal("O", Sql("select Valid from Ejournal where DateJ = '" & dayText & "'"))
+            Assert.Equal("O", Sql("select Valid from Ejournal where DateJ = ?", values:={dayText}))
             Assert.Contains("ALAMI", File.ReadAllText(Path.Combine(ftpDir, day.ToString("dd-MM-yyyy") & "-0000-v02.csv")))
             Assert.True(File.Exists(Path.Combine(ftpDir, day.ToString("dd-MM-yyyy") & "-0000-err.csv")))
             Assert.True(Forms.FMenu.Visible)
@@ -132,15 +131,6 @@ Friend Module Servers
         Next
         Throw New Exception("no server on port " & port & ": " & args)
     End Function
-
-    ''' <summary>Lets the screens run (timers, activations) for ms milliseconds.</summary>
-    Sub Settle(ms As Integer)
-        Dim sw = Stopwatch.StartNew()
-        While sw.ElapsedMilliseconds < ms
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-    End Sub
 
     ''' <summary>Disposes FUtilis, FInitier and FEnvoi (their Load runs again next time) and hides the menu.</summary>
     Sub CloseStart()

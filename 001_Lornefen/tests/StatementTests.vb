@@ -14,17 +14,17 @@ Public Class StatementTests
         FreshDatabases()
         ' Euro purchases of December by tourists (cedant 100) count; November's and a slip in error do not.
         Sql("insert into Achat (DateO, Ordre, CodeD, Codecedant, MontantAcheté, ContreValDH, Err) values " &
-            $"('{D}3 00:00:00', 0, 'EUR', '100', 100, 1085, 0), ('{D}5 00:00:00', 0, 'EUR', '100', 200, 2180, 0), " &
-            $"('{Today.Year}-11-20 00:00:00', 0, 'EUR', '100', 400, 4400, 0), ('{D}6 00:00:00', 0, 'EUR', '100', 800, 8800, 1)")
+            "(?, 0, 'EUR', '100', 100, 1085, 0), (?, 0, 'EUR', '100', 200, 2180, 0), (?, 0, 'EUR', '100', 400, 4400, 0), (?, 0, 'EUR', '100', 800, 8800, 1)",
+            values:={D & "3 00:00:00", D & "5 00:00:00", Today.Year & "-11-20 00:00:00", D & "6 00:00:00"})
         ' One sale for each dotation state: 301 (FDot1), 305 (FDot2), 320 (FDot3), 310 (FDot4).
         Sql("insert into Vente (DateO, Ordre, CodeD, CodeDot, Client, MontantVendu, ContreValDH, Mineur, CND, Err) values " &
-            $"('{D}4 00:00:00', 0, 'EUR', '301', 'A', 10, 110, 'N', 1, 0), ('{D}4 00:00:00', 0, 'EUR', '305', 'B', 20, 220, 'N', 1, 0), " &
-            $"('{D}4 00:00:00', 0, 'EUR', '320', 'C', 30, 330, 'N', 1, 0), ('{D}4 00:00:00', 0, 'EUR', '310', 'D', 40, 440, 'N', 1, 0)")
-        Sql($"insert into Banque (DateO, Ordre, CodeD, Client, Pièce, MontantVendu, ContreValDH) values ('{D}7 00:00:00', 0, 'EUR', 'ATTIJARIWAFA BANK', 'AWB', 50, 545)")
+            "(?, 0, 'EUR', '301', 'A', 10, 110, 'N', 1, 0), (?, 0, 'EUR', '305', 'B', 20, 220, 'N', 1, 0), " &
+            "(?, 0, 'EUR', '320', 'C', 30, 330, 'N', 1, 0), (?, 0, 'EUR', '310', 'D', 40, 440, 'N', 1, 0)", values:={D & "4 00:00:00", D & "4 00:00:00", D & "4 00:00:00", D & "4 00:00:00"})
+        Sql("insert into Banque (DateO, Ordre, CodeD, Client, Pièce, MontantVendu, ContreValDH) values (?, 0, 'EUR', 'ATTIJARIWAFA BANK', 'AWB', 50, 545)", values:={D & "7 00:00:00"})
 
         Answering(Sub()
-                      DataTests.Menu().BImprimM.PerformClick()
-                      DataTests.Pump(300)
+                      Menu().BImprimM.PerformClick()
+                      Pump(300)
                   End Sub, "12")
         Fm.FMenu.Hide()
 
@@ -43,7 +43,7 @@ Public Class StatementTests
     Public Sub AMonthOutsideOneToTwelveMakesNoStatement()
         FreshDatabases()
         Sql($"insert into Achat (DateO, Ordre, CodeD, Codecedant, MontantAcheté, ContreValDH) values ('{D}3 00:00:00', 0, 'EUR', '100', 100, 1085)")
-        Answering(Sub() DataTests.Menu().BImprimM.PerformClick(), "13")
+        Answering(Sub() Menu().BImprimM.PerformClick(), "13")
         Fm.FMenu.Hide()
         Assert.Equal(0L, Sql("select count(*) from RelMensuelAch"))
         Assert.False(Fm.FRelAP.Visible)

@@ -1,6 +1,5 @@
 ' What the tests share: fresh databases in the tests' folder (Application.StartupPath, where the
 ' program looks for them), SQL on them, and a user who answers the program's message and input boxes.
-Imports System.Diagnostics
 Imports System.IO
 Imports System.Reflection
 Imports Mono.Data.Sqlite
@@ -30,14 +29,35 @@ Public Module TestSupport
         Assert.Equal(0, sh.ExitCode)
     End Sub
 
-    ''' <summary>Runs SQL straight on a database; returns the first column of the first row.</summary>
-    Public Function Sql(text As String, Optional db As String = "ChangeG.mdb") As Object
+    ''' <summary>Runs SQL straight on a database, with values for its ? in order; returns the first column of the first row.</summary>
+    Public Function Sql(text As String, Optional db As String = "ChangeG.mdb", Optional values As Object() = Nothing) As Object
         Using c As New SqliteConnection("Data Source=" & Path.Combine(Application.StartupPath, db))
             c.Open()
             Using cmd As New SqliteCommand(text, c)
+                For Each v In If(values, {})
+                    cmd.Parameters.Add(New SqliteParameter With {.Value = v})
+                Next
                 Return cmd.ExecuteScalar()
             End Using
         End Using
+    End Function
+
+    ''' <summary>Lets the screens run (their timers, activations) for ms milliseconds.</summary>
+    Public Sub Pump(ms As Integer)
+        Dim sw = Stopwatch.StartNew()
+        While sw.ElapsedMilliseconds < ms
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>The menu, shown as the program shows it once started.</summary>
+    Public Function Menu() As Lornefen.FMenu
+        Dim m = Lornefen.My.MyProject.Forms.FMenu
+        m.Show()
+        m.Activate()
+        Pump(300)
+        Return m
     End Function
 
     ''' <summary>Runs a step of the program while a user answers its boxes: each input box gets the next

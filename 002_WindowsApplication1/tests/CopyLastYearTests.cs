@@ -40,10 +40,11 @@ public class CopyLastYearTests
 
         string said = null;
         var closer = new Timer { Interval = 200 };
-        closer.Tick += (s, e) => { foreach (Form f in Application.OpenForms) if (f.GetType().Name.Contains("MessageBox")) { said = f.Controls.Count >= 0 ? f.Text + "|" + Describe(f) : null; f.Close(); break; } };
+        closer.Tick += (s, e) => { foreach (Form f in Application.OpenForms) if (f.GetType().Name.Contains("MessageBox")) { said = f.Text + "|" + Describe(f); f.Close(); break; } };
         closer.Start();
         var form = new WindowsApplication1.Form1();
-        typeof(WindowsApplication1.Form1).GetMethod("Button1_Click", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(form, new object[] { null, EventArgs.Empty });
+        form.Show();
+        form.Button1.PerformClick();
         closer.Stop();
 
         Assert.Equal(3L, Sql(work, "select count(*) from Achat"));
