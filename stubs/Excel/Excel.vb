@@ -3,7 +3,8 @@
 ' read and written with ClosedXML; PrintOut prints the sheet's cells to the default printer through
 ' System.Drawing.Printing; a web query (QueryTables.Add("URL;...", destination) then Refresh) fetches the page
 ' and puts the cells of its tables into the sheet from the destination on; CopyPicture draws the cells into a
-' picture that a chart can paste and export.
+' picture that a chart can paste and export. Application.Run fails: there is no VBA here. At the end, namespace
+' mshtml stands in for the "htmlfile" COM object (MSHTML), which FModDevise creates to clear the clipboard.
 Imports System.Drawing
 Imports System.Drawing.Imaging
 Imports System.Drawing.Printing
