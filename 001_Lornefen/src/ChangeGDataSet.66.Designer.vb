@@ -137,11 +137,6 @@ Partial Public Class ChangeGDataSet
             RaiseEvent AchatRowDeleting(Me, New AchatRowChangeEvent(CType(e.Row,AchatRow), e.Action))
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveAchatRow(ByVal row As AchatRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
 End Class

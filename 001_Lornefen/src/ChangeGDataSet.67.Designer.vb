@@ -318,151 +318,6 @@ Partial Public Class ChangeGDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property UtilisateurColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUtilisateur
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property VenduColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnVendu
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DateVColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDateV
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property RachatColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRachat
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property HeureColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHeure
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CoursVColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCoursV
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CoursAColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCoursA
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property NIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DImpNColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDImpN
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DImpDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDImpD
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property NumBTColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumBT
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property NatureMRColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNatureMR
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CodePaysColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCodePays
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AdresseColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAdresse
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CodeDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCodeD
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ErrColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnErr
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As AchatErrRow
-            Get
-                Return CType(Me.Rows(index),AchatErrRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event AchatErrRowChanging As AchatErrRowChangeEventHandler
         
@@ -474,67 +329,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event AchatErrRowDeleted As AchatErrRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddAchatErrRow(ByVal row As AchatErrRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddAchatErrRow( _
-                    ByVal Opération As Double,  _
-                    ByVal NumBorderau As Double,  _
-                    ByVal Client As String,  _
-                    ByVal Pièce As String,  _
-                    ByVal NatureDevise As String,  _
-                    ByVal NatureDotation As String,  _
-                    ByVal MontantDevise As Double,  _
-                    ByVal CoursAppliqué As Double,  _
-                    ByVal ContreValDH As Double,  _
-                    ByVal MontantAcheté As Double,  _
-                    ByVal Total As Double,  _
-                    ByVal Cédants As String,  _
-                    ByVal NatDotation As String,  _
-                    ByVal Codecedant As String,  _
-                    ByVal MontantVendu As Double,  _
-                    ByVal DateO As Date,  _
-                    ByVal Ordre As Byte,  _
-                    ByVal Caisse As Double,  _
-                    ByVal Caisseinit As Double,  _
-                    ByVal Lieu As String,  _
-                    ByVal Autorite As String,  _
-                    ByVal Nationalite As String,  _
-                    ByVal Pays As String,  _
-                    ByVal Utilisateur As String,  _
-                    ByVal Vendu As String,  _
-                    ByVal DateV As Date,  _
-                    ByVal Rachat As String,  _
-                    ByVal Heure As Date,  _
-                    ByVal CoursV As Double,  _
-                    ByVal CoursA As Double,  _
-                    ByVal NID As String,  _
-                    ByVal DImpN As String,  _
-                    ByVal DImpD As Date,  _
-                    ByVal NumBT As String,  _
-                    ByVal NatureMR As String,  _
-                    ByVal CodePays As String,  _
-                    ByVal Adresse As String,  _
-                    ByVal CodeD As String,  _
-                    ByVal Err As Boolean) As AchatErrRow
-            Dim rowAchatErrRow As AchatErrRow = CType(Me.NewRow,AchatErrRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Opération, NumBorderau, Client, Pièce, NatureDevise, NatureDotation, MontantDevise, CoursAppliqué, ContreValDH, MontantAcheté, Total, Cédants, NatDotation, Codecedant, MontantVendu, DateO, Ordre, Caisse, Caisseinit, Lieu, Autorite, Nationalite, Pays, Utilisateur, Vendu, DateV, Rachat, Heure, CoursV, CoursA, NID, DImpN, DImpD, NumBT, NatureMR, CodePays, Adresse, CodeD, Err}
-            rowAchatErrRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowAchatErrRow)
-            Return rowAchatErrRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByNum(ByVal Num As Integer) As AchatErrRow
-            Return CType(Me.Rows.Find(New Object() {Num}),AchatErrRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -709,12 +503,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewAchatErrRow() As AchatErrRow
-            Return CType(Me.NewRow,AchatErrRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New AchatErrRow(builder)
         End Function
@@ -753,11 +541,6 @@ Partial Public Class ChangeGDataSet
             RaiseEvent AchatErrRowDeleting(Me, New AchatErrRowChangeEvent(CType(e.Row,AchatErrRow), e.Action))
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveAchatErrRow(ByVal row As AchatErrRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
 End Class

@@ -19,181 +19,6 @@ Partial Public Class ChangeGDataSet
             Me.tableAttij = CType(Me.Table,AttijDataTable)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Id() As Byte
-            Get
-                Return CType(Me(Me.tableAttij.IdColumn),Byte)
-            End Get
-            Set
-                Me(Me.tableAttij.IdColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DateO() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.DateOColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'DateO' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.DateOColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Code() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.CodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Code' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.CodeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Devises() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.DevisesColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Devises' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.DevisesColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property C1() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.C1Column),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'C1' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.C1Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property C2() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.C2Column),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'C2' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.C2Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property C3() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.C3Column),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'C3' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.C3Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property VB() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.VBColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'VB' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.VBColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property VC() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.VCColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'VC' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.VCColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Ordre() As Byte
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.OrdreColumn),Byte)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Ordre' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.OrdreColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EurUsd() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.EurUsdColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'EurUsd' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.EurUsdColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EUI() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableAttij.EUIColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'EUI' dans la table 'Attij' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAttij.EUIColumn) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -261,14 +86,6 @@ Partial Public Class ChangeGDataSet
             MyBase.New(info, context)
             Me.InitVars
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnId
-            End Get
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -358,23 +175,6 @@ Partial Public Class ChangeGDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As AttijaRow
-            Get
-                Return CType(Me.Rows(index),AttijaRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event AttijaRowChanging As AttijaRowChangeEventHandler
         
@@ -386,40 +186,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event AttijaRowDeleted As AttijaRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddAttijaRow(ByVal row As AttijaRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddAttijaRow( _
-                    ByVal Id As Byte,  _
-                    ByVal DateO As Date,  _
-                    ByVal Code As String,  _
-                    ByVal Devises As String,  _
-                    ByVal C1 As Double,  _
-                    ByVal C2 As Double,  _
-                    ByVal C3 As Double,  _
-                    ByVal VB As Double,  _
-                    ByVal VC As Double,  _
-                    ByVal Ordre As Byte,  _
-                    ByVal EurUsd As Double,  _
-                    ByVal EUI As Double) As AttijaRow
-            Dim rowAttijaRow As AttijaRow = CType(Me.NewRow,AttijaRow)
-            Dim columnValuesArray() As Object = New Object() {Id, DateO, Code, Devises, C1, C2, C3, VB, VC, Ordre, EurUsd, EUI}
-            rowAttijaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowAttijaRow)
-            Return rowAttijaRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindById(ByVal Id As Byte) As AttijaRow
-            Return CType(Me.Rows.Find(New Object() {Id}),AttijaRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -488,12 +254,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewAttijaRow() As AttijaRow
-            Return CType(Me.NewRow,AttijaRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New AttijaRow(builder)
         End Function
@@ -532,11 +292,6 @@ Partial Public Class ChangeGDataSet
             RaiseEvent AttijaRowDeleting(Me, New AttijaRowChangeEvent(CType(e.Row,AttijaRow), e.Action))
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveAttijaRow(ByVal row As AttijaRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
 End Class

@@ -316,23 +316,6 @@ Partial Public Class ChangeGDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As BanqueRow
-            Get
-                Return CType(Me.Rows(index),BanqueRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event BanqueRowChanging As BanqueRowChangeEventHandler
         
@@ -344,54 +327,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event BanqueRowDeleted As BanqueRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddBanqueRow(ByVal row As BanqueRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddBanqueRow( _
-                    ByVal Opération As Double,  _
-                    ByVal NumBorderau As Double,  _
-                    ByVal Client As String,  _
-                    ByVal Pièce As String,  _
-                    ByVal NatureDevise As String,  _
-                    ByVal MontantVendu As Double,  _
-                    ByVal CoursAppliqué As Double,  _
-                    ByVal ContreValDH As Double,  _
-                    ByVal MontantDevise As Double,  _
-                    ByVal MontantAcheté As Double,  _
-                    ByVal NatureDotation As String,  _
-                    ByVal Total As Double,  _
-                    ByVal Cédants As String,  _
-                    ByVal NatDotation As String,  _
-                    ByVal Mois As String,  _
-                    ByVal DateO As Date,  _
-                    ByVal Ordre As Byte,  _
-                    ByVal Caisse As Double,  _
-                    ByVal Caisseinit As Double,  _
-                    ByVal Supplement As Double,  _
-                    ByVal Ccompte As Double,  _
-                    ByVal Heure As Date,  _
-                    ByVal CoursA As Double,  _
-                    ByVal Utilisateur As String,  _
-                    ByVal CodeD As String,  _
-                    ByVal Commis As Double) As BanqueRow
-            Dim rowBanqueRow As BanqueRow = CType(Me.NewRow,BanqueRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Opération, NumBorderau, Client, Pièce, NatureDevise, MontantVendu, CoursAppliqué, ContreValDH, MontantDevise, MontantAcheté, NatureDotation, Total, Cédants, NatDotation, Mois, DateO, Ordre, Caisse, Caisseinit, Supplement, Ccompte, Heure, CoursA, Utilisateur, CodeD, Commis}
-            rowBanqueRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowBanqueRow)
-            Return rowBanqueRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByNum(ByVal Num As Integer) As BanqueRow
-            Return CType(Me.Rows.Find(New Object() {Num}),BanqueRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -506,12 +441,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewBanqueRow() As BanqueRow
-            Return CType(Me.NewRow,BanqueRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New BanqueRow(builder)
         End Function
@@ -550,11 +479,6 @@ Partial Public Class ChangeGDataSet
             RaiseEvent BanqueRowDeleting(Me, New BanqueRowChangeEvent(CType(e.Row,BanqueRow), e.Action))
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveBanqueRow(ByVal row As BanqueRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
 End Class

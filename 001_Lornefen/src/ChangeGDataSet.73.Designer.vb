@@ -19,61 +19,6 @@ Partial Public Class ChangeGDataSet
             Me.tableBanqueMar = CType(Me.Table,BanqueMarDataTable)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Num() As Integer
-            Get
-                Return CType(Me(Me.tableBanqueMar.NumColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBanqueMar.NumColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Nom() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableBanqueMar.NomColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Nom' dans la table 'BanqueMar' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBanqueMar.NomColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Code() As Short
-            Get
-                Try 
-                    Return CType(Me(Me.tableBanqueMar.CodeColumn),Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Code' dans la table 'BanqueMar' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBanqueMar.CodeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property sigle() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableBanqueMar.sigleColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'sigle' dans la table 'BanqueMar' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBanqueMar.sigleColumn) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -124,47 +69,6 @@ Partial Public Class ChangeGDataSet
             Me.InitVars
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property NumColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNum
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DateOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDateO
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property HeureColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHeure
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As C30jRow
-            Get
-                Return CType(Me.Rows(index),C30jRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event C30jRowChanging As C30jRowChangeEventHandler
         
@@ -176,28 +80,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event C30jRowDeleted As C30jRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddC30jRow(ByVal row As C30jRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC30jRow(ByVal DateO As Date, ByVal Heure As Date) As C30jRow
-            Dim rowC30jRow As C30jRow = CType(Me.NewRow,C30jRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, DateO, Heure}
-            rowC30jRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowC30jRow)
-            Return rowC30jRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByNum(ByVal Num As Integer) As C30jRow
-            Return CType(Me.Rows.Find(New Object() {Num}),C30jRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -240,12 +122,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewC30jRow() As C30jRow
-            Return CType(Me.NewRow,C30jRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New C30jRow(builder)
         End Function
@@ -284,11 +160,6 @@ Partial Public Class ChangeGDataSet
             RaiseEvent C30jRowDeleting(Me, New C30jRowChangeEvent(CType(e.Row,C30jRow), e.Action))
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveC30jRow(ByVal row As C30jRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     '''<summary>
@@ -306,46 +177,6 @@ Partial Public Class ChangeGDataSet
             Me.tableC30j = CType(Me.Table,C30jDataTable)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Num() As Integer
-            Get
-                Return CType(Me(Me.tableC30j.NumColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableC30j.NumColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DateO() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableC30j.DateOColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'DateO' dans la table 'C30j' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC30j.DateOColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Heure() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableC30j.HeureColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Heure' dans la table 'C30j' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC30j.HeureColumn) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -398,42 +229,9 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property NumColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNum
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DateOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDateO
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property HeureColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnHeure
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CaisseRow
-            Get
-                Return CType(Me.Rows(index),CaisseRow)
             End Get
         End Property
         
@@ -448,28 +246,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event CaisseRowDeleted As CaisseRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddCaisseRow(ByVal row As CaisseRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddCaisseRow(ByVal DateO As Date, ByVal Heure As Date) As CaisseRow
-            Dim rowCaisseRow As CaisseRow = CType(Me.NewRow,CaisseRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, DateO, Heure}
-            rowCaisseRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCaisseRow)
-            Return rowCaisseRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByNum(ByVal Num As Integer) As CaisseRow
-            Return CType(Me.Rows.Find(New Object() {Num}),CaisseRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -512,12 +288,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewCaisseRow() As CaisseRow
-            Return CType(Me.NewRow,CaisseRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New CaisseRow(builder)
         End Function
@@ -556,11 +326,6 @@ Partial Public Class ChangeGDataSet
             RaiseEvent CaisseRowDeleting(Me, New CaisseRowChangeEvent(CType(e.Row,CaisseRow), e.Action))
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveCaisseRow(ByVal row As CaisseRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
 End Class

@@ -86,23 +86,6 @@ Partial Public Class ChangeGDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CirculaireRow
-            Get
-                Return CType(Me.Rows(index),CirculaireRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event CirculaireRowChanging As CirculaireRowChangeEventHandler
         
@@ -114,22 +97,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event CirculaireRowDeleted As CirculaireRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddCirculaireRow(ByVal row As CirculaireRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddCirculaireRow(ByVal Num As String, ByVal _date As Date, ByVal Dot As String, ByVal coDot As String) As CirculaireRow
-            Dim rowCirculaireRow As CirculaireRow = CType(Me.NewRow,CirculaireRow)
-            Dim columnValuesArray() As Object = New Object() {Num, _date, Dot, coDot}
-            rowCirculaireRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCirculaireRow)
-            Return rowCirculaireRow
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -166,12 +133,6 @@ Partial Public Class ChangeGDataSet
             Me.columncoDot = New Global.System.Data.DataColumn("coDot", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncoDot)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewCirculaireRow() As CirculaireRow
-            Return CType(Me.NewRow,CirculaireRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -213,11 +174,6 @@ Partial Public Class ChangeGDataSet
             RaiseEvent CirculaireRowDeleting(Me, New CirculaireRowChangeEvent(CType(e.Row,CirculaireRow), e.Action))
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveCirculaireRow(ByVal row As CirculaireRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
 End Class

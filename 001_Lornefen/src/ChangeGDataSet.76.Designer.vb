@@ -206,63 +206,6 @@ Partial Public Class ChangeGDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Mineur5Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMineur5
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Mineur6Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMineur6
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Mineur7Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMineur7
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property OrdreColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnOrdre
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property MineurColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMineur
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As ClientRow
-            Get
-                Return CType(Me.Rows(index),ClientRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event ClientRowChanging As ClientRowChangeEventHandler
         
@@ -274,47 +217,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event ClientRowDeleted As ClientRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddClientRow(ByVal row As ClientRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddClientRow( _
-                    ByVal Nom As String,  _
-                    ByVal CNI As String,  _
-                    ByVal Passport As String,  _
-                    ByVal Montant As Double,  _
-                    ByVal DateO As Date,  _
-                    ByVal Mdot As Double,  _
-                    ByVal DT As String,  _
-                    ByVal Adresse As String,  _
-                    ByVal NatDot1 As String,  _
-                    ByVal NatDot2 As String,  _
-                    ByVal Mineur1 As String,  _
-                    ByVal Mineur2 As String,  _
-                    ByVal Mineur3 As String,  _
-                    ByVal Mineur4 As String,  _
-                    ByVal Mineur5 As String,  _
-                    ByVal Mineur6 As String,  _
-                    ByVal Mineur7 As String,  _
-                    ByVal Ordre As Byte,  _
-                    ByVal Mineur As String) As ClientRow
-            Dim rowClientRow As ClientRow = CType(Me.NewRow,ClientRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Nom, CNI, Passport, Montant, DateO, Mdot, DT, Adresse, NatDot1, NatDot2, Mineur1, Mineur2, Mineur3, Mineur4, Mineur5, Mineur6, Mineur7, Ordre, Mineur}
-            rowClientRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowClientRow)
-            Return rowClientRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByNum(ByVal Num As Integer) As ClientRow
-            Return CType(Me.Rows.Find(New Object() {Num}),ClientRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -408,12 +310,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewClientRow() As ClientRow
-            Return CType(Me.NewRow,ClientRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ClientRow(builder)
         End Function
@@ -452,90 +348,6 @@ Partial Public Class ChangeGDataSet
             RaiseEvent ClientRowDeleting(Me, New ClientRowChangeEvent(CType(e.Row,ClientRow), e.Action))
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveClientRow(ByVal row As ClientRow)
-            Me.Rows.Remove(row)
-        End Sub
-    End Class
-    
-    Partial Public Class ClientRow
-        Inherits Global.System.Data.DataRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Mineur5() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClient.Mineur5Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Mineur5' dans la table 'Client' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClient.Mineur5Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Mineur6() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClient.Mineur6Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Mineur6' dans la table 'Client' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClient.Mineur6Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Mineur7() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClient.Mineur7Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Mineur7' dans la table 'Client' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClient.Mineur7Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Ordre() As Byte
-            Get
-                Try 
-                    Return CType(Me(Me.tableClient.OrdreColumn),Byte)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Ordre' dans la table 'Client' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClient.OrdreColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Mineur() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClient.MineurColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Mineur' dans la table 'Client' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClient.MineurColumn) = value
-            End Set
-        End Property
     End Class
     
 End Class

@@ -542,23 +542,6 @@ Partial Public Class ChangeGDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As RelMensuelAchRow
-            Get
-                Return CType(Me.Rows(index),RelMensuelAchRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event RelMensuelAchRowChanging As RelMensuelAchRowChangeEventHandler
         
@@ -570,77 +553,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event RelMensuelAchRowDeleted As RelMensuelAchRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddRelMensuelAchRow(ByVal row As RelMensuelAchRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddRelMensuelAchRow( _
-                    ByVal dateo As Date,  _
-                    ByVal Mois As String,  _
-                    ByVal Cédants As String,  _
-                    ByVal MAEuro As Double,  _
-                    ByVal MADollar As Double,  _
-                    ByVal MALivSter As Double,  _
-                    ByVal ContValDH As Double,  _
-                    ByVal Total As Double,  _
-                    ByVal AutreDev As Double,  _
-                    ByVal Ordre As Byte,  _
-                    ByVal Caisse As Double,  _
-                    ByVal Caisseinit As Double,  _
-                    ByVal Autres As String,  _
-                    ByVal CodeDot As String,  _
-                    ByVal xx As String,  _
-                    ByVal Rachat As Double,  _
-                    ByVal VBank As Double,  _
-                    ByVal VbankC As Double,  _
-                    ByVal Nom As String,  _
-                    ByVal Autre1 As String,  _
-                    ByVal Autre2 As String,  _
-                    ByVal Autre3 As String,  _
-                    ByVal Autre4 As String,  _
-                    ByVal Autre5 As String,  _
-                    ByVal Autre6 As String,  _
-                    ByVal Autre7 As String,  _
-                    ByVal Autre8 As String,  _
-                    ByVal Autre9 As String,  _
-                    ByVal Autre10 As String,  _
-                    ByVal Autre11 As String,  _
-                    ByVal Autre12 As String,  _
-                    ByVal Autre13 As String,  _
-                    ByVal Autre14 As String,  _
-                    ByVal Autre15 As String,  _
-                    ByVal Autre16 As String,  _
-                    ByVal Autre17 As String,  _
-                    ByVal AdressEtab As String,  _
-                    ByVal NomEtab As String,  _
-                    ByVal NumAutorise As String,  _
-                    ByVal VilleEtab As String,  _
-                    ByVal Tél As String,  _
-                    ByVal Fax As String,  _
-                    ByVal RC As String,  _
-                    ByVal _IF As String,  _
-                    ByVal ICE As String,  _
-                    ByVal Patente As String,  _
-                    ByVal CNSS As String,  _
-                    ByVal Compte As String,  _
-                    ByVal Capital As Double) As RelMensuelAchRow
-            Dim rowRelMensuelAchRow As RelMensuelAchRow = CType(Me.NewRow,RelMensuelAchRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, dateo, Mois, Cédants, MAEuro, MADollar, MALivSter, ContValDH, Total, AutreDev, Ordre, Caisse, Caisseinit, Autres, CodeDot, xx, Rachat, VBank, VbankC, Nom, Autre1, Autre2, Autre3, Autre4, Autre5, Autre6, Autre7, Autre8, Autre9, Autre10, Autre11, Autre12, Autre13, Autre14, Autre15, Autre16, Autre17, AdressEtab, NomEtab, NumAutorise, VilleEtab, Tél, Fax, RC, _IF, ICE, Patente, CNSS, Compte, Capital}
-            rowRelMensuelAchRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowRelMensuelAchRow)
-            Return rowRelMensuelAchRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByNum(ByVal Num As Integer) As RelMensuelAchRow
-            Return CType(Me.Rows.Find(New Object() {Num}),RelMensuelAchRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

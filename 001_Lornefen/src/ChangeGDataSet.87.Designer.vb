@@ -7,23 +7,6 @@ Partial Public Class ChangeGDataSet
     Partial Public Class SuivDevDataTable
         Inherits Global.System.Data.TypedTableBase(Of SuivDevRow)
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As SuivDevRow
-            Get
-                Return CType(Me.Rows(index),SuivDevRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event SuivDevRowChanging As SuivDevRowChangeEventHandler
         
@@ -35,22 +18,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event SuivDevRowDeleted As SuivDevRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddSuivDevRow(ByVal row As SuivDevRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddSuivDevRow(ByVal Num As Integer, ByVal DateO As Date, ByVal Devise As String, ByVal Montant As Double, ByVal Cours As Double, ByVal CNTRVAL As Double, ByVal Commis As Double) As SuivDevRow
-            Dim rowSuivDevRow As SuivDevRow = CType(Me.NewRow,SuivDevRow)
-            Dim columnValuesArray() As Object = New Object() {Num, DateO, Devise, Montant, Cours, CNTRVAL, Commis}
-            rowSuivDevRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowSuivDevRow)
-            Return rowSuivDevRow
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -99,12 +66,6 @@ Partial Public Class ChangeGDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewSuivDevRow() As SuivDevRow
-            Return CType(Me.NewRow,SuivDevRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New SuivDevRow(builder)
         End Function
@@ -143,11 +104,6 @@ Partial Public Class ChangeGDataSet
             RaiseEvent SuivDevRowDeleting(Me, New SuivDevRowChangeEvent(CType(e.Row,SuivDevRow), e.Action))
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveSuivDevRow(ByVal row As SuivDevRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     Partial Public Class Table_des_erreursDataTable
@@ -324,71 +280,6 @@ Partial Public Class ChangeGDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DZDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDZD
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property TNDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTND
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property LYDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLYD
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property MROColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMRO
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DHColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDH
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property HeureColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHeure
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As Table_des_erreursRow
-            Get
-                Return CType(Me.Rows(index),Table_des_erreursRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event Table_des_erreursRowChanging As Table_des_erreursRowChangeEventHandler
         
@@ -401,105 +292,6 @@ Partial Public Class ChangeGDataSet
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event Table_des_erreursRowDeleted As Table_des_erreursRowChangeEventHandler
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddTable_des_erreursRow(ByVal row As Table_des_erreursRow)
-            Me.Rows.Add(row)
-        End Sub
-    End Class
-    
-    Partial Public Class Table_des_erreursRow
-        Inherits Global.System.Data.DataRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DZD() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableTable_des_erreurs.DZDColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'DZD' dans la table 'Table des erreurs' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTable_des_erreurs.DZDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property TND() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableTable_des_erreurs.TNDColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'TND' dans la table 'Table des erreurs' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTable_des_erreurs.TNDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property LYD() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableTable_des_erreurs.LYDColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'LYD' dans la table 'Table des erreurs' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTable_des_erreurs.LYDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property MRO() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableTable_des_erreurs.MROColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'MRO' dans la table 'Table des erreurs' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTable_des_erreurs.MROColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DH() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableTable_des_erreurs.DHColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'DH' dans la table 'Table des erreurs' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTable_des_erreurs.DHColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Heure() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTable_des_erreurs.HeureColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Heure' dans la table 'Table des erreurs' est DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTable_des_erreurs.HeureColumn) = value
-            End Set
-        End Property
     End Class
     
 End Class
