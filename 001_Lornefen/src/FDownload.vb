@@ -5,6 +5,6 @@
 Public Class FDownload
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        FMenu.DownloadFileFTP(Application.StartupPath & "\" & TextBox1.Text, TextBox1.Text, My.Settings.FtpGRT, "FTP_USER", "FTP_PASSWORD")
+        FMenu.DownloadFileFTP(Application.StartupPath & "\" & TextBox1.Text, TextBox1.Text, My.Settings.FtpGRT, My.Settings.FtpUtilisateur, My.Settings.FtpMotPasse)
     End Sub
 End Class

@@ -94,7 +94,7 @@ Partial Public Class FInitier
             excelApp.Worksheets(2).Name = "Feuil2"
             ' The refresh is synchronous, so the cells are filled before the loops below read
             ' them. Row 1 holds the field names, so the data starts at row 2.
-            With excelApp.Worksheets(1).QueryTables.Add(Connection:="URL;http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-des-billets-de-banque-etrangers", destination:=excelApp.Worksheets(1).Range("$A$1"))
+            With excelApp.Worksheets(1).QueryTables.Add(Connection:="URL;" & My.Settings.UrlBkamBillets, destination:=excelApp.Worksheets(1).Range("$A$1"))
                 .Name = "http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-des-billets-de-banque-etrangers"
                 ' Affiche les champs
                 .FieldNames = True
@@ -128,7 +128,7 @@ Partial Public Class FInitier
             End With
 
             ' Only A1 and A10 of this second copy are read, into chds.
-            With excelApp.Worksheets(2).QueryTables.Add(Connection:="URL;http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-des-billets-de-banque-etrangers", destination:=excelApp.Worksheets(2).Range("$A$1"))
+            With excelApp.Worksheets(2).QueryTables.Add(Connection:="URL;" & My.Settings.UrlBkamBillets, destination:=excelApp.Worksheets(2).Range("$A$1"))
                 .Name = "http://www.bkam.ma/Marches/Principaux-indicateurs/Marche-des-changes/Cours-de-change/Cours-des-billets-de-banque-etrangers"
                 ' Affiche les champs
                 .FieldNames = True

@@ -23,7 +23,7 @@ Partial Public Class FInitier
         xls.Worksheets(2).Name = "Feuil2"
 
 
-        With xls.Worksheets(1).QueryTables.Add(Connection:="URL;https://www.bmcecapitalbourse.com/bkbbourse/devises", destination:=xls.Worksheets(1).Range("$A$1"))
+        With xls.Worksheets(1).QueryTables.Add(Connection:="URL;" & My.Settings.UrlBmce, destination:=xls.Worksheets(1).Range("$A$1"))
 
             .Name = "https://www.bmcecapitalbourse.com/bkbbourse/devises"
             .FieldNames = True
@@ -139,7 +139,7 @@ Partial Public Class FInitier
         xls.Worksheets(1).Name = "Feuil1"
         xls.Worksheets(2).Name = "Feuil2"
 
-        With xls.Worksheets(1).QueryTables.Add(Connection:="URL;http://www.assaref.ma", destination:=xls.Worksheets(1).Range("$A$1"))
+        With xls.Worksheets(1).QueryTables.Add(Connection:="URL;" & My.Settings.UrlAssaref, destination:=xls.Worksheets(1).Range("$A$1"))
             .Name = "www.assaref.ma"
             .FieldNames = True
             .RowNumbers = False
@@ -282,9 +282,9 @@ Partial Public Class FInitier
         Next
 
 
-        Dim request As System.Net.FtpWebRequest = CType(System.Net.WebRequest.Create("ftp://files.example/Httpdocs/App_Data/Bureaux.mdb"), System.Net.FtpWebRequest)
+        Dim request As System.Net.FtpWebRequest = CType(System.Net.WebRequest.Create(My.Settings.FtpBureaux), System.Net.FtpWebRequest)
 
-        request.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
+        request.Credentials = New System.Net.NetworkCredential(My.Settings.FtpUtilisateur, My.Settings.FtpMotPasse)
 
 
         request.Method = System.Net.WebRequestMethods.Ftp.UploadFile

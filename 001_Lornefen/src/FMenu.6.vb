@@ -75,8 +75,8 @@ Partial Public Class FMenu
                     End If
                     q = q + 1
                 Loop
-                ' The sheet row is shifted by 3, so row 39 is stored at index 36.
-                tabl3(j, m - 3) = aa
+                ' The sheet row is shifted by 39, so row 39 is stored at index 0.
+                tabl3(j, m - 39) = aa
                 m = m + 1
             Loop
             j = j + 1
@@ -168,7 +168,7 @@ Partial Public Class FMenu
     ''' </summary>
     Function IsConnectionAvailable() As Boolean
         Dim response As WebResponse
-        Dim objUri As System.Uri = New System.Uri("http://www.exchange-office.example")
+        Dim objUri As System.Uri = New System.Uri(My.Settings.UrlConnexion)
         Dim request As WebRequest = WebRequest.Create(objUri)
         'fonction pour verifier la connexion internet
         Try

@@ -108,7 +108,7 @@ Partial Module Module1
 
         Try
             Dim request As FtpWebRequest = CType(WebRequest.Create(My.Settings.FtpGRT & fichEnvoi), FtpWebRequest)
-            request.Credentials = New NetworkCredential("FTP_USER", "FTP_PASSWORD")
+            request.Credentials = New NetworkCredential(My.Settings.FtpUtilisateur, My.Settings.FtpMotPasse)
             request.Method = WebRequestMethods.Ftp.UploadFile
 
             'Charging the file to be sent
@@ -173,7 +173,7 @@ Partial Module Module1
         FEnvoi.Label3.Text = ""
         Try
             Dim request As FtpWebRequest = CType(WebRequest.Create(My.Settings.FtpGRT & fichEnvoi), FtpWebRequest)
-            request.Credentials = New NetworkCredential("FTP_USER", "FTP_PASSWORD")
+            request.Credentials = New NetworkCredential(My.Settings.FtpUtilisateur, My.Settings.FtpMotPasse)
             request.Method = WebRequestMethods.Ftp.UploadFile
 
             'Charging the file to be sent
@@ -235,7 +235,7 @@ Partial Module Module1
         FEnvoi.Label3.Text = ""
         Try
             Dim request As FtpWebRequest = CType(WebRequest.Create(My.Settings.FtpGRT & fichEnvoi), FtpWebRequest)
-            request.Credentials = New NetworkCredential("FTP_USER", "FTP_PASSWORD")
+            request.Credentials = New NetworkCredential(My.Settings.FtpUtilisateur, My.Settings.FtpMotPasse)
             request.Method = WebRequestMethods.Ftp.UploadFile
 
             'Charging the file to be sent
