@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>The rates and settings screens (FModDevise, FDefaut, FEtablis) seen through the next purchase,
-''' the rates of the day fetched through FMenu's "BKAM", "Attijari", "Autres" and the opening's cours1 from
-''' local pages, and the sends to the FTP server with the settings' login ("Archiver Site", Quitter, FDownload).</summary>
+''' the rates of the day fetched through FMenu's "BKAM", "Attijari" and "Autres" from local pages,
+''' and the sends to the FTP server with the settings' login ("Archiver Site", Quitter, FDownload).</summary>
 Public Class RatesTests
     Implements IDisposable
 
@@ -118,26 +118,6 @@ Public Class RatesTests
         Assert.Equal(16L, Sql("select count(*) from CoursJ18 where C1 > 0 and C4 > 0", "Coursj.mdb"))
         Assert.Equal(29.35, Sql("select C1 from CoursJ18 where Ordre = 0", "Coursj.mdb"))
         Assert.Equal(29.95, Sql("select C4 from CoursJ18 where Ordre = 0", "Coursj.mdb"))
-    End Sub
-
-    ''' <summary>cours1, the rates part of the older opening init21 (which nothing calls): the central bank's,
-    ''' bcp's and Assaref's pages into Bureaux.mdb's CoursJ20, then the copy of Bureaux.mdb sent by FTP.</summary>
-    <Fact>
-    Public Sub TheOpeningsRatesOfTheDayFillBureauxCoursJ20AndAreSent()
-        FreshDatabases()
-        Sql("update CoursJ20 set DateO = '2000-01-01 00:00:00'", "Bureaux.mdb")
-        Lornefen.Module1.connect17()
-        Dim sent = FtpServing(Sub(dir) Serving(RatePage(), Sub(url)
-                                                               With Lornefen.My.MySettings.Default
-                                                                   .UrlBcp = url : .UrlBkamBillets = url : .UrlAssaref = url : .FtpBureaux = .FtpGRT & "Bureaux.mdb"
-                                                               End With
-                                                               Answering(Sub() Lornefen.My.MyProject.Forms.FInitier.cours1())
-                                                           End Sub))
-        Assert.Equal(10.85, Sql("select ABkm from CoursJ20 where Code = 'EUR'", "Bureaux.mdb"))
-        Assert.Equal(11.05, Sql("select VBkm from CoursJ20 where Code = 'EUR'", "Bureaux.mdb"))
-        Assert.Equal(11.35, Sql("select ABp from CoursJ20 where Code = 'EUR'", "Bureaux.mdb"))
-        Assert.Equal("11,7500", Sql("select RachatB from CoursJ20 where Code = 'EUR'", "Bureaux.mdb"))
-        Assert.Contains("Bureaux.mdb", sent)
     End Sub
 
     <Fact>
