@@ -109,4 +109,83 @@ Public Class MenuTests
         Assert.Equal(320.0, till("USD"))
         Forms.FCaisseJ.Hide() : m.Hide()
     End Sub
+
+    <Fact>
+    Public Sub VerifCaisseOfTheYearCountsTheYearsSlipsFromCaisseFin()
+        FreshDatabases()
+        Sql("update Devise set CaisseFin = 1000, CaisseIni = 5 where Code = 'EUR'")
+        Slip("Achat", 1, New Date(Today.Year, 1, 2), "EUR", 0, 300, 10.95)
+        Slip("Achat", 2, Today.AddYears(-1), "EUR", 0, 999, 10.85)
+        Slip("Vente", 1, Today, "EUR", 0, 100, 11.05)
+        Sql("insert into Banque (DateO, CodeD, Ordre, MontantVendu, ContreValDH) values (?, 'EUR', 0, 50, 547.5)", values:={Today.Year & "-01-03 00:00:00"})
+        Dim m = Menu()
+        Answering(Sub() m.CaisseAnnuelleToolStripMenuItem.PerformClick())
+        Assert.Equal({"Caisse Annuelle vérifiée !"}, Said)
+        Assert.Equal(1150.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+        m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub OrdreRenumbersEverySlipInTheOrderOfItsTime()
+        FreshDatabases()
+        Slip("Achat", 5, Today, "EUR", 0, 100, 10.95)
+        Slip("Achat", 2, Today.AddDays(-1), "USD", 1, 200, 9.9)
+        Slip("Achat", 3, Today, "EUR", 0, 50, 10.85)
+        Slip("Vente", 7, Today, "EUR", 0, 40, 11.05)
+        Slip("Vente", 4, Today, "USD", 1, 30, 10.1)
+        Dim m = Menu()
+        Answering(Sub() m.OrdreToolStripMenuItem.PerformClick())
+        m.Hide()
+        Assert.Equal({"C'est Vérifié !!"}, Said)
+        Dim yy = "/" & Today.AddDays(-1).ToString("yy")
+        Assert.Equal("3 A00003" & yy & ",1 A00001" & yy & ",2 A00002" & yy, Sql("select group_concat(cast(NumBorderau as int) || ' ' || NumBT, ',') from (select * from Achat order by Num)"))
+        Assert.Equal("2 V00002" & yy & ",1 V00001" & yy, Sql("select group_concat(cast(NumBorderau as int) || ' ' || NumBT, ',') from (select * from Vente order by Num)"))
+        Assert.Equal("3 2", Sql("select cast(nachat as int) || ' ' || cast(nvente as int) from Nbre"))
+    End Sub
+
+    ''' <summary>Types text into a box of the active screen and presses Enter, as a user does.</summary>
+    Private Shared Sub Typed(box As TextBox, text As String)
+        box.Focus()
+        box.Text = text
+        SendKeys.SendWait("{ENTER}")
+        Pump(200)
+    End Sub
+
+    <Fact>
+    Public Sub GrtBehindThePasswordEditsThenDeletesASlip()
+        FreshDatabases()
+        Sql("update Devise set Caisse = 1000 where Code = 'EUR'")
+        Slip("Achat", 1, Today, "EUR", 0, 100, 10.95)
+        Dim m = Menu()
+        Dim g = Forms.FGRT
+        m.GRTToolStripMenuItem1.PerformClick() : Pump(300)
+        Typed(g.TextBox1, "ADMIN_PASSWORD")
+        Typed(g.TextBox2, "1")
+        g.Tmontant.Text = "150" : g.tcours.Text = "10.85" : g.tcvdh.Text = "1627.5"
+        Answering(Sub() g.Button1.PerformClick())
+        Assert.Equal({" C'est Modifié !"}, Said)
+        Assert.Equal("150|10.85|1627.5", Sql("select printf('%g|%g|%g', MontantAcheté, CoursAppliqué, ContreValDH) from Achat"))
+        Assert.Equal(1050.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+
+        m.GRTToolStripMenuItem1.PerformClick() : Pump(300)
+        Typed(g.TextBox1, "ADMIN_PASSWORD")
+        Typed(g.TextBox2, "1")
+        Answering(Sub() g.Button2.PerformClick(), "Oui")
+        Assert.Contains("Bon Supprimé! Click sur defaut puis ord bord", Said)
+        Assert.Equal(0L, Sql("select count(*) from Achat"))
+        Assert.Equal(900.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+        m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub SuiviCaisseListsTheTillSnapshots()
+        FreshDatabases()
+        Sql("insert into C30j (DateO, Heure, EUR) values (?, ?, 1150.5), (?, ?, 900)",
+            values:={Today.ToString("yyyy-MM-dd") & " 00:00:00", Today.ToString("yyyy-MM-dd") & " 08:00:00", Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00", Today.AddDays(-1).ToString("yyyy-MM-dd") & " 08:00:00"})
+        Dim m = Menu()
+        m.BSCuisse.PerformClick() : Pump(300)
+        Dim grid = Forms.FSuivCais.DataGridView1
+        Assert.Equal("900 1150.5", String.Join(" ", grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("EUR").Value))))
+        Forms.FSuivCais.Hide() : m.Hide()
+    End Sub
 End Class

@@ -34,9 +34,14 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub WithTheCheckAndFtpAnsweringAPendingJournalDayIsUploadedAndMarkedSent()
+    Public Sub WithTheCheckAndFtpAnsweringAPendingJournalDayAndMonthAreUploadedAndMarkedSent()
         FreshDatabases()
         Dim day = Today.AddDays(-1), dayText = day.ToString("yyyy-MM-dd") & " 00:00:00"
+        ' A month before this one left unsent (in January there is none: the year's first month waits for February).
+        Dim month = Today.AddMonths(-1), monthText = month.ToString("yyyy-MM") & "-10 00:00:00"
+        Sql("update EMensuel set Valid = 'N' where Mois = ?", values:={month.Month})
+        Sql("insert into Achat (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH, Client, Cédants) " &
+            "values (3, 'A00003/26', ?, ?, 'EUR', 0, '1 Euro', 200, 10.95, 2190, 'BENNANI', 'MR')", values:={monthText, monthText})
         Sql("delete from Ejournal where DateJ = ?", values:={dayText})
         Sql("insert into Ejournal (DateJ, Valid) values (?, 'N')", values:={dayText})
         Sql("insert into Achat (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH, Client, Cédants) " &
@@ -59,6 +64,8 @@ Public Class StartTests
             Assert.Equal("O", Sql("select Valid from Ejournal where DateJ = ?", values:={dayText}))
             Assert.Contains("ALAMI", File.ReadAllText(Path.Combine(ftpDir, day.ToString("dd-MM-yyyy") & "-0000-v02.csv")))
             Assert.True(File.Exists(Path.Combine(ftpDir, day.ToString("dd-MM-yyyy") & "-0000-err.csv")))
+            Assert.Equal("O", Sql("select Valid from EMensuel where Mois = ?", values:={month.Month}))
+            Assert.Contains(";EUR;200;2190", File.ReadAllText(Directory.GetFiles(ftpDir, "Achat-" & month.ToString("MM") & "-*.csv").Single()))
             Assert.True(Forms.FMenu.Visible)
         Finally
             web.Kill() : ftp.Kill() : Directory.Delete(ftpDir, True)
