@@ -1,7 +1,7 @@
 Imports System.IO
 
-''' <summary>FMenu and the jobs it runs itself: its layout, "Vérif Caisse", the day's journal, the
-''' commissions (FCommis23, FCommisP's mail) and the till screen FCaisseJ.</summary>
+''' <summary>FMenu and the jobs it runs itself: "Vérif Caisse" (day and year), "Ordre", the day's journal, the
+''' commissions (FCommis23, FCommisP's mail), the till screens FCaisseJ and FSuivCais, and FGRT.</summary>
 Public Class MenuTests
     Private ReadOnly Forms As Lornefen.My.MyProject.MyForms = Lornefen.My.MyProject.Forms
 
