@@ -72,8 +72,8 @@ Public Module TestSupport
                                           Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                           Said.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
                                           Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                                          Dim no = buttons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.No)
-                                          Dim yes = buttons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes)
+                                          Dim no = buttons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.No OrElse b.Text = "No")
+                                          Dim yes = buttons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text = "Yes")
                                           If no IsNot Nothing AndAlso queue.Count > 0 AndAlso queue.Peek() = "Non" Then queue.Dequeue() : f.DialogResult = DialogResult.No : Exit For
                                           If yes IsNot Nothing AndAlso queue.Count > 0 AndAlso queue.Peek() = "Oui" Then queue.Dequeue()
                                           f.DialogResult = If(yes IsNot Nothing, DialogResult.Yes, DialogResult.OK)
