@@ -103,6 +103,7 @@ Partial Public Class FAchat
         For j = 0 To dtt.Rows.Count - 1
             xcodeD = dtt.Rows(j).Item("CodeD")
             xmontantAch = dtt.Rows(j).Item("MontantAcheté")
+            xcours1 = dtt.Rows(j).Item("CoursAppliqué")
 
             For q = 0 To nb2 - 1
 

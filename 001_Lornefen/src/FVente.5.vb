@@ -364,6 +364,7 @@ Partial Public Class FVente
                 dtr("Passport") = xpass
 
                 dts1.Tables("client").Rows.Add(dtr)
+                n = n + 1
                 cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
 
                 ' Each new row is written at once, one Update per sale that adds a client.
