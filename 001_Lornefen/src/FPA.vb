@@ -51,7 +51,9 @@ Public Class FPA
     sourceDC = sourceGraphic.GetHdc()
     destinDC = destinGraphic.GetHdc()
 
-    Graphics.FromImage(destinationImage).CopyFromScreen(Me.PointToScreen(Point.Empty), Point.Empty, Me.ClientRectangle.Size)
+    BitBlt(destinDC, 0, 0, Me.ClientRectangle.Width, _
+         Me.ClientRectangle.Height, sourceDC, 0, 0, _
+         &HCC0020)
 
     ' Both device contexts must be released before the bitmap is drawn with again.
     sourceGraphic.ReleaseHdc(sourceDC)

@@ -30,7 +30,9 @@ Public Class FPA1B
     sourceDC = sourceGraphic.GetHdc()
     destinDC = destinGraphic.GetHdc()
 
-    Graphics.FromImage(destinationImage).CopyFromScreen(Me.PointToScreen(Point.Empty), Point.Empty, Me.ClientRectangle.Size)
+    BitBlt(destinDC, 0, 0, Me.ClientRectangle.Width, _
+         Me.ClientRectangle.Height, sourceDC, 0, 0, _
+         &HCC0020)
 
     sourceGraphic.ReleaseHdc(sourceDC)
     destinGraphic.ReleaseHdc(destinDC)

@@ -34,8 +34,9 @@ Public Class FPAP
         hdcSrc = g.GetHdc()
         hdcDest = memoryGraphics.GetHdc()
 
-        ' Copie de la zone client telle qu'elle est à l'écran, comme le faisait BitBlt
-        Graphics.FromImage(bm).CopyFromScreen(Me.PointToScreen(Point.Empty), Point.Empty, Me.ClientRectangle.Size)
+        ' Perform appel Win API BitBlt blt  pour transfer
+        BitBlt(hdcDest, 0, 0, Me.ClientRectangle.Width, _
+                          Me.ClientRectangle.Height, hdcSrc, 0, 0, SRCCOPY)
 
         ' Each GetHdc must be released before its Graphics object is used again.
         g.ReleaseHdc(hdcSrc)

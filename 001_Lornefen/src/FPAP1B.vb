@@ -25,9 +25,9 @@ Public Class FPAP1B
         Dim dc2 As IntPtr
         dc1 = desk.GetHdc
         dc2 = mm.GetHdc
-        ' The client area is copied from the screen, so whatever is drawn over the client area,
+        ' 13369376 is the GDI SRCCOPY raster code, so whatever is drawn over the client area,
         ' including any window covering it, lands in the bitmap.
-        Graphics.FromImage(bmp).CopyFromScreen(Me.PointToScreen(Point.Empty), Point.Empty, Me.ClientRectangle.Size)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
         desk.ReleaseHdc(dc1)
         mm.ReleaseHdc(dc2)
         Return bmp

@@ -25,8 +25,8 @@ Public Class FPVB1
         Dim g2 As Graphics = Graphics.FromImage(MyImage)
         Dim dc1 As IntPtr = g1.GetHdc()
         Dim dc2 As IntPtr = g2.GetHdc()
-        ' The screen pixels of the client area are copied unchanged (gdi32 is not to be had here).
-        Graphics.FromImage(MyImage).CopyFromScreen(Me.PointToScreen(Point.Empty), Point.Empty, Me.ClientRectangle.Size)
+        ' 13369376 is GDI's SRCCOPY: source pixels are copied unchanged.
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
         ' GDI+ rejects other calls on a Graphics while its device context is held, so both are
         ' released before returning.
         g1.ReleaseHdc(dc1)

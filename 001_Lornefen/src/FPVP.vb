@@ -25,7 +25,7 @@ Public Class FPVP
         Dim memoryGrfx As Graphics = Graphics.FromImage(memoryBmp)
         Dim dc1 As IntPtr = sourceGrfx.GetHdc()
         Dim dc2 As IntPtr = memoryGrfx.GetHdc()
-        Graphics.FromImage(memoryBmp).CopyFromScreen(Me.PointToScreen(Point.Empty), Point.Empty, Me.ClientRectangle.Size)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
         sourceGrfx.ReleaseHdc(dc1)
         memoryGrfx.ReleaseHdc(dc2)
         Return memoryBmp
