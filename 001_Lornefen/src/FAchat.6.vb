@@ -61,7 +61,7 @@ Partial Public Class FAchat
             Exit Sub
         End If
 
-        reste = xmontantAch Mod 1000
+        reste = xsomme Mod 1000
         If reste <> 0 And xordre = 14 Then
             rep = MsgBox("Corriger la somme !!", 48, "Confirmation")
             Exit Sub

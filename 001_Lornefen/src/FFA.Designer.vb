@@ -583,6 +583,7 @@ Partial Class FFA
         Me.TableAdapterManager.AchatErrTableAdapter = Nothing
         Me.TableAdapterManager.AchatTableAdapter = Nothing
         Me.TableAdapterManager.AttijaTableAdapter = Nothing
+        Me.TableAdapterManager.SeldetiaTableAdapter = Nothing
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.BanqueMarTableAdapter = Nothing
         Me.TableAdapterManager.BanqueTableAdapter = Nothing

@@ -41,7 +41,7 @@ Partial Public Class FModifA
         totD += xcontrvalDH
 
         ' Rounding per currency Ordre: 7 needs a multiple of 10, 6 and 8 a multiple of 50, 14
-        ' checks the amount by 1000, and 0, 2, 3, 4 and 11 need a multiple of 5. For example, 125
+        ' checks xsomme by 1000, and 0, 2, 3, 4 and 11 need a multiple of 5. For example, 125
         ' passes the 5 rule but fails the 10 rule.
         If xordre = 7 Then
             If xmontantAch Mod 10 <> 0 Then
@@ -56,7 +56,7 @@ Partial Public Class FModifA
             rep = MsgBox("Corriger la somme !!", MsgBoxStyle.Exclamation, "Confirmation")
             Exit Sub
         End If
-        qv = (xmontantAch Mod 1000)
+        qv = (xsomme Mod 1000)
         If qv <> 0 And xordre = 14 Then
             rep = MsgBox("Corriger la somme !!", MsgBoxStyle.Exclamation, "Confirmation")
             Exit Sub

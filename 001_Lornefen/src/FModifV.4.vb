@@ -43,7 +43,7 @@ Partial Public Class FModifV
         totD = totD + xcontrvalDH
 
         ' Denomination rules by currency order. Order 7 needs a multiple of 10, orders 6 and 8 a
-        ' multiple of 50, order 14 a multiple of 1000, and orders 0, 2, 3, 4
+        ' multiple of 50, order 14 a multiple of 1000 (tested on xsomme), and orders 0, 2, 3, 4
         ' and 11 a multiple of 5. Example: 125 passes for order 2 but fails for order 6.
         If xordre = 7 Then
             If xmontantAch Mod 10 <> 0 Then
@@ -59,7 +59,7 @@ Partial Public Class FModifV
             Exit Sub
         End If
 
-        e1 = xmontantAch Mod 1000
+        e1 = xsomme Mod 1000
         If e1 <> 0 And xordre = 14 Then
             rep = MsgBox("Corriger la somme !!", MsgBoxStyle.Exclamation, "Confirmation")
             Exit Sub

@@ -83,8 +83,8 @@ Partial Public Class FVente
             Exit Sub
 
         End If
-        ' Order 14 needs multiples of 1000.
-        xzz = xmontantAch Mod 1000
+        ' For order 14, the test is on xsomme, not on the amount sold.
+        xzz = xsomme Mod 1000
         If xzz <> 0 And (xordre = 14) Then
             rep = MsgBox("Corriger la somme !!", MsgBoxStyle.Exclamation, "Confirmation")
             Exit Sub

@@ -26,7 +26,7 @@ Partial Module Module1
         n1 = dtt1.Rows.Count
         For I = 0 To 16 - 1
             t1(I) = dtt1.Rows(I).Item("ordre")
-            tabDevise(I) = dtt1.Rows(I).Item("Code")
+            tabDevise(I) = dtt1.Rows(I).Item("Utilisat")
         Next
         sql = "select * from Achat"
         dts.Clear()
@@ -44,7 +44,7 @@ Partial Module Module1
                 If Trim(dtt1.Rows(j).Item("Devise")) = Trim(xdevise) Then
                     xordre = 0
                     xordre = dtt1.Rows(j).Item("ordre")
-                    xcode = dtt1.Rows(j).Item("Code")
+                    xcode = dtt1.Rows(j).Item("Utilisat")
                     Exit For
                 End If
             Next
@@ -83,7 +83,7 @@ Partial Module Module1
             tabDevise(i) = ""
         Next
         For i = 0 To 16 - 1
-            tabDevise(i) = dtt1.Rows(i).Item("Code")
+            tabDevise(i) = dtt1.Rows(i).Item("Utilisat")
         Next i
 
         sql = "select * from Achat"
@@ -192,7 +192,7 @@ Partial Module Module1
             tabDevise(i) = ""
         Next
         For i = 0 To 16 - 1
-            tabDevise(i) = dtt1.Rows(i).Item("Code")
+            tabDevise(i) = dtt1.Rows(i).Item("Utilisat")
         Next i
 
         sql = "select * from Achat"
