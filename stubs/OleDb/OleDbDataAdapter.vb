@@ -1,8 +1,6 @@
 ' Stand-in for System.Data.OleDb.OleDbDataAdapter and OleDbCommandBuilder (Microsoft Jet / Access
 ' OLE DB provider). Fill and Update are the framework's own (DbDataAdapter, DbCommandBuilder); the
-' commands are OleDbCommands on the SQLite database behind OleDbConnection. As Access gives a new
-' row its AutoNumber, the key of a row that Update has just inserted is set to the number it got,
-' so that the same row can be updated or deleted afterwards.
+' commands are OleDbCommands on the SQLite database behind OleDbConnection.
 Imports System.Data.Common
 
 Namespace Global.System.Data.OleDb
@@ -11,7 +9,6 @@ Namespace Global.System.Data.OleDb
         Inherits DbDataAdapter
 
         Friend Event RowUpdating(sender As Object, e As RowUpdatingEventArgs)
-        Private _autoNumber As String
 
         Public Sub New()
         End Sub
@@ -30,7 +27,6 @@ Namespace Global.System.Data.OleDb
             End Get
             Set(value As OleDbCommand)
                 MyBase.SelectCommand = value
-                _autoNumber = Nothing
             End Set
         End Property
 
@@ -64,31 +60,6 @@ Namespace Global.System.Data.OleDb
         Protected Overrides Sub OnRowUpdating(value As RowUpdatingEventArgs)
             RaiseEvent RowUpdating(Me, value)
         End Sub
-
-        Protected Overrides Sub OnRowUpdated(value As RowUpdatedEventArgs)
-            If value.StatementType <> StatementType.Insert OrElse value.Status <> UpdateStatus.Continue OrElse value.Row Is Nothing Then Return
-            Dim key As String = AutoNumber()
-            If key = "" OrElse Not value.Row.Table.Columns.Contains(key) Then Return
-            Dim connection As OleDbConnection = DirectCast(value.Command, OleDbCommand).Connection
-            Dim column As DataColumn = value.Row.Table.Columns(key)
-            Dim wasReadOnly As Boolean = column.ReadOnly
-            column.ReadOnly = False
-            value.Row(column) = New OleDbCommand("select last_insert_rowid()", connection) With {.Transaction = DirectCast(value.Command, OleDbCommand).Transaction}.ExecuteScalar()
-            column.ReadOnly = wasReadOnly
-        End Sub
-
-        ' The AutoNumber column of the table the select reads ("" if none), looked up once.
-        Private Function AutoNumber() As String
-            If _autoNumber Is Nothing AndAlso SelectCommand IsNot Nothing Then
-                _autoNumber = ""
-                Using reader As IDataReader = SelectCommand.ExecuteReader(CommandBehavior.SchemaOnly Or CommandBehavior.KeyInfo)
-                    For Each info As DataRow In reader.GetSchemaTable().Rows
-                        If CBool(info("IsAutoIncrement")) Then _autoNumber = CStr(info("ColumnName"))
-                    Next
-                End Using
-            End If
-            Return If(_autoNumber, "")
-        End Function
 
     End Class
 
