@@ -22,7 +22,7 @@ Public Class BankTests
         Assert.Contains("Opération enregistrée !", Said)
         Assert.Equal("CDM", Sql("select Client from Banque where MontantVendu = 100"))
         Assert.Equal(100.0, Sql("select Caisse from Devise where Code = 'EUR'"))
-        Assert.Equal(50000.0 - 2200.0 + 1200.0, Sql("select Caisse from Devise where Code = 'DH'"))
+        Assert.Equal(50000.0 - 2160.0 + 1200.0, Sql("select Caisse from Devise where Code = 'DH'"))
         Assert.Equal(1L, Sql("select NbreBnk from Nbre"))
     End Sub
 

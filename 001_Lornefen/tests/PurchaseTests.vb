@@ -13,45 +13,48 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
-    Public Sub APurchaseOf200EurosIsSavedTheTillsMoveAndTheSlipPrints()
-        Screens.Counter(euroRate:=11, dh:=50000)
+    Public Sub APurchaseOf500EurosIsSavedTheTillsMoveAndTheSlipPrints()
+        Screens.Counter(euroRate:=10.8, dh:=50000)
         Sql("update Defaut set Bord = 1")
         Dim pdfs = Screens.PrintedSlips()
         Dim f = Screens.OpenPurchase()
-        Screens.EnterPurchase(f, "1 Euro", "200", "AB123")
+        Screens.EnterPurchase(f, "1 Euro", "500", "AB123")
         Answering(Sub()
                       f.Button1.PerformClick()
                       Pump(1500)
                   End Sub)
         Assert.Equal("A00001/" & Format(Today, "yy"), Sql("select NumBT from Achat"))
-        Assert.Equal(200.0, Sql("select MontantAcheté from Achat"))
-        Assert.Equal(200.0, Sql("select Caisse from Devise where Code = 'EUR'"))
-        Assert.Equal(50000.0 - 2200.0, Sql("select Caisse from Devise where Code = 'DH'"))
+        Assert.Equal(500.0, Sql("select MontantAcheté from Achat"))
+        Assert.Equal(5400.0, Sql("select ContreValDH from Achat"))
+        Assert.Equal(500.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+        Assert.Equal(50000.0 - 5400.0, Sql("select Caisse from Devise where Code = 'DH'"))
         Assert.True(Screens.WaitFor(Function() Screens.PrintedSlips() > pdfs), "no slip printed")
     End Sub
 
     <Fact>
-    Public Sub ATwoCurrencySlipSavesBothLinesUnderOneNumber()
-        Screens.Counter(euroRate:=11, dh:=50000)
-        Sql("update Devise set AchatClientèle = 10 where Code = 'USD'")
+    Public Sub ATwoCurrencySlipSavesBothLinesUnderOneNumberEachAtItsRate()
+        Screens.Counter(euroRate:=10.8, dh:=50000)
+        Sql("update Devise set AchatClientèle = ? where Code = 'GBP'", values:={12.6})
         Dim f = Screens.OpenPurchase()
         f.RB2.Checked = True
-        Screens.EnterPurchase(f, "1 Euro", "200", "AB123")
+        Screens.EnterPurchase(f, "1 Euro", "150", "AB123")
         Answering(Sub() f.Button1.PerformClick())
-        Screens.EnterPurchase(f, "1 Dollar U.S.A", "100", "AB123")
+        Screens.EnterPurchase(f, "1 Livre Sterling", "50", "AB123")
         Answering(Sub() f.Button1.PerformClick())
         Answering(Sub()
                       f.Button2.PerformClick()
                       Pump(300)
                   End Sub)
         Assert.Equal(2L, Sql("select count(*) from Achat where NumBT = ? and NumBorderau = 1", values:={"A00001/" & Format(Today, "yy")}))
-        Assert.Equal(100.0, Sql("select Caisse from Devise where Code = 'USD'"))
-        Assert.Equal(50000.0 - 2200.0 - 1000.0, Sql("select Caisse from Devise where Code = 'DH'"))
+        Assert.Equal(50.0, Sql("select Caisse from Devise where Code = 'GBP'"))
+        Assert.Equal(50000.0 - 1620.0 - 630.0, Sql("select Caisse from Devise where Code = 'DH'"))
+        Assert.Equal(10.8, Sql("select AchatClientèle from Devise where Code = 'EUR'"))
+        Assert.Equal(12.6, Sql("select AchatClientèle from Devise where Code = 'GBP'"))
     End Sub
 
     <Fact>
     Public Sub ABlacklistedCniIsRefused()
-        Screens.Counter(euroRate:=11, dh:=50000)
+        Screens.Counter(euroRate:=10.8, dh:=50000)
         Sql("insert into ListeNoire (CIN) values ('ZZ999')")
         Dim f = Screens.OpenPurchase()
         Screens.EnterPurchase(f, "1 Euro", "200", "ZZ999")
@@ -67,7 +70,7 @@ Public Class PurchaseTests
     <InlineData("1 Euro", "123")>
     <InlineData("100 Couronnes Suedoises", "15")>
     Public Sub AnAmountNotInWholeNotesIsRefused(devise As String, amount As String)
-        Screens.Counter(euroRate:=11, dh:=50000)
+        Screens.Counter(euroRate:=10.8, dh:=50000)
         Sql("update Devise set AchatClientèle = 120 where Code = 'SEK'")
         Dim f = Screens.OpenPurchase()
         Screens.EnterPurchase(f, devise, amount, "AB123")
@@ -78,8 +81,8 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
-    Public Sub ASlipCorrectedInFModifAMovesItsOldLineToAchatErr()
-        Screens.Counter(euroRate:=11, dh:=50000)
+    Public Sub ASlipCorrectedInFModifAMovesItsOldLineToAchatErrAndKeepsItsClient()
+        Screens.Counter(euroRate:=10.8, dh:=50000)
         Dim f = Screens.OpenPurchase()
         Screens.EnterPurchase(f, "1 Euro", "200", "AB123")
         Answering(Sub() f.Button1.PerformClick())
@@ -101,22 +104,23 @@ Public Class PurchaseTests
         Assert.Equal(200.0, Sql("select MontantAcheté from AchatErr"))
         Assert.Equal(100.0, Sql("select MontantAcheté from Achat"))
         Assert.Equal(100.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+        Assert.Equal("ALAMI", Sql("select Client from Achat"))
     End Sub
 End Class
 
 ''' <summary>What the tests of the counter's screens share: a counter set up, the menu shown, a purchase
 ''' entered as a cashier does, time for the screens' timers.</summary>
 Friend Module Screens
-    ''' <summary>Fresh databases with the day's euro rates (buying euroRate, selling one more) and DH in the till.</summary>
+    ''' <summary>Fresh databases with the day's euro rates (buying euroRate, selling 10.95) and DH in the till.</summary>
     Sub Counter(euroRate As Double, dh As Double)
         FreshDatabases()
-        Sql("update Devise set AchatClientèle = ?, VenteClientèle = ? where Code = 'EUR'", values:={euroRate, euroRate + 1})
+        Sql("update Devise set AchatClientèle = ?, VenteClientèle = ? where Code = 'EUR'", values:={euroRate, 10.95})
         Sql("update Devise set Caisse = ? where Code = 'DH'", values:={dh})
     End Sub
 
-    ''' <summary>A counter (euro at 11 to buy, 12 to sell; 50000 DH) whose till got 200 euros from a purchase.</summary>
+    ''' <summary>A counter (euro at 10.8 to buy, 10.95 to sell; 50000 DH) whose till got 200 euros (2160 DH) from a purchase.</summary>
     Sub TillWith200Euros()
-        Counter(euroRate:=11, dh:=50000)
+        Counter(euroRate:=10.8, dh:=50000)
         Dim f = OpenPurchase()
         EnterPurchase(f, "1 Euro", "200", "AB123")
         Answering(Sub() f.Button1.PerformClick())

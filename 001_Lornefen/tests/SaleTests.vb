@@ -22,8 +22,27 @@ Public Class SaleTests
                   End Sub)
         Assert.Equal("V00001/" & Format(Today, "yy"), Sql("select NumBT from Vente"))
         Assert.Equal(100.0, Sql("select MontantVendu from Vente"))
+        Assert.Equal(1095.0, Sql("select ContreValDH from Vente"))
+        Assert.Equal(10.95, Sql("select VenteClientèle from Devise where Code = 'EUR'"))
         Assert.Equal(100.0, Sql("select Caisse from Devise where Code = 'EUR'"))
-        Assert.Equal(50000.0 - 2200.0 + 1200.0, Sql("select Caisse from Devise where Code = 'DH'"))
+        Assert.Equal(50000.0 - 2160.0 + 1095.0, Sql("select Caisse from Devise where Code = 'DH'"))
+    End Sub
+
+    <Fact>
+    Public Sub Button6RebuildsOneClientPerNameAndPassport()
+        Screens.TillWith200Euros()
+        Dim v = OpenSale()
+        For Each amount In {"100", "50"}
+            EnterSale(v, amount)
+            Answering(Sub()
+                          v.Button1.PerformClick()
+                          Pump(300)
+                      End Sub)
+        Next
+        Answering(Sub() v.Button6.PerformClick())
+        Assert.Contains("ok", Said)
+        Assert.Equal(2L, Sql("select count(*) from Vente"))
+        Assert.Equal(1L, Sql("select count(*) from Client"))
     End Sub
 
     <Fact>
