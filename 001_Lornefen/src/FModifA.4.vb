@@ -41,7 +41,7 @@ Partial Public Class FModifA
         totD += xcontrvalDH
 
         ' Rounding per currency Ordre: 7 needs a multiple of 10, 6 and 8 a multiple of 50, 14
-        ' checks the amount by 1000, and 0, 2, 3, 4 and 11 need a multiple of 5. For example, 125
+        ' checks xsomme by 1000, and 0, 2, 3, 4 and 11 need a multiple of 5. For example, 125
         ' passes the 5 rule but fails the 10 rule.
         If xordre = 7 Then
             If xmontantAch Mod 10 <> 0 Then
@@ -56,7 +56,7 @@ Partial Public Class FModifA
             rep = MsgBox("Corriger la somme !!", MsgBoxStyle.Exclamation, "Confirmation")
             Exit Sub
         End If
-        qv = (xmontantAch Mod 1000)
+        qv = (xsomme Mod 1000)
         If qv <> 0 And xordre = 14 Then
             rep = MsgBox("Corriger la somme !!", MsgBoxStyle.Exclamation, "Confirmation")
             Exit Sub
@@ -283,6 +283,17 @@ Partial Public Class FModifA
             dtr("Codecedant") = dtt1.Rows(0).Item("Codecedant")
             dtr("NumBorderau") = dtt1.Rows(0).Item("NumBorderau")
             dtr("NumBT") = dtt1.Rows(0).Item("NumBT")
+            dtr("Opération") = dtt1.Rows(0).Item("Opération")
+            dtr("Client") = dtt1.Rows(0).Item("Client")
+            dtr("Pièce") = dtt1.Rows(0).Item("Pièce")
+            dtr("NID") = dtt1.Rows(0).Item("NID")
+            dtr("Adresse") = dtt1.Rows(0).Item("Adresse")
+            dtr("NatDotation") = dtt1.Rows(0).Item("NatDotation")
+            dtr("NatureDotation") = dtt1.Rows(0).Item("NatureDotation")
+            dtr("Autorite") = dtt1.Rows(0).Item("Autorite")
+            dtr("Lieu") = dtt1.Rows(0).Item("Lieu")
+            dtr("Rachat") = dtt1.Rows(0).Item("Rachat")
+            dtr("CoursA") = dtt1.Rows(0).Item("CoursA")
             dts2.Tables("TmpAchat").Rows.Add(dtr)
             cmdb2 = New OleDb.OleDbCommandBuilder(dta2)
             dta2.Update(dts2, "TmpAchat")
