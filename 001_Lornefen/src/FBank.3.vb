@@ -55,6 +55,8 @@ Partial Public Class FBank
         If Val(CoursAppliquéTextBox.Text) > 2 * xcours Then MsgBox("Corriger le cours !!") : Exit Sub
         Button1.Enabled = False
 
+        ' In "Plusieurs Devises" mode (RB2) the line is only gathered in tmpBanque; Button2 posts it.
+        If RB1.Checked = True Then
         dts1.Clear()
         sql = "select * from Devise"
         cmd1 = New OleDb.OleDbCommand(sql)
@@ -95,6 +97,7 @@ Partial Public Class FBank
         ' Update is called.
         cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
         dta1.Update(dts1, "Devise")
+        End If
 
 
         xdat2 = Today
@@ -149,6 +152,8 @@ Partial Public Class FBank
         ' The sale is also queued in tmpBanque, and nb3 counts the queued rows for the batch
         ' posting.
         dts.Tables("tmpBanque").Rows.Add(dtr)
+        ' The shared dta may have been reused by another screen since Activated set it.
+        dta = New OleDb.OleDbDataAdapter("select * from tmpbanque", cnx)
         cmdb = New OleDb.OleDbCommandBuilder(dta)
         dta.Update(dts, "tmpBanque")
         passG = False
@@ -156,6 +161,7 @@ Partial Public Class FBank
         Me.Validate()
         Me.DeviseBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.ChangeGDataSet)
+        If RB1.Checked = True Then
         sql = "select * from Banque "
         dts1.Clear()
         cmd1 = New OleDb.OleDbCommand(sql)
@@ -195,9 +201,9 @@ Partial Public Class FBank
         dtt1.Rows(0).Item("NbreBnk") = NumBnk
         cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
         dta1.Update(dts1, "Nbre")
+        End If
         BnkB22()
-        ' In "Plusieurs Devises" mode the slip stays open (same NumBnk) until Button2 closes it.
-        If RB1.Checked = True Then passG = True
+        passG = True
         BanqueDataGridView.Refresh()
 
         ' The grid is detached before the refill so that it rebinds to the reloaded rows.
@@ -220,6 +226,8 @@ Partial Public Class FBank
         BanqueDataGridView.Refresh()
 
         MsgBox("Opération enregistrée !")
+        ' Windows raises Activated when the box closes, Mono does not; the next slip gets its number there.
+        If RB1.Checked = True Then passG = True : FBank_Activated(Me, e)
 
     End Sub
 
@@ -229,8 +237,12 @@ Partial Public Class FBank
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Dim i As Object, j, k As Integer
-        ' Button1 has already written each line to Banque and Devise, so only the slip is closed here.
-        GoTo fin
+        ' The lines Button1 gathered are read back, as another screen may have reused dts, dta and dtt.
+        dta = New OleDb.OleDbDataAdapter("select * from tmpbanque", cnx)
+        dts.Clear()
+        dta.Fill(dts, "tmpbanque")
+        dtt = dts.Tables("tmpbanque")
+        nb3 = dtt.Rows.Count
         sql = "select * from Banque"
         dts1.Clear()
         cmd1 = New OleDb.OleDbCommand(sql)
@@ -268,7 +280,7 @@ Partial Public Class FBank
             xmontantAch = dtt.Rows(k).Item("MontantVendu")
 
             For i = 0 To nb2 - 1
-                If dtt1.Rows(i).Item("Code") = xcodeD Or dtt1.Rows(i).Item("NatureDevise") = xdevise Then
+                If dtt1.Rows(i).Item("Code") = xcodeD Or dtt1.Rows(i).Item("Devise") = xdevise Then
                     dtt1.Rows(i).Item("Caisse") = dtt1.Rows(i).Item("Caisse") - xmontantAch
                     ' The change is saved as soon as it is made, so debits already written stay
                     ' saved even if a later row fails.
@@ -281,7 +293,7 @@ Partial Public Class FBank
 
         cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
         dta1.Update(dts1, "Devise")
-fin:
+
         dts1.Clear()
         sql = "select * from Nbre"
         cmd1 = New OleDb.OleDbCommand(sql)
@@ -302,6 +314,7 @@ fin:
         BanqueDataGridView.DataSource = BanqueBindingSource
         BanqueDataGridView.Refresh()
         BanqueBindingSource.MoveLast()
+        FBank_Activated(Me, e)
     End Sub
 
     Private Sub RB2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RB2.CheckedChanged
@@ -367,16 +380,18 @@ fin:
     End Sub
 
     ''' <summary>
-    ''' Supprimer: deletes the selected Banque line and gives its amount back to the currency till
-    ''' and its counter-value back out of the DH till.
+    ''' Supprimer: deletes the selected Banque line and undoes what Button1 posted for it: the
+    ''' currency's Caisse, Caisse1, AchatInter and VenteInter (at the stock's average rate) and the
+    ''' DH till. The screen and its shared x variables are left as they are.
     ''' </summary>
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        Dim codeD, montant, contreVal, nvCours
         If BanqueBindingSource.Current Is Nothing Then Exit Sub
         rep = MsgBox("Voulez-vraiment supprimer ce Bon?", vbYesNo + vbQuestion + vbDefaultButton2, "Confirmation")
         If rep = vbYes Then
-            xcodeD = BanqueBindingSource.Current("CodeD")
-            xmontantAch = BanqueBindingSource.Current("MontantVendu")
-            xcontrvalDH = BanqueBindingSource.Current("ContreValDH")
+            codeD = BanqueBindingSource.Current("CodeD")
+            montant = BanqueBindingSource.Current("MontantVendu")
+            contreVal = BanqueBindingSource.Current("ContreValDH")
             BanqueBindingSource.RemoveCurrent()
             BanqueTableAdapter.Update(Me.ChangeGDataSet.Banque)
 
@@ -388,13 +403,19 @@ fin:
             dta1.Fill(dts1, "Devise")
             dtt1 = dts1.Tables("Devise")
             For i = 0 To dtt1.Rows.Count - 1
-                If dtt1.Rows(i).Item("Code") = xcodeD Then dtt1.Rows(i).Item("Caisse") = dtt1.Rows(i).Item("Caisse") + xmontantAch
-                If Trim(dtt1.Rows(i).Item("Code")) = "DH" Then dtt1.Rows(i).Item("Caisse") = dtt1.Rows(i).Item("Caisse") - xcontrvalDH
+                If dtt1.Rows(i).Item("Code") = codeD Then
+                    dtt1.Rows(i).Item("Caisse") = dtt1.Rows(i).Item("Caisse") + montant
+                    dtt1.Rows(i).Item("Caisse1") = dtt1.Rows(i).Item("Caisse1") - montant
+                    nvCours = 0
+                    If dtt1.Rows(i).Item("AchatInter") <> 0 Then nvCours = dtt1.Rows(i).Item("VenteInter") / dtt1.Rows(i).Item("AchatInter")
+                    dtt1.Rows(i).Item("AchatInter") = dtt1.Rows(i).Item("AchatInter") + montant
+                    dtt1.Rows(i).Item("VenteInter") = dtt1.Rows(i).Item("VenteInter") + montant * nvCours
+                End If
+                If Trim(dtt1.Rows(i).Item("Code")) = "DH" Then dtt1.Rows(i).Item("Caisse") = dtt1.Rows(i).Item("Caisse") - contreVal
             Next
             cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
             dta1.Update(dts1, "Devise")
             DeviseTableAdapter.Fill(Me.ChangeGDataSet.devise)
-            initC()
             MsgBox("Bon Supprimé!")
         End If
     End Sub

@@ -11,26 +11,54 @@ Public Class BankTests
     End Sub
 
     <Fact>
-    Public Sub ASaleOf100EurosToABankIsSavedWithThatBank()
+    Public Sub TwoSalesInARowToABankAreSlips1And2()
         Screens.TillWith200Euros()
         Dim b = OpenBank()
-        EnterBankSale(b, "100")
-        Answering(Sub()
-                      b.Button1.PerformClick()
-                      Pump(300)
-                  End Sub)
-        Assert.Contains("Opération enregistrée !", Said)
-        Assert.Equal("CDM", Sql("select Client from Banque where MontantVendu = 100"))
-        Assert.Equal(100.0, Sql("select Caisse from Devise where Code = 'EUR'"))
-        Assert.Equal(50000.0 - 2200.0 + 1200.0, Sql("select Caisse from Devise where Code = 'DH'"))
-        Assert.Equal(1L, Sql("select NbreBnk from Nbre"))
+        For Each sale In {"100|11.55", "60|11.85"}
+            EnterBankSale(b, "1 Euro", sale.Split("|"c)(0), sale.Split("|"c)(1))
+            Answering(Sub()
+                          b.Button1.PerformClick()
+                          Pump(300)
+                      End Sub)
+            Assert.Contains("Opération enregistrée !", Said)
+        Next
+        Assert.Equal("1:100.0:CDM|2:60.0:CDM", Sql("select group_concat(CAST(NumBorderau AS INT) || ':' || MontantVendu || ':' || Client, '|') from Banque"))
+        Assert.Equal(40.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+        Assert.Equal(50000.0 - 2200.0 + 1155.0 + 711.0, CDbl(Sql("select Caisse from Devise where Code = 'DH'")), 6)
+        Assert.Equal(2L, Sql("select NbreBnk from Nbre"))
+    End Sub
+
+    ''' <summary>"Plusieurs Devises": a euro line, a visit to "Consultation Achat" (which reuses the shared
+    ''' adapter), a dollar line; "Enregistrer Tout" posts each line once, on slip 1, from its own till.</summary>
+    <Fact>
+    Public Sub ASlipOfTwoCurrenciesIsPostedOnceByEnregistrerTout()
+        Screens.TillWith200Euros()
+        Sql("update Devise set Caisse = 300, VenteClientèle = 10.45 where Code = 'USD'")
+        Dim b = OpenBank()
+        b.RB2.Checked = True
+        For Each sale In {"1 Euro|100|11.55", "1 Dollar U.S.A|50|9.9"}
+            EnterBankSale(b, sale.Split("|"c)(0), sale.Split("|"c)(1), sale.Split("|"c)(2))
+            Answering(Sub()
+                          b.Button1.PerformClick()
+                          Menu().Button2.PerformClick()
+                          Pump(300)
+                          b.Activate()
+                          Pump(300)
+                      End Sub)
+        Next
+        Assert.Equal(0L, Sql("select count(*) from Banque"))
+        Answering(Sub() b.Button2.PerformClick())
+        Assert.Contains(" Cessions Enregistrées !", Said)
+        Assert.Equal("1:EUR:100.0|1:USD:50.0", Sql("select group_concat(CAST(NumBorderau AS INT) || ':' || CodeD || ':' || MontantVendu, '|') from Banque"))
+        Assert.Equal("100.0|250.0", Sql("select group_concat(Caisse, '|') from Devise where Code in ('EUR', 'USD')"))
+        Assert.Equal("2", b.TextBox1.Text)
     End Sub
 
     <Fact>
     Public Sub AnAmountAboveTheTillIsRefused()
         Screens.TillWith200Euros()
         Dim b = OpenBank()
-        EnterBankSale(b, "300")
+        EnterBankSale(b, "1 Euro", "300", "11.55")
         Assert.Equal("0", b.MontantVenduTextBox.Text)
         Answering(Sub()
                       b.Button1.PerformClick()
@@ -50,12 +78,12 @@ Public Class BankTests
         Return Lornefen.My.MyProject.Forms.FBank
     End Function
 
-    ''' <summary>A euro sale to Crédit du Maroc typed in at 12 DH.</summary>
-    Private Sub EnterBankSale(b As Lornefen.FBank, amount As String)
+    ''' <summary>A sale to Crédit du Maroc typed in: currency, amount, rate.</summary>
+    Private Sub EnterBankSale(b As Lornefen.FBank, devise As String, amount As String, rate As String)
         b.CDevise.SelectedIndex = -1
-        b.CDevise.SelectedItem = "1 Euro"
+        b.CDevise.SelectedItem = devise
         b.CBnk.SelectedItem = "CREDIT DU MAROC"
-        b.CoursAppliquéTextBox.Text = "12"
+        b.CoursAppliquéTextBox.Text = rate
         b.MontantVenduTextBox.Text = amount
     End Sub
 End Class
