@@ -55,6 +55,24 @@ Public Class BankTests
     End Sub
 
     <Fact>
+    Public Sub SupprimerUndoesItsLineAndLeavesTheScreenAsItWas()
+        Screens.TillWith200Euros()
+        Sql("update Devise set AchatInter = 500, VenteInter = 5775 where Code = 'EUR'")
+        Const tills = "select group_concat(round(Caisse, 6) || ':' || round(Caisse1, 6) || ':' || round(AchatInter, 6) || ':' || round(VenteInter, 6), '|') from Devise where Code in ('EUR', 'DH')"
+        Dim before = Sql(tills)
+        Dim b = OpenBank()
+        EnterBankSale(b, "1 Euro", "100", "11.55")
+        Answering(Sub() b.Button1.PerformClick())
+        Assert.NotEqual(before, Sql(tills))
+        EnterBankSale(b, "1 Dollar U.S.A", "", "9.9")
+        Answering(Sub() b.Button4.PerformClick(), "Oui")
+        Assert.Contains("Bon Supprimé!", Said)
+        Assert.Equal(0L, Sql("select count(*) from Banque"))
+        Assert.Equal(before, Sql(tills))
+        Assert.Equal("USD", Lornefen.Module1.xcodeD)
+    End Sub
+
+    <Fact>
     Public Sub AnAmountAboveTheTillIsRefused()
         Screens.TillWith200Euros()
         Dim b = OpenBank()
