@@ -16,12 +16,14 @@ Public Class FCommisP
         fileStream.Dispose()
     End Sub
 
-    Private Sub FCommisP_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub FCommisP_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
         Me.tmpDTableAdapter.Fill(Me.ChangeGDataSet.tmpD)
 
         Me.ReportViewer1.RefreshReport()
         ' Reset so EnvoiDork reflects only the sends of this activation.
         EnvoiDork = False
+        ' Shown too: Mono raises no Activated for a form shown from another form's Load, where
+        ' Windows activates it at once.
         ' Activated fires each time the form regains focus, so each activation refills the data,
         ' resets tm and restarts one send cycle. Only one of the two timers runs.
         If EnvCompt = True Then

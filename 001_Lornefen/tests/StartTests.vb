@@ -66,6 +66,50 @@ Public Class StartTests
         End Try
     End Sub
 
+    ''' <summary>An opening that finds the last month of a quarter unsent sends it, then mails that quarter's
+    ''' commissions (FCommisP: the figures of tmpD in Trimestre&lt;q&gt;-&lt;year&gt;.pdf) to Defaut's two addresses.</summary>
+    <QuarterEndedFact>
+    Public Sub AnOpeningAfterAQuartersLastMonthMailsItsCommissions()
+        FreshDatabases()
+        Dim q = (Month(Today) - 1) \ 3, day = New Date(Year(Today), 3 * q, 10).ToString("yyyy-MM-dd") & " 00:00:00"
+        Sql("update EMensuel set Valid = 'N' where Mois = ?", values:={3 * q})
+        Sql("insert into Achat (NumBorderau, DateO, CodeD, Ordre, MontantAcheté, CoursAppliqué, ContreValDH) values (1, ?, 'EUR', 0, 200, 10.85, 2170)", values:={day})
+        Sql("insert into Vente (NumBorderau, DateO, CodeD, Ordre, MontantVendu, CoursAppliqué, CoursA, ContreValDH) values (1, ?, 'EUR', 0, 120, 10.95, 10.85, 1314)", values:={day})
+        Dim pdf = Path.Combine(Application.StartupPath, "Trimestre" & q & "-" & Year(Today) & ".pdf")
+        Dim mailDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N")), got = Path.Combine(mailDir, "new")
+        File.Delete(pdf)
+        Dim webPort = Servers.FreePort(), smtpPort = Servers.FreePort()
+        Dim web = Servers.Serve(webPort, "-m http.server " & webPort & " --bind 127.0.0.1")
+        Dim smtp = Servers.Serve(smtpPort, "-m aiosmtpd -n -l 127.0.0.1:" & smtpPort & " -c aiosmtpd.handlers.Mailbox " & mailDir)
+        Try
+            With Lornefen.My.MySettings.Default
+                .UrlConnexion = "http://127.0.0.1:" & webPort & "/"
+                .FtpEnvoi = "ftp://127.0.0.1:" & Servers.FreePort() & "/"
+                .SmtpServeur = "127.0.0.1" : .SmtpPort = smtpPort : .SmtpSsl = False
+            End With
+            Forms.FCommisP = Nothing
+            Lornefen.Module1.connect17()
+            Answering(Sub()
+                          Forms.FInitier.Show()
+                          For i = 1 To 100
+                              Pump(100)
+                              If Directory.Exists(got) AndAlso Directory.GetFiles(got).Length = 2 Then Exit For
+                          Next
+                      End Sub)
+
+            Assert.Contains("Commis = 12 ;", File.ReadAllText(pdf))
+            Dim mails = String.Join("", Directory.GetFiles(got).Select(Function(m) File.ReadAllText(m)))
+            Assert.Contains("To: comptable@example.com", mails)
+            Assert.Contains("To: siege@example.com", mails)
+            Assert.Contains("filename=" & Path.GetFileName(pdf), mails)
+        Finally
+            web.Kill() : smtp.Kill()
+            If Directory.Exists(mailDir) Then Directory.Delete(mailDir, True)
+            Forms.FCommisP = Nothing
+            Servers.CloseStart()
+        End Try
+    End Sub
+
     ''' <summary>`End` stops the whole process, so the opening with a DateInit two years back runs in a child
     ''' process (YearChild below) and this test reads what it said and what it left.</summary>
     <Fact>
@@ -102,6 +146,14 @@ Public Class ChildProcessFactAttribute
     Inherits FactAttribute
     Public Sub New()
         If Environment.GetEnvironmentVariable("LORNEFEN_CHILD") Is Nothing Then Skip = "runs in its own process, started by AJumpOfTwoYearsSaysSetTheSystemDateAndStops"
+    End Sub
+End Class
+
+''' <summary>A test that needs a quarter of this year ended before this month (none from January to March).</summary>
+Public Class QuarterEndedFactAttribute
+    Inherits FactAttribute
+    Public Sub New()
+        If Month(Today) <= 3 Then Skip = "no quarter of this year has ended yet"
     End Sub
 End Class
 
