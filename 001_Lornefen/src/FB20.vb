@@ -244,8 +244,9 @@ Public Class FB20
             rep = MsgBox("Voulez-vous Imprimer??", vbYesNo + vbQuestion)
             If rep = vbYes Then
                 ' Each slip opens its own hidden Excel instance on Achatvente.xlsx from the
-                ' startup folder, fills sheet "Achat", prints it and quits Excel.
-                For m = 0 To nb - 1
+                ' startup folder, fills sheet "Achat", prints it and quits Excel. The last row is
+                ' the blank one added above for the journal, with no slip to print.
+                For m = 0 To nb - 2
                     Dim appl As New Microsoft.Office.Interop.Excel.Application
                     Dim ws As Microsoft.Office.Interop.Excel.Worksheet
                     appl.Visible = False

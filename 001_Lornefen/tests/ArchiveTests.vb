@@ -104,4 +104,53 @@ Public Class ArchiveTests
         Assert.Equal({"A00001", "A00002"}, shown)
         f.Hide() : Forms.FMenu.Hide()
     End Sub
+
+    ''' <summary>"Achats supérieurs à un montant" (Enter in its amount box) lists last year's purchases from that
+    ''' amount in FB20; "Valider" with a slip ticked and a client typed prints its declaration and goes back to the menu.</summary>
+    <Fact>
+    Public Sub ValiderInFB20NamesTheTickedSlipAndPrintsItsDeclaration()
+        FreshDatabases()
+        Archive(LastYear)
+        Sql("insert into Achat (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH, Err) values " &
+            "(1, 'A00001', ?, ?, 'EUR', 0, '1 Euro', 2000, 10.85, 21700, 0), (2, 'A00002', ?, ?, 'EUR', 0, '1 Euro', 100, 10.85, 1085, 0)", LastYear & "/ChangeG.mdb",
+            {LastYear & "-03-10 00:00:00", LastYear & "-03-10 10:00:00", LastYear & "-03-11 00:00:00", LastYear & "-03-11 11:00:00"})
+        Dim f = Archi(LastYear), b = Forms.FB20, pdfs = Screens.PrintedSlips()
+        f.Button6.PerformClick()
+        f.TMT.Text = "500"
+        Answering(Sub() GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TMT, {New KeyPressEventArgs(ChrW(13))}))
+        Dim t = CType(b.ChangeGDataSet, DataSet).Tables("Tmpachat")
+        Assert.Equal({"A00001"}, t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("NumBT"))).ToArray())
+        t.Rows(0)("Err") = True
+        b.Tnom.Text = "ALAMI AHMED" : b.TCIN.Text = "BK123456" : b.Tadresse.Text = "12 RUE X"
+        Answering(Sub() b.Button2.PerformClick(), "Oui")
+
+        Assert.Contains("Voulez-vous Imprimer??", Said)
+        Assert.Equal("ALAMI AHMED|BK123456", Sql("select Client || '|' || Autorite from tmpvente where NumBT = 'A00001'"))
+        Assert.True(Screens.WaitFor(Function() Screens.PrintedSlips() > pdfs), "no declaration printed")
+        Assert.True(Forms.FMenu.Visible)
+        Forms.FJournal23 = Nothing : f.Hide() : Forms.FMenu.Hide()
+    End Sub
+
+    ''' <summary>"Récupérer archives" makes the folders 2012 to 2018 and copies into each the purchases of the old
+    ''' file c:\Gchange\&lt;year&gt;\Acha&lt;year&gt;.mdb (drive C: is the folder "c:" where the program runs).</summary>
+    <Fact>
+    Public Sub RecupererArchivesCopiesAnOldYearsPurchases()
+        FreshDatabases()
+        For y = 2012 To 2018
+            If Directory.Exists(CStr(y)) Then Directory.Delete(CStr(y), True)
+        Next
+        Directory.CreateDirectory("c:/Gchange/2015")
+        File.Delete("c:/Gchange/2015/Acha2015.mdb")
+        Sql("create table Achat (Num INTEGER PRIMARY KEY AUTOINCREMENT, NumBorderau DOUBLE, NumBT TEXT, [date] DATETIME, Heure DATETIME, " &
+            "MontantAcheté DOUBLE, CoursAppliqué DOUBLE, ContreValDH DOUBLE, Ordre TINYINT, NatureDevise TEXT)", "c:/Gchange/2015/Acha2015.mdb")
+        Sql("insert into Achat (NumBorderau, NumBT, [date], Heure, MontantAcheté, CoursAppliqué, ContreValDH, Ordre, NatureDevise) " &
+            "values (7, 'A00007', '2015-05-04 00:00:00', '2015-05-04 09:30:00', 300, 10.95, 3285, 0, '1 Euro')", "c:/Gchange/2015/Acha2015.mdb")
+        Dim f = Archi(LastYear)
+        Answering(Sub() f.Button1.PerformClick())
+
+        Assert.Equal({"Archives récupérés !"}, Said)
+        Assert.True(Directory.Exists("2012") AndAlso Directory.Exists("2018"))
+        Assert.Equal("A00007|2015-05-04 00:00:00|300|10.95", Sql("select printf('%s|%s|%g|%g', NumBT, DateO, MontantAcheté, CoursAppliqué) from Achat", "2015/ChangeG.mdb"))
+        f.Hide() : Forms.FMenu.Hide()
+    End Sub
 End Class
