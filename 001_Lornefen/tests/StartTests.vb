@@ -152,7 +152,7 @@ End Class
 Public Class ChildProcessFactAttribute
     Inherits FactAttribute
     Public Sub New()
-        If Environment.GetEnvironmentVariable("LORNEFEN_CHILD") Is Nothing Then Skip = "runs in its own process, started by AJumpOfTwoYearsSaysSetTheSystemDateAndStops"
+        If Environment.GetEnvironmentVariable("LORNEFEN_CHILD") Is Nothing Then Skip = "runs in its own process, started by another test (the program ends with End)"
     End Sub
 End Class
 
