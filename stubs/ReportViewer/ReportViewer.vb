@@ -1,8 +1,10 @@
 ' Stand-in for the ReportViewer control (Microsoft.Reporting.WinForms), a report renderer this machine lacks and
 ' whose report designs (.rdlc) are not in the project: the control shows the rows of the data source it is given
-' in a grid, and LocalReport.Render("PDF") returns a PDF listing those rows. Only the members Lornefen calls.
+' in a grid, and LocalReport.Render("PDF") returns a PDF listing those rows; of the toolbar, only its Print button,
+' which prints those pages to the default printer. Only the members Lornefen calls.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
+Imports System.Drawing.Printing
 Imports System.Windows.Forms
 
 Namespace Microsoft.Reporting.WinForms
@@ -11,11 +13,22 @@ Namespace Microsoft.Reporting.WinForms
         Inherits UserControl
         Private ReadOnly grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False,
                                                        .AllowUserToDeleteRows = False, .BackgroundColor = Drawing.Color.White}
+        Private ReadOnly toolBar As New ToolStrip With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden}
         Public ReadOnly Property LocalReport As New LocalReport()
-        Public Property ShowToolBar As Boolean = True
+
+        Public Property ShowToolBar As Boolean
+            Get
+                Return toolBar.Visible
+            End Get
+            Set(value As Boolean)
+                toolBar.Visible = value
+            End Set
+        End Property
 
         Public Sub New()
             Controls.Add(grid)
+            toolBar.Items.Add("Print", Nothing, Sub() LocalReport.Print())
+            Controls.Add(toolBar)
         End Sub
 
         ''' <summary>Shows the rows of the report's (first) data source.</summary>
@@ -46,6 +59,28 @@ Namespace Microsoft.Reporting.WinForms
                                ByRef fileNameExtension As String, ByRef streams As String(), ByRef warnings As Warning()) As Byte()
             mimeType = "application/pdf" : encoding = Nothing : fileNameExtension = "pdf"
             streams = New String() {} : warnings = New Warning() {}
+            Return Pdf(Pages())
+        End Function
+
+        ''' <summary>Prints the pages that Render lays out to the default printer, in the same lines.</summary>
+        Friend Sub Print()
+            Dim pages = Me.Pages(), n = 0
+            Using doc As New PrintDocument With {.DocumentName = Name()}, font As New Drawing.Font("Helvetica", 9, Drawing.GraphicsUnit.World)
+                AddHandler doc.PrintPage,
+                    Sub(sender, e)
+                        e.Graphics.PageUnit = Drawing.GraphicsUnit.Point
+                        For i = 0 To pages(n).Count - 1
+                            e.Graphics.DrawString(pages(n)(i), font, Drawing.Brushes.Black, 40, 33 + 11 * i)
+                        Next
+                        n += 1
+                        e.HasMorePages = n < pages.Count
+                    End Sub
+                doc.Print()
+            End Using
+        End Sub
+
+        ''' <summary>The report's pages of 66 lines: its name, then each row of each data source, field by field.</summary>
+        Private Function Pages() As List(Of List(Of String))
             Dim lines As New List(Of String) From {Name(), ""}
             For Each source In DataSources
                 Dim fields = ListBindingHelper.GetListItemProperties(source.Value)
@@ -63,7 +98,7 @@ Namespace Microsoft.Reporting.WinForms
                     lines.Add(line)
                 Next
             Next
-            Return Pdf(lines)
+            Return Enumerable.Range(0, Math.Max(1, (lines.Count + 65) \ 66)).Select(Function(p) lines.Skip(p * 66).Take(66).ToList()).ToList()
         End Function
 
         ''' <summary>The report's name: RPA for Lornefen.RPA.rdlc.</summary>
@@ -71,9 +106,8 @@ Namespace Microsoft.Reporting.WinForms
             Return IO.Path.GetFileNameWithoutExtension(If(If(ReportEmbeddedResource, ReportPath), "").Split("\"c, "/"c).Last()).Split("."c).Last()
         End Function
 
-        ''' <summary>A plain PDF: the lines in Helvetica 9, 66 to an A4 page.</summary>
-        Private Shared Function Pdf(lines As List(Of String)) As Byte()
-            Dim pages = Enumerable.Range(0, Math.Max(1, (lines.Count + 65) \ 66)).Select(Function(p) lines.Skip(p * 66).Take(66).ToList()).ToList()
+        ''' <summary>A plain PDF: the pages' lines in Helvetica 9 on A4.</summary>
+        Private Shared Function Pdf(pages As List(Of List(Of String))) As Byte()
             Dim objs As New List(Of String) From {"<< /Type /Catalog /Pages 2 0 R >>",
                 "<< /Type /Pages /Kids [" & String.Join(" ", pages.Select(Function(p, i) (4 + 2 * i) & " 0 R")) & "] /Count " & pages.Count & " >>",
                 "<< /Type /Font /Subtype /Type1 /BaseFont /Helvetica /Encoding /WinAnsiEncoding >>"}
