@@ -10,6 +10,7 @@ Public Class FClient
 
     Private Sub FClient_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ClientTableAdapter.Fill(Me.ChangeGDataSet.Client)
+        Me.ClientDataGridView.DataSource = Me.ClientBindingSource
 
     End Sub
 

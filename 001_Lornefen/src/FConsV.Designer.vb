@@ -495,6 +495,7 @@ Partial Class FConsV
         '
         'VenteDataGridView
         '
+        Me.VenteDataGridView.AllowUserToAddRows = False
         Me.VenteDataGridView.AllowUserToDeleteRows = False
         Me.VenteDataGridView.AutoGenerateColumns = False
         Me.VenteDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -253,6 +253,7 @@ Partial Class FListN
         '
         'ListeNoireDataGridView
         '
+        Me.ListeNoireDataGridView.AllowUserToAddRows = False
         Me.ListeNoireDataGridView.AllowUserToDeleteRows = False
         Me.ListeNoireDataGridView.AllowUserToOrderColumns = True
         Me.ListeNoireDataGridView.AutoGenerateColumns = False

@@ -284,7 +284,6 @@ Partial Class FUtilis
         Me.UtilisatDataGridView.AutoGenerateColumns = False
         Me.UtilisatDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.UtilisatDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
-        Me.UtilisatDataGridView.DataSource = Me.UtilisatBindingSource
         Me.UtilisatDataGridView.Location = New System.Drawing.Point(35, 285)
         Me.UtilisatDataGridView.Name = "UtilisatDataGridView"
         Me.UtilisatDataGridView.Size = New System.Drawing.Size(401, 220)

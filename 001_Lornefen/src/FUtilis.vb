@@ -8,6 +8,7 @@ Public Class FUtilis
     Private Sub FUtilis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         connect17()
         Me.UtilisatTableAdapter.Fill(Me.ChangeGDataSet.utilisat)
+        Me.UtilisatDataGridView.DataSource = Me.UtilisatBindingSource
         sql = "select * from utilisat "
         ' Clears the shared set first so a reload does not add the rows twice.
         dts.Clear()
