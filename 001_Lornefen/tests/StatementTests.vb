@@ -1,7 +1,12 @@
 ''' <summary>The monthly statements: FMenu's "Imprimés Mensuels" runs FRelevM's routines, then opens the eight screens.</summary>
 Public Class StatementTests
+    Implements IDisposable
     Private Shared ReadOnly Fm As Lornefen.My.MyProject.MyForms = Lornefen.My.MyProject.Forms
     Private Shared ReadOnly D As String = Today.Year & "-12-0"
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Screens.CloseAll()
+    End Sub
 
     ''' <summary>The rows a statement screen's report viewer shows.</summary>
     Friend Shared Function Shown(f As Form) As Integer
@@ -37,6 +42,23 @@ Public Class StatementTests
             Assert.True(Shown(f) > 0, f.Name)
             f.Close()
         Next
+    End Sub
+
+    <Fact>
+    Public Sub ThePrintButtonPrintsTheStatementShown()
+        FreshDatabases()
+        Sql("insert into Achat (DateO, Ordre, CodeD, Codecedant, MontantAcheté, ContreValDH, Err) values (?, 0, 'EUR', '100', 150, 1642.5, 0)", values:={D & "3 00:00:00"})
+        Answering(Sub()
+                      Menu().BImprimM.PerformClick()
+                      Pump(300)
+                  End Sub, "12")
+        Dim viewer = Fm.FRelAP.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer)().Single()
+        Dim since = Now.AddSeconds(-1)
+        viewer.Controls.OfType(Of ToolStrip)().Single().Items(0).PerformClick()
+        ' A page in the printer's folder, written since, with the figures the screen shows.
+        Dim text = Function(pdf As String) Process.Start(New ProcessStartInfo("pdftotext", pdf & " -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+        Assert.True(Screens.WaitFor(Function() IO.Directory.GetFiles(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"), "*.pdf").Any(
+            Function(pdf) IO.File.GetLastWriteTime(pdf) > since AndAlso text(pdf).Contains("MAEuro = 150 ;") AndAlso text(pdf).Contains("ContValDH = 1642.5 ;"))), "no statement printed")
     End Sub
 
     <Fact>

@@ -1,0 +1,58 @@
+''' <summary>The menu's "Consultation Vente" (FConsV) and "Consultation Achat" (FConsA): the day's slips in a grid, and
+''' the client's details corrected through "Actualiser".</summary>
+Public Class ConsultationTests
+    Implements IDisposable
+
+    Public Sub New()
+        Screens.CloseAll()
+        FreshDatabases()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Screens.CloseAll()
+    End Sub
+
+    ''' <summary>The rows a grid shows, its new-row line left out.</summary>
+    Private Shared Function Shown(grid As DataGridView) As Integer
+        Return grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
+    End Function
+
+    ''' <summary>A user types into a box, then clicks a button (the box loses the focus first).</summary>
+    Private Shared Sub Correct(box As TextBox, text As String, button As Button)
+        box.Focus()
+        box.Text = text
+        button.Focus()
+        button.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ConsultationVenteShowsEverySaleAndCorrectsTheLatest()
+        For Each s In {"A|08:00|10.85", "B|09:00|21.7", "C|10:00|32.55"}
+            Dim p = s.Split("|"c)
+            Sql("insert into Vente (DateO, Heure, Ordre, CodeD, Client, MontantVendu, ContreValDH, Err) values (?, ?, 0, 'EUR', ?, 1, ?, 0)",
+                values:={Today.ToString("yyyy-MM-dd 00:00:00"), Today.ToString("yyyy-MM-dd ") & p(1) & ":00", p(0), Val(p(2))})
+        Next
+        Menu().Button1.PerformClick()
+        Pump(500)
+        Dim f = Lornefen.My.MyProject.Forms.FConsV
+        Assert.Equal(3, Shown(f.VenteDataGridView))
+        Assert.Equal("C", f.ClientTextBox.Text)
+        Correct(f.ClientTextBox, "CLIENT C", f.Button9)
+        Assert.Equal("A B CLIENT C", Sql("select group_concat(Client, ' ') from (select Client from Vente order by Num)"))
+    End Sub
+
+    <Fact>
+    Public Sub ConsultationAchatShowsEveryPurchaseAndCorrectsTheLatest()
+        For Each s In {"A|08:00|10.95", "B|09:00|21.9"}
+            Dim p = s.Split("|"c)
+            Sql("insert into Achat (DateO, Heure, Ordre, CodeD, Client, MontantAcheté, ContreValDH, Err) values (?, ?, 0, 'EUR', ?, 1, ?, 0)",
+                values:={Today.ToString("yyyy-MM-dd 00:00:00"), Today.ToString("yyyy-MM-dd ") & p(1) & ":00", p(0), Val(p(2))})
+        Next
+        Menu().Button2.PerformClick()
+        Pump(500)
+        Dim f = Lornefen.My.MyProject.Forms.FConsA
+        Assert.Equal(2, Shown(f.AchatDataGridView))
+        Correct(f.ClientTextBox, "CLIENT B", f.Button9)
+        Assert.Equal("A CLIENT B", Sql("select group_concat(Client, ' ') from (select Client from Achat order by Num)"))
+    End Sub
+End Class
