@@ -93,7 +93,10 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
-            Return ToSqlite().ExecuteReader(behavior And Not CommandBehavior.CloseConnection)
+            Dim command As SqliteCommand = ToSqlite()
+            Dim reader As SqliteDataReader = command.ExecuteReader(behavior And Not CommandBehavior.CloseConnection)
+            _connection.Reading(command, reader)
+            Return reader
         End Function
 
         Protected Overrides Function CreateDbParameter() As DbParameter

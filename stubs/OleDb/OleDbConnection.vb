@@ -12,6 +12,9 @@ Namespace Global.System.Data.OleDb
 
         Private _connectionString As String = ""
         Friend Inner As SqliteConnection
+        ' The commands behind the readers handed out: SQLite's statements are finalized here, on the program's
+        ' thread, once their reader is closed (left to the finalizer thread, they were seen to crash Mono).
+        Private ReadOnly _readers As New List(Of KeyValuePair(Of SqliteCommand, SqliteDataReader))
 
         Shared Sub New()
             ' The Access functions the SQL of the program uses (CDate, DateValue, Month, UCase...).
@@ -71,8 +74,21 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Overrides Sub Close()
+            For Each r In _readers
+                r.Value.Close()
+                r.Key.Dispose()
+            Next
+            _readers.Clear()
             If Inner IsNot Nothing Then Inner.Close()
             Inner = Nothing
+        End Sub
+
+        Friend Sub Reading(command As SqliteCommand, reader As SqliteDataReader)
+            For Each r In _readers.Where(Function(x) x.Value.IsClosed).ToList()
+                r.Key.Dispose()
+                _readers.Remove(r)
+            Next
+            _readers.Add(New KeyValuePair(Of SqliteCommand, SqliteDataReader)(command, reader))
         End Sub
 
         Public Overrides Sub ChangeDatabase(databaseName As String)
