@@ -120,6 +120,7 @@ Public Class ArchiveTests
         Answering(Sub() GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TMT, {New KeyPressEventArgs(ChrW(13))}))
         Dim t = CType(b.ChangeGDataSet, DataSet).Tables("Tmpachat")
         Assert.Equal({"A00001"}, t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("NumBT"))).ToArray())
+        Assert.Equal("A00001", b.TmpachatDataGridView.Rows(0).Cells(b.DataGridViewTextBoxColumn41.Index).Value)
         t.Rows(0)("Err") = True
         b.Tnom.Text = "ALAMI AHMED" : b.TCIN.Text = "BK123456" : b.Tadresse.Text = "12 RUE X"
         Answering(Sub() b.Button2.PerformClick(), "Oui")

@@ -84,6 +84,7 @@ Public Class SaleTests
                       m.Button2.PerformClick()
                       Pump(300)
                   End Sub)
+        Assert.Equal(CInt(Sql("select count(*) from devise")), c.DeviseDataGridView.RowCount)
         c.CDevise.SelectedItem = "1 Euro"
         c.MontantVenduTextBox.Text = "50"
         Answering(Sub()
