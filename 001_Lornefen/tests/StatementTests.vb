@@ -57,14 +57,15 @@ Public Class StatementTests
         viewer.Controls.OfType(Of ToolStrip)().Single().Items(0).PerformClick()
         ' A page in the printer's folder, written since, with the figures the screen shows.
         Dim text = Function(pdf As String) Process.Start(New ProcessStartInfo("pdftotext", pdf & " -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
-        Assert.True(Screens.WaitFor(Function() IO.Directory.GetFiles(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"), "*.pdf").Any(
+        Dim dir = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF") ' cups-pdf makes it on its first job
+        Assert.True(Screens.WaitFor(Function() IO.Directory.Exists(dir) AndAlso IO.Directory.GetFiles(dir, "*.pdf").Any(
             Function(pdf) IO.File.GetLastWriteTime(pdf) > since AndAlso text(pdf).Contains("MAEuro = 150 ;") AndAlso text(pdf).Contains("ContValDH = 1642.5 ;"))), "no statement printed")
     End Sub
 
     <Fact>
     Public Sub AMonthOutsideOneToTwelveMakesNoStatement()
         FreshDatabases()
-        Sql($"insert into Achat (DateO, Ordre, CodeD, Codecedant, MontantAcheté, ContreValDH) values ('{D}3 00:00:00', 0, 'EUR', '100', 100, 1085)")
+        Sql("insert into Achat (DateO, Ordre, CodeD, Codecedant, MontantAcheté, ContreValDH) values (?, 0, 'EUR', '100', 100, 1085)", values:={D & "3 00:00:00"})
         Answering(Sub() Menu().BImprimM.PerformClick(), "13")
         Fm.FMenu.Hide()
         Assert.Equal(0L, Sql("select count(*) from RelMensuelAch"))
