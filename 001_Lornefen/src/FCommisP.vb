@@ -90,6 +90,8 @@ Public Class FCommisP
         Catch ex As Exception
             EnvoiDork = False
         End Try
+        ' Releases the attached PDF, so that the next cycle's Save can write it again.
+        att1.Dispose()
 
     End Sub
     ''' <summary>
@@ -147,6 +149,7 @@ Public Class FCommisP
                 Timer1.Stop()
                 Timer1.Enabled = False
             End Try
+            att1.Dispose()
         End If
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

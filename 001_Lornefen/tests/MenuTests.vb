@@ -84,6 +84,19 @@ Public Class MenuTests
             Assert.Contains("siege@example.com", mail)
             Assert.Contains("Trimestre", mail)
             Assert.Contains("JVBERi0", mail) ' the attached PDF, in base64
+
+            ' Back from the menu to the report's window: a second cycle, whose mail and file still hold the figures.
+            m.Show() : m.Activate() : Pump(300)
+            Answering(Sub()
+                          Forms.FCommisP.Activate()
+                          WaitFor(Function() Directory.GetFiles(Path.Combine(mailDir, "new")).Length = 2)
+                      End Sub)
+            For Each f In Directory.GetFiles(Path.Combine(mailDir, "new"))
+                Dim pdf = String.Concat(File.ReadAllLines(f).SkipWhile(Function(l) Not l.StartsWith("JVBERi0")).TakeWhile(Function(l) l.Trim() <> "" AndAlso Not l.StartsWith("--")))
+                Assert.Contains("Commis = 16 ;", Text.Encoding.ASCII.GetString(Convert.FromBase64String(pdf)))
+            Next
+            Assert.Equal(2, Directory.GetFiles(Path.Combine(mailDir, "new")).Length)
+            Assert.Contains("Commis = 16 ;", File.ReadAllText(CStr(Lornefen.fich1)))
             Forms.FCommisP.Hide() : m.Hide()
         Finally
             smtp.Kill()
