@@ -627,6 +627,7 @@ Partial Class FModifA
         Me.DeviseDataGridView.Location = New System.Drawing.Point(865, 61)
         Me.DeviseDataGridView.Name = "DeviseDataGridView"
         Me.DeviseDataGridView.ReadOnly = True
+        Me.DeviseDataGridView.RowTemplate.Height = 23
         Me.DeviseDataGridView.Size = New System.Drawing.Size(447, 445)
         Me.DeviseDataGridView.TabIndex = 0
         '
