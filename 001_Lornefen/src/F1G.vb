@@ -24,7 +24,9 @@ Public Class F1G
     End Sub
     Sub RempliDD()
         Dim j, i0 As Integer
+        Dim tr As OleDbTransaction
         i0 = 0
+        Try
         Call con1()
         Call con2()
 
@@ -80,6 +82,8 @@ Public Class F1G
         Next
 
         ' The deletions are sent before any insert, so the copies land in an empty table.
+        tr = cnx1.BeginTransaction()
+        cmd2.Transaction = tr
         cmdb2 = New OleDbCommandBuilder(dta2)
         dta2.Update(dts2, "Achat")
 
@@ -96,6 +100,7 @@ Public Class F1G
 
         cmdb2 = New OleDbCommandBuilder(dta2)
         dta2.Update(dts2, "Achat")
+        tr.Commit()
 
         '****** Vente
 
@@ -120,6 +125,8 @@ Public Class F1G
             dtt2.Rows(i2).Delete()
         Next
 
+        tr = cnx1.BeginTransaction()
+        cmd2.Transaction = tr
         cmdb2 = New OleDbCommandBuilder(dta2)
         dta2.Update(dts2, "Vente")
 
@@ -133,6 +140,7 @@ Public Class F1G
 
         cmdb2 = New OleDbCommandBuilder(dta2)
         dta2.Update(dts2, "Vente")
+        tr.Commit()
 
         '****** Banque
 
@@ -158,6 +166,8 @@ Public Class F1G
             dtt2.Rows(i2).Delete()
         Next
 
+        tr = cnx1.BeginTransaction()
+        cmd2.Transaction = tr
         cmdb2 = New OleDbCommandBuilder(dta2)
         dta2.Update(dts2, "Banque")
 
@@ -172,6 +182,7 @@ Public Class F1G
 
         cmdb2 = New OleDbCommandBuilder(dta2)
         dta2.Update(dts2, "Banque")
+        tr.Commit()
 
         '****** Client
 
@@ -197,6 +208,8 @@ Public Class F1G
             dtt2.Rows(i2).Delete()
         Next
 
+        tr = cnx1.BeginTransaction()
+        cmd2.Transaction = tr
         cmdb2 = New OleDbCommandBuilder(dta2)
         dta2.Update(dts2, "Client")
 
@@ -211,6 +224,7 @@ Public Class F1G
 
         cmdb2 = New OleDbCommandBuilder(dta2)
         dta2.Update(dts2, "Client")
+        tr.Commit()
 
         '****** Dévise
 
@@ -245,6 +259,10 @@ Public Class F1G
         ' End stops the whole application here, so control never returns to Button1_Click.
         MsgBox("ok")
         End
+        Finally
+            If cnx IsNot Nothing Then cnx.Close()
+            If cnx1 IsNot Nothing Then cnx1.Close()
+        End Try
 
     End Sub
     Private Sub F1G_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
