@@ -268,8 +268,8 @@ Partial Public Class FAchat
     End Sub
 
     ''' <summary>
-    ''' Same slip lookup as Button3. The earlier rows of tmpachat are not deleted here, so they stay
-    ''' alongside the new lines. FPA24 is always opened, whatever defImp is.
+    ''' Same slip lookup as Button3. The earlier rows of tmpachat are deleted first, so only this
+    ''' slip's lines remain. FPA24 is always opened, whatever defImp is.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
@@ -316,6 +316,14 @@ Partial Public Class FAchat
         dtt = dts.Tables("tmpachat")
 
         nb4 = dtt.Rows.Count
+
+        If dtt.Rows.Count > 0 Then
+            For i = 0 To dtt.Rows.Count - 1
+                dtt.Rows(i).Delete()
+            Next i
+            cmdb = New OleDbCommandBuilder(dta)
+            dta.Update(dts, "tmpachat")
+        End If
 
         ' The loop is bounded by nb3, the row count of the slip found above.
         For i = 0 To nb3 - 1
