@@ -37,14 +37,13 @@ Partial Public Class FAchat
                 dta1.Fill(dts1, "Client")
                 dtt1 = dts1.Tables("Client")
                 nb1 = dtt1.Rows.Count
-                ' From here on, a failing assignment, such as a null field put into a Text
-                ' property, is skipped and the next line still runs.
+                ' From here on, a failing assignment is skipped and the next line still runs.
                 On Error Resume Next
                 For i = 0 To nb1 - 1
                     If Not IsDBNull(dtt1.Rows.Item(i)!CNI) And UCase(dtt1.Rows.Item(i)!CNI) = UCase(xCIN) Then
-                        Me.ClientTextBox.Text = dtt1.Rows.Item(nb1 - 1)!nom
-                        Me.TAdresseC.Text = dtt1.Rows.Item(nb1 - 1)!Adresse
-                        Me.PièceTextBox.Text = dtt1.Rows.Item(nb1 - 1)!Passport
+                        Me.ClientTextBox.Text = dtt1.Rows.Item(i)!nom.ToString()
+                        Me.TAdresseC.Text = dtt1.Rows.Item(i)!Adresse.ToString()
+                        Me.PièceTextBox.Text = dtt1.Rows.Item(i)!Passport.ToString()
                         Exit For
                     End If
                 Next
@@ -84,9 +83,12 @@ Partial Public Class FAchat
         insertCommand.Parameters.AddWithValue("@CoursA", CoursAppliquéTextBox.Text)
         insertCommand.Parameters.AddWithValue("@ContreV", ContreValDHTextBox.Text)
         insertCommand.Connection = cnx
-        cnx.Open()
-        insertCommand.ExecuteNonQuery()
-        cnx.Close()
+        Try
+            cnx.Open()
+            insertCommand.ExecuteNonQuery()
+        Finally
+            cnx.Close()
+        End Try
 
         MsgBox("c bon")
 
@@ -103,13 +105,15 @@ Partial Public Class FAchat
         ' empty.
         For j = 0 To Len(element) - 1
 
-            ' If the marker is absent, InStr returns 0 and Mid raises an error on a start of 0.
+            ' If the marker is absent, InStr returns 0 and nothing is shown.
             yy = InStr(element, x)
-            zz = Mid(element, yy, 30)
-            ' Mid is 1-based and the marker is 21 characters long, so starting at 24 skips two
-            ' characters after it and takes the next 7 as the price.
-            zz = Mid(zz, 24, 7)
-            MsgBox(zz)
+            If yy > 0 Then
+                zz = Mid(element, yy, 30)
+                ' Mid is 1-based and the marker is 21 characters long, so starting at 24 skips two
+                ' characters after it and takes the next 7 as the price.
+                zz = Mid(zz, 24, 7)
+                MsgBox(zz)
+            End If
             Exit For
         Next
 
