@@ -68,7 +68,7 @@ k4:
     End Sub
 
     Public Sub Aprc()
-        On Error Resume Next
+        Try
         Dim startInfo As New System.Diagnostics.ProcessStartInfo()
         Dim process0 As New System.Diagnostics.Process()
         Dim output As String = process0.StartInfo.FileName
@@ -79,9 +79,11 @@ k4:
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
         End With
-        process0 = System.Diagnostics.Process.Start(startInfo.FileName)
-        output = process0.StandardOutput.ReadToEnd()
-        process0.WaitForExit()
+        process0 = System.Diagnostics.Process.Start(startInfo)
+        If process0 IsNot Nothing Then process0.WaitForExit()
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString)
+        End Try
     End Sub
 
     ''' <summary>
@@ -100,6 +102,8 @@ k4:
         BitBlt(pt1, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, pt0, 0, 0, 13369376)
         gr0.ReleaseHdc(pt0)
         gr1.ReleaseHdc(pt1)
+        gr1.Dispose()
+        gr0.Dispose()
         Return bm
     End Function
 
@@ -117,7 +121,7 @@ k4:
         Dim picture1 As String
         Dim bm1, pbm As Bitmap
         Dim gr1, pgr As Graphics
-        picture1 = (Application.StartupPath & "\BPAE" & ".pdf")
+        picture1 = (Application.StartupPath & "\BPAE" & ".png")
         bm1 = New Bitmap(Me.Width, Me.Height, Imaging.PixelFormat.Format32bppArgb)
         gr1 = Graphics.FromImage(bm1)
         ' Location and Size describe the outer window in screen coordinates, so the title bar and
@@ -125,7 +129,7 @@ k4:
         gr1.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, Me.Size, CopyPixelOperation.SourceCopy)
         Try
             gr1.Dispose()
-            bm1.Save(picture1)
+            bm1.Save(picture1, Imaging.ImageFormat.Png)
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
         End Try
@@ -177,7 +181,7 @@ k4:
         xlApp.Workbooks.Open(Application.StartupPath & "\Achatvente.xlsx")
         xlWS = xlApp.ActiveWorkbook.Worksheets("Achat")
 
-        ' SaveForm_shift1 writes to this same path, and Aprc opens it.
+        ' Aprc opens this same path.
         fich11 = Application.StartupPath & "\BPAE.pdf"
         xlWT = xlWS
         ' Exports pages 1 to 10 only and ignores the sheet's print areas. Excel stays open and
