@@ -41,9 +41,9 @@ Partial Public Class FAchat
 
     Private Sub ContreValDHTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContreValDHTextBox.TextChanged
 
-        xcontrvalDH = Val(ContreValDHTextBox.Text)
+        xcontrvalDH = Val(ContreValDHTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator, "."))
 
-        If Val(ContreValDHTextBox.Text) > 0 Then
+        If Val(ContreValDHTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator, ".")) > 0 Then
             Button1.Enabled = True
         End If
 
