@@ -59,10 +59,6 @@ Partial Public Class FAchat
 
             MsgBox("Corriger Pièce d'identité  !! ")
             Exit Sub
-        Else
-
-            totD = totD + xcontrvalDH
-
         End If
 
         ' These denomination checks use the xordre already held when Sav24 starts. The currency
@@ -200,6 +196,7 @@ Partial Public Class FAchat
             ' rate of 21.5 is refused and 21 is accepted.
             If (Val(CoursAppliquéTextBox.Text) > 2 * xcours) Then
                 MsgBox("Corriger le cours !!")
+                Me.Button1.Enabled = True
                 Exit Sub
             End If
 
@@ -221,8 +218,8 @@ Partial Public Class FAchat
             dts1.Clear()
 
             ' The number is zero-padded to five digits, so 42 gives "A00042" followed by "/" and
-            ' the last two digits of the current year. From 100000 up, no branch applies and NumBT
-            ' keeps its previous value.
+            ' the last two digits of the current year. From 10000 up, the number is written
+            ' without padding.
             If numbon < 10 Then
                 NumBT = "A0000" & numbon & "/" & Mid(Year(Today), 3, 2)
             End If
@@ -235,7 +232,7 @@ Partial Public Class FAchat
             If numbon >= 1000 And numbon < 10000 Then
                 NumBT = "A0" & numbon & "/" & Mid(Year(Today), 3, 2)
             End If
-            If numbon >= 10000 And numbon < 100000 Then
+            If numbon >= 10000 Then
                 NumBT = "A" & numbon & "/" & Mid(Year(Today), 3, 2)
             End If
 
@@ -329,6 +326,7 @@ Partial Public Class FAchat
 
             ' This is the permanent record. It shares numbon and NumBT with the voucher row but
             ' stores Pièce and the identifiers without truncation.
+            Err.Clear()
             sql = "select * from Achat "
             dts1.Clear()
 
@@ -376,6 +374,12 @@ Partial Public Class FAchat
             cmdb1 = New OleDbCommandBuilder(dta1)
 
             dta1.Update(dts1, "Achat")
+            If Err.Number <> 0 Then
+                MsgBox("Opération non enregistrée !!")
+                Me.Button1.Enabled = True
+                Exit Sub
+            End If
+            totD = totD + xcontrvalDH
 
             '--Actualisation
             Me.AchatDataGridView.DataSource = ""
@@ -485,7 +489,7 @@ Partial Public Class FAchat
 
                 ' The client match ignores surrounding spaces. A new client starts with Montant
                 ' set to this counter-value. For an existing client only Passport is rewritten,
-                ' even when PièceTextBox is empty.
+                ' and only when PièceTextBox is filled.
                 sql = "select * from Client where Trim(CNI)=?"
 
                 cmd1 = New OleDbCommand(sql)
@@ -518,7 +522,7 @@ Partial Public Class FAchat
 
                 Else
 
-                    dtt1.Rows(0).Item("Passport") = PièceTextBox.Text
+                    If PièceTextBox.Text <> "" Then dtt1.Rows(0).Item("Passport") = PièceTextBox.Text
                     cmdb1 = New OleDbCommandBuilder(dta1)
 
                     dta1.Update(dts1, "client")
