@@ -233,7 +233,7 @@ Partial Public Class FAchat
                 Me.TableAdapterManager.UpdateAll(Me.ChangeGDataSet)
                 ' dtt1 is still the Client table from the lookup, so the first matching client
                 ' gets the new passport.
-                dtt1.Rows(0).Item("Passport") = PièceTextBox.Text
+                If PièceTextBox.Text <> "" Then dtt1.Rows(0).Item("Passport") = PièceTextBox.Text
                 cmdb1 = New OleDbCommandBuilder(dta1)
                 dta1.Update(dts1, "client")
 
@@ -251,9 +251,9 @@ Partial Public Class FAchat
         dta.Fill(dts, "tmpachat")
         dtt = dts.Tables("tmpachat")
         nb = dtt.Rows.Count
-        ' From here on every error is skipped silently, so tmpachat can stay partly or fully
-        ' unemptied without notice.
-        On Error Resume Next
+        ' From here on any error stops the clearing and is reported, since tmpachat may then stay
+        ' partly or fully unemptied.
+        On Error GoTo ErrTmpA
         If nb > 0 Then
             ' Delete only marks rows, so the indexes stay valid while the loop runs.
             For i As Object = 0 To nb - 1
@@ -262,6 +262,9 @@ Partial Public Class FAchat
             cmdb = New OleDbCommandBuilder(dta)
             dta.Update(dts, "tmpachat")
         End If
+        Exit Sub
+ErrTmpA:
+        MsgBox("Le vidage de tmpachat a échoué : " & Err.Description)
     End Sub
     Sub AchB22()
     End Sub
