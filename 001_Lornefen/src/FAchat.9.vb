@@ -22,8 +22,8 @@ Partial Public Class FAchat
         dts1.Clear()
 
         ' Pads the counter to five digits and appends the last two digits of the current year,
-        ' e.g. numbon 42 gives "A00042/" plus those two digits. At 100000 or more no branch
-        ' matches and NumBT keeps its previous value.
+        ' e.g. numbon 42 gives "A00042/" plus those two digits. From 10000 up, the number is
+        ' written without padding.
         If numbon < 10 Then
             NumBT = "A0000" & numbon & "/" & Mid(Year(Today), 3, 2)
         End If
@@ -39,7 +39,7 @@ Partial Public Class FAchat
             NumBT = "A0" & numbon & "/" & Mid(Year(Today), 3, 2)
         End If
 
-        If numbon >= 10000 And numbon < 100000 Then
+        If numbon >= 10000 Then
             NumBT = "A" & numbon & "/" & Mid(Year(Today), 3, 2)
 
         End If
@@ -54,9 +54,9 @@ Partial Public Class FAchat
         dtt1 = dts1.Tables("Achat")
         nb = dtt1.Rows.Count
 
-        ' From here on, any failing statement is skipped and the next one still runs, so the later
-        ' steps are still tried when an earlier save fails.
-        On Error Resume Next
+        ' While the lines are saved, a failing statement stops the remaining steps and its error
+        ' is shown, so nothing else is changed when the lines are not saved.
+        On Error GoTo ErrEnregistrement
         Dim i, j As Integer
         For j = 0 To dtt.Rows.Count - 1
             dtr1 = dts1.Tables("Achat").NewRow
@@ -74,6 +74,8 @@ Partial Public Class FAchat
 
         cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
         dta1.Update(dts1, "Achat")
+        ' Once the lines are saved, a failing statement is skipped and the next one still runs.
+        On Error Resume Next
 
         dts1.Clear()
         sql = "select * from Nbre"
@@ -144,7 +146,8 @@ Partial Public Class FAchat
 
         xCIN = TIdentifiant.Text
         ' A customer is recorded only when an ID is entered. The lookup trims both sides, but a
-        ' new row stores the ID untrimmed. For an existing customer only Passport is updated.
+        ' new row stores the ID untrimmed. For an existing customer only Passport is updated, and
+        ' only when PièceTextBox is filled.
         If xCIN <> "" Then
             trouve = False
             dts1.Clear()
@@ -171,7 +174,7 @@ Partial Public Class FAchat
                 dta1.Update(dts1, "client")
 
             Else
-                dtt1.Rows(0).Item("Passport") = PièceTextBox.Text
+                If PièceTextBox.Text <> "" Then dtt1.Rows(0).Item("Passport") = PièceTextBox.Text
                 cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
                 dta1.Update(dts1, "client")
             End If
@@ -219,6 +222,9 @@ Partial Public Class FAchat
         fich11 = chemin & "BPA.pdf"
         Me.Hide()
         FMenu.Show()
+        Exit Sub
+ErrEnregistrement:
+        MsgBox(Err.Description)
     End Sub
 
     Private Sub RB2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB2.CheckedChanged
