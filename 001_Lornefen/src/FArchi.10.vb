@@ -6,6 +6,7 @@ Partial Public Class FArchi
     Public Sub ImpA()
         Dim objxlapp As Microsoft.Office.Interop.Excel.Application
         objxlapp = New Microsoft.Office.Interop.Excel.Application
+        Try
         objxlapp.Visible = False
         objxlapp.Workbooks.Open(Application.StartupPath + "\Achatvente.xlsx")
         Dim StRAchat As Microsoft.Office.Interop.Excel.Worksheet
@@ -95,10 +96,13 @@ Partial Public Class FArchi
         objxlapp.DisplayAlerts = False
         ' Closing without saving leaves the template file unchanged for the next slip.
         objxlapp.Workbooks("AchatVente.xlsx").Close(False)
-        objxlapp.Workbooks.Close()
-        objxlapp.Application.Quit()
-        objxlapp.Quit()
-        objxlapp = Nothing
+        Finally
+            objxlapp.DisplayAlerts = False
+            objxlapp.Workbooks.Close()
+            objxlapp.Application.Quit()
+            objxlapp.Quit()
+            objxlapp = Nothing
+        End Try
     End Sub
     Public Sub ImpBrdA(ByVal brd)
         Dim Num1 As Object
