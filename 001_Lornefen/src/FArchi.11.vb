@@ -149,15 +149,19 @@ Partial Public Class FArchi
         If ff <> "" Then
 
             conn = "provider = microsoft.jet.oledb.4.0 ; data source =" & dir1 & ""
-            cnx = New OleDb.OleDbConnection
-            cnx.ConnectionString = conn
-            cnx.Open()
+            Dim srcCnx As New OleDb.OleDbConnection
+            srcCnx.ConnectionString = conn
+            srcCnx.Open()
             sql = "select * from Achat "
             dts1.Clear()
             cmd1 = New OleDbCommand(sql)
             dta1 = New OleDbDataAdapter(cmd1)
-            cmd1.Connection = cnx
-            dta1.Fill(dts1, "Achat")
+            cmd1.Connection = srcCnx
+            Try
+                dta1.Fill(dts1, "Achat")
+            Finally
+                srcCnx.Close()
+            End Try
             dtt1 = dts1.Tables("Achat")
             nb = dtt1.Rows.Count
             ' The source rows are fully loaded into dts1 before the archive connection cnx1 is
@@ -205,15 +209,19 @@ Partial Public Class FArchi
         If ff <> "" Then
 
             conn = "provider = microsoft.jet.oledb.4.0 ; data source =" & dir1 & ""
-            cnx = New OleDb.OleDbConnection
-            cnx.ConnectionString = conn
-            cnx.Open()
+            Dim srcCnx As New OleDb.OleDbConnection
+            srcCnx.ConnectionString = conn
+            srcCnx.Open()
             sql = "select * from Vente "
             dts1.Clear()
             cmd1 = New OleDbCommand(sql)
             dta1 = New OleDbDataAdapter(cmd1)
-            cmd1.Connection = cnx
-            dta1.Fill(dts1, "Vente")
+            cmd1.Connection = srcCnx
+            Try
+                dta1.Fill(dts1, "Vente")
+            Finally
+                srcCnx.Close()
+            End Try
             dtt1 = dts1.Tables("Vente")
             nb = dtt1.Rows.Count
             connectAncien(aa)
@@ -265,15 +273,19 @@ Partial Public Class FArchi
         If ff <> "" Then
 
             conn = "provider = microsoft.jet.oledb.4.0 ; data source =" & dir1 & ""
-            cnx = New OleDb.OleDbConnection
-            cnx.ConnectionString = conn
-            cnx.Open()
+            Dim srcCnx As New OleDb.OleDbConnection
+            srcCnx.ConnectionString = conn
+            srcCnx.Open()
             sql = "select * from Vente "
             dts1.Clear()
             cmd1 = New OleDbCommand(sql)
             dta1 = New OleDbDataAdapter(cmd1)
-            cmd1.Connection = cnx
-            dta1.Fill(dts1, "Vente")
+            cmd1.Connection = srcCnx
+            Try
+                dta1.Fill(dts1, "Vente")
+            Finally
+                srcCnx.Close()
+            End Try
             dtt1 = dts1.Tables("Vente")
             nb = dtt1.Rows.Count
             connectAncien(aa)
