@@ -7,13 +7,12 @@ Partial Public Class FArchi
         trouve = False
 
         '-----------------Archive 2012 -
-        On Error Resume Next
-        ' Because errors are resumed, a failed MkDir, FileCopy or copy step is passed over
-        ' silently and the next year still runs.
+        On Error GoTo ErrArchive
+        ' A failed MkDir, FileCopy or copy step stops the archiving, and the later years do not run.
         repert = Application.StartupPath & "\2012"
         nn = Dir(CStr(repert), vbDirectory)
-        ' A year is archived only when its folder is absent. Once the folder exists, every later
-        ' click skips that year, even if the copy inside it did not finish.
+        ' A year is archived only when its folder is absent. A folder left by a failed copy is
+        ' removed, so a later click archives that year again.
         If nn = "" Then
             MkDir(repert)
             FileCopy(Application.StartupPath & "\BDA.mdb", Application.StartupPath & "\2012\ChangeG.mdb")
@@ -25,7 +24,7 @@ Partial Public Class FArchi
 
 
         '-----------------Archive 2013 -
-        On Error Resume Next
+        On Error GoTo ErrArchive
         repert = Application.StartupPath & "\2013"
         nn = Dir(CStr(repert), vbDirectory)
         If nn = "" Then
@@ -39,7 +38,7 @@ Partial Public Class FArchi
 
 
         '-----------------Archive 2014 -
-        On Error Resume Next
+        On Error GoTo ErrArchive
         repert = Application.StartupPath & "\2014"
         nn = Dir(CStr(repert), vbDirectory)
         If nn = "" Then
@@ -53,7 +52,7 @@ Partial Public Class FArchi
 
 
         '-----------------Archive 2015 -
-        On Error Resume Next
+        On Error GoTo ErrArchive
         repert = Application.StartupPath & "\2015"
         nn = Dir(CStr(repert), vbDirectory)
         If nn = "" Then
@@ -67,7 +66,7 @@ Partial Public Class FArchi
 
 
         '-----------------Archive 2016 -
-        On Error Resume Next
+        On Error GoTo ErrArchive
         repert = Application.StartupPath & "\2016"
         nn = Dir(CStr(repert), vbDirectory)
         If nn = "" Then
@@ -81,7 +80,7 @@ Partial Public Class FArchi
 
 
         '-----------------Archive 2017 -
-        On Error Resume Next
+        On Error GoTo ErrArchive
         repert = Application.StartupPath & "\2017"
         nn = Dir(CStr(repert), vbDirectory)
         If nn = "" Then
@@ -95,7 +94,7 @@ Partial Public Class FArchi
 
 
         '-----------------Archive 2018 -
-        On Error Resume Next
+        On Error GoTo ErrArchive
         repert = Application.StartupPath & "\2018"
         nn = Dir(CStr(repert), vbDirectory)
         ' 2018 is archived only when the current year is 2019 or later. Earlier clicks create no
@@ -111,6 +110,18 @@ Partial Public Class FArchi
 
         cnx.Close() : connect17()
         MsgBox("Archives récupérés !")
+        Exit Sub
+ErrArchive:
+        ' The folder created for the year that failed is removed, so a later click archives it again.
+        If nn = "" Then deconAncien() : SupprimerDossier(CStr(repert))
+        MsgBox("Archivage interrompu : " & Err.Description)
+    End Sub
+
+    Private Sub SupprimerDossier(dossier As String)
+        Try
+            If System.IO.Directory.Exists(dossier) Then System.IO.Directory.Delete(dossier, True)
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub BBanque_ClientSizeChanged(sender As System.Object, e As System.EventArgs) Handles BBanque.ClientSizeChanged
@@ -132,7 +143,7 @@ Partial Public Class FArchi
         '------------ CREATION DE LA TABLE BILAN  ------
         Dim es, nn0 As Object
         Dim aa1, nn1, nn2, a3, a2 As Object
-        Dim aa0 As Integer
+        Dim aa0 As Decimal
         Dim nbval As String
         Dim tab(4, 16) As Object
 
@@ -183,8 +194,7 @@ Partial Public Class FArchi
             For i3 As Object = 0 To nb - 1
 
                 If Month(dtt1.Rows(i3)("DateO")) = i2 Then
-                    ' aa0 is an Integer, so each sum is rounded to a whole number. A month total
-                    ' beyond the Integer range throws.
+                    ' aa0 is a Decimal, so each sum keeps the decimal part of the amounts.
                     aa0 = aa0 + dtt1.Rows(i3)("ContreValDH")
                 End If
 
@@ -282,7 +292,7 @@ Partial Public Class FArchi
         Dim es, nn0 As Object
         Dim aa1 As Object
         Dim nn1, nn2, a3, a2 As Object
-        Dim aa0 As Integer
+        Dim aa0 As Decimal
         Dim nbval As String
         Dim tab(4, 16) As Object
 
@@ -397,6 +407,7 @@ Partial Public Class FArchi
         Next i2
         ' For example, income 1100 minus purchases 1000 gives a balance of 100.
         tabMt(2) = tabMt(1) - tabMt(0)
+        cnx1.Close()
 
 
     End Sub
