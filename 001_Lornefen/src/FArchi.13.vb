@@ -42,7 +42,7 @@ Partial Public Class FArchi
         dta1.Fill(dts1, "Achat")
         dtt1 = dts1.Tables("Achat")
         nb = dtt1.Rows.Count
-        Dim i, j As Integer
+        Dim i As Decimal, j As Integer
         i = 0
         ' tabMt(3) to tabMt(5) hold the purchase, sale and difference totals for the year passed
         ' in. Button2 passes the previous year.
@@ -126,6 +126,7 @@ Partial Public Class FArchi
         ' For example, purchases 100000, sales 70000 and bank 40000 give tabMt(4) = 110000 and
         ' tabMt(5) = 10000.
         tabMt(5) = tabMt(4) - tabMt(3)
+        cnx1.Close()
 
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -236,9 +237,13 @@ Partial Public Class FArchi
             dta.Fill(dts, "Achat")
             dtt = dts.Tables("Achat")
             nb = dtt.Rows.Count
+            If nb = 0 Then
+                MsgBox("Bordereau non Trouvé !!")
+                Exit Sub
+            End If
             dtr = dts1.Tables("tmpachat").NewRow
             ' Columns 2 to 39 are copied by position, so Achat and tmpachat must share that column
-            ' order. Rows(0) assumes at least one matching slip.
+            ' order. Rows(0) is the first matching slip.
             For i As Integer = 2 To 39
 
                 dtr.Item(i) = dtt.Rows(0).Item(i)
