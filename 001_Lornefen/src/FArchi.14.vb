@@ -2,7 +2,7 @@ Partial Public Class FArchi
     Inherits System.Windows.Forms.Form
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        On Error Resume Next
+        On Error GoTo ErrImpression
         ' The current year's records are read through cnx; any other year's records are opened by
         ' connectAncien into cnx1.
         If Val(Tan.Text) = Year(Today) Then
@@ -38,6 +38,7 @@ Partial Public Class FArchi
 
             ' Empties tmpvente before the slip is written, so the report shows only this slip.
             sql = "select * from tmpvente order by Heure"
+            dts1.Clear()
             cmd1 = New OleDb.OleDbCommand(sql)
             dta1 = New OleDb.OleDbDataAdapter(cmd1)
             cmd1.Connection = cnx
@@ -71,6 +72,10 @@ Partial Public Class FArchi
             dta.Fill(dts, "Vente")
             dtt = dts.Tables("Vente")
             nb = dtt.Rows.Count
+            If nb = 0 Then
+                MsgBox("Bordereau introuvable: " & rep, MsgBoxStyle.Exclamation, "Impression")
+                Exit Sub
+            End If
 
 
 
@@ -128,6 +133,9 @@ Partial Public Class FArchi
 
 
         End If
+        Exit Sub
+ErrImpression:
+        MsgBox(Err.Description, MsgBoxStyle.Critical, "Impression")
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
