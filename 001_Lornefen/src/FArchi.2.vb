@@ -23,9 +23,9 @@ Partial Public Class FArchi
         Dim SolBanque(8, 15) As Object
         Dim XSolBq() As Double
         EnvCompt = False
-        ' From here any failing statement, such as a missing row or column, is skipped and the
-        ' routine carries on with the next one.
-        On Error Resume Next
+        ' From here any failing statement, such as a missing row or column, stops the routine
+        ' and the error is passed to the caller.
+        On Error GoTo 0
         xnb = 0 : xnb2 = 0 : XBQ = 0 : xb = 0 : xeV = 0 : Iannee = Year(Today) : XI = 0
         ReDim XSolBq(0 To 15)
         For i = 0 To 15
