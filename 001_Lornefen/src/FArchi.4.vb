@@ -33,14 +33,15 @@ Partial Public Class FArchi
                 tabT(j, i) = 0
             Next
         Next
-        ' Keeping the first 10 characters drops the time of day, so both bounds compare as plain
+        ' Keeping only the date part drops the time of day, so both bounds compare as plain
         ' dates, inclusive.
-        xdat1 = CDate(Mid(CStr(DT1.Value), 1, 10))
-        xdat2 = CDate(Mid(CStr(DT2.Value), 1, 10))
+        xdat1 = CDate(DT1.Value).Date
+        xdat2 = CDate(DT2.Value).Date
         annee = Year(Today)
         ' If either date falls outside the current year, the archive for the start date's year is
         ' opened.
         If Year(xdat1) = annee And Year(xdat2) = annee Then
+            xan = annee
         Else
             xan = Year(xdat1)
             connectAncien(xan)
