@@ -36,7 +36,7 @@ Partial Public Class FArchi
             a = 2
         End If
         xdate = DT1.Value
-        xdat1 = DT1.Value
+        xdat1 = DT1.Value.Date
         xdat2 = DT2.Value
         ' From 2017 on the currency table is named Devise; earlier years use Device.
         If xan >= 2017 Then
