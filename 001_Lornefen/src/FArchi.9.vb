@@ -22,9 +22,9 @@ Partial Public Class FArchi
         XLapp.Workbooks.Open(Application.StartupPath & "\Achatvente.xlsx")
         XLFeuil = XLapp.ActiveWorkbook.Worksheets("Vente")
 
-        ' From here on, runtime errors are ignored and execution continues, so a failed cell write
-        ' or print still reaches the save and Excel shutdown below.
-        On Error Resume Next
+        ' From here on, a runtime error jumps to ErrVente, which closes Excel without saving
+        ' and passes the error on to the caller.
+        On Error GoTo ErrVente
 
         '----------------Vente devises-----------------
         XLapp.Visible = False
@@ -113,6 +113,15 @@ Partial Public Class FArchi
         XLapp = Nothing
 
         Exit Sub
+
+ErrVente:
+        Dim exVente As Exception = Err.GetException()
+        XLapp.DisplayAlerts = False
+        XLapp.Workbooks("Achatvente.xlsx").Close(SaveChanges:=False)
+        FinRel()
+        XLapp.Quit()
+        XLapp = Nothing
+        Throw exVente
 
 
     End Sub
