@@ -199,6 +199,7 @@ Public Class FB20
             ' copied over.
             n2 = dtt2.Rows.Count
             'Effacement des table Temp
+            Dim dttsauve As System.Data.DataTable = dtt1.Copy()
             For j = 0 To dtt1.Rows.Count - 1
                 dtt1.Rows(j).Delete()
             Next
@@ -219,6 +220,11 @@ Public Class FB20
                 dtr2.Item("MontantAcheté") = dtt2.Rows(j).Item("MontantAcheté")
                 dtr2.Item("CoursAppliqué") = dtt2.Rows(j).Item("CoursAppliqué")
                 dtr2.Item("ContreValDH") = dtt2.Rows(j).Item("ContreValDH")
+                dtr2.Item("Cédants") = dttsauve.Rows(j).Item("Cédants")
+                dtr2.Item("Pièce") = dttsauve.Rows(j).Item("Pièce")
+                dtr2.Item("NatureDotation") = dttsauve.Rows(j).Item("NatureDotation")
+                dtr2.Item("NatureMR") = dttsauve.Rows(j).Item("NatureMR")
+                dtr2.Item("Lieu") = dttsauve.Rows(j).Item("Lieu")
                 dtr2.Item("NomEtab") = xEtablis
                 dtr2.Item("AdressEtab") = AdressEtab
                 dtr2.Item("NumAutorise") = codEtablis
@@ -249,6 +255,7 @@ Public Class FB20
                 For m = 0 To nb - 2
                     Dim appl As New Microsoft.Office.Interop.Excel.Application
                     Dim ws As Microsoft.Office.Interop.Excel.Worksheet
+                    Try
                     appl.Visible = False
                     appl.Workbooks.Open(Application.StartupPath & "\Achatvente.xlsx")
                     ws = appl.ActiveWorkbook.Worksheets("Achat")
@@ -291,8 +298,11 @@ Public Class FB20
                     appl.DisplayAlerts = False
                     appl.Workbooks.Application.SaveWorkspace()
                     appl.Workbooks.Close()
-                    appl.Application.Quit()
-                    appl = Nothing
+                    Finally
+                        appl.DisplayAlerts = False
+                        appl.Application.Quit()
+                        appl = Nothing
+                    End Try
                 Next
             End If
             Me.Hide()
