@@ -20,7 +20,13 @@ Partial Public Class FBank
         dtt1 = dts1.Tables("devise")
         nb1 = dtt1.Rows.Count
         xdevise = Me.NatureDeviseTextBox.Text
-        For i = 0 To nb1
+        xcours = Nothing
+        xcoursA = Nothing
+        xcoursMoy = Nothing
+        xcodeD = Nothing
+        xordre = Nothing
+        xcaisse = Nothing
+        For i = 0 To nb1 - 1
             If dtt1.Rows(i).Item("Devise") = xdevise Then
                 xcours = dtt1.Rows(i).Item("VenteClientèle")
                 xcoursA = dtt1.Rows(i).Item("AchatClientèle")
