@@ -4,6 +4,7 @@ Public Class FCCF
     Private bounds
     Private g
     Private img As Image
+    Private label1Base As String
 
     ''' <summary>
     ''' Activated fires whenever the form regains focus, so the fields, the date label and the timer
@@ -62,7 +63,7 @@ Public Class FCCF
         TextBox45.Text = ("QAR")
         TextBox46.Text = ("BHD")
         TextBox47.Text = ("JPY")
-        TextBox48.Text = ("MRO")
+        TextBox48.Text = ("OMR")
 
         TextBox49.Text = "1 Euro"
         TextBox50.Text = "1 Dollar U.S.A"
@@ -81,8 +82,9 @@ Public Class FCCF
         TextBox63.Text = "100 Yens Japonais"
         TextBox64.Text = "1 RIAL OMANI"
 
-        ' The date is appended to the label's current text.
-        Label1.Text = Label1.Text & " " & Today()
+        ' The date is appended to the label's original text.
+        If label1Base Is Nothing Then label1Base = Label1.Text
+        Label1.Text = label1Base & " " & Today()
 
         TextBox32.Focus()
 
@@ -171,6 +173,8 @@ Public Class FCCF
         ' G2's HDC is still held.
         g.ReleaseHdc(windowDC)
         G2.ReleaseHdc(memDC)
+        G2.Dispose()
+        g.Dispose()
     End Sub
 
 
@@ -199,7 +203,9 @@ Public Class FCCF
 
         ' save reads FModDevise.PictB1.Image, so the capture must be assigned there before calling
         ' it.
+        Dim oldImg As Image = FModDevise.PictB1.Image
         FModDevise.PictB1.Image = img
+        If oldImg IsNot Nothing AndAlso oldImg IsNot img Then oldImg.Dispose()
         Call save()
         Me.Hide()
         FMenu.Show()
@@ -241,7 +247,7 @@ Public Class FCCF
 
     Private Sub OpenFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         Dim strFile As String
-        strFile = System.IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, SaveFileDialog1.FileName)
+        strFile = System.IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, OpenFileDialog1.FileName)
         PictureBox1.Image.Save(strFile, System.Drawing.Imaging.ImageFormat.Jpeg)
     End Sub
 
@@ -250,10 +256,10 @@ Public Class FCCF
     ''' The timer is disabled after one tick, so each activation makes one capture.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
         Call paintF()
         Call sauvdrct()
         Button2.Visible = True
-        Timer1.Enabled = False
     End Sub
 
     Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click
