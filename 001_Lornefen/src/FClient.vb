@@ -48,10 +48,10 @@ Public Class FClient
             xmontant = dtt.Rows(i).Item("ContreValDH")
             trouve = False
 
-            For j As Object = 0 To nb1 - 1
+            For j As Object = 0 To dtt1.Rows.Count - 1
                 ' A sale counts as an existing client only when name, CNI and passport all match;
                 ' a difference in any one adds a new client.
-                If dtt1.Rows(j).Item("Nom") = xnom And dtt1.Rows(j).Item("CNI") = xCIN And dtt1.Rows(j).Item("Passport") = xpiece Then
+                If dtt1.Rows(j).Item("Nom") = xnom And dtt1.Rows(j).Item("CNI").ToString() = xCIN.ToString() And dtt1.Rows(j).Item("Passport").ToString() = xpiece.ToString() Then
                     trouve = True
                     Exit For
                 End If
