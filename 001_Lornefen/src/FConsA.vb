@@ -35,7 +35,11 @@ Public Class FConsA
             cmdb = New OleDb.OleDbCommandBuilder(dta)
             dta.Update(dts, "tmpachat")
         End If
+        ' The month is that of the checked month button, or 1 when none is checked.
         xmois1 = 1
+        For Each rb In GroupBox1.Controls.OfType(Of RadioButton)()
+            If rb.Checked Then xmois1 = CInt(Mid(rb.Name, 3))
+        Next
         AchatBindingSource.Sort = "Heure"
         AchatBindingSource.MoveLast()
 
@@ -66,9 +70,11 @@ Public Class FConsA
         dta.Update(dts, "tmpachat")
         rownum = 0
 
-        sql = "select * from Achat Where Month(dateO)=" & xmois1 & " ORDER BY Heure"
+        sql = "select * from Achat Where Month(dateO)=" & xmois1 & " And dateO >= ? And dateO < ? ORDER BY Heure"
         dts1.Clear()
         cmd1 = New OleDb.OleDbCommand(sql)
+        cmd1.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+        cmd1.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date.AddDays(1))
         dta1 = New OleDb.OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "Achat")
