@@ -32,9 +32,11 @@ Public Class FConsV
         cmdb = New OleDb.OleDbCommandBuilder(dta)
         dta.Update(dts, "tmpvente")
 
-        ' Each activation resets the month to 1; the month buttons change it only when their
-        ' checked state changes.
+        ' The month is that of the checked month button, or 1 when none is checked.
         xmois1 = 1
+        For Each rb In GroupBox1.Controls.OfType(Of RadioButton)()
+            If rb.Checked Then xmois1 = CInt(Mid(rb.Name, 3))
+        Next
 
         VenteBindingSource.Sort = "Heure"
         ' With rows sorted by Heure, the last row is the latest sale.
@@ -77,11 +79,11 @@ Public Class FConsV
 
         rownum = 0
 
-        ' Only the month is compared, so sales from that month in every year stored in Vente are
-        ' included; rows with Err set are left out.
-        sql = "select * from Vente Where Month(dateO)=" & xmois1 & "  and Err=false order by Heure"
+        ' The chosen month of this year; rows with Err set are left out.
+        sql = "select * from Vente Where Month(dateO)=" & xmois1 & " And Year(dateO)=? and Err=false order by Heure"
         dts1.Clear()
         cmd1 = New OleDb.OleDbCommand(sql)
+        cmd1.Parameters.AddWithValue("@an", Year(Today))
         dta1 = New OleDb.OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "Vente")
@@ -227,7 +229,7 @@ Public Class FConsV
             Case "Dotation Pèrelinage"
                 xcdot = 380
             Case ""
-                NatDotationTextBox.Text = "Dotation touristique"
+                NatDotationTextBox.Text = "Dotation Touristique"
         End Select
         ' Text that matches no case keeps the last code; it starts at 301, the code for "Dotation
         ' Touristique".
