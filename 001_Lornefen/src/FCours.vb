@@ -138,6 +138,7 @@ Public Class FCours
             dta = New OleDb.OleDbDataAdapter(cmd)
             cmd.Connection = cnx
             dta.Fill(dts, "CoursJ")
+            cnx.Close()
             dtt = dts.Tables("CoursJ")
 
 
@@ -173,6 +174,7 @@ Public Class FCours
             cmd.Connection = cnx
             dta.Fill(dts, "CoursJ")
             dtt = dts.Tables("CoursJ")
+            cnx.Close()
             nb = dtt.Rows.Count
             ' DateO of the first row gives the date of the rates last saved.
             xdat1 = dtt.Rows(0)("DateO")
@@ -261,6 +263,7 @@ Public Class FCours
             ' Only the first occurrence of the marker is used, because the loop exits after one
             ' pass.
             yy = InStr(page, taux)
+            If yy = 0 Then Exit For
             zz = Mid(page, yy, 30)
             ' Of the 30 characters read from the marker onward, the 7 starting at the 24th are
             ' kept as the rate text.
