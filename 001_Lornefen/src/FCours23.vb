@@ -22,6 +22,7 @@ Public Class FCours23
     ' From here on, a failing statement is skipped and execution continues, so a missing sheet or
     ' cell leaves its rate unchanged.
     On Error Resume Next
+    appExcel.Quit()
     appExcel = New Excel.Application
     appExcel.Visible = False
 
@@ -30,8 +31,7 @@ Public Class FCours23
     D = "URL;https://www.asharqbusiness.com/stocks/security/EURMAD:CUR/"
     EUROarabic = "اليورو-مقابل-الدرهم-المغربي/"
     D = D + EUROarabic
-    appExcel.Workbooks.Open(Application.StartupPath + "\CoursCharq.xlsx", _
-                         "https://www.asharqbusiness.com/stocks/security/EURMAD:CUR/اليورو-مقابل-الدرهم-المغربي/")
+    appExcel.Workbooks.Open(Application.StartupPath + "\CoursCharq.xlsx")
 
     MWS = appExcel.ActiveWorkbook.Worksheets("EURMAD")
     MWS.ResetAllPageBreaks()
@@ -89,8 +89,8 @@ Public Class FCours23
 
     MsgBox(COUREUR & "  " & COURUSD & "  " & COURGBP & "  " & COURCHF)
 
-    CObj(appExcel).close()
-    CObj(appExcel).exit()
+    appExcel.ActiveWorkbook.Close(False)
+    appExcel.Quit()
 
 
   End Sub
@@ -106,7 +106,9 @@ Public Class FCours23
 
     Dim xlApp As New Excel.Application
     xlApp.Visible = False
+    xlApp.DisplayAlerts = False
     Dim wb As New Excel.Application
+    Try
     xlApp.Workbooks.Add()
     D = "URL;https://www.asharqbusiness.com/stocks/security/EURMAD:CUR/"
     EUROarabic = "اليورو-مقابل-الدرهم-المغربي/"
@@ -145,6 +147,10 @@ Public Class FCours23
     str = ""
     f = xlApp.Worksheets(1).Range("$A21").text
     xlApp.Workbooks.Close()
+    Finally
+      xlApp.Quit()
+      wb.Quit()
+    End Try
     xlApp = Nothing
 
     MsgBox(f)
