@@ -1,11 +1,12 @@
 Public Class FDefaut
 
     ''' <summary>
-    ''' This reloads on every activation, so values saved from this screen show again when it is
+    ''' This reloads each time the form is shown, so values saved from this screen show again when it is
     ''' reopened from the menu. Defaut needs at least one row, or Rows(0) throws. A null field also
     ''' throws when assigned to Text.
     ''' </summary>
-    Private Sub FDefaut_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub FDefaut_Activated(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible Then Exit Sub
         sql = "select * from Defaut "
         cmd2 = New OleDb.OleDbCommand(sql)
         dta2 = New OleDb.OleDbDataAdapter(cmd2)
@@ -103,8 +104,8 @@ Public Class FDefaut
 
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        ' The form is hidden, not closed, so the same instance is shown again and reloads in
-        ' Activated.
+        ' The form is hidden, not closed, so the same instance is shown again and reloads when
+        ' it becomes visible.
         Me.Hide()
         FMenu.Show()
     End Sub
