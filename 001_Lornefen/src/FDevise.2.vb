@@ -114,7 +114,7 @@ Partial Public Class FDevise
                     End If
                     ' When the first two values of a column match and so do the next two, b is
                     ' set, and the save loop below reads every second scraped row through i.
-                    If tab21(c, 0) = tab21(c, 1) And tab21(c, 2) = tab21(c, 3) Then b = True
+                    If j = 5 And tab21(c, 0) = tab21(c, 1) And tab21(c, 2) = tab21(c, 3) Then b = True
                     zt = zz
                 Next
             Next
