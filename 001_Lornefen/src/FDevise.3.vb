@@ -108,7 +108,7 @@ Partial Public Class FDevise
 
                     ' When cells 0 and 1 and cells 2 and 3 hold equal values, each currency is
                     ' taken to appear twice. The second loop then reads every other slot.
-                    If tval(f, 0) = tval(f, 1) And tval(f, 2) = tval(f, 3) Then
+                    If nl = 34 AndAlso tval(f, 0) IsNot Nothing AndAlso (tval(f, 0) = tval(f, 1) And tval(f, 2) = tval(f, 3)) Then
                         bb = True
                     End If
 
