@@ -13,9 +13,9 @@ Partial Public Class FDevise
 
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
-        ' Errors in any step are ignored and the next line runs, so the later steps can work on
-        ' empty or partial rate data.
-        On Error Resume Next
+        ' Any error jumps to the handler at the end, which quits Excel, closes the database and
+        ' shows the message, so no empty or partial rate data is written.
+        On Error GoTo Erreur
         Dim valeur As String
         Dim dij As String
         Dim j, n, m As Integer
@@ -25,6 +25,7 @@ Partial Public Class FDevise
 
         Dim coue(,) As Object
         Dim sh As Object
+        Dim ouvert As Boolean
         xls = CreateObject("Excel.Application")
 
         xls.Caption = "Mon fichier Excel"
@@ -102,6 +103,7 @@ Partial Public Class FDevise
         cnx1.ConnectionString = conn1
 
         cnx1.Open()
+        ouvert = True
         sql = "select * from CoursJ18"
 
         dts1.Clear()
@@ -143,9 +145,17 @@ Partial Public Class FDevise
         cnx1 = Nothing
 
         FCB.Show()
+        Exit Sub
+Erreur:
+        If xls IsNot Nothing Then
+            xls.DisplayAlerts = False
+            xls.Quit()
+        End If
+        If ouvert AndAlso cnx1 IsNot Nothing Then cnx1.Close()
+        MessageBox.Show(Err.Description)
     End Sub
     ''' <summary>
-    ''' Same steps as Button5_Click, but without On Error Resume Next, so a failed download or
+    ''' Same steps as Button5_Click, but without its error handler, so a failed download or
     ''' conversion is raised to the caller. It uses the class-level xls.
     ''' </summary>
     Public Sub assr()
@@ -158,6 +168,7 @@ Partial Public Class FDevise
         Dim coue(,) As Object
         Dim sh As Object
         xls = CreateObject("Excel.Application")
+        Try
 
         xls.Caption = "Mon fichier Excel"
 
@@ -207,6 +218,12 @@ Partial Public Class FDevise
             Next
 
         Next
+        Catch
+            xls.DisplayAlerts = False
+            xls.Quit()
+            xls = Nothing
+            Throw
+        End Try
 
         xls.DisplayAlerts = False
 
@@ -224,6 +241,7 @@ Partial Public Class FDevise
         cnx1.ConnectionString = conn1
 
         cnx1.Open()
+        Try
         sql = "select * from CoursJ18"
 
         dts1.Clear()
@@ -257,7 +275,9 @@ Partial Public Class FDevise
         cmdb1 = New OleDbCommandBuilder(dta1)
         dta1.Update(dts1, "CoursJ18")
         dts1.Clear()
+        Finally
         cnx1.Close()
+        End Try
         cnx1 = Nothing
 
         FCB.Show()
