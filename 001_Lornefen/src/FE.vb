@@ -287,9 +287,9 @@ Public Class FE
             xvalid = dtt1.Rows(ii).Item(3)
             moisenv = dtt1.Rows(ii).Item(4)
             ' Item(3) and Item(4) are read by position, so the Emensuel column order must not
-            ' change. In January xmois is 1, so the first test never holds and only the second can
-            ' queue a month.
-            If (xvalid = "N" And moisenv < xmois) Or (année = AnFin + 1 And moisenv = xmois) Then
+            ' change. While the system year is one past AnFin (the year not yet rolled over), the
+            ' second test queues that year's December, which the first test never reaches.
+            If (xvalid = "N" And moisenv < xmois) Or (xvalid = "N" And année = AnFin + 1 And moisenv = 12) Then
                 iii = iii + 1
                 ' Month numbers become two characters, e.g. 3 becomes "03".
                 If moisenv < 10 Then moisenv = "0" & moisenv
@@ -303,42 +303,59 @@ Public Class FE
             ii = 1 : PassEnvoiG = True : EnvJ = False : EnvM = True
             ' From here on, a runtime error in any builder or send skips to the next statement, so
             ' the remaining reports and months are still attempted.
+            Dim errMois As Boolean
             On Error Resume Next
             For xmois = 1 To iii
                 moisenv = tab1(xmois)
+                errMois = False
                 fich10 = ""
                 FEnvoi.Label1.Text = "Mensuel: " & moisenv
                 AchatCSV(moisenv)
+                If Err.Number <> 0 Then errMois = True : Err.Clear()
 
                 FInitier.bworker_dowork(fich10, 1)
+                If Err.Number <> 0 Then errMois = True : Err.Clear()
 
 
                 fich10 = ""
                 VenteCSV(moisenv)
+                If Err.Number <> 0 Then errMois = True : Err.Clear()
 
                 FInitier.bworker_dowork(fich10, 1)
+                If Err.Number <> 0 Then errMois = True : Err.Clear()
 
 
                 fich10 = ""
                 recapCSV(moisenv)
+                If Err.Number <> 0 Then errMois = True : Err.Clear()
 
                 FInitier.bworker_dowork(fich10, 1)
+                If Err.Number <> 0 Then errMois = True : Err.Clear()
 
 
                 fich10 = ""
                 CessionCSV(moisenv)
+                If Err.Number <> 0 Then errMois = True : Err.Clear()
 
                 FInitier.bworker_dowork(fich10, 1)
+                If Err.Number <> 0 Then errMois = True : Err.Clear()
 
 
                 fich10 = ""
                 DotG(moisenv)
+                If Err.Number <> 0 Then errMois = True : Err.Clear()
 
                 FInitier.bworker_dowork(fich10, 1)
+                If Err.Number <> 0 Then errMois = True : Err.Clear()
 
 
-                ' Runs once per month, after all five files of that month.
-                FInitier.rempliOM()
+                ' Runs once per month, after all five files of that month were built and sent
+                ' without a runtime error.
+                If errMois Then
+                    PassEnvoiG = False
+                Else
+                    FInitier.rempliOM()
+                End If
 
             Next xmois
             If PassEnvoiG = True Then
