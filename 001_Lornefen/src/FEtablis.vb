@@ -1,9 +1,9 @@
 Public Class FEtablis
     ''' <summary>
-    ''' Activated fires each time the form regains focus, so the boxes are reloaded from the table
-    ''' then and unsaved edits are overwritten.
+    ''' Load fires once when the form is first shown, so the boxes are read from the table
+    ''' then and later edits are kept when the form regains focus.
     ''' </summary>
-    Private Sub FEtablis_Activated(sender As Object, e As System.EventArgs) Handles MyBase.Activated
+    Private Sub FEtablis_Activated(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' Clearing first keeps Fill from adding rows beside those of an earlier load.
         dts1.Clear()
         sql = "select * from etablis"
