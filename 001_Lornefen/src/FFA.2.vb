@@ -11,9 +11,9 @@ Partial Public Class FFA
         prt.UseShellExecute = True
         ' The shell prints through the program registered for PDF files, and the printer name is
         ' passed to that program as its argument.
-        prt.Verb = "print"
+        prt.Verb = "printto"
         prt.WindowStyle = ProcessWindowStyle.Hidden
-        prt.Arguments = PrintDialog1.PrinterSettings.PrinterName.ToString
+        prt.Arguments = Chr(34) & PrintDialog1.PrinterSettings.PrinterName.ToString & Chr(34)
         prt.FileName = Application.StartupPath & "\" & "BPA.pdf"
         System.Diagnostics.Process.Start(prt)
         prt.UseShellExecute = False
@@ -36,6 +36,7 @@ Partial Public Class FFA
         dta.Fill(dts, "Achat")
         dtt = dts.Tables("Achat")
         Dim dttr As Object = dtt.Rows.Count
+        If dtt Is Nothing OrElse dtt.Rows.Count = 0 Then Exit Sub
         ' The first returned row's number starts the sequence; the rows are numbered consecutively
         ' in the order the query returns them.
         numbon = dtt.Rows(0).Item("NumBorderau")
