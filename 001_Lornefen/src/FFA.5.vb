@@ -282,13 +282,12 @@ Partial Public Class FFA
                 FIA23.Show()
             End If
             If defImp = 1 Then
-                ' From here to the end of the procedure a failing statement is skipped and
-                ' execution goes on. If Excel or the template is unavailable, the flags below are
-                ' still set and initAch still runs.
-                On Error Resume Next
-                Dim ex As New Microsoft.Office.Interop.Excel.Application
+                ' If Excel or the template is unavailable, the error is shown and Excel is closed.
+                Dim ex As Microsoft.Office.Interop.Excel.Application = Nothing
+                Dim feuil1 As Microsoft.Office.Interop.Excel.Worksheet = Nothing
+                Try
+                ex = New Microsoft.Office.Interop.Excel.Application
                 ex.Visible = False
-                Dim feuil1 As Microsoft.Office.Interop.Excel.Worksheet
                 'Ouvrir 
                 'Open + nom du fichier
                 ex.Workbooks.Open(Application.StartupPath & "\Achatvente.xlsx")
@@ -337,6 +336,13 @@ Partial Public Class FFA
                 ex.Workbooks.Application.SaveWorkspace()
                 ex.Workbooks.Close()
                 ex.Application.Quit()
+                Catch exc As Exception
+                    MsgBox("Impression impossible : " & exc.Message)
+                    If ex IsNot Nothing Then
+                        ex.DisplayAlerts = False
+                        ex.Quit()
+                    End If
+                End Try
 
                 passG = True
             End If
