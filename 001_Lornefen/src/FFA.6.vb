@@ -181,9 +181,9 @@ Partial Public Class FFA
             On Error Resume Next
             For i = 0 To nb1 - 1
                 If (Not IsDBNull(dtt1.Rows(i).Item("CNI"))) And (UCase(dtt1.Rows(i).Item("CNI")) = UCase(xCIN)) Then
-                    ClientTextBox.Text = dtt1.Rows(nb1 - 1).Item("nom")
-                    TAdresseC.Text = dtt1.Rows(nb1 - 1).Item("Adresse")
-                    PièceTextBox.Text = dtt1.Rows(nb1 - 1).Item("Passport")
+                    ClientTextBox.Text = dtt1.Rows(i).Item("nom")
+                    TAdresseC.Text = dtt1.Rows(i).Item("Adresse")
+                    PièceTextBox.Text = dtt1.Rows(i).Item("Passport")
                     Exit For
                 End If
             Next
@@ -213,9 +213,14 @@ Partial Public Class FFA
         commande.Parameters.AddWithValue("@CoursA", CoursAppliquéTextBox.Text)
         commande.Parameters.AddWithValue("@ContreV", ContreValDHTextBox.Text)
         commande.Connection = connexionSQLServer                                                                   'On lie la connexion à la commande
-        connexionSQLServer.Open()                                                                                  'On ouvre la connexion
-        commande.ExecuteNonQuery()                                                                                 'On exécute la commande
-        connexionSQLServer.Close()
+        Try
+            connexionSQLServer.Open()                                                                                  'On ouvre la connexion
+            commande.ExecuteNonQuery()                                                                                 'On exécute la commande
+        Finally
+            connexionSQLServer.Close()
+            commande.Dispose()
+            connexionSQLServer.Dispose()
+        End Try
 
         MsgBox("c bon")
 
