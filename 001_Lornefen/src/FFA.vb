@@ -78,9 +78,9 @@ Partial Public Class FFA
     ''' ANSI code page, not as UTF-16.
     ''' </summary>
     Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" ( _
-     ByVal hWnd As Long, ByVal lpOperation As String, _
+     ByVal hWnd As IntPtr, ByVal lpOperation As String, _
      ByVal lpFile As String, ByVal lpParameters As String, _
-     ByVal lpDirectory As String, ByVal nShowCmd As Long) As Long
+     ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
     ''' <summary>
     ''' Typed as Object, so comparisons and arithmetic on it are bound at run time. The value that
     ''' is stored decides the kind of operation used.
