@@ -43,11 +43,15 @@ Partial Public Class FInitier
             End If
         Next
         If n > 1 Then
-            p.Kill()
+            Try
+                p.Kill()
+            Catch ex As InvalidOperationException
+            Catch ex As System.ComponentModel.Win32Exception
+            End Try
             MsgBox("Application déjà lancée !!")
         End If
 
-        myApps = System.Diagnostics.Process.GetProcessesByName("Gchange22.exe")
+        myApps = System.Diagnostics.Process.GetProcessesByName("Gchange22")
         For Each p In myApps
             n = n + 1
             If n = 2 Then
@@ -179,26 +183,25 @@ Partial Public Class FInitier
         Dim dateTrim As Date
         dateTrim = DateValue("01/04/" & Year(Today))
         Dim nrim As Integer = 0
-        MsgBox(fichtrim & "  " & dateTrim)
-        If fichtrim = "" And dateTrim >= Today Then
+        If fichtrim = "" And dateTrim <= Today Then
             nrim = 4
             commis22(nrim)
         End If
         fichtrim = Dir(Application.StartupPath + "\Trimestre2-" & Year(Today) & ".pdf", FileAttribute.Normal)
         dateTrim = DateValue("01/07/" & Year(Today))
-        If fichtrim = "" And dateTrim >= Today Then
+        If fichtrim = "" And dateTrim <= Today Then
             nrim = 7
             commis22(nrim)
         End If
         fichtrim = Dir(Application.StartupPath + "\Trimestre3-" & Year(Today) & ".pdf", FileAttribute.Normal)
-        dateTrim = DateValue("01/09/" & Year(Today))
-        If fichtrim = "" And dateTrim >= Today Then
+        dateTrim = DateValue("01/10/" & Year(Today))
+        If fichtrim = "" And dateTrim <= Today Then
             nrim = 10
             commis22(nrim)
         End If
-        fichtrim = Dir(Application.StartupPath + "\Trimestre4-" & Year(Today) & ".pdf", FileAttribute.Normal)
+        fichtrim = Dir(Application.StartupPath + "\Trimestre4-" & Year(Today) - 1 & ".pdf", FileAttribute.Normal)
         dateTrim = DateValue("01/01/" & Year(Today))
-        If fichtrim = "" And dateTrim >= Today Then
+        If fichtrim = "" And dateTrim <= Today Then
             nrim = 1
             commis22(nrim)
         End If
@@ -292,8 +295,8 @@ Partial Public Class FInitier
                 xvalid = dtt1.Rows(i).Item(3)
                 moisenv = dtt1.Rows(i).Item(4)
                 ' An unvalidated month earlier than the current one is queued. When the year has
-                ' moved past AnFin by one, the current month is queued too.
-                If (xvalid = "N" And moisenv < moisact) Or (année = AnFin + 1 And moisenv = moisact) Then
+                ' moved past AnFin by one (not yet rolled over), last year's unsent December is queued too.
+                If (xvalid = "N" And moisenv < moisact) Or (xvalid = "N" And année = AnFin + 1 And moisenv = 12) Then
                     nbenv = nbenv + 1
                     ' Months below 10 are padded to two digits, e.g. 3 becomes "03".
                     If moisenv < 10 Then moisenv = "0" & moisenv
@@ -427,7 +430,7 @@ Partial Public Class FInitier
             fich1 = Dir(source, FileAttribute.Normal)
 
             If fich1 = "" Then
-                MkDir(Application.StartupPath + "\" + CStr(mem))
+                Directory.CreateDirectory(Application.StartupPath + "\" + CStr(mem))
             End If
             ' The whole database is copied into the previous year's folder before supprimer()
             ' runs.
