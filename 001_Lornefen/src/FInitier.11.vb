@@ -59,11 +59,11 @@ Partial Public Class FInitier
             cmdbE = New OleDb.OleDbCommandBuilder(dtaE)
             dtaE.Update(dtsE, "ECommis")
         End If
-        If v4 = "N" And xdat2 >= DateValue("01/01/" & (xan + 1)) Then
+        If v4 = "N" And xdat2 >= DateValue("01/01/" & xan) Then
             EnvCompt = True
             fich1 = Nothing
             EnvoiDork = False
-            fich1 = Application.StartupPath & "\Trimestre 4-" & xan & ".pdf"
+            fich1 = Application.StartupPath & "\Trimestre 4-" & (xan - 1) & ".pdf"
             Call commis22(1)
             dttE.Rows(3).Item("valid") = "O"
             cmdbE = New OleDb.OleDbCommandBuilder(dtaE)
