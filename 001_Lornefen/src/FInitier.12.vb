@@ -18,13 +18,20 @@ Partial Public Class FInitier
         Dim i As Integer = 0
         For Each prs In Process.GetProcessesByName("Lornefen")
             i += 1
-            If i = 2 Then MsgBox("Application déjà lancée !!") : prs.Kill() : prs.Start()
+            If i = 2 Then MsgBox("Application déjà lancée !!") : prs.Kill()
         Next
         For Each prs In Process.GetProcessesByName("Lornefen2B")
             i += 1
-            If i = 2 Then MsgBox("Application déjà lancée !!") : prs.Kill() : prs.Start()
+            If i = 2 Then MsgBox("Application déjà lancée !!") : prs.Kill()
         Next
-        If i > 1 Then prs.Kill() : MsgBox("Application déjà lancée !!")
+        If i > 1 Then
+            Try
+                prs.Kill()
+            Catch ex As InvalidOperationException
+            Catch ex As System.ComponentModel.Win32Exception
+            End Try
+            MsgBox("Application déjà lancée !!")
+        End If
         For Each prs In Process.GetProcessesByName("Gchange20.exe")
             i += 1
             If i = 2 Then MsgBox("Application déjà lancée !!") : prs.Kill() : prs.Start()
@@ -234,9 +241,9 @@ Partial Public Class FInitier
             xvalid = dtt1.Rows(i).Item(3)
             moisenv = dtt1.Rows(i).Item(4)
             ' Columns are read by position: 3 is the valid flag and 4 the month. A month is sent
-            ' if it is unsent and earlier than this month, or if it is the current month during
-            ' the first year after AnFin.
-            If (xvalid = "N" And moisenv < moisJour) Or (Année = AnFin + 1 And moisenv = moisJour) Then
+            ' if it is unsent and earlier than this month, or if it is last year's unsent December
+            ' while the system year is one past AnFin (not yet rolled over).
+            If (xvalid = "N" And moisenv < moisJour) Or (xvalid = "N" And Année = AnFin + 1 And moisenv = 12) Then
                 j += 1
                 ' Pads the month to two digits: 3 becomes "03".
                 If moisenv < 10 Then moisenv = "0" & moisenv
