@@ -24,14 +24,14 @@ Partial Public Class FInitier
         Dim bak As String
 
         Try
-            Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create("ftp://203.0.113.10/2018/")
-            Dim response As System.Net.HttpWebResponse = request.GetResponse()
+            Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://203.0.113.10/2018/")
+            Dim response As System.Net.FtpWebResponse = request.GetResponse()
             response.Close()
         Catch e As System.Net.WebException
             System.Console.WriteLine(e.Message)
             If e.Status = System.Net.WebExceptionStatus.ProtocolError Then
-                System.Console.WriteLine("Status Code : {0}", CType(e.Response, System.Net.HttpWebResponse).StatusCode)
-                System.Console.WriteLine("Status Description : {0}", CType(e.Response, System.Net.HttpWebResponse).StatusDescription)
+                System.Console.WriteLine("Status Code : {0}", CType(e.Response, System.Net.FtpWebResponse).StatusCode)
+                System.Console.WriteLine("Status Description : {0}", CType(e.Response, System.Net.FtpWebResponse).StatusDescription)
             End If
         Catch ex As Exception
             MsgBox("Erreur d'Envoi")
@@ -103,6 +103,8 @@ Partial Public Class FInitier
     Sub EnvoiFGrt(ByVal Fic1 As Object)
         fich1 = Fic1
         fich3 = Fic1
+        RemoveHandler Client.UploadProgressChanged, AddressOf client_ProgressChanged
+        RemoveHandler Client.UploadFileCompleted, AddressOf client_uploadCompleted
         AddHandler Client.UploadProgressChanged, AddressOf client_ProgressChanged
         AddHandler Client.UploadFileCompleted, AddressOf client_uploadCompleted
         Client.UploadFileAsync(New Uri(xURL), fich3)
@@ -120,11 +122,15 @@ Partial Public Class FInitier
         On Error GoTo fin
         Dim ress = request1.GetRequestStream()
         ress.Write(xarr, 0, xarr.Length)
+        ress.Close()
+        request1.GetResponse().Close()
         Exit Sub
 fin:
     End Sub
 
     Private Sub client_ProgressChanged(ByVal sender As Object, ByVal e As System.Net.UploadProgressChangedEventArgs)
+        RemoveHandler Client.UploadProgressChanged, AddressOf client_ProgressChanged
+        RemoveHandler Client.UploadFileCompleted, AddressOf client_uploadCompleted
         AddHandler Client.UploadProgressChanged, AddressOf client_ProgressChanged
         AddHandler Client.UploadFileCompleted, AddressOf client_uploadCompleted
 
@@ -134,11 +140,11 @@ fin:
             Dim j2 As Double
             Dim i2 As Integer
             Dim j3 As Double
-            j1 = Double.Parse(e.BytesReceived.ToString)
+            j1 = Double.Parse(e.BytesSent.ToString)
             j2 = j1 / 1024
             i1 = CType(j2, Integer)
             Format(i1, "#0")
-            j3 = Double.Parse(e.TotalBytesToReceive.ToString)
+            j3 = Double.Parse(e.TotalBytesToSend.ToString)
             j2 = j3 / 1024
             i2 = CType(j2, Integer)
             Format(j3, "#0")
