@@ -250,6 +250,16 @@ Partial Public Class FInitier
             excelApp.Application.Quit()
             excelApp = Nothing
 
+            ' Nothing is saved unless every rate was read, so the next call fetches again.
+            For J = 0 To 15
+                If Cours(0, J) <= 0 Or Cours(1, J) <= 0 Then
+                    dts1.Clear()
+                    cnx1.Close()
+                    conn1 = Nothing
+                    Exit Sub
+                End If
+            Next
+
             '' **************************** remodification de cours via banque centrale 
             ' *******************************************************************
             connect20()
@@ -298,11 +308,11 @@ Partial Public Class FInitier
                     dtt1.Rows(jch)("VBp") = tabl2(4, jch + 1)
                     dtt1.Rows(jch)("EUI") = Format(tab2d(0, jch) - Cours(0, jch), "00")
                     If ordre <> 6 And ordre <> 7 And ordre <> 8 Then
-                        dtt1.Rows(jch)("EUI") = Format((Cstock(0, jch + 1) * 10000) - (Cstock(1, jch + 1) * 10000), "0000")
+                        dtt1.Rows(jch)("EUI") = Format((tab2d(0, jch) * 10000) - (Cours(0, jch) * 10000), "0000")
                     Else
                         ' Rows with ordre 6, 7 or 8 are scaled down by 100. For example, a 0.0125
                         ' difference gives "0125", which becomes 1.25.
-                        dtt1.Rows(jch)("EUI") = Format((Cstock(0, jch + 1) * 10000) - (Cstock(1, jch + 1) * 10000), "0000") / 100
+                        dtt1.Rows(jch)("EUI") = Format((tab2d(0, jch) * 10000) - (Cours(0, jch) * 10000), "0000") / 100
                     End If
 
                     ' Buy rate of the first row divided by that of the second. The euro and the
