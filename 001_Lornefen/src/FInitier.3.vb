@@ -209,6 +209,7 @@ Partial Public Class FInitier
         cnx1 = New OleDb.OleDbConnection
         cnx1.ConnectionString = conn1
         cnx1.Open()
+        Try
         sql = "select * from CoursJ20"
         dts1.Clear()
         cmd1 = New OleDb.OleDbCommand(sql)
@@ -240,7 +241,9 @@ Partial Public Class FInitier
         dts1.Clear()
 
 
-        cnx1.Close()
+        Finally
+            cnx1.Close()
+        End Try
         cnx1 = Nothing
 
 
@@ -266,7 +269,7 @@ Partial Public Class FInitier
 
         j = 0
 
-        For Each p As Process In Process.GetProcessesByName("MSACCESS.EXE")
+        For Each p As Process In Process.GetProcessesByName("MSACCESS")
             j = j + 1
             If (j) = 1 Then p.Kill()
 
@@ -306,6 +309,8 @@ Partial Public Class FInitier
         Catch ex As Exception
 
             MsgBox("Erreur d'envoi !!")
+        Finally
+            oStream.Dispose()
         End Try
 
     End Sub
