@@ -13,7 +13,7 @@ Partial Public Class FInitier
         vdat = rep
         yy = ""
         For I = 1 To Len(rep) + 2
-            xx = Mid(var1, I, 1)
+            xx = Mid(rep, I, 1)
             If xx = "/" Then xx = "-"
             yy = yy & xx
         Next
@@ -38,6 +38,7 @@ Partial Public Class FInitier
         cmd1 = New OleDb.OleDbCommand(sql)
         dta1 = New OleDb.OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
+        dts1.Clear()
         dta1.Fill(dts1, "tmpachat")
         dtt1 = dts1.Tables("tmpachat")
         nb1 = dtt1.Rows.Count
@@ -190,6 +191,7 @@ Partial Public Class FInitier
 
         ' True appends, so running the same day twice writes its lines twice.
         objSW = My.Computer.FileSystem.OpenTextFileWriter("c:\Lornefen\Jour.csv", True)
+        Try
 
         xx = ""
         For iLigne As Object = 0 To nb1 - 1
@@ -203,7 +205,9 @@ Partial Public Class FInitier
             xx = ""
 
         Next
-        objSW.Close()
+        Finally
+            objSW.Close()
+        End Try
 
     End Sub
 
