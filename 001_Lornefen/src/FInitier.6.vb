@@ -21,7 +21,8 @@ Partial Public Class FInitier
 
     End Function
     Shared Function DelayA(delay1 As TimeSpan) As Task
-        Dim tache As Task = DelayA(delay1)
+        Dim tache As Task = Task.Delay(delay1)
+        Return tache
     End Function
     Shared Function Delay(millisecondsDelay As Integer) As Task
 
@@ -45,13 +46,13 @@ Partial Public Class FInitier
             request.Method = WebRequestMethods.Ftp.UploadFile
             request.UseBinary = True
             request.UsePassive = False
-            request.Timeout = 700
+            request.Timeout = 100000
 
 
             ' Copy the contents of the file to the request stream.  
             Dim fileContents As Byte() = System.IO.File.ReadAllBytes(fichG)
 
-            Dim requestStream As Stream = request.GetRequestStream()
+            Using requestStream As Stream = request.GetRequestStream()
 
             Dim taille_envoi As Int32
 
@@ -69,6 +70,7 @@ Partial Public Class FInitier
 
             requestStream.Close()
             requestStream.Dispose()
+            End Using
             ValEnvoi = True
 
         Catch ex As Exception
