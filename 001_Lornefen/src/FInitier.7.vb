@@ -28,7 +28,7 @@ Partial Public Class FInitier
         vdat = rep
         yy = ""
         For I = 1 To Len(rep) + 2
-            xx = Mid(var1, I, 1)
+            xx = Mid(rep, I, 1)
             If xx = "/" Then xx = "-"
             yy = yy & xx
         Next I
@@ -48,6 +48,7 @@ Partial Public Class FInitier
         cmd1 = New OleDbCommand(sql)
         dta1 = New OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
+        dts1.Clear()
         dta1.Fill(dts1, "tmpachat")
         dtt1 = dts1.Tables("tmpachat")
         nb1 = dtt1.Rows.Count
@@ -105,8 +106,9 @@ Partial Public Class FInitier
         ' The True argument opens the file for appending, so an existing file is extended rather
         ' than replaced.
         w = My.Computer.FileSystem.OpenTextFileWriter(fichier, True)
+        Try
         xx = ""
-        For ii = 0 To nb1 - 1
+        For ii = 0 To dtt1.Rows.Count - 1
             ' Columns 1 to 40 are joined with ";", column 0 is left out, and the table must have
             ' at least 41 columns.
             For I As Integer = 1 To 40
@@ -115,7 +117,9 @@ Partial Public Class FInitier
             w.WriteLine(xx) : xx = ""
         Next ii
 
+        Finally
         w.Close()
+        End Try
     End Sub
 
     Sub direct()
