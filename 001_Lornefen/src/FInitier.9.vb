@@ -37,10 +37,14 @@ Partial Public Class FInitier
             dta1.Fill(dts1, "Devise")
             dtt1 = dts1.Tables("Devise")
             nb = dtt1.Rows.Count
+            Dim dejaJour As Boolean = False
+            For Each r As System.Data.DataRow In dts.Tables("C30j").Rows
+                If r.RowState <> System.Data.DataRowState.Deleted AndAlso Not IsDBNull(r("DateO")) AndAlso CDate(r("DateO")).Date = DateAndTime.Today Then dejaJour = True
+            Next
             For d = 0 To nb - 1
                 ' The current cash of each currency becomes its opening cash for the day, before
                 ' any of the day's operations change it.
-                dtt1.Rows(d)("caisseIni") = dtt1.Rows(d)("caisse")
+                If Not dejaJour Then dtt1.Rows(d)("caisseIni") = dtt1.Rows(d)("caisse")
 
             Next d
             ' The command builder generates the UPDATE from the select, so the Devise table needs
@@ -205,9 +209,9 @@ Partial Public Class FInitier
                 xvalid = "O"
                 xvalid = dtt1.Rows(d)(3)
                 moisenv = dtt1.Rows(d)(4)
-                ' Unsent earlier months are queued. On the first run of a new year, the current
-                ' month's row is also taken whatever its Valid flag.
-                If (xvalid = "N" And moisenv < moisa) Or (année = AnFin + 1 And moisenv = moisa) Then
+                ' Unsent earlier months are queued. While the system year is one past AnFin (the
+                ' year not yet rolled over), last year's unsent December is queued too.
+                If (xvalid = "N" And moisenv < moisa) Or (xvalid = "N" And année = AnFin + 1 And moisenv = 12) Then
                     i = i + 1
                     ' Month numbers are zero-padded for the file names: 3 becomes "03".
                     If moisenv < 10 Then moisenv = "0" & moisenv
@@ -362,7 +366,7 @@ Partial Public Class FInitier
             Dim yyy As String
             yyy = Application.StartupPath & "\" & xan & "\ChangeG.mdb"
             fich1 = Dir(yyy)
-            If fich1 = "" Then MkDir(Application.StartupPath & "\" & xan)
+            If Not System.IO.Directory.Exists(Application.StartupPath & "\" & xan) Then MkDir(Application.StartupPath & "\" & xan)
             FileCopy(Application.StartupPath & "\ChangeG.mdb", Application.StartupPath & "\" & xan & "\ChangeG.mdb")
             FEnvoi.Show()
             FEnvoi.Timer1.Enabled = True
