@@ -323,10 +323,10 @@ Partial Public Class FInitier
 
             If tdeb(0, j) > 0 Then
                 ' The average buying rate is the total counter-value divided by the amount bought,
-                ' rounded to two decimals before scaling. For example, 10500 / 1000 gives 10.50,
+                ' rounded to two decimals after scaling. For example, 10500 / 1000 gives 10.50,
                 ' or 1050.00 for rows 6, 7, 8 and 14.
                 dtt.Rows(j).Item("CoursA") = Format(tdeb(1, j) / tdeb(0, j), "00.00")
-                xcoursA = CDbl(Format(tdeb(1, j) / tdeb(0, j), "00.00"))
+                xcoursA = tdeb(1, j) / tdeb(0, j)
                 If (j = 6 Or j = 7 Or j = 8) Or j = 14 Then
                     xcoursA = xcoursA * 100
                 End If
