@@ -33,6 +33,8 @@ Public Class FMODVNT
             nb = dtt1.Rows.Count
             For i As Object = 0 To nb - 1
                 If dtt1.Rows(i).Item("NumBorderau") = nbre Then
+                    Dim pos As Integer = Me.VenteBindingSource.Find("NumBorderau", dtt1.Rows(i).Item("NumBorderau"))
+                    If pos >= 0 Then Me.VenteBindingSource.Position = pos
                     Exit For
                 End If
             Next
