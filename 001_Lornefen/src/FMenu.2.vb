@@ -47,13 +47,17 @@ Partial Public Class FMenu
         mymail.IsBodyHtml = False
         client.Credentials = CredentialCache.DefaultNetworkCredentials
         client.Credentials = New System.Net.NetworkCredential(AdrMail, MotPs)
-        ' Send errors are swallowed, so the caller cannot tell whether the email went out.
+        ' Send errors are passed on to the caller, so it can tell whether the email went out.
         Try
 
 
             client.Send(mymail)
 
         Catch ex As Exception
+            Throw
+        Finally
+            mymail.Dispose()
+            client.Dispose()
         End Try
 
     End Sub
@@ -134,9 +138,10 @@ Partial Public Class FMenu
         Dim i, j As Integer
         Dim nb0 As Integer
         dat = InputBox("Date du journal: ", "Journal", CStr(Today))
-        ' Cancel and an empty answer both return "" and leave. Text that is not a date makes
-        ' DateValue throw.
+        ' Cancel and an empty answer both return "" and leave. Text that is not a date also
+        ' leaves.
         If dat = "" Then Exit Sub
+        If Not IsDate(dat) Then Exit Sub
         xdate = DateValue(dat)
 
         crd1 = 562
