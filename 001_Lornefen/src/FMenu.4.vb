@@ -131,7 +131,7 @@ Partial Public Class FMenu
             ' The row count is read again for every sale, so a client added earlier in this loop
             ' is found and not added twice.
             For x = 0 To dtt1.Rows.Count - 1
-                test = (dtt1.Rows(x).Item("Nom") = xnom And dtt1.Rows(x).Item("CNI") = xCIN And dtt1.Rows(x).Item("Passport") = xpiece)
+                test = ((dtt1.Rows(x).Item("Nom") & "") = (xnom & "") And (dtt1.Rows(x).Item("CNI") & "") = (xCIN & "") And (dtt1.Rows(x).Item("Passport") & "") = (xpiece & ""))
                 If test Then
                     trouve = True
                     Exit For
