@@ -32,7 +32,7 @@ Partial Public Class FMenu
         dta.Fill(dts, "tmpachat")
         dtt = dts.Tables("tmpachat")
         nb = dtt.Rows.Count
-        On Error Resume Next
+        On Error GoTo 0
         If nb > 0 Then
             For i = 0 To nb - 1
                 ' Delete only marks rows loaded by Fill, so the indices stay valid through the
@@ -48,7 +48,7 @@ Partial Public Class FMenu
 
 
     Public Sub TmpV()
-        On Error Resume Next
+        On Error GoTo 0
         sql = "select * from tmpvente "
         cmd = New OleDbCommand(sql)
         dta = New OleDbDataAdapter(cmd)
