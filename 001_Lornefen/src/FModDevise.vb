@@ -52,6 +52,7 @@ Public Class FModDevise
         Dim gr As Graphics = Me.CreateGraphics
         ' The bitmap takes the form's resolution and the client-area size, so the copy is pixel
         ' for pixel.
+        If Me.img IsNot Nothing AndAlso Me.img IsNot PictB1.Image Then Me.img.Dispose()
         Me.img = New Bitmap(Me.ClientRectangle.Width, Me.ClientRectangle.Height, gr)
         g = Graphics.FromImage(Me.img)
 
@@ -66,6 +67,8 @@ Public Class FModDevise
         gr.ReleaseHdc(hSrcDC)
 
         g.ReleaseHdc(BuffDC)
+        g.Dispose()
+        gr.Dispose()
     End Sub
 
     Sub sauvdrct()
@@ -119,6 +122,7 @@ Public Class FModDevise
 
     Sub impCJ()
         Dim Classeur As New Excel.Application
+        On Error GoTo ErreurExcel
         Dim cel As Excel.Worksheet
         Dim plageA As Excel.Range
 
@@ -234,6 +238,12 @@ Public Class FModDevise
 
 
         MsgBox("Photo enregistrée ")
+        Exit Sub
+
+ErreurExcel:
+        Classeur.DisplayAlerts = False
+        Classeur.Quit()
+        MsgBox("Une erreur est survenue...")
     End Sub
 
     Sub ExempleExportImage()
@@ -393,6 +403,9 @@ GestionErreur:
             Case ".png"
                 bmDest.Save(cheminDestination, System.Drawing.Imaging.ImageFormat.Png)
         End Select
+        grph.Dispose()
+        bmDest.Dispose()
+        bmOrig.Dispose()
 
     End Sub
 
@@ -436,7 +449,7 @@ GestionErreur:
         ' Me.PictureBox1 is the form field; the local PictureBox1 above shadows it.
         Me.PictureBox1.Image = PictureBox1.Image
         '---------------------------------------
-        PictureBox1.Image.Dispose()
+        PictureBox1.Dispose()
 
         Dim Dig As New SaveFileDialog()
         Try
@@ -458,6 +471,7 @@ GestionErreur:
 
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -492,11 +506,13 @@ GestionErreur:
         Dim aspect As Double
         Dim height1 As Double
         Dim width1 As Double
+        Dim flux As Stream = Nothing
 
         aspect = Largeur / Hauteur
 
         If chemin.Contains("http://") Then
-            imageOrig = Image.FromStream(Client.OpenRead(chemin))
+            flux = Client.OpenRead(chemin)
+            imageOrig = Image.FromStream(flux)
         Else
             imageOrig = Image.FromFile(chemin)
         End If
@@ -510,10 +526,10 @@ GestionErreur:
         If width1 > Largeur Or height1 > Hauteur Then
             If width1 > Largeur Then
 
-                If 1 > rapport Then
+                If aspect > rapport Then
                     height1 = Hauteur
                     If width1 > imageOrig.Height Then
-                        width1 = height1 / rapport
+                        width1 = height1 * rapport
                     Else
                         width1 = height1 * rapport
                     End If
@@ -535,10 +551,11 @@ GestionErreur:
             imageF = imageOrig.GetThumbnailImage(CType(width1, Integer), CType(height1, Integer), Nothing, System.IntPtr.Zero)
             imageF.Save("c:\CoursJ\CoursF.jpg")
         Else
-            imageF = imageOrig
+            imageF = New Bitmap(imageOrig)
         End If
 
         imageOrig.Dispose()
+        If flux IsNot Nothing Then flux.Close()
 
         Return imageF
     End Function
@@ -554,6 +571,7 @@ GestionErreur:
             gr.SmoothingMode = SmoothingMode.HighQuality
             gr.InterpolationMode = InterpolationMode.HighQualityBicubic
             gr.PixelOffsetMode = PixelOffsetMode.HighQuality
+            gr.DrawImage(img, 0, 0, width, height)
         End Using
         Return bmpDest
     End Function
@@ -579,5 +597,6 @@ GestionErreur:
         p1 = Image.FromFile("c:\CoursJ\Cours120421.jpg")
 
         MsgBox("ok")
+        p1.Dispose()
     End Sub
 End Class
