@@ -31,7 +31,7 @@ Public Class FModif
             For i = 0 To nb1 - 1
                 xd = dtt.Rows(i).Item("NumBT")
                 ' Rows without a NumBT are not offered in the list.
-                If xd <> "" Then
+                If Not IsDBNull(xd) AndAlso xd <> "" Then
                     CBA.Items.Add(xd)
                 End If
             Next
@@ -50,7 +50,7 @@ Public Class FModif
             CBV.Items.Clear()
             For i = 0 To nb1 - 1
                 xd = dtt.Rows(i).Item("NumBT")
-                If xd <> "" Then
+                If Not IsDBNull(xd) AndAlso xd <> "" Then
                     CBV.Items.Add(xd)
                 End If
             Next
@@ -132,9 +132,9 @@ Public Class FModif
                 TM1.Text = dtt1.Rows(d4).Item("MontantAcheté")
                 TCR1.Text = dtt1.Rows(d4).Item("CoursAppliqué")
                 TCVD1.Text = dtt1.Rows(d4).Item("ContreValDH")
-                GroupBox5.Visible = False
-                GroupBox6.Visible = False
-                Button4.Visible = False
+                GroupBox5.Visible = (nb1 = 2)
+                GroupBox6.Visible = (nb1 = 2)
+                Button4.Visible = (nb1 = 2)
             End If
             If d4 = 1 Then
                 tabM(0, 1) = dtt1.Rows(1).Item("Ordre")
@@ -272,8 +272,22 @@ Public Class FModif
                 xa = dtt1.Rows(0).Item("Caisse")
                 o1 = dtt1.Rows(0).Item("Ordre")
                 'devise entrée *************************
-                If Val(TM3.Text) + xa - tabM(2, 0) < 0 Then
-                    MsgBox("Impossible de modifier Caisse négative !!!") : Exit Sub
+                If xc1 = tabM(1, 0) Then
+                    If Val(TM3.Text) + xa - tabM(2, 0) < 0 Then
+                        MsgBox("Impossible de modifier Caisse négative !!!") : Exit Sub
+                    End If
+                Else
+                    sql = "select * from Devise where Code=?"
+                    dts1.Clear()
+                    cmd1 = New OleDbCommand(sql)
+                    cmd1.Parameters.AddWithValue("?", tabM(1, 0))
+                    dta1 = New OleDbDataAdapter(cmd1)
+                    cmd1.Connection = cnx
+                    dta1.Fill(dts1, "Devise")
+                    xa2 = dts1.Tables("Devise").Rows(0).Item("Caisse")
+                    If xa2 - tabM(2, 0) < 0 Then
+                        MsgBox("Impossible de modifier Caisse négative !!!") : Exit Sub
+                    End If
                 End If
                 ' The second line is checked only when its code and counter-value are both filled.
                 If TC4.Text <> "" And TCVD4.Text <> "" Then
@@ -297,8 +311,22 @@ Public Class FModif
                     xa = dtt1.Rows(0).Item("Caisse") : o2 = dtt1.Rows(0).Item("Ordre")
                     d2 = dtt1.Rows(0).Item("Devise")
                     'Devise sortie ***************************************
-                    If Val(TM4.Text) + xa - tabM(2, 1) < 0 Then
-                        MsgBox("Impossible de modifier Caisse négative !!!") : Exit Sub
+                    If xc2 = tabM(1, 1) Then
+                        If Val(TM4.Text) + xa - tabM(2, 1) < 0 Then
+                            MsgBox("Impossible de modifier Caisse négative !!!") : Exit Sub
+                        End If
+                    Else
+                        sql = "select * from Devise where Code=?"
+                        dts1.Clear()
+                        cmd1 = New OleDbCommand(sql)
+                        cmd1.Parameters.AddWithValue("?", tabM(1, 1))
+                        dta1 = New OleDbDataAdapter(cmd1)
+                        cmd1.Connection = cnx
+                        dta1.Fill(dts1, "Devise")
+                        xa2 = dts1.Tables("Devise").Rows(0).Item("Caisse")
+                        If xa2 - tabM(2, 1) < 0 Then
+                            MsgBox("Impossible de modifier Caisse négative !!!") : Exit Sub
+                        End If
                     End If
                 End If
                 '*************************************
@@ -438,8 +466,23 @@ Public Class FModif
                 xa = dtt1.Rows(0).Item("Caisse")
                 d1 = dtt1.Rows(0).Item("Devise") : o1 = dtt1.Rows(0).Item("Ordre")
                 'devise entrée *************************
-                If xa + tabM(2, 0) - Val(TM3.Text) < 0 Then
+                If xa + IIf(xc1 = tabM(1, 0), tabM(2, 0), 0) - Val(TM3.Text) < 0 Then
                     MsgBox("Impossible de modifier Caisse négative !!!") : Exit Sub
+                End If
+                If TC4.Text <> "" And TCVD4.Text <> "" Then
+                    sql = "select * from Devise where Code=?"
+                    dts1.Clear()
+                    cmd1 = New OleDbCommand(sql)
+                    cmd1.Parameters.AddWithValue("?", xc2)
+                    dta1 = New OleDbDataAdapter(cmd1)
+                    cmd1.Connection = cnx
+                    dta1.Fill(dts1, "Devise")
+                    dtt1 = dts1.Tables("Devise")
+                    xa = dtt1.Rows(0).Item("Caisse") : o2 = dtt1.Rows(0).Item("Ordre")
+                    d2 = dtt1.Rows(0).Item("Devise")
+                    If xa + IIf(xc2 = tabM(1, 1), tabM(2, 1), 0) - Val(TM4.Text) < 0 Then
+                        MsgBox("Impossible de modifier Caisse négative !!!") : Exit Sub
+                    End If
                 End If
                 sql = "select * from vente where NumBorderau=?"
                 dts.Clear()
@@ -584,18 +627,19 @@ Public Class FModif
             xcodeD = rep
             'cas d un modification de la 1 ere devise
             If tabM(1, 0) = CodeDevise Then
-                sql = "select * from Achat where NumBorderau=? and CodeD=?"
+                Dim xt As String = IIf(xcas = 1, "Achat", "Vente")
+                sql = "select * from " & xt & " where NumBorderau=? and CodeD=?"
                 dts.Clear()
                 cmd = New OleDbCommand(sql)
                 cmd.Parameters.AddWithValue("?", numbon)
                 cmd.Parameters.AddWithValue("?", xcodeD)
                 dta = New OleDbDataAdapter(cmd)
                 cmd.Connection = cnx
-                dta.Fill(dts, "Achat")
-                dtt = dts.Tables("Achat")
+                dta.Fill(dts, xt)
+                dtt = dts.Tables(xt)
                 dtt.Rows(0).Delete()
                 cmdb = New OleDbCommandBuilder(dta)
-                dta.Update(dts, "Achat")
+                dta.Update(dts, xt)
             End If
             If tabM(1, 1) = CodeDevise Then
 
