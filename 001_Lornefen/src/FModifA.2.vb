@@ -2,12 +2,16 @@ Imports System.Data.OleDb
 Partial Public Class FModifA
     Inherits System.Windows.Forms.Form
 
+    ' Text of TextBox2 before the voucher number is appended.
+    Private libelleTextBox2 As String
+
     ''' <summary>
     ''' Runs each time the form gets focus, not just once, so everything below is redone on every
     ''' return to this screen.
     ''' </summary>
     Private Sub FAchat_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        TextBox2.Text = TextBox2.Text & ": " & numbon
+        If libelleTextBox2 Is Nothing Then libelleTextBox2 = TextBox2.Text
+        TextBox2.Text = libelleTextBox2 & ": " & numbon
         ' The date and time are turned into text in the current culture's format.
         TDate.Text = Now
         TextBox1.Text = numbon
