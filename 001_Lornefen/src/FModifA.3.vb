@@ -32,7 +32,7 @@ Partial Public Class FModifA
 
         ' Setting the rate fires CoursAppliquéTextBox_TextChanged, which recomputes the counter
         ' value; xordre must already be updated above so the right formula applies.
-        CoursAppliquéTextBox.Text = xcours
+        CoursAppliquéTextBox.Text = Convert.ToString(xcours, System.Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub MontantAchetéTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MontantAchetéTextBox.TextChanged
