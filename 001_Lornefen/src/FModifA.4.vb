@@ -38,7 +38,6 @@ Partial Public Class FModifA
             MsgBox("Corriger Pièce d'identité  !! ", MsgBoxStyle.OkOnly)
             Exit Sub
         End If
-        totD += xcontrvalDH
 
         ' Rounding per currency Ordre: 7 needs a multiple of 10, 6 and 8 a multiple of 50, 14
         ' checks xsomme by 1000, and 0, 2, 3, 4 and 11 need a multiple of 5. For example, 125
@@ -67,6 +66,7 @@ Partial Public Class FModifA
             rep = MsgBox("Corriger la somme !!", MsgBoxStyle.Exclamation, "Confirmation")
             Exit Sub
         End If
+        totD += xcontrvalDH
 
         ' The nature defaults to "Autres". Under MR the last checked sub-option sets the code, and
         ' the country is cleared.
@@ -342,8 +342,8 @@ Partial Public Class FModifA
             dtt1 = dts1.Tables("Achat")
             nb = dtt1.Rows.Count
 
-            heure1 = dtt2.Rows(0).Item("Heure")
-            xutilis = dtt2.Rows(0).Item("Utilisateur")
+            heure1 = dtt1.Rows(0).Item("Heure")
+            xutilis = dtt1.Rows(0).Item("Utilisateur")
             ' The old lines are deleted before the rewrite, so Achat never holds old and new lines
             ' for the slip together.
             For q = 0 To nb - 1
