@@ -134,6 +134,7 @@ Partial Public Class FModifA
             For j = 1 To 38
                 dtr(j) = dtt2.Rows.Item(i).Item(j)
             Next
+            dts1.Tables("Achat").Rows.Add(dtr)
         Next
         cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
         dta1.Update(dts1, "Achat")
@@ -199,7 +200,7 @@ Partial Public Class FModifA
         Dim i As Integer
         Dim m
         xnbre1 = 0
-        xnbre1 = InputBox("Donnez le N° de Bordereau: ", "Impression")
+        xnbre1 = Val(InputBox("Donnez le N° de Bordereau: ", "Impression"))
         ' Only a number above zero prints anything.
         If xnbre1 > 0 Then
             FMenu.tmpA()
