@@ -157,9 +157,9 @@ Partial Public Class FModifV
         cmdb1 = New OleDbCommandBuilder(dta1)
         dta1.Update(dts1, "Vente")
 
-        ' One Vente row is added for each Tmpvente row, but the amounts come from the text boxes
+        ' One Vente row is added; the amounts come from the text boxes
         ' and the other fields from Tmpvente row 0.
-        For i = 0 To dtt2.Rows.Count - 1
+        For i = 0 To Math.Min(0, dtt2.Rows.Count - 1)
             dtr = dts1.Tables("Vente").NewRow()
 
             dtr("Ordre") = xordre
@@ -414,8 +414,8 @@ Partial Public Class FModifV
     End Sub
 
     Private Sub TPass_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TPass.TextChanged
-        ' Errors are ignored here, so a failed query or a bad Passport value leaves the list empty
-        ' or partly filled with no message.
+        ' A failed query is reported; other errors are ignored, so a bad value may leave the list
+        ' partly filled with no message.
         On Error Resume Next
         Dim i As Object
         sql = "select * from Client "
@@ -424,6 +424,10 @@ Partial Public Class FModifV
         dta1 = New OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "client")
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+            Exit Sub
+        End If
         dtt1 = dts1.Tables("client")
         nb1 = dtt1.Rows.Count
         xpass = TPass.Text
@@ -431,7 +435,7 @@ Partial Public Class FModifV
         For i = 0 To nb1 - 1
             ' This is a prefix match. An empty box matches the first client, and only the first
             ' match is listed because of Exit For.
-            If Mid(dtt1.Rows(i).Item("Passport"), 1, Len(xpass)) = xpass Then
+            If Mid(dtt1.Rows(i).Item("Passport").ToString(), 1, Len(xpass)) = xpass Then
                 xCIN = dtt1.Rows(i).Item("CNI")
                 xnom = dtt1.Rows(i).Item("nom")
                 xdot = dtt1.Rows(i).Item("Mdot")
