@@ -3,9 +3,9 @@ Partial Public Class FModifV
     Inherits System.Windows.Forms.Form
 
     Private Sub ListClient_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListClient.SelectedIndexChanged
-        ' Errors are swallowed, so a failing field read leaves the boxes after it holding the
-        ' previous client's values.
+        ' Errors are swallowed; empty fields are read as blank text.
         On Error Resume Next
+        If ListClient.SelectedItem Is Nothing Then Exit Sub
         Dim v
         sql = "select * from Client "
         ' Fill appends rows, so the table is emptied first to keep one copy of each client.
@@ -18,13 +18,12 @@ Partial Public Class FModifV
         nb1 = dtt1.Rows.Count
         xpass = ListClient.SelectedItem
         For v = 0 To nb1 - 1
-            ' Prefix match: selecting "AB12" also matches a stored passport "AB123". The first row
-            ' that matches wins.
-            If Mid(dtt1.Rows(v).Item("Passport"), 1, Len(xpass)) = xpass Then
-                xCIN = dtt1.Rows(v).Item("CNI")
-                xnom = dtt1.Rows(v).Item("nom")
-                xdot = dtt1.Rows(v).Item("Mdot")
-                xadresseC = dtt1.Rows(v).Item("Adresse")
+            ' Exact match on the passport. The first row that matches wins.
+            If dtt1.Rows(v).Item("Passport").ToString() = xpass Then
+                xCIN = dtt1.Rows(v).Item("CNI").ToString()
+                xnom = dtt1.Rows(v).Item("nom").ToString()
+                xdot = dtt1.Rows(v).Item("Mdot").ToString()
+                xadresseC = dtt1.Rows(v).Item("Adresse").ToString()
                 TPass.Text = xpass
                 TCNI.Text = xCIN
                 ClientTextBox.Text = xnom
@@ -36,10 +35,10 @@ Partial Public Class FModifV
     End Sub
 
     Private Sub TCNI_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TCNI.KeyDown
-        ' The first two characters must be non-digits and the rest digits. Only top-row digit keys
-        ' (codes 48 to 57) count as digits here.
-        If e.KeyCode >= 48 And e.KeyCode <= 57 And Len(TCNI.Text) <= 1 Then e.SuppressKeyPress = True
-        If (e.KeyCode < 48 Or e.KeyCode > 57) And Len(TCNI.Text) > 1 Then e.SuppressKeyPress = True
+        ' The first two characters must be non-digits and the rest digits. Top-row digit keys
+        ' (codes 48 to 57) and keypad digit keys count as digits here.
+        If ((e.KeyCode >= 48 And e.KeyCode <= 57) Or (e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9)) And Len(TCNI.Text) <= 1 Then e.SuppressKeyPress = True
+        If (e.KeyCode < 48 Or e.KeyCode > 57) And (e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9) And Len(TCNI.Text) > 1 Then e.SuppressKeyPress = True
         ' Backspace is always allowed, even when a rule above suppressed it.
         If e.KeyCode = Keys.Back Then e.SuppressKeyPress = False
     End Sub
