@@ -19,7 +19,6 @@ Public Class FPA
 
 
   Public Sub Aprc()
-    On Error Resume Next
     Dim startInfo As New ProcessStartInfo()
     Dim proc As New Process()
     Dim output As String = proc.StartInfo.FileName
@@ -30,9 +29,8 @@ Public Class FPA
       .WindowStyle = ProcessWindowStyle.Hidden
       .Verb = "runas"
     End With
-    proc = Process.Start(startInfo.FileName)
-    output = proc.StandardOutput.ReadToEnd()
-    proc.WaitForExit()
+    proc = Process.Start(startInfo)
+    If proc IsNot Nothing Then proc.WaitForExit()
   End Sub
   ''' <summary>
   ''' Copies the client area as it is drawn on screen, so any window covering the form is captured
@@ -58,6 +56,8 @@ Public Class FPA
     ' Both device contexts must be released before the bitmap is drawn with again.
     sourceGraphic.ReleaseHdc(sourceDC)
     destinGraphic.ReleaseHdc(destinDC)
+    sourceGraphic.Dispose()
+    destinGraphic.Dispose()
 
     Return destinationImage
 
@@ -86,6 +86,7 @@ Public Class FPA
   Dim WithEvents pd1 As System.Drawing.Printing.PrintDocument
   Public Sub EnvoiPrint()
     ' The capture is kept in img so each Print call below draws the same picture.
+    If img IsNot Nothing Then img.Dispose()
     img = CaptureForm1()
 
     pd = New Printing.PrintDocument
@@ -97,6 +98,8 @@ Public Class FPA
     If NbreB = 2 Then
       pd.Print()
     End If
+    pd.Dispose()
+    pd1.Dispose()
   End Sub
   Public Sub impression(ByVal pathFile As String)
     Dim Process1 As New Process()
@@ -105,13 +108,13 @@ Public Class FPA
       Process1.StartInfo.Verb = "Print"
       Process1.StartInfo.CreateNoWindow = True
       Process1.StartInfo.UseShellExecute = True
-      Process1.Start()
-      Process1.WaitForExit()
+      If Process1.Start() Then Process1.WaitForExit()
       Process1.Dispose()
       Me.Close()
       FMenu.Show()
     Catch ex As Exception
       Process1.Dispose()
+      MessageBox.Show(ex.Message)
     End Try
   End Sub
 
