@@ -36,6 +36,8 @@ Public Class FPA1B
 
     sourceGraphic.ReleaseHdc(sourceDC)
     destinGraphic.ReleaseHdc(destinDC)
+    sourceGraphic.Dispose()
+    destinGraphic.Dispose()
 
     Return destinationImage
 
@@ -65,10 +67,17 @@ Public Class FPA1B
   ''' screen.
   ''' </summary>
   Public Sub EnvoiPrint()
+    If img IsNot Nothing Then img.Dispose()
+    If pd IsNot Nothing Then pd.Dispose()
     img = CaptureForm1()
     pd = New Printing.PrintDocument
     pd.DefaultPageSettings.Landscape = False
     pd.Print()
+  End Sub
+
+  Private Sub FPA1B_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
+    If img IsNot Nothing Then img.Dispose()
+    If pd IsNot Nothing Then pd.Dispose()
   End Sub
 
   Private Sub FPA1B_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
