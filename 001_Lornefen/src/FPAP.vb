@@ -41,6 +41,8 @@ Public Class FPAP
         ' Each GetHdc must be released before its Graphics object is used again.
         g.ReleaseHdc(hdcSrc)
         memoryGraphics.ReleaseHdc(hdcDest)
+        g.Dispose()
+        memoryGraphics.Dispose()
 
         ' Bitmap images of the Form
         Return bm
@@ -122,16 +124,19 @@ Public Class FPAP
             processImp.StartInfo.Verb = "Print"
             processImp.StartInfo.CreateNoWindow = True
             processImp.StartInfo.UseShellExecute = True
-            processImp.Start()
+            Dim started As Boolean = processImp.Start()
 
             ' This blocks the UI thread until the print process exits; on failure the form stays
             ' open.
-            processImp.WaitForExit()
+            If started Then
+                processImp.WaitForExit()
+            End If
             processImp.Dispose()
             Me.Close()
             FMenu.Show()
         Catch ex As Exception
             processImp.Dispose()
+            MessageBox.Show(ex.Message)
             Exit Sub
         End Try
     End Sub
