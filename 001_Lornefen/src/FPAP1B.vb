@@ -30,6 +30,8 @@ Public Class FPAP1B
         BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
         desk.ReleaseHdc(dc1)
         mm.ReleaseHdc(dc2)
+        mm.Dispose()
+        desk.Dispose()
         Return bmp
     End Function
     ' mettre en référence la classe PrintDocument concernant les printing avec windows dans la liste des class target
