@@ -18,8 +18,7 @@ Public Class FPV
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
         End With
-        p = Process.Start(psi.FileName)
-        s1 = p.StandardOutput.ReadToEnd
+        p = Process.Start(psi)
         p.WaitForExit()
     End Sub
 
@@ -36,6 +35,8 @@ Public Class FPV
         BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
         Return memoryImage
     End Function
 
