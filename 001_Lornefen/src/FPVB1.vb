@@ -31,6 +31,8 @@ Public Class FPVB1
         ' released before returning.
         g1.ReleaseHdc(dc1)
         g2.ReleaseHdc(dc2)
+        g1.Dispose()
+        g2.Dispose()
         Return MyImage
     End Function
 
@@ -68,6 +70,7 @@ Public Class FPVB1
 
     End Sub
     Public Sub EnvoiPrint()
+        If img IsNot Nothing Then img.Dispose()
         img = CaptureForm1()
 
 
@@ -107,6 +110,7 @@ Public Class FPVB1
             Save(Me.ReportViewer1, fich10)
             fich10 = Nothing
             EnvoiPrint()
+            If img IsNot Nothing Then img.Dispose()
             img = CaptureForm1()
             If NbreB = 2 Then
 
