@@ -28,6 +28,8 @@ Public Class FPVP
         BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
         sourceGrfx.ReleaseHdc(dc1)
         memoryGrfx.ReleaseHdc(dc2)
+        memoryGrfx.Dispose()
+        sourceGrfx.Dispose()
         Return memoryBmp
     End Function
     Public Sub pd_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pd.PrintPage
