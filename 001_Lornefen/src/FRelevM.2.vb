@@ -8,9 +8,10 @@ Partial Public Class FRelevM
         Dim tabst(6, 40)
         xmois1 = mm
         FMenu.tmpA()
-        sql = "select * from vente where (month(dateO)=?)  and Err=false "
+        sql = "select * from vente where (month(dateO)=?) and (year(dateO)=?)  and Err=false "
         cmd1 = New OleDb.OleDbCommand(sql)
         cmd1.Parameters.AddWithValue("@mois", CInt(xmois1))
+        cmd1.Parameters.AddWithValue("@an", Year(Today))
         dta1 = New OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "vente")
@@ -105,6 +106,7 @@ Partial Public Class FRelevM
                     tabst(0, 7) = tabst(0, 7) + dtt1.Rows(lig).Item("ContreValDH")
             End Select
         Next lig
+        On Error GoTo 0
         '*********************************
         dtr = dts.Tables("RelMensuelVent").NewRow
 
