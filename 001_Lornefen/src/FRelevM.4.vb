@@ -32,22 +32,21 @@ Partial Public Class FRelevM
         dtt1 = dts1.Tables("CodeBnk")
         nb1 = dtt1.Rows.Count
 
-        ' Reads exactly the first 18 banks in Code order into slots 0 to 17. CodeBnk must hold at
-        ' least 18 rows or Rows(j) throws. Banks beyond the eighteenth never appear on the
-        ' statement.
-        For j = 0 To 17
+        ' Reads every bank in Code order into slots 0 to nb1 - 1.
+        ReDim cmb(nb1 - 1), nocmb(nb1 - 1), SigCmb(nb1 - 1)
+        For j = 0 To nb1 - 1
             cmb(j) = dtt1.Rows(j).Item("Nom")
             nocmb(j) = dtt1.Rows(j).Item("CodeBnk")
             SigCmb(j) = dtt1.Rows(j).Item("Sigle")
         Next j
 
-        ' The filter is on the month only. Banque rows dated in that month of any year are all
-        ' counted.
-        sql = "select * from Banque where (month(dateO)=?)"
+        ' Only Banque rows dated in that month of the current year are counted.
+        sql = "select * from Banque where (month(dateO)=?) and (year(dateO)=?)"
         cmd1 = New OleDb.OleDbCommand(sql)
         ' OleDb binds "?" placeholders by position, so the name given here is ignored. Only the
         ' order of added parameters matters.
         cmd1.Parameters.AddWithValue("@mois", CInt(xmois1))
+        cmd1.Parameters.AddWithValue("@an", CInt(AnFin))
         dta1 = New OleDb.OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "Banque")
@@ -79,9 +78,9 @@ Partial Public Class FRelevM
         ' only the rows written up to that point.
         dta.Update(dts, "ReleveBnk")
 
-        ' For each of the 18 banks, the same scan-and-write step is repeated once per ordre value
+        ' For each bank, the same scan-and-write step is repeated once per ordre value
         ' 0 to 15, giving at most 16 rows per bank.
-        For k = 0 To 17
+        For k = 0 To UBound(cmb)
             montant = 0
             contrevalD = 0
             ' NumBq is the bank's CodeBnk value, written to every row produced for this bank.
@@ -247,6 +246,7 @@ Partial Public Class FRelevM
                 End If
             Next i
 
+            If trouve = True And montant > 0 Then
             dtr = dts.Tables("ReleveBnk").NewRow
             dtr("Mois") = xmois1
             dtr("Annee") = AnFin
@@ -270,6 +270,7 @@ Partial Public Class FRelevM
             dts.Tables("ReleveBnk").Rows.Add(dtr)
             cmdb = New OleDb.OleDbCommandBuilder(dta)
             dta.Update(dts, "ReleveBnk")
+            End If
 
             ' Totals are cleared before the ordre 4 scan. The row for ordre 3 above has already
             ' been built from its own sums.
