@@ -17,13 +17,14 @@ Partial Public Class FRelevM
 
         FMenu.tmpA()
 
-        sql = "select * from vente where (month(dateO)=?) and Err=false "
+        sql = "select * from vente where (month(dateO)=?) and (year(dateO)=?) and Err=false "
         dts1.Clear()
 
         cmd1 = New OleDbCommand(sql)
         ' OleDb binds ? placeholders by position, so the name @mois is ignored; the month is
         ' converted to Integer to match month(dateO).
         cmd1.Parameters.AddWithValue("@mois", CInt(xmois1))
+        cmd1.Parameters.AddWithValue("@an", CInt(AnFin))
         dta1 = New OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "vente")
@@ -62,8 +63,8 @@ Partial Public Class FRelevM
             xordre = dtt1.Rows(i)("ordre")
 
             '--------DT1----Dotation Touristique
-            If (dtt1.Rows(i)("CodeDot") = "301" Or dtt1.Rows(i)("CodeDot") = "302" Or dtt1.Rows(i)("CodeDot") = "303" _
-            Or dtt1.Rows(i)("NatDotation") = "Dotation Touristique") Then
+            If (dtt1.Rows(i)("CodeDot").ToString() = "301" Or dtt1.Rows(i)("CodeDot").ToString() = "302" Or dtt1.Rows(i)("CodeDot").ToString() = "303" _
+            Or dtt1.Rows(i)("NatDotation").ToString() = "Dotation Touristique") Then
                 dtr = dts.Tables("EtatDotation1").NewRow
                 dtr("Nom") = dtt1.Rows(i)("Client")
                 dtr("NumCNI") = dtt1.Rows(i)("CNI")
@@ -74,11 +75,11 @@ Partial Public Class FRelevM
 
                 ' Any Mineur value other than "O" counts as adult: ContreValDH 1000 with Mineur
                 ' "N" or "X" gives MontantAdulte 1000 and MontantEnfant 0.
-                If (dtt1.Rows(i)("Mineur") = "N" Or dtt1.Rows(i)("Mineur") <> "O") Then
+                If (dtt1.Rows(i)("Mineur").ToString() = "N" Or dtt1.Rows(i)("Mineur").ToString() <> "O") Then
                     dtr("MontantAdulte") = dtt1.Rows(i)("ContreValDH")
                     dtr("MontantEnfant") = 0
                 End If
-                If dtt1.Rows(i)("Mineur") = "O" Then
+                If dtt1.Rows(i)("Mineur").ToString() = "O" Then
                     dtr("MontantEnfant") = dtt1.Rows(i)("ContreValDH")
                     dtr("MontantAdulte") = 0
                 End If
@@ -107,8 +108,10 @@ Partial Public Class FRelevM
             cmdb = New OleDbCommandBuilder(dta)
             dta.Update(dts, "EtatDotation1")
         Next
+        On Error GoTo 0
         cmdb = New OleDbCommandBuilder(dta)
         dta.Update(dts, "EtatDotation1")
+        On Error Resume Next
 
         ' After Update the deleted rows are gone, so this counts only the rows added in this run.
         nb = dtt.Rows.Count
@@ -132,6 +135,7 @@ Partial Public Class FRelevM
             dtr("Compte") = xCompte
             dtr("Capital") = XCapital
             dts.Tables("EtatDotation1").Rows.Add(dtr)
+            On Error GoTo 0
             cmdb = New OleDbCommandBuilder(dta)
             dta.Update(dts, "EtatDotation1")
         End If
@@ -146,11 +150,12 @@ Partial Public Class FRelevM
         AnFin = Year(Today)
 
         FMenu.tmpA()
-        sql = "select * from vente where (month(dateO)=?) and Err=false "
+        sql = "select * from vente where (month(dateO)=?) and (year(dateO)=?) and Err=false "
 
         dts1.Clear()
         cmd1 = New OleDbCommand(sql)
         cmd1.Parameters.AddWithValue("@mois", CInt(xmois1))
+        cmd1.Parameters.AddWithValue("@an", CInt(AnFin))
         dta1 = New OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "vente")
@@ -182,7 +187,7 @@ Partial Public Class FRelevM
             ' "Emigration à l'étranger".
             xordre = dtt1.Rows(i)("ordre")
             '--------DT2---Emigration à l'étranger
-            If (dtt1.Rows(i)("CodeDot") = "305" Or dtt1.Rows(i)("CND") = 2 Or dtt1.Rows(i)("NatDotation") = "Emigration à l'étranger") Then
+            If (dtt1.Rows(i)("CodeDot").ToString() = "305" Or (Not IsDBNull(dtt1.Rows(i)("CND")) AndAlso dtt1.Rows(i)("CND") = 2) Or dtt1.Rows(i)("NatDotation").ToString() = "Emigration à l'étranger") Then
 
                 dtr = dts.Tables("EtatDotation2").NewRow
                 dtr("Nom") = dtt1.Rows(i)("Client")
@@ -193,11 +198,11 @@ Partial Public Class FRelevM
                 dtr("DateOctroi") = dtt1.Rows(i)("DateO")
                 dtr("CodeNatDot") = dtt1.Rows(i)("CND")
 
-                If (dtt1.Rows(i)("Mineur") = "N" Or dtt1.Rows(i)("Mineur") <> "O") Then
+                If (dtt1.Rows(i)("Mineur").ToString() = "N" Or dtt1.Rows(i)("Mineur").ToString() <> "O") Then
                     dtr("MontantAdulte") = dtt1.Rows(i)("ContreValDH")
                     dtr("MontantEnfant") = 0
                 End If
-                If dtt1.Rows(i)("Mineur") = "O" Then
+                If dtt1.Rows(i)("Mineur").ToString() = "O" Then
                     dtr("MontantEnfant") = dtt1.Rows(i)("ContreValDH")
                     dtr("MontantAdulte") = 0
                 End If
@@ -222,6 +227,7 @@ Partial Public Class FRelevM
             End If
 
         Next
+        On Error GoTo 0
         cmdb = New OleDbCommandBuilder(dta)
         dta.Update(dts, "EtatDotation2")
 
@@ -237,11 +243,12 @@ Partial Public Class FRelevM
         AnFin = Year(Today)
 
         FMenu.tmpA()
-        sql = "select * from vente where (month(dateO)=?) and Err=false "
+        sql = "select * from vente where (month(dateO)=?) and (year(dateO)=?) and Err=false "
 
         dts1.Clear()
         cmd1 = New OleDbCommand(sql)
         cmd1.Parameters.AddWithValue("@mois", CInt(xmois1))
+        cmd1.Parameters.AddWithValue("@an", CInt(AnFin))
         dta1 = New OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "vente")
@@ -274,7 +281,7 @@ Partial Public Class FRelevM
             xordre = dtt1.Rows(i)("ordre")
 
             '--------DT3
-            If dtt1.Rows(i)("CodeDot") = "320" Then
+            If dtt1.Rows(i)("CodeDot").ToString() = "320" Then
                 dtr = dts.Tables("EtatDotation3").NewRow
                 dtr("Nom") = dtt1.Rows(i)("Client")
                 dtr("NumCNI") = dtt1.Rows(i)("CNI")
@@ -283,11 +290,11 @@ Partial Public Class FRelevM
                 dtr("DateOctroi") = dtt1.Rows(i)("DateO")
                 dtr("CodeNatDot") = dtt1.Rows(i)("CND")
 
-                If (dtt1.Rows(i)("Mineur") = "N" Or dtt1.Rows(i)("Mineur") <> "O") Then
+                If (dtt1.Rows(i)("Mineur").ToString() = "N" Or dtt1.Rows(i)("Mineur").ToString() <> "O") Then
                     dtr("MontantAdulte") = dtt1.Rows(i)("ContreValDH")
                     dtr("MontantEnfant") = 0
                 End If
-                If dtt1.Rows(i)("Mineur") = "O" Then
+                If dtt1.Rows(i)("Mineur").ToString() = "O" Then
                     dtr("MontantEnfant") = dtt1.Rows(i)("ContreValDH")
                     dtr("MontantAdulte") = 0
                 End If
@@ -313,6 +320,7 @@ Partial Public Class FRelevM
             End If
 
         Next
+        On Error GoTo 0
         cmdb = New OleDbCommandBuilder(dta)
         dta.Update(dts, "EtatDotation3")
 
