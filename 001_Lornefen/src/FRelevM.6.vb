@@ -7,12 +7,13 @@ Partial Public Class FRelevM
         xmois1 = mm
         AnFin = Year(Today())
         FMenu.tmpA()
-        ' Matches the month in any year, so sales from every year in that month are included. Only
+        ' Matches the month in the current year only. Only
         ' rows with Err false are read.
-        sql = "select * from vente where (month(dateO)=?) and Err=false "
+        sql = "select * from vente where (month(dateO)=?) and (year(dateO)=?) and Err=false "
         dts1.Clear()
         cmd1 = New OleDbCommand(sql)
         cmd1.Parameters.AddWithValue("@mois", CInt(xmois1))
+        cmd1.Parameters.AddWithValue("@annee", CInt(AnFin))
         dta1 = New OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "vente")
@@ -34,13 +35,13 @@ Partial Public Class FRelevM
         cmdb = New OleDbCommandBuilder(dta)
         dta.Update(dts, "EtatDotation4")
         xan = Year(Today)
-        ' From here a failing statement is skipped and execution moves to the next one, so a row
-        ' can be added with some fields unset.
-        On Error Resume Next
+        ' From here a failing statement raises the error to the caller instead of being skipped,
+        ' so no row is added with some fields unset. An empty CodeDot or Mineur reads as "".
+        On Error GoTo 0
         For j = 0 To nb1 - 1
             xordre = dtt1.Rows(j).Item("ordre")
             ' Only sales with allowance code "310" go into this statement.
-            If dtt1.Rows(j).Item("CodeDot") = "310" Then
+            If dtt1.Rows(j).Item("CodeDot").ToString() = "310" Then
                 dtr = dts.Tables("EtatDotation4").NewRow
                 dtr.Item("Nom") = dtt1.Rows(j).Item("Client")
                 dtr.Item("NumCNI") = dtt1.Rows(j).Item("CNI")
@@ -48,11 +49,11 @@ Partial Public Class FRelevM
                 dtr.Item("DateOctroi") = dtt1.Rows(j).Item("DateO")
                 dtr.Item("CodeNatDot") = dtt1.Rows(j).Item("CND")
                 ' Any Mineur value other than "O" counts as adult.
-                If dtt1.Rows(j).Item("Mineur") = "N" Or dtt1.Rows(j).Item("Mineur") <> "O" Then
+                If dtt1.Rows(j).Item("Mineur").ToString() = "N" Or dtt1.Rows(j).Item("Mineur").ToString() <> "O" Then
                     dtr.Item("MontantAdulte") = dtt1.Rows(j).Item("ContreValDH")
                     dtr.Item("MontantEnfant") = 0
                 End If
-                If dtt1.Rows(j).Item("Mineur") = "O" Then
+                If dtt1.Rows(j).Item("Mineur").ToString() = "O" Then
                     dtr.Item("MontantEnfant") = dtt1.Rows(j).Item("ContreValDH")
                     dtr.Item("MontantAdulte") = 0
                 End If
