@@ -17,12 +17,15 @@ Partial Public Class FRelevM
 
         ' The OleDb provider binds "?" by position, and the name "@mois" is ignored. A month with
         ' no purchases still yields seven rows, all amounts 0.
-        sql = "select * from Achat where (month(dateO)=?) and Err=false "
+        ' Only purchases of month mm in the current year are read.
+        xan = Year(Today)
+        sql = "select * from Achat where (month(dateO)=?) and (year(dateO)=?) and Err=false "
         ' Clearing first keeps Fill from adding these rows to those left by an earlier call.
         dts1.Clear()
         cmd1 = New OleDb.OleDbCommand(sql)
         ' CInt throws when mm cannot be read as a number.
         cmd1.Parameters.AddWithValue("@mois", CInt(xmois1))
+        cmd1.Parameters.AddWithValue("@an", xan)
         dta1 = New OleDb.OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx : dta1.Fill(dts1, "Achat") : dtt1 = dts1.Tables("Achat")
         nb1 = dtt1.Rows.Count
@@ -47,7 +50,6 @@ Partial Public Class FRelevM
         ' DELETE needs a key column in the table's select, or Update throws.
         cmdb = New OleDb.OleDbCommandBuilder(dta) : dta.Update(dts, "RelMensuelAch")
 
-        xan = Year(Today)
         ' pour les achats
 
         For i = 4 To 40
