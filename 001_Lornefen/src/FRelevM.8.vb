@@ -22,9 +22,9 @@ Partial Public Class FRelevM
         ' month.
         xmois1 = mm
         FMenu.tmpA()
-        ' Err=false keeps sales flagged as erroneous out of every total below. The single ? is the
-        ' month parameter.
-        sql = "select * from Vente where (month(dateO)=?) and Err=false "
+        ' Err=false keeps sales flagged as erroneous out of every total below. The two ? are the
+        ' month and the current year.
+        sql = "select * from Vente where (month(dateO)=?) and (year(dateO)=?) and Err=false "
         ' Cleared first so Fill does not append to rows left from an earlier call, which would
         ' count those sales twice.
         dts1.Clear()
@@ -32,6 +32,7 @@ Partial Public Class FRelevM
         ' OleDb binds ? placeholders by position, not by name, so "@mois" is only a label. The
         ' order of Parameters must follow the order of the ? marks.
         cmd1.Parameters.AddWithValue("@mois", CInt(xmois1))
+        cmd1.Parameters.AddWithValue("@an", Year(Today))
         dta1 = New OleDbDataAdapter(cmd1)
         ' The connection is set before Fill. Fill opens cnx itself if it is closed and closes it
         ' again afterwards.
