@@ -57,11 +57,12 @@ Partial Class FRelevM
         xmois1 = mm
         FMenu.tmpA()
         'etat mensuel des achats 
-        sql = "select * from Achat where (month(dateO)=?) and Err=false "
+        sql = "select * from Achat where (month(dateO)=?) and (year(dateO)=?) and Err=false "
         cmd1 = New System.Data.OleDb.OleDbCommand(sql)
-        ' OleDb binds parameters by position, not by name, so this value fills the single ? in the
-        ' query. Val turns the month into a number.
+        ' OleDb binds parameters by position, not by name, so these values fill the ? in the
+        ' query in order. Val turns the month into a number.
         cmd1.Parameters.AddWithValue("@mois", Val(xmois1))
+        cmd1.Parameters.AddWithValue("@an", Year(Date.Today))
         dta1 = New System.Data.OleDb.OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "Achat")
@@ -82,8 +83,8 @@ Partial Class FRelevM
         cmdb = New System.Data.OleDb.OleDbCommandBuilder(dta)
         dta.Update(dts, "RelMensuelAch")
         xan = Year(Date.Today)
-        ' From here on, any failing statement is skipped silently. A row whose amount cannot be
-        ' added just adds nothing to its total.
+        ' From here on, any failing statement in the sums is skipped silently. A row whose amount
+        ' cannot be added just adds nothing to its total.
         On Error Resume Next
         ' Slots 4 to 40 start at zero, so a total with no matching purchases is written as 0.
         For j As Integer = 4 To 40
@@ -148,6 +149,8 @@ Partial Class FRelevM
                     tabdcu(0, 7) = tabdcu(0, 7) + dtt1.Rows(i).Item("ContreValDH")
             End Select
         Next
+        ' A failure while the row is built or saved stops here and its error is shown.
+        On Error GoTo ErrStatA
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         '    create rows RelMensuelAch
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -184,5 +187,8 @@ Partial Class FRelevM
         ' This Update inserts the new row. The deletions were already saved above.
         cmdb = New System.Data.OleDb.OleDbCommandBuilder(dta)
         dta.Update(dts, "RelMensuelAch")
+        Exit Sub
+ErrStatA:
+        MsgBox(Err.Description)
     End Sub
 End Class
