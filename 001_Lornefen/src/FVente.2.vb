@@ -2,8 +2,8 @@ Partial Public Class FVente
     Inherits Form
 
     Public Sub sav24()
-        ' Any failing statement is skipped silently. Only the blacklist lookup below inspects Err,
-        ' so later database failures let the method carry on.
+        ' Any failing statement is skipped silently. The blacklist lookup and the sale row save
+        ' inspect Err; other failures let the method carry on.
         On Error Resume Next
         Dim xautorit As String
 
@@ -64,7 +64,6 @@ Partial Public Class FVente
         If Len(TCNI.Text) < 3 And xmineur = "N" Then
 
         End If
-        totD += xcontrvalDH
         ' These are denomination rules per currency order. Order 7 needs multiples of 10; orders 6
         ' and 8 need multiples of 50; orders 0, 2, 3, 4 and 11 need multiples of 5. An amount of
         ' 125 passes the rule of 5 but fails the rule of 10. xordre here is the order from the
@@ -277,13 +276,12 @@ Partial Public Class FVente
             NumbonV += 1
             NumBTV = ""
             ' The number is zero-padded to five digits and followed by the two-digit year, so 42
-            ' gives "V00042/yy". At 100000 or more, none of these lines match and NumBTV stays
-            ' empty.
+            ' gives "V00042/yy". At 100000 or more, the number is written without padding.
             If NumbonV < 10 Then NumBTV = "V0000" & CStr(NumbonV) & "/" & (Mid(CStr(Year(Today)), 3, 2))
             If NumbonV >= 10 And NumbonV < 100 Then NumBTV = "V000" & CStr(NumbonV) & "/" & (Mid(CStr(Year(Today)), 3, 2))
             If NumbonV >= 100 And NumbonV < 1000 Then NumBTV = "V00" & CStr(NumbonV) & "/" & (Mid(CStr(Year(Today)), 3, 2))
             If NumbonV >= 1000 And NumbonV < 10000 Then NumBTV = "V0" & CStr(NumbonV) & "/" & (Mid(CStr(Year(Today)), 3, 2))
-            If NumbonV >= 10000 And NumbonV < 100000 Then NumBTV = "V" & CStr(NumbonV) & "/" & (Mid(CStr(Year(Today)), 3, 2))
+            If NumbonV >= 10000 Then NumBTV = "V" & CStr(NumbonV) & "/" & (Mid(CStr(Year(Today)), 3, 2))
 
             xdat2 = Today
 
@@ -520,7 +518,16 @@ Partial Public Class FVente
 
             dts1.Tables("vente").Rows.Add(dtr1)
             cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
+            Err.Clear()
             dta1.Update(dts1, "vente")
+            If Err.Number <> 0 Then
+                Err.Clear()
+                CaisseGen += Val(MontantVenduTextBox.Text) * xcoursA
+                FMenu.TmpV()
+                MsgBox("Enregistrement de la vente impossible !!!")
+                Exit Sub
+            End If
+            totD += xcontrvalDH
 
             VenteDataGridView.DataSource = VenteBindingSource
             VenteDataGridView.Refresh()
