@@ -114,10 +114,10 @@ Partial Public Class FVente
 
             Else
                 If i >= 1 Then
-                    shXL.Range("A23").Value = shXL.Range("A23").Value & Chr(10) & Chr(13) & dtt.Rows(i).Item("NatureDevise")
-                    shXL.Range("D23").Value = shXL.Range("D23").Value & Chr(10) & Chr(13) & dtt.Rows(i).Item("MontantVendu")
-                    shXL.Range("E23").Value = shXL.Range("E23").Value & Chr(10) & Chr(13) & dtt.Rows(i).Item("CoursAppliqué")
-                    shXL.Range("F23").Value = shXL.Range("F23").Value & Chr(10) & Chr(13) & dtt.Rows(i).Item("ContreValDH")
+                    shXL.Range("A23").Value = shXL.Range("A23").Value & Chr(10) & dtt.Rows(i).Item("NatureDevise")
+                    shXL.Range("D23").Value = shXL.Range("D23").Value & Chr(10) & dtt.Rows(i).Item("MontantVendu")
+                    shXL.Range("E23").Value = shXL.Range("E23").Value & Chr(10) & dtt.Rows(i).Item("CoursAppliqué")
+                    shXL.Range("F23").Value = shXL.Range("F23").Value & Chr(10) & dtt.Rows(i).Item("ContreValDH")
 
 
                 End If
@@ -205,7 +205,7 @@ Partial Public Class FVente
 
     Private Sub RER_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RER.CheckedChanged
         If RER.Checked = True Then
-            xdotation = RMR.Text
+            xdotation = "Dotation touristique"
             Me.Gpays.Visible = True
             xcedant = "ER"
             xcodDot = 303
