@@ -59,9 +59,9 @@ Partial Public Class FVente
             ListClient.Items.Clear()
             On Error Resume Next
             For i = 0 To nb1 - 1
-                ' A row counts only when its upper-cased Passport equals the text exactly as
-                ' typed.
-                If Not IsDBNull(dtt1.Rows(i).Item("Passport")) And UCase(dtt1.Rows(i).Item("Passport")) = xpass Then
+                ' A row counts only when its upper-cased Passport equals the upper-cased typed
+                ' text.
+                If Not IsDBNull(dtt1.Rows(i).Item("Passport")) And UCase(dtt1.Rows(i).Item("Passport")) = UCase(xpass) Then
                     xCIN = dtt1.Rows(i).Item("CNI")
                     xnom = dtt1.Rows(i).Item("nom")
 
@@ -124,7 +124,7 @@ Partial Public Class FVente
 
                 TPass.Text = xpass1
                 TCNI.Text = xCIN
-                If (xCIN = "") Then CMineur.Checked = True
+                CMineur.Checked = (xCIN = "")
 
                 ClientTextBox.Text = xnom
                 TAdresse.Text = xadresseC
@@ -174,7 +174,7 @@ Partial Public Class FVente
 
             TPass.Text = xpass1
             TCNI.Text = xCIN
-            If (xCIN = "") Then CMineur.Checked = True
+            CMineur.Checked = (xCIN = "")
 
             ClientTextBox.Text = xnom
             TAdresse.Text = xadresseC
@@ -230,10 +230,9 @@ Partial Public Class FVente
             ' chercher Client existant
 
 
-            sql = "select * from Client where UCase(CNI)= ? ORDER BY Num DESC"
+            sql = "select * from Client where UCase(CNI)= ? ORDER BY Num"
 
-            ' With descending Num, row nb1 - 1 is the lowest Num. This is the opposite end from
-            ' the passport search.
+            ' With ascending Num, row nb1 - 1 is the highest Num, as in the passport search.
             dts1.Clear()
             cmd1 = New OleDb.OleDbCommand(sql)
             cmd1.Parameters.AddWithValue("?", xCIN)
@@ -293,7 +292,7 @@ Partial Public Class FVente
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As System.EventArgs) Handles Button6.Click
         Dim m As Integer
-        ' Holds indices 0 to 6223, so more than 6224 clients raise an index error here.
+        ' Resized below once the number of clients is known.
         Dim b(6223) As String  ' stocker les CNI
         sql = "select * from Client "
 
@@ -304,10 +303,11 @@ Partial Public Class FVente
         dta1.Fill(dts1, "client")
         dtt1 = dts1.Tables("client")
         nb1 = dtt1.Rows.Count()
+        ReDim b(nb1)
 
         For i = 0 To nb1 - 1
 
-            b(i) = dtt1.Rows(i).Item("CNI")
+            If Not IsDBNull(dtt1.Rows(i).Item("CNI")) Then b(i) = dtt1.Rows(i).Item("CNI")
         Next
         For j = 0 To nb1 - 1
 
@@ -344,7 +344,7 @@ Partial Public Class FVente
 
             trouve = False
 
-            For m = 0 To n - 1
+            For m = 0 To dtt1.Rows.Count - 1
 
                 ' A client counts as already present only when both name and passport match.
                 If (dtt1.Rows(m).Item("nom") = xnom And dtt1.Rows(m).Item("Passport") = xpass) Then
