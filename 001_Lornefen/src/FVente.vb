@@ -10,12 +10,12 @@ Partial Public Class FVente
 
     ''' <summary>
     ''' Renumbers today's sales consecutively from the voucher number on the first row returned.
-    ''' With no sale today, Rows(0) fails, and under Resume Next numbon keeps its previous value.
+    ''' With no sale today, nothing is renumbered and the stored counter is left as is.
     ''' </summary>
     Sub verifVO()
-        On Error Resume Next
+        On Error GoTo ErrVerif
         xdat1 = Today
-        sql = "select * from Vente where datevalue(DateO)= '" & CDate(Format(xdat1, "dd/MM/yyyy")) & "'"
+        sql = "select * from Vente where datevalue(DateO)= '" & CDate(Format(xdat1, "dd/MM/yyyy")) & "' order by heure"
         dts.Clear()
         cmd = New OleDbCommand(sql)
         dta = New OleDbDataAdapter(cmd)
@@ -23,6 +23,7 @@ Partial Public Class FVente
         dta.Fill(dts, "Vente")
         dtt = dts.Tables("Vente")
         Dim a = dtt.Rows.Count
+        If a = 0 Then Exit Sub
         numbon = dtt.Rows(0)("NumBorderau")
 
         For i = 0 To dtt.Rows.Count - 1
@@ -34,7 +35,7 @@ Partial Public Class FVente
             If numbon >= 10 And numbon < 100 Then NumBT = "V000" & numbon & "/" & Mid(Year(Today), 3, 2)
             If numbon >= 100 And numbon < 1000 Then NumBT = "V00" & numbon & "/" & Mid(Year(Today), 3, 2)
             If numbon >= 1000 And numbon < 10000 Then NumBT = "V0" & numbon & "/" & Mid(Year(Today), 3, 2)
-            If numbon >= 10000 And numbon < 100000 Then NumBT = "V" & numbon & "/" & Mid(Year(Today), 3, 2)
+            If numbon >= 10000 Then NumBT = "V" & numbon & "/" & Mid(Year(Today), 3, 2)
             dtt.Rows(i)("NumBT") = NumBT
             ' After the loop, numbon is one past the last number written.
             numbon = numbon + 1
@@ -57,7 +58,9 @@ Partial Public Class FVente
         cmdb1 = New OleDbCommandBuilder(dta1)
         dta1.Update(dts1, "Nbre")
         dts1.Clear()
-
+        Exit Sub
+ErrVerif:
+        MsgBox(Err.Description)
     End Sub
     ''' <summary>
     ''' Runs on every activation, but only resets the entry while passG is True. Typing an amount
@@ -82,7 +85,7 @@ Partial Public Class FVente
             If NumbonV >= 10 And NumbonV < 100 Then NumBTV = "V000" & NumbonV & "/" & Mid(Year(Today), 3, 2)
             If NumbonV >= 100 And NumbonV < 1000 Then NumBTV = "V00" & NumbonV & "/" & Mid(Year(Today), 3, 2)
             If NumbonV >= 1000 And NumbonV < 10000 Then NumBTV = "V0" & NumbonV & "/" & Mid(Year(Today), 3, 2)
-            If NumbonV >= 10000 And NumbonV < 100000 Then NumBTV = "V" & NumbonV & "/" & Mid(Year(Today), 3, 2)
+            If NumbonV >= 10000 Then NumBTV = "V" & NumbonV & "/" & Mid(Year(Today), 3, 2)
             NumBorderauTextBox.Text = NumBTV
             Button1.Enabled = False
             TextBox1.Text = NumBTV
@@ -103,7 +106,7 @@ Partial Public Class FVente
             Button2.Enabled = False
             NatureDeviseTextBox.Text = ""
             NatureDeviseTextBox.Text = "1 Euro"
-            NumBorderauTextBox.Text = numbon
+            NumBorderauTextBox.Text = NumBTV
             MontantVenduTextBox.Text = ""
             xnid = "PASS"
             xcodeD = "EUR"
@@ -299,7 +302,8 @@ Partial Public Class FVente
         xdevise = NatureDeviseTextBox.Text
         For i = 0 To nb1
             If dtt1.Rows(i)("Devise") = xdevise Then
-                xcours = dtt1.Rows(i)("AchatClientèle")
+                xcours = dtt1.Rows(i)("VenteClientèle")
+                xcaisse = dtt1.Rows(i)("Caisse")
                 xcodeD = dtt1.Rows(i)("Code")
                 xordre = dtt1.Rows(i)("Ordre")
                 Exit For
