@@ -233,6 +233,9 @@ Public Class FGRT
                     Button1.Visible = True
                     Button2.Visible = True
 
+                Else
+                    Button1.Visible = False
+                    Button2.Visible = False
                 End If
             End If
 
@@ -263,10 +266,9 @@ Public Class FGRT
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         rep = MsgBox("Voulez-vraiment supprimer ce Bon?", vbYesNo + vbQuestion + vbDefaultButton2, "Confirmation")
         If rep = vbYes Then
-            ' The values come from the left panel, which holds the slip as loaded unless it was
-            ' edited.
-            xdevise = Tdevise.Text
-            xmontant = Val(Tmontant.Text)
+            ' The currency and amount are those of the slip as loaded by the search.
+            xdevise = xdevise1
+            xmontant = xmontant1
             xcours = Val(tcours.Text)
             xcontrvalDH = Val(tcvdh.Text)
 
