@@ -71,14 +71,17 @@ Partial Public Class FInitier
             Fic_Byte = IO.File.ReadAllBytes(fichG)
             'Obtention du stream FTP
             FTP_Ecriture = FTP.GetRequestStream()
-            For i = 0 To Fic_Byte.Length Step 1024
-                Tranche = Fic_Byte.Length - i
-                If Tranche > 1024 Then Tranche = 1024
-                FTP_Ecriture.Write(Fic_Byte, i, Tranche)
-            Next i
+            Try
+                For i = 0 To Fic_Byte.Length Step 1024
+                    Tranche = Fic_Byte.Length - i
+                    If Tranche > 1024 Then Tranche = 1024
+                    FTP_Ecriture.Write(Fic_Byte, i, Tranche)
+                Next i
 
-            FTP_Ecriture.Close()
-            FTP_Ecriture.Dispose()
+            Finally
+                FTP_Ecriture.Close()
+                FTP_Ecriture.Dispose()
+            End Try
 
         Catch ex As Exception
             MsgBox("non envoi!")
@@ -174,13 +177,18 @@ Partial Public Class FInitier
 
         Dim fileoz As String = f2
         Dim outs As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(File.Create(fileoz))
+        Try
         outs.SetLevel(9)
         Dim cpt = 0
         fichiertozip = f1
         fs = File.OpenRead(fichiertozip)
 
-        ReDim tempbuf(fs.Length)
-        fs.Read(tempbuf, 0, tempbuf.Length)
+        Try
+            ReDim tempbuf(fs.Length - 1)
+            fs.Read(tempbuf, 0, tempbuf.Length)
+        Finally
+            fs.Close()
+        End Try
 
         fileHandle = CreateObject("Scripting.FileSystemObject")
         fileHandle.GetFileName(f1)
@@ -188,7 +196,9 @@ Partial Public Class FInitier
         outs.PutNextEntry(e)
         outs.Write(tempbuf, 0, tempbuf.Length)
         outs.Finish()
-        outs.Close()
+        Finally
+            outs.Close()
+        End Try
         MsgBox("ok")
 
     End Sub
