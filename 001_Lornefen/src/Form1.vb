@@ -22,6 +22,7 @@ Public Class Form1
     Public sql = ""
 
     Public Sub connect()
+        If cnx IsNot Nothing Then cnx.Close()
         conn = "provider = microsoft.jet.oledb.4.0 ; data source = " & Application.StartupPath & "\ChangeG.mdb;"
         cnx = New OleDb.OleDbConnection
         cnx.ConnectionString = conn
