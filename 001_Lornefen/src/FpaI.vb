@@ -36,6 +36,8 @@ Public Class FpaI
         ' Both device contexts must be released before the bitmap is used or drawn on.
         grahH.ReleaseHdc(hdcFrom)
         grahI.ReleaseHdc(hdcTo)
+        grahH.Dispose()
+        grahI.Dispose()
 
         Return img
 
@@ -88,6 +90,8 @@ Public Class FpaI
 
             If NbreB = 2 Then
 
+                If img IsNot Nothing Then img.Dispose()
+                If pd IsNot Nothing Then pd.Dispose()
                 img = CaptureForm1()
                 ' pd is WithEvents, so the new document still raises pd_PrintPage with the fresh
                 ' capture.
