@@ -52,6 +52,7 @@ Partial Module Module1
 
 
             Dim xlapp As Excel.Application = CreateObject("Excel.Application")
+            Try
             xlapp.Caption = "Mon fichier Excel"
             'ajout d'un classeur'
             xlapp.Workbooks.Add()
@@ -152,7 +153,7 @@ Partial Module Module1
                     ' Set once the first two values of a column match and the next two match as
                     ' well; the page then lists each currency twice, so the update reads every
                     ' second entry through ncs2. It never resets to False.
-                    If tab(I, 0) = tab(I, 1) And tab(I, 2) = tab(I, 3) Then
+                    If j >= 5 And tab(I, 0) = tab(I, 1) And tab(I, 2) = tab(I, 3) Then
                         existe = True
                     End If
                     cour = zz
@@ -198,13 +199,15 @@ Partial Module Module1
 
             Next
 
+            Finally
             ' Stops Excel from prompting to save the unsaved workbook while it closes.
             xlapp.DisplayAlerts = False
 
-            xlapp.ActiveWorkbook.Close()
+            If xlapp.ActiveWorkbook IsNot Nothing Then xlapp.ActiveWorkbook.Close()
             xlapp.Workbooks.Close()
             xlapp.Application.Quit()
             xlapp = Nothing
+            End Try
 
             '####################Update CoursJ TavleData#######################################################################################################
 
@@ -270,7 +273,7 @@ Partial Module Module1
                     dtt1.Rows(ncs).Item("CA") = tabl2(0, ncs + 1)
                     dtt1.Rows(ncs).Item("CV") = tabl2(4, ncs + 1)
                     If I1 <> 6 And I1 <> 7 And I1 <> 8 Then
-                        dtt1.Rows(ncs).Item("EUI") = Format(tab2(0, ncs + 1) * 10000 - tab2(1, ncs + 1) * 10000, "0000") / 100
+                        dtt1.Rows(ncs).Item("EUI") = Format(tab2(0, ncs + 1) * 10000 - tab2(1, ncs + 1) * 10000, "0000")
                     Else
                         dtt1.Rows(ncs).Item("EUI") = Format(tab2(0, ncs + 1) * 100 - tab2(1, ncs + 1) * 100, "0000")
                     End If
