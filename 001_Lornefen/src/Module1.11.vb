@@ -6,7 +6,7 @@ Partial Module Module1
     Public rep As Object
 
     ''' <summary>
-    ''' Rebuilds the Journal table from the purchases and sales of the given date, then appends it
+    ''' Rebuilds the Journal table from the purchases and sales of the given date, then writes it
     ''' to a CSV file. dts and dts1 must already exist, because they are cleared here before use.
     ''' </summary>
     Sub JourCSV(ByVal xdt)
@@ -170,9 +170,10 @@ Partial Module Module1
         nomfich = annee & "-" & codetablis1 & "-" & "v02.csv"
         fich10 = ""
         fich10 = nomfich
-        ' The file is opened in append mode, so exporting the same date again adds lines to the
+        ' The file is opened in overwrite mode, so exporting the same date again replaces the
         ' existing file.
-        writer = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & nomfich, True)
+        writer = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & nomfich, False)
+        Try
 
 
         xx = ""
@@ -190,7 +191,9 @@ Partial Module Module1
             writer.WriteLine(xx)
             xx = ""
         End If
+        Finally
         writer.Close()
+        End Try
 
         fich2 = writer
     End Sub
