@@ -112,9 +112,9 @@ Partial Module Module1
         fichier = "Dotations-" & mois1 & "-" & année & "-" & codetablis1 & ".csv"
         fich10 = ""
         fich10 = fichier
-        ' The file is opened in append mode, so running the same month again adds the lines after
-        ' the existing ones.
-        fi = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & fichier, True)
+        ' The file is opened in overwrite mode, so running the same month again replaces the
+        ' existing lines.
+        fi = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & fichier, False)
         xx = ""
         ' With no rows, a single empty line is written so the file still exists.
         If nb1 > 0 Then
@@ -149,8 +149,8 @@ Partial Module Module1
         mois1 = Trim(Str(xmois1)) : If xmois1 < 10 Then mois1 = "0" & xmois1
         nomfichier = "Cession-" & mois1 & "-" & année & "-" & codetablis1 & ".csv"
         fich10 = "" : fich10 = nomfichier
-        ' As with the allowance file, this appends, so repeated runs duplicate the lines.
-        fi = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & nomfichier, True)
+        ' This overwrites too, so repeated runs replace the lines.
+        fi = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & nomfichier, False)
         xx = ""
         If nb1 > 0 Then
             For i = 0 To nb1 - 1
@@ -229,7 +229,7 @@ Partial Module Module1
         mois1 = Trim(Str(xmois1)) : If xmois1 < 10 Then mois1 = "0" & xmois1
         nomfichier = tabOp & "-" & mois1 & "-" & année & "-" & codetablis1 & ".csv"
         fich10 = "" : fich10 = nomfichier
-        fi = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & nomfichier, True)
+        fi = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & nomfichier, False)
         xx = ""
         If nb1 > 0 Then
             For i = 0 To nb1 - 1
