@@ -66,8 +66,8 @@ Partial Module Module1
             End Select
 
             ' A row flagged Err shares its number and reference with the row after it, and the
-            ' counter moves on once for the pair. A flagged row must never be last, because Rows(N
-            ' + 1) is written too.
+            ' counter moves on once for the pair. A flagged last row has no partner and is numbered
+            ' alone.
             If dtt1.Rows(N).Item("Err") = False Then
                 dtt1.Rows(N).Item("Opération") = nbre
                 dtt1.Rows(N).Item("Numborderau") = nbre
@@ -77,9 +77,11 @@ Partial Module Module1
                 dtt1.Rows(N).Item("Numborderau") = nbre
                 dtt1.Rows(N).Item("NumBT") = (NumBT)
 
-                dtt1.Rows(N + 1).Item("Opération") = nbre
-                dtt1.Rows(N + 1).Item("Numborderau") = nbre
-                dtt1.Rows(N + 1).Item("NumBT") = (NumBT)
+                If N + 1 < dtt1.Rows.Count Then
+                    dtt1.Rows(N + 1).Item("Opération") = nbre
+                    dtt1.Rows(N + 1).Item("Numborderau") = nbre
+                    dtt1.Rows(N + 1).Item("NumBT") = (NumBT)
+                End If
                 ' Moving the loop variable on here makes Next skip the partner row, so the partner
                 ' is not numbered a second time.
                 N = N + 1
@@ -118,8 +120,8 @@ Partial Module Module1
         dtt1 = dts1.Tables("vente")
         nb1 = dtt1.Rows.Count
 
+        nbre = 1
         If nb1 > 0 Then
-            nbre = 1
             xdat1 = CDate(dtt1.Rows(0).Item("DateO"))
             annee = CInt(Microsoft.VisualBasic.Right(xdat1, 2))
             xlist = "" : xlist = Str(nbre)
@@ -150,9 +152,11 @@ Partial Module Module1
 
                     ' Same pairing rule as for purchases: the flagged row and the row after it
                     ' share one sale number, and k is moved on to skip the partner.
-                    dtt1.Rows(k + 1).Item("Opération") = nbre
-                    dtt1.Rows(k + 1).Item("Numborderau") = nbre
-                    dtt1.Rows(k + 1).Item("NumBT") = (NumBT)
+                    If k + 1 < dtt1.Rows.Count Then
+                        dtt1.Rows(k + 1).Item("Opération") = nbre
+                        dtt1.Rows(k + 1).Item("Numborderau") = nbre
+                        dtt1.Rows(k + 1).Item("NumBT") = (NumBT)
+                    End If
                     k = k + 1
                 End If
                 nbre = nbre + 1
@@ -253,15 +257,15 @@ Partial Module Module1
         xdat1 = CDate("01/01/" & Year(Today))
         N = 0
         nbnb = 0
-        n1 = xannée Mod 4
+        n1 = Year(Today) Mod 4
         If n1 = 0 Then
             n1 = 366
         Else
             n1 = 365
         End If
-        ' nb still holds the row count of Ejournal before it was cleared, so the journal is
-        ' rebuilt with as many daily rows as it held before.
-        For a = 1 To nb
+        ' n1 holds the number of days in the year, so the journal is rebuilt with one row per
+        ' day.
+        For a = 1 To n1
             dtr = dts1.Tables("Ejournal").NewRow
             dtr.Item("DateJ") = xdate
             dtr.Item("Valid") = "N"
