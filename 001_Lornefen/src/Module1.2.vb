@@ -21,8 +21,7 @@ Partial Module Module1
         Dim re As String
         re = ""
         Dim Sortie As String
-        ' Every error from here on is skipped silently, including a failed folder creation or file
-        ' copy.
+        ' Every error from here on is skipped, but a backup that could not be made is reported.
         On Error Resume Next
         deconnect()
         fermexcel()
@@ -49,7 +48,9 @@ Partial Module Module1
         If Entree = "" Then
             passG = False
             FMenu.Hide()
+            Err.Clear()
             FileCopy(Application.StartupPath & "\ChangeG.mdb", Application.StartupPath & "\Sauv\ChangeG-" & jour1 & ".mdb")
+            If Err.Number <> 0 Then MsgBox("Sauvegarde impossible : " & Err.Description, MsgBoxStyle.Exclamation)
         End If
         End
 
@@ -222,8 +223,10 @@ Partial Module Module1
 
             Next Col
         Next n
+        xls.DisplayAlerts = False
         xls.ActiveWorkbook.Close()
         xls.Workbooks.Close()
+        xls.Quit()
         xls = Nothing
         For n = 0 To 15 Step 1
             MsgBox(tabl1(n, 1))
