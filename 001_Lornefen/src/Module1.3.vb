@@ -197,7 +197,7 @@ Partial Module Module1
                     dtt1.Rows(i).Item("Code") = "KWD"
 
                 Case "DINAR BAHREIN"
-                    dtt1.Rows(i).Item("Code") = "BHR"
+                    dtt1.Rows(i).Item("Code") = "BHD"
 
                 Case "DIRHAM E-A-U (BB)"
                     dtt1.Rows(i).Item("Code") = "AED"
@@ -218,7 +218,7 @@ Partial Module Module1
                     dtt1.Rows(i).Item("Code") = "GIP"
 
                 Case "LIVRE IRLANDAISE"
-                    dtt1.Rows(i).Item("Code") = "IRD"
+                    dtt1.Rows(i).Item("Code") = "IEP"
 
                 Case "RIYAL QATARI"
                     dtt1.Rows(i).Item("Code") = "QAR"
