@@ -98,15 +98,6 @@ Partial Module Module1
         oexcelApplic.Workbooks.Close()
         oexcelApplic = Nothing
 
-        ' Only the first column, indexes 0 to 15, is shown, one message box each.
-        For a = 0 To 15
-            MsgBox(tabl3(0, a))
-
-
-        Next a
-
-        Exit Sub
-
         '       ici les cours ont été rempli partie boursorama 
 
 
@@ -243,10 +234,6 @@ Partial Module Module1
                     Else
                         aa = aa & Mid(zz, q, 1)
                     End If
-                    ' One dialog appears for every character appended, showing the text built so
-                    ' far.
-                    MsgBox(aa)
-
                 Next q
 
 
