@@ -4,8 +4,8 @@ Partial Module Module1
     Public tablXE(8, 16) As Object
     Public aa As Object
     Public Sub invest()
-        ' Errors in any step are ignored and execution moves to the next line, so failures pass
-        ' silently.
+        ' Errors in any step are ignored and execution moves to the next line; an error in the
+        ' query or the reads is raised once Excel is closed.
         On Error Resume Next
         Dim k, j As Integer
         Dim ch As String
@@ -15,6 +15,7 @@ Partial Module Module1
         xls.worksheets(1).Name = "Feuil1"
         xls.worksheets(2).Name = "Feuil2"
         'Requete
+        Err.Clear()
         With xls.Worksheets(1).QueryTables.Add(Connection:="URL;https://www.xe.com/currencytables/", destination:=xls.Worksheets(1).Range("$A$2"))
             ' This name only labels the query table; the data comes from the Connection URL.
             .Name = "https://www.investing.com/currencies/exchange-rates-table"
@@ -68,9 +69,17 @@ Partial Module Module1
 
 
         Next k
+        Dim echec As Integer = Err.Number
+        Dim echecMsg As String = Err.Description
+        xls.DisplayAlerts = False
         xls.Activeworkbook.close()
         xls.Workbooks.Close()
+        xls.Quit()
         xls = Nothing
+        If echec <> 0 Then
+            On Error GoTo 0
+            Err.Raise(echec, , echecMsg)
+        End If
 
         For k = 0 To 6
             MsgBox(tabl3(1, k))
@@ -86,6 +95,7 @@ Partial Module Module1
         xls.worksheets(1).Name = "Feuil1"
         xls.worksheets(2).Name = "Feuil2"
         'Requete
+        Err.Clear()
         With xls.Worksheets(1).QueryTables.Add(Connection:="URL;https://www.xe.com/currencytables/", destination:=xls.Worksheets(1).Range("$A$2"))
             .Name = "https://www.investing.com/currencies/exchange-rates-table"
             .FieldNames = True
@@ -144,6 +154,7 @@ Partial Module Module1
 
 
         Next k
+        Dim echec As Boolean = (Err.Number <> 0)
 
         'desactiver alertes
         xls.DisplayAlerts = False
@@ -156,6 +167,10 @@ Partial Module Module1
         FXE.ListBox1.Items.Clear()
         FXE.ListBox2.Items.Clear()
         FXE.ListBox3.Items.Clear()
+        If echec Then
+            MsgBox("Impossible de lire la table des taux XE.")
+            Exit Sub
+        End If
         ' Only the first 8 rows read are shown.
         For k = 0 To 7
             FXE.ListBox1.Items.Add(tablXE(0, k))
