@@ -162,8 +162,10 @@ Partial Module Module1
         Next x
 
 
+        xls.DisplayAlerts = False
         xls.ActiveWorkbook.Close()
         xls.Workbooks.Close()
+        xls.Quit()
         xls = Nothing
 
     End Sub
