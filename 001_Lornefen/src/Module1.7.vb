@@ -73,7 +73,7 @@ Partial Module Module1
         xls = Nothing 'proche excel appication
         Dim count As Integer
         Dim proc As Process = Nothing
-        Dim procs() As Process = Process.GetProcessesByName("Excel.exe")
+        Dim procs() As Process = Process.GetProcessesByName("EXCEL")
         count = 0
         For Each proc In procs
             count = count + 1
@@ -123,9 +123,10 @@ Partial Module Module1
 
                 fileRequest.ContentLength = fileBuffer.Length
 
-                Dim fileStream = fileRequest.GetRequestStream()
-                fileStream.Write(fileBuffer, 0, fileBuffer.Length)
-                fileStream.Close()
+                Using fileStream = fileRequest.GetRequestStream()
+                    fileStream.Write(fileBuffer, 0, fileBuffer.Length)
+                    fileStream.Close()
+                End Using
 
                 ' The file is deleted only after the server has replied.
                 Using fileResponse = CType(fileRequest.GetResponse(), FtpWebResponse)
