@@ -28,7 +28,7 @@ Partial Module Module1
         vdat = rep
         yy = ""
         For I = 1 To Len(rep) + 2
-            xx = Mid(var1, I, 1)
+            xx = Mid(rep, I, 1)
             If xx = "/" Then xx = "-"
             yy = yy & xx
 
@@ -57,9 +57,10 @@ Partial Module Module1
         fich10 = ""
         fich10 = vfich
 
-        ' The file is opened for append, so a second run on the same day adds the rows after those
+        ' The file is opened for overwrite, so a second run on the same day replaces the rows
         ' already written, and the whole file is uploaded again.
-        fnc = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & vfich, True)
+        fnc = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & vfich, False)
+        Try
 
         xx = ""
         nbre = 0
@@ -87,9 +88,11 @@ Partial Module Module1
             fnc.WriteLine(xx)
 
         Next
-        ' The writer must be closed before ReadAllBytes so buffered rows reach the file being
-        ' sent.
-        fnc.Close()
+        Finally
+            ' The writer must be closed before ReadAllBytes so buffered rows reach the file being
+            ' sent.
+            fnc.Close()
+        End Try
         Dim Fviter As String
         Dim fichEnvoi As String
         fich3 = vfich
@@ -115,22 +118,25 @@ Partial Module Module1
             Dim bFille() As Byte = IO.File.ReadAllBytes(Fviter)
 
             'Getting the stream to send the file
-            Dim strFtpStream As IO.Stream = request.GetRequestStream()
-            strFtpStream.Write(bFille, 0, bFille.Length)
-            strFtpStream.Close()
-            strFtpStream.Dispose()
+            Using strFtpStream As IO.Stream = request.GetRequestStream()
+                strFtpStream.Write(bFille, 0, bFille.Length)
+                strFtpStream.Close()
+                strFtpStream.Dispose()
+            End Using
             repons = True
 
         Catch ex As Exception
             repons = False
         End Try
+        If Not repons Then MsgBox("Echec de l'envoi du fichier " & fichEnvoi)
 
 
         vfich = "V-" & V10 & "-" & codetablis1 & ".csv"
         fich10 = ""
         fich10 = vfich
 
-        fnc = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & vfich, True)
+        fnc = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & vfich, False)
+        Try
 
         xx = ""
         nbre = 0
@@ -157,7 +163,9 @@ Partial Module Module1
             fnc.WriteLine(xx)
 
         Next
-        fnc.Close()
+        Finally
+            fnc.Close()
+        End Try
 
         fich3 = vfich
         fichG = ""
@@ -180,20 +188,22 @@ Partial Module Module1
             Dim bFille() As Byte = IO.File.ReadAllBytes(Fviter)
 
             'Getting the stream to send the file
-            Dim strFtpStream As IO.Stream = request.GetRequestStream()
-            strFtpStream.Write(bFille, 0, bFille.Length)
-            strFtpStream.Close()
-            strFtpStream.Dispose()
+            Using strFtpStream As IO.Stream = request.GetRequestStream()
+                strFtpStream.Write(bFille, 0, bFille.Length)
+                strFtpStream.Close()
+                strFtpStream.Dispose()
+            End Using
 
         Catch ex As Exception
-
+            MsgBox("Echec de l'envoi du fichier " & fichEnvoi & " : " & ex.Message)
         End Try
         '******* banque
 
         vfich = "B-" & V10 & "-" & codetablis1 & ".csv"
         fich10 = ""
         fich10 = vfich
-        fnc = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & vfich, True)
+        fnc = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & vfich, False)
+        Try
 
         xx = ""
         nbre = 0
@@ -219,7 +229,9 @@ Partial Module Module1
             fnc.WriteLine(xx)
 
         Next
-        fnc.Close()
+        Finally
+            fnc.Close()
+        End Try
 
         fich3 = vfich
         fichG = ""
@@ -242,13 +254,14 @@ Partial Module Module1
             Dim bFille() As Byte = IO.File.ReadAllBytes(Fviter)
 
             'Getting the stream to send the file
-            Dim strFtpStream As IO.Stream = request.GetRequestStream()
-            strFtpStream.Write(bFille, 0, bFille.Length)
-            strFtpStream.Close()
-            strFtpStream.Dispose()
+            Using strFtpStream As IO.Stream = request.GetRequestStream()
+                strFtpStream.Write(bFille, 0, bFille.Length)
+                strFtpStream.Close()
+                strFtpStream.Dispose()
+            End Using
 
         Catch ex As Exception
-
+            MsgBox("Echec de l'envoi du fichier " & fichEnvoi & " : " & ex.Message)
         End Try
 
     End Sub
