@@ -106,6 +106,34 @@ Public Class PurchaseTests
         Assert.Equal(100.0, Sql("select Caisse from Devise where Code = 'EUR'"))
         Assert.Equal("ALAMI", Sql("select Client from Achat"))
     End Sub
+
+    <Fact>
+    Public Sub ASlipReprintedTwiceShowsItsLineOnce()
+        Screens.Counter(euroRate:=10.8, dh:=50000)
+        Dim f = Screens.OpenPurchase()
+        Screens.EnterPurchase(f, "1 Euro", "200", "AB123")
+        Answering(Sub() f.Button1.PerformClick())
+        f = Screens.OpenPurchase()
+        f.MontantAchetéTextBox.Text = "100"
+        Answering(Sub() f.Button6.PerformClick(), "1")
+        Answering(Sub() f.Button6.PerformClick(), "1")
+        Assert.Equal(1L, Sql("select count(*) from tmpachat where NumBT = ?", values:={"A00001/" & Format(Today, "yy")}))
+    End Sub
+
+    <Fact>
+    Public Sub AClientWithNoAddressDoesNotTakeThePreviousClientsAddress()
+        Screens.Counter(euroRate:=10.8, dh:=50000)
+        Sql("insert into Client (Nom, CNI, Passport, Adresse) values ('ALAMI', 'AB123', 'P1', 'RABAT'), ('BENNANI', 'CD456', 'P2', NULL)")
+        Dim f = Screens.OpenPurchase()
+        Dim enter = Sub(cni As String)
+                        f.TIdentifiant.Text = cni
+                        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TIdentifiant, {New KeyPressEventArgs(ChrW(13))})
+                    End Sub
+        enter("AB123")
+        enter("CD456")
+        Assert.Equal("BENNANI", f.ClientTextBox.Text)
+        Assert.Equal("", f.TAdresseC.Text)
+    End Sub
 End Class
 
 ''' <summary>What the tests of the counter's screens share: a counter set up, the menu shown, a purchase
