@@ -132,6 +132,55 @@ Public Class ArchiveTests
         Forms.FJournal23 = Nothing : f.Hide() : Forms.FMenu.Hide()
     End Sub
 
+    ''' <summary>"Valider" in FB20 moves the ticked slip through tmpvente and back: it keeps the slip's cédant
+    ''' and passport, which its declaration prints.</summary>
+    <Fact>
+    Public Sub ValiderInFB20KeepsTheSlipsCedantAndPassport()
+        FreshDatabases()
+        Archive(LastYear)
+        Sql("insert into Achat (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH, Cédants, Pièce, Err) values " &
+            "(1, 'A00001', ?, ?, 'EUR', 0, '1 Euro', 2000, 10.85, 21700, 'MRE', 'P123', 0)", LastYear & "/ChangeG.mdb", {LastYear & "-03-10 00:00:00", LastYear & "-03-10 10:00:00"})
+        Dim f = Archi(LastYear), b = Forms.FB20
+        f.Button6.PerformClick()
+        f.TMT.Text = "500"
+        Answering(Sub() GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TMT, {New KeyPressEventArgs(ChrW(13))}))
+        CType(b.ChangeGDataSet, DataSet).Tables("Tmpachat").Rows(0)("Err") = True
+        b.Tnom.Text = "ALAMI AHMED" : b.TCIN.Text = "BK123456" : b.Tadresse.Text = "12 RUE X"
+        Answering(Sub() b.Button2.PerformClick(), "Non")
+
+        Assert.Equal("MRE|P123", Sql("select Cédants || '|' || Pièce from tmpachat where NumBT = 'A00001'"))
+        Forms.FJournal23 = Nothing : f.Hide() : Forms.FMenu.Hide()
+    End Sub
+
+    ''' <summary>"Réimprimer un bordereau de vente" twice in a row: the second slip typed is the one put in tmpvente for its print.</summary>
+    <Fact>
+    Public Sub ASecondSaleSlipReprintedShowsThatSlip()
+        FreshDatabases()
+        Archive(LastYear)
+        Dim yy = Mid(CStr(LastYear), 3, 2)
+        Sql("insert into Vente (NumBorderau, NumBT, DateO, Heure, CodeD, Ordre, NatureDevise, MontantVendu, CoursAppliqué, ContreValDH, Err) values " &
+            "(1, ?, ?, ?, 'EUR', 0, '1 Euro', 40, 11, 440, 0), (2, ?, ?, ?, 'EUR', 0, '1 Euro', 50, 11, 550, 0)", LastYear & "/ChangeG.mdb",
+            {"V00001/" & yy, LastYear & "-03-10 00:00:00", LastYear & "-03-10 11:00:00", "V00002/" & yy, LastYear & "-03-11 00:00:00", LastYear & "-03-11 11:00:00"})
+        Dim f = Archi(LastYear)
+        Answering(Sub() f.Button4.PerformClick(), "1")
+        Answering(Sub() f.Button4.PerformClick(), "2")
+
+        Assert.Equal("V00002/" & yy, Sql("select group_concat(NumBT, ' ') from tmpvente"))
+        f.Hide() : Forms.FMenu.Hide()
+    End Sub
+
+    ''' <summary>"Réimprimer un bordereau d'achat" with a slip number that the year does not hold says so.</summary>
+    <Fact>
+    Public Sub AnUnknownPurchaseSlipToReprintIsSaidNotFound()
+        FreshDatabases()
+        Archive(LastYear, {1, 3, 1000})
+        Dim f = Archi(LastYear)
+        Answering(Sub() f.Button3.PerformClick(), "9")
+
+        Assert.Equal({"Bordereau non Trouvé !!"}, Said)
+        f.Hide() : Forms.FMenu.Hide()
+    End Sub
+
     ''' <summary>"Récupérer archives" makes the folders 2012 to 2018 and copies into each the purchases of the old
     ''' file c:\Gchange\&lt;year&gt;\Acha&lt;year&gt;.mdb (drive C: is the folder "c:" where the program runs).</summary>
     <Fact>
