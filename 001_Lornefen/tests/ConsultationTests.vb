@@ -1,5 +1,5 @@
 ''' <summary>The menu's "Consultation Vente" (FConsV) and "Consultation Achat" (FConsA): the day's slips in a grid, and
-''' the client's details corrected through "Actualiser".</summary>
+''' the client's details corrected through "Actualiser"; the month's list printed.</summary>
 Public Class ConsultationTests
     Implements IDisposable
 
@@ -54,5 +54,38 @@ Public Class ConsultationTests
         Assert.Equal(2, Shown(f.AchatDataGridView))
         Correct(f.ClientTextBox, "CLIENT B", f.Button9)
         Assert.Equal("A CLIENT B", Sql("select group_concat(Client, ' ') from (select Client from Achat order by Num)"))
+    End Sub
+
+    <Fact>
+    Public Sub ImprimerListsTheChosenMonthOfThisYearOnly()
+        For Each d In {Today, Today.AddYears(-1)}
+            Sql("insert into Achat (DateO, Heure, Ordre, CodeD, Client, MontantAcheté, ContreValDH, Err) values (?, ?, 0, 'EUR', 'A', 1, 10.95, 0)",
+                values:={d.ToString("yyyy-MM-dd 00:00:00"), d.ToString("yyyy-MM-dd 08:00:00")})
+        Next
+        Menu().Button2.PerformClick()
+        Pump(500)
+        Dim f = Lornefen.My.MyProject.Forms.FConsA
+        CType(f.GroupBox1.Controls("RB" & Today.Month), RadioButton).Checked = True
+        f.Button3.PerformClick()
+        Pump(500)
+        Assert.Equal(1L, Sql("select count(*) from tmpachat where ContreValDH is not null"))
+    End Sub
+
+    <Fact>
+    Public Sub ImprimerAgainAfterTheListKeepsTheChosenMonth()
+        Dim may = New Date(Today.Year, 5, 15)
+        Sql("insert into Vente (DateO, Heure, Ordre, CodeD, Client, MontantVendu, ContreValDH, Err) values (?, ?, 0, 'EUR', 'A', 1, 10.85, 0)",
+            values:={may.ToString("yyyy-MM-dd 00:00:00"), may.ToString("yyyy-MM-dd 08:00:00")})
+        Menu().Button1.PerformClick()
+        Pump(500)
+        Dim f = Lornefen.My.MyProject.Forms.FConsV
+        f.RB5.Checked = True
+        f.Button3.PerformClick()
+        Pump(500)
+        f.Activate()
+        Pump(500)
+        f.Button3.PerformClick()
+        Pump(500)
+        Assert.Equal(1L, Sql("select count(*) from tmpvente where ContreValDH is not null"))
     End Sub
 End Class
