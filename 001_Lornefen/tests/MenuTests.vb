@@ -191,6 +191,37 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub GrtDeletingASlipAfterEditingItsAmountGivesBackTheStoredAmount()
+        FreshDatabases()
+        Sql("update Devise set Caisse = 1000 where Code = 'EUR'")
+        Slip("Achat", 1, Today, "EUR", 0, 100, 10.95)
+        Dim m = Menu()
+        Dim g = Forms.FGRT
+        m.GRTToolStripMenuItem1.PerformClick() : Pump(300)
+        Typed(g.TextBox1, "ADMIN_PASSWORD")
+        Typed(g.TextBox2, "1")
+        g.Tmontant.Text = "150"
+        Answering(Sub() g.Button2.PerformClick(), "Oui")
+        Assert.Equal(0L, Sql("select count(*) from Achat"))
+        Assert.Equal(900.0, Sql("select Caisse from Devise where Code = 'EUR'"))
+        m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub ClientsTakesTheBuyersOfSalesWithoutAPassport()
+        FreshDatabases()
+        Sql("insert into Client (Nom, CNI) values ('ALAMI', 'AB123')")
+        Slip("Vente", 1, Today, "EUR", 0, 40, 10.9)
+        Slip("Vente", 2, Today, "EUR", 0, 60, 10.9)
+        Sql("update Vente set Client = 'ALAMI', CNI = 'AB123' where NumBorderau = 1")
+        Dim m = Menu()
+        Answering(Sub() m.ClientToolStripMenuItem.PerformClick())
+        Assert.Equal({"Clients Enregistrés !"}, Said)
+        Assert.Equal("ALAMI,CLIENT2", Sql("select group_concat(Nom, ',') from (select Nom from Client order by Num)"))
+        m.Hide()
+    End Sub
+
+    <Fact>
     Public Sub SuiviCaisseListsTheTillSnapshots()
         FreshDatabases()
         Sql("insert into C30j (DateO, Heure, EUR) values (?, ?, 1150.5), (?, ?, 900)",
