@@ -117,6 +117,41 @@ Public Class StartTests
         End Try
     End Sub
 
+    ''' <summary>A start later on a day already opened (today's C30j snapshot is there) leaves the day's opening cash alone.</summary>
+    <Fact>
+    Public Sub ASecondOpeningOnTheSameDayKeepsTheDaysOpeningCash()
+        FreshDatabases()
+        Sql("update Devise set Caisse = 700, CaisseIni = 500 where Code = 'EUR'")
+        Sql("insert into C30j (DateO, Heure, EUR) values (date('now', 'localtime') || ' 00:00:00', date('now', 'localtime') || ' 08:00:00', 500)")
+        Lornefen.My.MySettings.Default.UrlConnexion = "http://127.0.0.1:" & Servers.FreePort() & "/"
+        Lornefen.Module1.connect17()
+        Answering(Sub() Forms.FInitier.Show())
+
+        Assert.Equal(500.0, Sql("select CaisseIni from Devise where Code = 'EUR'"))
+        Servers.CloseStart()
+    End Sub
+
+    ''' <summary>The first start of a year whose last year's folder is already there (without its copy) still copies the database and starts the year.</summary>
+    <Fact>
+    Public Sub ANewYearWithLastYearsFolderAlreadyThereIsStarted()
+        FreshDatabases()
+        Sql("update Nbre set DateInit = date('now', 'localtime', 'start of year', '-1 years') || ' 00:00:00'")
+        Dim lastYear = Path.Combine(Application.StartupPath, CStr(Year(Today) - 1))
+        If Directory.Exists(lastYear) Then Directory.Delete(lastYear, True)
+        Directory.CreateDirectory(lastYear)
+        Try
+            Lornefen.My.MySettings.Default.UrlConnexion = "http://127.0.0.1:" & Servers.FreePort() & "/"
+            Lornefen.Module1.connect17()
+            Answering(Sub() Forms.FInitier.Show())
+
+            Assert.True(File.Exists(Path.Combine(lastYear, "ChangeG.mdb")))
+            Assert.Equal(CStr(Year(Today)), CStr(Sql("select substr(DateInit, 1, 4) from Nbre")))
+        Finally
+            Directory.Delete(lastYear, True)
+            Servers.CloseStart()
+        End Try
+    End Sub
+
     ''' <summary>`End` stops the whole process, so the opening with a DateInit two years back runs in a child
     ''' process (YearChild below) and this test reads what it said and what it left.</summary>
     <Fact>
