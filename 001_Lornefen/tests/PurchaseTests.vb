@@ -150,6 +150,31 @@ Public Class PurchaseTests
         Assert.Equal("BENNANI", f.ClientTextBox.Text)
         Assert.Equal("", f.TAdresseC.Text)
     End Sub
+
+    <Fact>
+    Public Sub ATwoCurrencySlipChosenForCorrectionShowsItsSecondLine()
+        Screens.Counter(euroRate:=10.8, dh:=50000)
+        Sql("update Devise set AchatClientèle = ? where Code = 'GBP'", values:={12.6})
+        Dim f = Screens.OpenPurchase()
+        f.RB2.Checked = True
+        Screens.EnterPurchase(f, "1 Euro", "150", "AB123")
+        Answering(Sub() f.Button1.PerformClick())
+        Screens.EnterPurchase(f, "1 Livre Sterling", "50", "AB123")
+        Answering(Sub() f.Button1.PerformClick())
+        Answering(Sub()
+                      f.Button2.PerformClick()
+                      Pump(300)
+                  End Sub)
+        Dim m = Lornefen.My.MyProject.Forms.FModif
+        Answering(Sub()
+                      Menu().SaisieToolStripMenuItem.PerformClick()
+                      Pump(300)
+                      m.CBA.SelectedItem = "A00001/" & Format(Today, "yy")
+                      Pump(300)
+                  End Sub)
+        Assert.True(m.GroupBox5.Visible, "second line hidden")
+        Assert.Equal("GBP", m.TC2.Text)
+    End Sub
 End Class
 
 ''' <summary>What the tests of the counter's screens share: a counter set up, the menu shown, a purchase
