@@ -44,4 +44,13 @@ Public Class Module1Tests
         Assert.Equal($"{days} {days} {Today.Year}-01-01", Sql("select count(*) || ' ' || sum(Valid = 'N') || ' ' || substr(min(DateJ), 1, 10) from Ejournal"))
         Assert.Equal($"12 12 {Today.Year}", Sql("select count(*) || ' ' || sum(Valid = 'N') || ' ' || min(Annee) from EMensuel"))
     End Sub
+
+    ''' <summary>The year reset makes one journal row a day of the new year, whatever the old journal held.</summary>
+    <Fact>
+    Public Sub SupprimerAfterAnEmptyJournalStillMakesTheYearsDays()
+        FreshDatabases()
+        Sql("delete from Ejournal")
+        Lornefen.Module1.supprimer()
+        Assert.Equal(If(Date.IsLeapYear(Today.Year), 366, 365), CInt(Sql("select count(*) from Ejournal")))
+    End Sub
 End Class

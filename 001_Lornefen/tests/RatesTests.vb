@@ -129,6 +129,24 @@ Public Class RatesTests
         Assert.Contains("A-" & Today.ToString("dd-MM-yy") & "-0000.csv", sent)
     End Sub
 
+    ''' <summary>"Archiver site" run twice on one day sends each purchase once.</summary>
+    <Fact>
+    Public Sub ArchiverSiteTwiceSendsEachPurchaseOnce()
+        FreshDatabases()
+        Lornefen.Module1.connect17()
+        Sql("insert into Achat (DateO, Heure, NumBT, CodeD, Client) values (?, ?, 'A00001/26', 'EUR', 'ALAMI')",
+            values:={Today.ToString("yyyy-MM-dd") & " 00:00:00", Today.ToString("yyyy-MM-dd") & " 09:30:00"})
+        Dim lines As String() = Nothing
+        FtpServing(Sub(dir)
+                       Answering(Sub() Menu().ArchiverSiteToolStripMenuItem.PerformClick())
+                       Answering(Sub() Menu().ArchiverSiteToolStripMenuItem.PerformClick())
+                       lines = File.ReadAllLines(Path.Combine(dir, "A-" & Today.ToString("dd-MM-yy") & "-0000.csv"))
+                   End Sub)
+        Servers.CloseStart()
+        Assert.Single(lines)
+        Assert.Contains("A00001/26", lines(0))
+    End Sub
+
     ''' <summary>FGRT's "Télécharger" (menu GRT) opens FDownload, which fetches the named file of the FTP folder.</summary>
     <Fact>
     Public Sub FDownloadFetchesAFileOfTheFtpFolder()
