@@ -45,6 +45,28 @@ Public Class StatementTests
     End Sub
 
     <Fact>
+    Public Sub LastYearsSlipsOfTheSameMonthStayOutOfTheStatements()
+        FreshDatabases()
+        ' Last year's December (copied in by WindowsApplication1) beside this year's.
+        Dim L As String = (Today.Year - 1) & "-12-0"
+        Sql("insert into Achat (DateO, Ordre, CodeD, Codecedant, MontantAcheté, ContreValDH, Err) values (?, 0, 'EUR', '100', 100, 1085, 0), (?, 0, 'EUR', '100', 400, 4400, 0)",
+            values:={D & "3 00:00:00", L & "3 00:00:00"})
+        Sql("insert into Vente (DateO, Ordre, CodeD, CodeDot, Client, MontantVendu, ContreValDH, Mineur, CND, Err) values (?, 0, 'EUR', '301', 'A', 10, 110, 'N', 1, 0), (?, 0, 'EUR', '301', 'B', 20, 220, 'N', 1, 0)",
+            values:={D & "4 00:00:00", L & "4 00:00:00"})
+        Sql("insert into Banque (DateO, Ordre, CodeD, Client, Pièce, MontantVendu, ContreValDH) values (?, 0, 'EUR', 'ATTIJARIWAFA BANK', 'AWB', 50, 545), (?, 0, 'EUR', 'ATTIJARIWAFA BANK', 'AWB', 70, 763)",
+            values:={D & "7 00:00:00", L & "7 00:00:00"})
+        Answering(Sub()
+                      Menu().BImprimM.PerformClick()
+                      Pump(300)
+                  End Sub, "12")
+        Fm.FMenu.Hide()
+        Assert.Equal("100 1085", Sql("select cast(MAEuro as int) || ' ' || cast(ContValDH as int) from RelMensuelAch where CodeDot = '100'"))
+        Assert.Equal("10 110", Sql("select cast(MAEuro as int) || ' ' || cast(ContValDH as int) from RelMensuelVent where CodeDot = '301'"))
+        Assert.Equal("A", Sql("select group_concat(Nom) from EtatDotation1"))
+        Assert.Equal("7 EUR 50", Sql("select CodeBnk || ' ' || CodeDevise || ' ' || cast(MontantDevise as int) from ReleveBnk"))
+    End Sub
+
+    <Fact>
     Public Sub ThePrintButtonPrintsTheStatementShown()
         FreshDatabases()
         Sql("insert into Achat (DateO, Ordre, CodeD, Codecedant, MontantAcheté, ContreValDH, Err) values (?, 0, 'EUR', '100', 150, 1642.5, 0)", values:={D & "3 00:00:00"})
