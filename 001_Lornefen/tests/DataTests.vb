@@ -34,4 +34,17 @@ Public Class DataTests
         Assert.Equal("4 V00004" & suffix & ",5 V00005" & suffix, Sql("select group_concat(cast(NumBorderau as int) || ' ' || NumBT, ',') from (select * from Vente order by Num)"))
         Assert.Equal("8 5", Sql("select cast(nachat as int) || ' ' || cast(nvente as int) from Nbre"))
     End Sub
+
+    <Fact>
+    Public Sub OrdreBJOnADayWithoutSlipsKeepsTheCounters()
+        FreshDatabases()
+        ' The last purchase (slip 7) and the last sale (slip 4) yesterday.
+        Dim y = Today.AddDays(-1).ToString("yyyy-MM-dd")
+        Sql("insert into Achat (DateO, NumBorderau, NumBT) values (?, 7, 'A00007')", values:={y & " 09:15:00"})
+        Sql("insert into Vente (DateO, NumBorderau, NumBT) values (?, 4, 'V00004')", values:={y & " 10:00:00"})
+        Sql("update Nbre set nachat = 7, nvente = 4")
+        Answering(Sub() Menu().OrdBJToolStripMenuItem.PerformClick())
+        Fm.FMenu.Hide() : Fm.FAchat.Dispose() : Fm.FVente.Dispose()
+        Assert.Equal("7 4", Sql("select cast(nachat as int) || ' ' || cast(nvente as int) from Nbre"))
+    End Sub
 End Class
