@@ -41,15 +41,15 @@ Partial Public Class FRelevM
             tbdev(i) = dtt1.Rows(i).Item("Code")
         Next i
         '' Calcul  achats par devise
-        sql = "select * from Achat where (month(dateO)=?) and Err=false "
+        sql = "select * from Achat where (month(dateO)=?) and (year(dateO)=?) and Err=false "
         ' Devise rows are discarded here; tbdev already holds the codes. Without the clear, Fill
         ' would add these rows to whatever dts1 already held.
         dts1.Clear()
-        ' Only the month is compared, so Achat rows from that month in any year are summed. Rows
-        ' with Err set are left out.
+        ' Only Achat rows of month mm in the year AnFin are summed. Rows with Err set are left out.
         cmd1 = New OleDb.OleDbCommand(sql)
         ' OLE DB binds parameters by position to the ? marker; the name "@mois" plays no part.
         cmd1.Parameters.AddWithValue("@mois", xmois1)
+        cmd1.Parameters.AddWithValue("@an", AnFin)
         dta1 = New OleDb.OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "Achat")
@@ -160,12 +160,13 @@ Partial Public Class FRelevM
                 tbvv(i, var) = 0
             Next i
         Next var
-        sql = "select * from Vente where (month(dateO)=?) and Err=false "
-        ' Same month-only, Err = false filter as for purchases. The clear drops the Achat rows,
+        sql = "select * from Vente where (month(dateO)=?) and (year(dateO)=?) and Err=false "
+        ' Same month, year and Err = false filter as for purchases. The clear drops the Achat rows,
         ' whose totals are already in tbc1.
         dts1.Clear()
         cmd1 = New OleDb.OleDbCommand(sql)
         cmd1.Parameters.AddWithValue("@mois", xmois1)
+        cmd1.Parameters.AddWithValue("@an", AnFin)
         dta1 = New OleDb.OleDbDataAdapter(cmd1)
         cmd1.Connection = cnx
         dta1.Fill(dts1, "Vente")
