@@ -64,6 +64,7 @@ Public Class StatementTests
         Assert.Equal("10 110", Sql("select cast(MAEuro as int) || ' ' || cast(ContValDH as int) from RelMensuelVent where CodeDot = '301'"))
         Assert.Equal("A", Sql("select group_concat(Nom) from EtatDotation1"))
         Assert.Equal("7 EUR 50", Sql("select CodeBnk || ' ' || CodeDevise || ' ' || cast(MontantDevise as int) from ReleveBnk"))
+        Assert.Equal("100 10", Sql("select cast(sum(MTA) as int) || ' ' || cast(sum(MTV) as int) from Recap"))
     End Sub
 
     <Fact>
