@@ -2,13 +2,17 @@ Imports System.Data.OleDb
 Partial Public Class FModifV
     Inherits System.Windows.Forms.Form
 
+    ' Text of TextBox2 before the voucher number is appended.
+    Private libelleTextBox2 As String
+
     ''' <summary>
     ''' Activated fires every time this form regains focus, not only when it first opens, so
     ''' everything below runs again on each return.
     ''' </summary>
     Private Sub FVente_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
-        TextBox2.Text = TextBox2.Text + ": " & numbon
+        If libelleTextBox2 Is Nothing Then libelleTextBox2 = TextBox2.Text
+        TextBox2.Text = libelleTextBox2 + ": " & numbon
         TDate.Text = Now
 
         Me.DeviseTableAdapter.Fill(Me.ChangeGDataSet.devise)
