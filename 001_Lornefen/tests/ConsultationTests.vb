@@ -72,6 +72,21 @@ Public Class ConsultationTests
     End Sub
 
     <Fact>
+    Public Sub ImprimerListsTheChosenMonthsSalesOfThisYearOnly()
+        For Each d In {Today, Today.AddYears(-1)}
+            Sql("insert into Vente (DateO, Heure, Ordre, CodeD, Client, MontantVendu, ContreValDH, Err) values (?, ?, 0, 'EUR', 'A', 1, 10.85, 0)",
+                values:={d.ToString("yyyy-MM-dd 00:00:00"), d.ToString("yyyy-MM-dd 08:00:00")})
+        Next
+        Menu().Button1.PerformClick()
+        Pump(500)
+        Dim f = Lornefen.My.MyProject.Forms.FConsV
+        CType(f.GroupBox1.Controls("RB" & Today.Month), RadioButton).Checked = True
+        f.Button3.PerformClick()
+        Pump(500)
+        Assert.Equal(1L, Sql("select count(*) from tmpvente where ContreValDH is not null"))
+    End Sub
+
+    <Fact>
     Public Sub ImprimerAgainAfterTheListKeepsTheChosenMonth()
         Dim may = New Date(Today.Year, 5, 15)
         Sql("insert into Vente (DateO, Heure, Ordre, CodeD, Client, MontantVendu, ContreValDH, Err) values (?, ?, 0, 'EUR', 'A', 1, 10.85, 0)",
