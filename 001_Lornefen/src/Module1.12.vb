@@ -161,9 +161,9 @@ Partial Module Module1
 
         On Error Resume Next
         Dim cj As System.IO.StreamWriter
-        ' The writer opens in append mode, so each run on the same day adds its lines after those
+        ' The writer opens in overwrite mode, so exporting the same day again replaces the lines
         ' already in the file.
-        cj = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & ch10, True)
+        cj = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & ch10, False)
         xx = ""
         'Monter les enregs
         If nb1 > 0 Then
@@ -219,8 +219,8 @@ Partial Module Module1
         'Ouverture du journal et remplissage
 
         Dim cj As System.IO.StreamWriter
-        ' Append mode here too, so a second run for the same month repeats the rows in the file.
-        cj = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & ch10, True)
+        ' Overwrite mode here too, so a second run for the same month replaces the rows in the file.
+        cj = My.Computer.FileSystem.OpenTextFileWriter(Application.StartupPath & "\" & ch10, False)
         xx = ""
         'Monter les enregs
         If nb1 > 0 Then
