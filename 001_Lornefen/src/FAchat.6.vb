@@ -36,14 +36,13 @@ Partial Public Class FAchat
         End If
 
         xCIN = TIdentifiant.Text
-        ' totD is tested before the current purchase is added to it at the next statement. An
-        ' identity number is demanded when this purchase reaches 100000 DH or when earlier
-        ' purchases already exceed 100000 DH.
+        ' totD is tested before the current purchase is added to it, once the purchase is stored
+        ' further down. An identity number is demanded when this purchase reaches 100000 DH or
+        ' when earlier purchases already exceed 100000 DH.
         If (xcontrvalDH >= 100000 Or totD > 100000) And xnbre = 0 And xCIN = "" Then
             MsgBox("Corriger Pièce d'identité  !! ")
             Exit Sub
         End If
-        totD = totD + xcontrvalDH
 
         ' xordre here still holds the value from before this click. It is reloaded from the devise
         ' table only further down.
@@ -131,52 +130,6 @@ Partial Public Class FAchat
             ' 10.5, an entry of 21.1 is refused.
             If Val(CoursAppliquéTextBox.Text) > 2 * xcours Then MsgBox("Corriger le cours !!") : Exit Sub
 
-            dts1.Clear()
-
-            sql = "select * from Devise"
-            cmd1 = New OleDb.OleDbCommand(sql)
-            dta1 = New OleDb.OleDbDataAdapter(cmd1)
-            cmd1.Connection = cnx
-            dta1.Fill(dts1, "Devise")
-            dtt1 = dts1.Tables("Devise")
-            xcours1 = Val(CoursAppliquéTextBox.Text)
-            nb2 = dtt1.Rows.Count
-
-            For j = 0 To nb2 - 1
-                If dtt1.Rows(j).Item("Code") = xcodeD Then
-                    dtt1.Rows(j).Item("AchatJ") = dtt1.Rows(j).Item("AchatJ") + xmontantAch
-                    dtt1.Rows(j).Item("Caisse") = dtt1.Rows(j).Item("Caisse") + xmontantAch
-                    dtt1.Rows(j).Item("AchatInter") = dtt1.Rows(j).Item("AchatInter") + xmontantAch
-                    dtt1.Rows(j).Item("VenteInter") = dtt1.Rows(j).Item("VenteInter") + Val(ContreValDHTextBox.Text)
-                    ' The stored buying rate is replaced by the applied one, so the next
-                    ' purchase's rate check compares against this rate.
-                    If dtt1.Rows(j).Item("AchatClientèle") <> xcours1 Then dtt1.Rows(j).Item("AchatClientèle") = xcours1
-                    ' After these two steps xcoursMoy is the highest of the stored rate, the
-                    ' applied rate and the row's rate.
-                    If xcoursMoy < xcours1 Then xcoursMoy = xcours1
-                    If xcoursMoy < dtt1.Rows(j).Item("AchatClientèle") Then xcoursMoy = dtt1.Rows(j).Item("AchatClientèle")
-                End If
-            Next
-            ' The DH counter-value leaves the general cash and the drawer of the current cashier.
-            ' The user "Caissier1" uses Caisse1, and every other user uses Caisse2.
-            For j = 0 To nb2 - 1
-                If dtt1.Rows(j).Item("Code") = "DH" Then
-                    dtt1.Rows(j).Item("Caisse") = dtt1.Rows(j).Item("Caisse") - Val(ContreValDHTextBox.Text)
-                    If xutilis = "Caissier1" Then
-                        dtt1.Rows(j).Item("Caisse1") = dtt1.Rows(j).Item("Caisse1") - Val(ContreValDHTextBox.Text)
-                    Else
-                        dtt1.Rows(j).Item("Caisse2") = dtt1.Rows(j).Item("Caisse2") - Val(ContreValDHTextBox.Text)
-                    End If
-                    CaisseU1 = dtt1.Rows(j).Item("Caisse1")
-                    CaisseU2 = dtt1.Rows(j).Item("Caisse2")
-                End If
-            Next
-
-
-            ' The command builder derives the update command from the "select * from Devise"
-            ' query. Update then writes every modified currency row.
-            cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
-            dta1.Update(dts1, "Devise")
             sql = "select * from Nbre"
             cmd1 = New OleDb.OleDbCommand(sql)
             dta1 = New OleDb.OleDbDataAdapter(cmd1)
@@ -190,13 +143,13 @@ Partial Public Class FAchat
             numbon = numbon + 1
             dts1.Clear()
             ' NumBT is "A", then the number padded to five digits, "/" and the last two digits of
-            ' the year. For example, 42 gives "A00042/" plus those two digits. From 100000 on, no
-            ' line matches and NumBT keeps its previous value.
+            ' the year. For example, 42 gives "A00042/" plus those two digits. From 10000 on, the
+            ' number is written without padding.
             If numbon < 10 Then NumBT = "A0000" & numbon & "/" & Mid(Year(Today), 3, 2)
             If numbon >= 10 And numbon < 100 Then NumBT = "A000" & numbon & "/" & Mid(Year(Today), 3, 2)
             If numbon >= 100 And numbon < 1000 Then NumBT = "A00" & numbon & "/" & Mid(Year(Today), 3, 2)
             If numbon >= 1000 And numbon < 10000 Then NumBT = "A0" & numbon & "/" & Mid(Year(Today), 3, 2)
-            If numbon >= 10000 And numbon < 100000 Then NumBT = "A" & numbon & "/" & Mid(Year(Today), 3, 2)
+            If numbon >= 10000 Then NumBT = "A" & numbon & "/" & Mid(Year(Today), 3, 2)
 
 
             sql = "select * from tmpachat"
@@ -309,11 +262,66 @@ Partial Public Class FAchat
             dtr1.Item("MontantAcheté") = Val(MontantAchetéTextBox.Text)
             dtr1.Item("CoursAppliqué") = Val(CoursAppliquéTextBox.Text)
             dtr1.Item("ContreValDH") = Val(ContreValDHTextBox.Text)
-            ' The general cash total grows by the DH counter-value of this purchase.
-            CaisseGen = CaisseGen + Val(ContreValDHTextBox.Text)
             dts1.Tables("Achat").Rows.Add(dtr1)
             cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
+            ' Only a failed save of the purchase stops here: the tills, the counter and the client
+            ' are written below, once the purchase is stored.
+            Err.Clear()
             dta1.Update(dts1, "Achat")
+            If Err.Number <> 0 Then
+                MsgBox("Opération non enregistrée !!")
+                Button1.Enabled = True
+                Exit Sub
+            End If
+            totD = totD + xcontrvalDH
+            ' The general cash total grows by the DH counter-value of this purchase.
+            CaisseGen = CaisseGen + Val(ContreValDHTextBox.Text)
+            dts1.Clear()
+
+            sql = "select * from Devise"
+            cmd1 = New OleDb.OleDbCommand(sql)
+            dta1 = New OleDb.OleDbDataAdapter(cmd1)
+            cmd1.Connection = cnx
+            dta1.Fill(dts1, "Devise")
+            dtt1 = dts1.Tables("Devise")
+            xcours1 = Val(CoursAppliquéTextBox.Text)
+            nb2 = dtt1.Rows.Count
+
+            For j = 0 To nb2 - 1
+                If dtt1.Rows(j).Item("Code") = xcodeD Then
+                    dtt1.Rows(j).Item("AchatJ") = dtt1.Rows(j).Item("AchatJ") + xmontantAch
+                    dtt1.Rows(j).Item("Caisse") = dtt1.Rows(j).Item("Caisse") + xmontantAch
+                    dtt1.Rows(j).Item("AchatInter") = dtt1.Rows(j).Item("AchatInter") + xmontantAch
+                    dtt1.Rows(j).Item("VenteInter") = dtt1.Rows(j).Item("VenteInter") + Val(ContreValDHTextBox.Text)
+                    ' The stored buying rate is replaced by the applied one, so the next
+                    ' purchase's rate check compares against this rate.
+                    If dtt1.Rows(j).Item("AchatClientèle") <> xcours1 Then dtt1.Rows(j).Item("AchatClientèle") = xcours1
+                    ' After these two steps xcoursMoy is the highest of the stored rate, the
+                    ' applied rate and the row's rate.
+                    If xcoursMoy < xcours1 Then xcoursMoy = xcours1
+                    If xcoursMoy < dtt1.Rows(j).Item("AchatClientèle") Then xcoursMoy = dtt1.Rows(j).Item("AchatClientèle")
+                End If
+            Next
+            ' The DH counter-value leaves the general cash and the drawer of the current cashier.
+            ' The user "Caissier1" uses Caisse1, and every other user uses Caisse2.
+            For j = 0 To nb2 - 1
+                If dtt1.Rows(j).Item("Code") = "DH" Then
+                    dtt1.Rows(j).Item("Caisse") = dtt1.Rows(j).Item("Caisse") - Val(ContreValDHTextBox.Text)
+                    If xutilis = "Caissier1" Then
+                        dtt1.Rows(j).Item("Caisse1") = dtt1.Rows(j).Item("Caisse1") - Val(ContreValDHTextBox.Text)
+                    Else
+                        dtt1.Rows(j).Item("Caisse2") = dtt1.Rows(j).Item("Caisse2") - Val(ContreValDHTextBox.Text)
+                    End If
+                    CaisseU1 = dtt1.Rows(j).Item("Caisse1")
+                    CaisseU2 = dtt1.Rows(j).Item("Caisse2")
+                End If
+            Next
+
+
+            ' The command builder derives the update command from the "select * from Devise"
+            ' query. Update then writes every modified currency row.
+            cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
+            dta1.Update(dts1, "Devise")
 
             AchatDataGridView.DataSource = ""
             AchatDataGridView.Refresh()
@@ -351,7 +359,8 @@ Partial Public Class FAchat
             AchB22()
             xCIN = TIdentifiant.Text
             ' Clients are matched on the trimmed CNI. An unknown CNI adds a client row with the DH
-            ' counter-value, and a known one only has its passport number refreshed.
+            ' counter-value, and a known one only has its passport number refreshed, when one is
+            ' entered.
             If xCIN <> "" Then
                 trouve = False
                 dts1.Clear()
@@ -378,7 +387,7 @@ Partial Public Class FAchat
                     dta1.Update(dts1, "client")
 
                 Else
-                    dtt1.Rows(0).Item("Passport") = PièceTextBox.Text
+                    If PièceTextBox.Text <> "" Then dtt1.Rows(0).Item("Passport") = PièceTextBox.Text
                     cmdb1 = New OleDb.OleDbCommandBuilder(dta1)
                     dta1.Update(dts1, "client")
                 End If
