@@ -23,18 +23,19 @@ Partial Public Class FAchat
         processStartInfo1 = Nothing
     End Sub
     ''' <summary>
-    ''' Renumbers today's purchase slips in row order, writes them back, then records the last
-    ''' number used in Nbre.
+    ''' Renumbers today's purchase slips in the order they were made, writes them back, then records
+    ''' the last number used in Nbre. With no purchase today, nothing is renumbered and the stored
+    ''' counter is left as is.
     ''' </summary>
     Sub verifO()
 
-        On Error Resume Next
+        On Error GoTo ErrVerif
 
         xdat1 = Today
 
         ' Only the date part of DateO is compared, so every purchase made today matches whatever
         ' its time.
-        sql = "select * from Achat where datevalue(DateO)= '" & CDate(Format(xdat1, "dd/MM/yyyy")) & "'"
+        sql = "select * from Achat where datevalue(DateO)= '" & CDate(Format(xdat1, "dd/MM/yyyy")) & "' order by heure"
 
         dts.Clear()
 
@@ -51,6 +52,7 @@ Partial Public Class FAchat
         dtt = dts.Tables("Achat")
 
         Dim nb1 As Object = dtt.Rows.Count
+        If nb1 = 0 Then Exit Sub
 
         ' Numbering restarts from the first row's stored number, so today's rows become
         ' consecutive. For example, if the first row holds 37 and there are three rows, they get
@@ -62,8 +64,8 @@ Partial Public Class FAchat
             dtt.Rows(n)("NumBorderau") = numbon
 
             ' The slip label is "A", the number padded to five digits, "/" and the last two digits
-            ' of the current year. For example, 42 gives A00042 followed by the year suffix. A
-            ' number of 100000 or more matches no branch, so NumBT keeps its previous value.
+            ' of the current year. For example, 42 gives A00042 followed by the year suffix. From
+            ' 10000 up, the number is written without padding.
             If numbon < 10 Then
                 NumBT = "A0000" & numbon & "/" & Mid(CStr(Year(Today)), 3, 2)
             End If
@@ -76,7 +78,7 @@ Partial Public Class FAchat
             If numbon >= 1000 And numbon < 10000 Then
                 NumBT = "A0" & numbon & "/" & Mid(CStr(Year(Today)), 3, 2)
             End If
-            If numbon >= 10000 And numbon < 100000 Then
+            If numbon >= 10000 Then
                 NumBT = "A" & numbon & "/" & Mid(CStr(Year(Today)), 3, 2)
             End If
 
@@ -118,6 +120,9 @@ Partial Public Class FAchat
         dta1.Update(dts1, "Nbre")
 
         dts1.Clear()
+        Exit Sub
+ErrVerif:
+        MsgBox(Err.Description)
     End Sub
     ''' <summary>
     ''' Prepares a new purchase with the next slip number and clears the customer fields.
@@ -181,7 +186,7 @@ Partial Public Class FAchat
             If numbon >= 1000 And numbon < 10000 Then
                 NumBT = "A0" & numbon & "/" & Mid(CStr(Year(Today)), 3, 2)
             End If
-            If numbon >= 10000 And numbon < 100000 Then
+            If numbon >= 10000 Then
                 NumBT = "A" & numbon & "/" & Mid(CStr(Year(Today)), 3, 2)
             End If
 
