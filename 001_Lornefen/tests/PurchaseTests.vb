@@ -137,6 +137,33 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub AKnownClientServedWithoutPassportInOneCurrencyKeepsTheStoredOne()
+        Screens.Counter(euroRate:=10.8, dh:=50000)
+        Sql("insert into Client (Nom, CNI, Passport) values ('ALAMI', 'AB123', 'P1234')")
+        Dim f = Screens.OpenPurchase()
+        Screens.EnterPurchase(f, "1 Euro", "150", "AB123")
+        Answering(Sub()
+                      f.Button1.PerformClick()
+                      Pump(300)
+                  End Sub)
+        Assert.Equal(1L, Sql("select count(*) from Achat"))
+        Assert.Equal("P1234", Sql("select Passport from Client where CNI = 'AB123'"))
+    End Sub
+
+    <Fact>
+    Public Sub ThePurchaseAfterSlip99999IsNumberedA100000()
+        Screens.Counter(euroRate:=10.8, dh:=50000)
+        Sql("update Nbre set nachat = 99999")
+        Dim f = Screens.OpenPurchase()
+        Screens.EnterPurchase(f, "1 Euro", "200", "AB123")
+        Answering(Sub()
+                      f.Button1.PerformClick()
+                      Pump(300)
+                  End Sub)
+        Assert.Equal("A100000/" & Format(Today, "yy"), Sql("select NumBT from Achat"))
+    End Sub
+
+    <Fact>
     Public Sub AClientWithNoAddressDoesNotTakeThePreviousClientsAddress()
         Screens.Counter(euroRate:=10.8, dh:=50000)
         Sql("insert into Client (Nom, CNI, Passport, Adresse) values ('ALAMI', 'AB123', 'P1', 'RABAT'), ('BENNANI', 'CD456', 'P2', NULL)")
