@@ -76,11 +76,7 @@ Partial Public Class FAchat
     ''' Without Unicode or Auto, Declare marshals strings as ANSI, which matches the ShellExecuteA
     ''' entry point. Switching to the wide entry point would need the Unicode modifier as well.
     ''' </summary>
-    Private Declare Function ShellExecuteNative Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As IntPtr, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As IntPtr
-
-    Public Shared Function ShellExecute(ByVal hWnd As Long, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Long) As Long
-        Return ShellExecuteNative(New IntPtr(hWnd), lpOperation, lpFile, lpParameters, lpDirectory, CInt(nShowCmd)).ToInt64()
-    End Function
+    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As IntPtr, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As IntPtr
 
 #Region " BitBlt "
     ''' <summary>
