@@ -69,7 +69,6 @@ Partial Public Class FInitier
             Next offset
 
             requestStream.Close()
-            requestStream.Dispose()
             End Using
             ValEnvoi = True
 

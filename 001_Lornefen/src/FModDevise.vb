@@ -528,11 +528,7 @@ GestionErreur:
 
                 If aspect > rapport Then
                     height1 = Hauteur
-                    If width1 > imageOrig.Height Then
-                        width1 = height1 * rapport
-                    Else
-                        width1 = height1 * rapport
-                    End If
+                    width1 = height1 * rapport
                 Else
                     ' For a 400 x 300 image, rapport is 1.333, so width becomes 160 and height 160
                     ' / 1.333 = 120.

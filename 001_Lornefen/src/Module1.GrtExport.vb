@@ -121,7 +121,6 @@ Partial Module Module1
             Using strFtpStream As IO.Stream = request.GetRequestStream()
                 strFtpStream.Write(bFille, 0, bFille.Length)
                 strFtpStream.Close()
-                strFtpStream.Dispose()
             End Using
             repons = True
 
@@ -191,7 +190,6 @@ Partial Module Module1
             Using strFtpStream As IO.Stream = request.GetRequestStream()
                 strFtpStream.Write(bFille, 0, bFille.Length)
                 strFtpStream.Close()
-                strFtpStream.Dispose()
             End Using
 
         Catch ex As Exception
@@ -257,7 +255,6 @@ Partial Module Module1
             Using strFtpStream As IO.Stream = request.GetRequestStream()
                 strFtpStream.Write(bFille, 0, bFille.Length)
                 strFtpStream.Close()
-                strFtpStream.Dispose()
             End Using
 
         Catch ex As Exception
