@@ -5,7 +5,7 @@ Public Class FDefaut
     ''' reopened from the menu. Defaut needs at least one row, or Rows(0) throws. A null field also
     ''' throws when assigned to Text.
     ''' </summary>
-    Private Sub FDefaut_Activated(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+    Private Sub FDefaut_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then Exit Sub
         sql = "select * from Defaut "
         cmd2 = New OleDb.OleDbCommand(sql)
