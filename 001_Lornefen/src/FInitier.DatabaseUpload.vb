@@ -60,7 +60,7 @@ Partial Public Class FInitier
             fichG = "Bureaux.mdb"
             FTP = Net.FtpWebRequest.Create(New Uri("ftp://ftp.example/Httpdocs/App_Data/" & fichG))                       'Adresse FTP
 
-            FTP.Credentials = New Net.NetworkCredential("<FTP_USER>", "<FTP_PASSWORD>") 'Logon/Password
+            FTP.Credentials = New Net.NetworkCredential(My.Settings.FtpUtilisateurMdb, My.Settings.FtpMotPasseMdb) 'Logon/Password
             FTP.Method = Net.WebRequestMethods.Ftp.UploadFile
             FTP.UseBinary = True
             'Connexion/Déconnexion automatique / Connexion Passives / Ne pas utiliser avec UploadStreamRequest
@@ -119,7 +119,7 @@ Partial Public Class FInitier
         Dim listdir As Net.FtpWebRequest
         listdir = Net.WebRequest.Create("203.0.113.10/")
         prox.Address = New Uri("203.0.113.10/")
-        prox.Credentials = New NetworkCredential("<PROXY_USER>", "<PROXY_PASSWORD>")
+        prox.Credentials = New NetworkCredential(My.Settings.ProxyUtilisateur, My.Settings.ProxyMotPasse)
         listdir.Proxy = prox
 
         Dim srListfile As Net.FtpWebResponse
