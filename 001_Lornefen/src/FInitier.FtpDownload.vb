@@ -85,14 +85,14 @@ Partial Public Class FInitier
         ' Create a new WebClient object
         Dim client As New Net.WebClient()
 
-        client.Credentials = New System.Net.NetworkCredential("utilisateur2", "<FTP_PASSWORD_2>")
+        client.Credentials = New System.Net.NetworkCredential(My.Settings.FtpUtilisateur2, My.Settings.FtpMotPasse2)
         ' Make the FTP request and file transfer here - note that the FTP path needs to be correct
         data = client.DownloadData("ftp://203.0.113.10/" & "A-07-09-21-11-00482-0000-0480-13.csv")
         Try
 
             ' Create a file stream to your destination and open the file.
             Dim vFichier As System.IO.FileStream
-            vFichier = System.IO.File.Create("utilisateur2", CInt("<FTP_PASSWORD_2>"))
+            vFichier = System.IO.File.Create(My.Settings.FtpUtilisateur2, CInt(My.Settings.FtpMotPasse2))
 
             ' Now write the data from the server to the destination and save the file.
             vFichier.Write(data, 0, data.Length)
@@ -115,7 +115,7 @@ Partial Public Class FInitier
         ' Request object with request url.  
         Dim request As FtpWebRequest = DirectCast(WebRequest.Create(SourcePath), FtpWebRequest)
         ' Pass the credentials.  
-        request.Credentials = New NetworkCredential("utilisateur2", "<FTP_PASSWORD_2>")
+        request.Credentials = New NetworkCredential(My.Settings.FtpUtilisateur2, My.Settings.FtpMotPasse2)
         'Affecte l'indice KeepAlive à False pour ne pas laisser 
         'la connexion ftp inactive indéfiniment au delà du timeout (60000=1 min)
         request.KeepAlive = False
