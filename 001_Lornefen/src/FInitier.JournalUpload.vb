@@ -110,7 +110,7 @@ Partial Public Class FInitier
         Client.UploadFileAsync(New Uri(xURL), fich3)
 
         Dim request1 = CType(WebRequest.Create(xURL & fich3), FtpWebRequest)
-        request1.Credentials = New NetworkCredential("<ftp-user>", "<ftp-password>")
+        request1.Credentials = New NetworkCredential(My.Settings.FtpUtilisateurGrt, My.Settings.FtpMotPasseGrt)
 
         request1.Method = "STOR"
         Dim xarr As Byte()

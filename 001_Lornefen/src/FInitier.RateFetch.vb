@@ -325,7 +325,7 @@ Partial Public Class FInitier
 
         Dim request As System.Net.FtpWebRequest = CType(System.Net.WebRequest.Create("ftp://203.0.113.10/Httpdocs/G19"), System.Net.FtpWebRequest)
 
-        request.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
+        request.Credentials = New System.Net.NetworkCredential(My.Settings.FtpUtilisateurGrt, My.Settings.FtpMotPasseGrt)
 
 
         request.Method = System.Net.WebRequestMethods.Ftp.DownloadFile
