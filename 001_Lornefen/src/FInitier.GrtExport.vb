@@ -158,6 +158,7 @@ Partial Public Class FInitier
         ' append-mode writers start from empty files.
         If xx <> "" Then Kill(Application.StartupPath & "\*.csv")
         If i > 0 Then
+            ValEnvoi = True
             For j As Integer = 1 To i
                 ' After the loop, xdat1 is the first collected day and xdat2 the last, which the
                 ' messages show as a range.
@@ -165,8 +166,9 @@ Partial Public Class FInitier
                 JourCSV(xdat2) : EnvoiFGrt(fich10)
             Next j
         End If
-        If i = 1 Then MsgBox("Journal du: " & xdat1 & "  Envoyé avec succé !")
-        If i > 1 Then MsgBox("Journal du: " & xdat1 & " au: " & xdat2 & "  Envoyés avec succé !")
+        If i = 1 And ValEnvoi Then MsgBox("Journal du: " & xdat1 & "  Envoyé avec succé !")
+        If i > 1 And ValEnvoi Then MsgBox("Journal du: " & xdat1 & " au: " & xdat2 & "  Envoyés avec succé !")
+        If i > 0 And Not ValEnvoi Then MsgBox("Erreur d'envoi!")
         finEv()
         FMenu.Show() : Me.Hide() : Timer1.Stop()
         FMenu.Activate()

@@ -74,6 +74,7 @@ Partial Public Class FInitier
         bak = Dir(Application.StartupPath & "\*.csv")
         If bak <> "" Then Kill(Application.StartupPath & "\*.csv")
         If kk > 0 Then
+            ValEnvoi = True
             ' xdat1 ends as the first collected date and xdat2 as the last, for the message below.
             For mm = 1 To kk
                 xdat1 = tab1(1)
@@ -83,12 +84,13 @@ Partial Public Class FInitier
             Next
         End If
         ' With kk = 0, no message is shown.
-        If kk = 1 Then
+        If kk = 1 And ValEnvoi Then
             MsgBox("Journal du: " & xdat1 & "  Envoyé avec succé !")
         End If
-        If kk > 1 Then
+        If kk > 1 And ValEnvoi Then
             MsgBox("Journal du: " & xdat1 & " au: " & xdat2 & "  Envoyés avec succé !")
         End If
+        If kk > 0 And Not ValEnvoi Then MsgBox("Erreur d'envoi!")
         nActiv = 1
         pass = 1
     End Sub
@@ -117,8 +119,8 @@ Partial Public Class FInitier
         xarr = IO.File.ReadAllBytes(fich3)
         ' taille is the file size in bytes, for example 2048 for a 2 KB file.
         taille = xarr.Length
-        ' Only errors from here on jump to fin, which returns without notice. A ReadAllBytes error
-        ' reaches the caller.
+        ' Only errors from here on jump to fin, which sets ValEnvoi to False for the caller. A
+        ' ReadAllBytes error reaches the caller.
         On Error GoTo fin
         Dim ress = request1.GetRequestStream()
         ress.Write(xarr, 0, xarr.Length)
@@ -126,6 +128,7 @@ Partial Public Class FInitier
         request1.GetResponse().Close()
         Exit Sub
 fin:
+        ValEnvoi = False
     End Sub
 
     Private Sub client_ProgressChanged(ByVal sender As Object, ByVal e As System.Net.UploadProgressChangedEventArgs)
