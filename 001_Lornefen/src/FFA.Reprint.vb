@@ -94,9 +94,8 @@ Partial Public Class FFA
         dta1.Fill(dts1, "Achat")
         dtt1 = dts1.Tables("Achat")
         nb = dtt1.Rows.Count
-        ' nb3 is the count left by the last slip lookup in Button3_Click, not the count read just
-        ' above.
-        For i = 0 To nb3 - 1
+        ' dtt holds the slip's lines as Button1 saved them to tmpachat.
+        For i = 0 To dtt.Rows.Count - 1
             dtr1 = dts1.Tables("Achat").NewRow
             ' Columns 1 to 39 are copied by position, so Achat and tmpachat must share that column
             ' order. Column 0 is never set here.
