@@ -192,7 +192,7 @@ Partial Public Class FFA
             NumBT = "A" & numbon & "/" & Mid(CStr(Year(Today)), 3, 2)
         End If
 
-        FMenu.tmpA()
+        If xnbre = 0 Then FMenu.tmpA()
 
         sql = "select * from tmpachat"
         cmd = New OleDb.OleDbCommand(sql)
