@@ -202,6 +202,28 @@ Public Class PurchaseTests
         Assert.True(m.GroupBox5.Visible, "second line hidden")
         Assert.Equal("GBP", m.TC2.Text)
     End Sub
+
+    <Fact>
+    Public Sub AnFFASlipSavedAfterAnUnknownSlipWasAskedForKeepsItsLine()
+        Dim f = OpenFFAForSeveralCurrencies()
+        f.CDevise.SelectedItem = "1 Euro"
+        f.MontantAchetéTextBox.Text = "150"
+        Answering(Sub() f.Button1.PerformClick())
+        Answering(Sub() f.Button3.PerformClick(), "77")
+        Answering(Sub() f.Button2.PerformClick())
+        Assert.Equal(150.0, Sql("select MontantAcheté from Achat"))
+    End Sub
+
+    ''' <summary>FFA, the other purchase screen, shown over the menu on a fresh counter, "Plusieurs Devises" chosen.</summary>
+    Private Shared Function OpenFFAForSeveralCurrencies() As Lornefen.FFA
+        Screens.Counter(euroRate:=10.8, dh:=50000)
+        Menu()
+        Dim f = Lornefen.My.MyProject.Forms.FFA
+        f.Show()
+        Pump(400)
+        f.RB2.Checked = True
+        Return f
+    End Function
 End Class
 
 ''' <summary>What the tests of the counter's screens share: a counter set up, the menu shown, a purchase
