@@ -204,6 +204,18 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub ATwoCurrencySlipInFFASavesBothLines()
+        Dim f = OpenFFAForSeveralCurrencies()
+        For Each line In {"1 Euro|150", "1 Livre Sterling|50"}
+            f.CDevise.SelectedItem = line.Split("|"c)(0)
+            f.MontantAchetéTextBox.Text = line.Split("|"c)(1)
+            Answering(Sub() f.Button1.PerformClick())
+        Next
+        Answering(Sub() f.Button2.PerformClick())
+        Assert.Equal(2L, Sql("select count(*) from Achat"))
+    End Sub
+
+    <Fact>
     Public Sub AnFFASlipSavedAfterAnUnknownSlipWasAskedForKeepsItsLine()
         Dim f = OpenFFAForSeveralCurrencies()
         f.CDevise.SelectedItem = "1 Euro"
