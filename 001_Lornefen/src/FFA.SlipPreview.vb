@@ -230,7 +230,12 @@ Partial Public Class FFA
 
         Dim entry As HtmlElement
         Dim Zm As String
-        entry = WebBrowser1.Document.GetElementsByTagName("data-test")("EUR/MAD - Euro Dirham marocain")
+        For Each el As HtmlElement In WebBrowser1.Document.All
+            If el.GetAttribute("data-test") = "EUR/MAD - Euro Dirham marocain" Then
+                entry = el
+                Exit For
+            End If
+        Next
 
         Zm = entry.InnerText
 
