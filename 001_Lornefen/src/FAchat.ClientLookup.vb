@@ -96,7 +96,13 @@ Partial Public Class FAchat
 
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Dim VariableEuro As System.Windows.Forms.HtmlElement = WebBrowser1.Document.GetElementsByTagName("data-test")("EUR/MAD - Euro Dirham marocain")
+        Dim VariableEuro As System.Windows.Forms.HtmlElement = Nothing
+        For Each el As System.Windows.Forms.HtmlElement In WebBrowser1.Document.All
+            If el.GetAttribute("data-test") = "EUR/MAD - Euro Dirham marocain" Then
+                VariableEuro = el
+                Exit For
+            End If
+        Next
         Dim element As String
         Dim tst As String = VariableEuro.InnerText
         Dim x As String = "instrument-price-last"
