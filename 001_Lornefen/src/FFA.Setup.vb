@@ -160,7 +160,7 @@ Partial Public Class FFA
         ContreValDHTextBox.Text = Val(MontantAchetéTextBox.Text) * Val(CoursAppliquéTextBox.Text)
     End Sub
     Sub connexion()
-        Dim wb As WebBrowser
+        Dim wb As New WebBrowser
         Dim inputBuyCurr
 
         wb.Visible = False
