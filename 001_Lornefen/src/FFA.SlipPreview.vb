@@ -245,14 +245,16 @@ Partial Public Class FFA
         te = TextBox2.Text
         ' The body runs at most once because of Exit For, and not at all on empty text.
         For j = 0 To Len(te) - 1
-            ' InStr gives a 1-based position, or 0 when the marker is absent, in which case Mid
-            ' raises an error.
+            ' InStr gives a 1-based position, or 0 when the marker is absent, in which case
+            ' nothing is shown.
             yy = InStr(te, u)
-            zz = Mid(te, yy, 30)
-            ' The marker is 21 characters long, so characters 24 to 30 of the slice are the 7
-            ' characters that follow the marker and two more characters.
-            zz = Mid(zz, 24, 7)
-            MsgBox(zz)
+            If yy > 0 Then
+                zz = Mid(te, yy, 30)
+                ' The marker is 21 characters long, so characters 24 to 30 of the slice are the 7
+                ' characters that follow the marker and two more characters.
+                zz = Mid(zz, 24, 7)
+                MsgBox(zz)
+            End If
             Exit For
         Next j
 
