@@ -38,10 +38,6 @@ Partial Public Class FModifV
             Exit Sub
         End If
 
-        ' This is added before the denomination checks, so returning from any of them keeps the
-        ' addition.
-        totD = totD + xcontrvalDH
-
         ' Denomination rules by currency order. Order 7 needs a multiple of 10, orders 6 and 8 a
         ' multiple of 50, order 14 a multiple of 1000 (tested on xsomme), and orders 0, 2, 3, 4
         ' and 11 a multiple of 5. Example: 125 passes for order 2 but fails for order 6.
@@ -71,6 +67,10 @@ Partial Public Class FModifV
             rep = MsgBox("Corriger la somme !!", MsgBoxStyle.Exclamation, "Confirmation")
             Exit Sub
         End If
+
+        ' Added once the amount has passed the denomination checks, so a refused attempt is not
+        ' counted again on the retry.
+        totD = totD + xcontrvalDH
 
         ' Later tests override earlier ones. If no sub-option is checked, a resident keeps code
         ' "MR" and "Dotation Touristique".
