@@ -114,4 +114,32 @@ Public Class SaleTests
         v.TCNI.Text = "AB123"
         v.MontantVenduTextBox.Text = amount
     End Sub
+
+    <Fact>
+    Public Sub TwoRefusedAmountsInFModifVDoNotCallForAnIdentityOnTheRetry()
+        Screens.TillWith200Euros()
+        Dim v = OpenSale()
+        EnterSale(v, "100")
+        v.TCNI.Text = "AB"
+        Answering(Sub() v.Button1.PerformClick())
+        Dim c = Lornefen.My.MyProject.Forms.FModifV
+        Answering(Sub()
+                      Menu().SaisieToolStripMenuItem1.PerformClick()
+                      Pump(300)
+                      Lornefen.My.MyProject.Forms.FModif.CBV.SelectedItem = "V00001/" & Format(Today, "yy")
+                      Lornefen.My.MyProject.Forms.FModif.Button2.PerformClick()
+                      Pump(300)
+                  End Sub)
+        c.CDevise.SelectedItem = "1 Euro"
+        ' 5001 euros (54760.95 DH) is not a multiple of 5: refused twice, then 50 euros.
+        For Each amount In {"5001", "5001", "50"}
+            c.MontantVenduTextBox.Text = amount
+            Answering(Sub()
+                          c.Button1.PerformClick()
+                          Pump(300)
+                      End Sub)
+        Next
+        Assert.DoesNotContain("Corriger Pièce d'identité  !! ", Said)
+        Assert.Equal(50.0, Sql("select MontantVendu from Vente"))
+    End Sub
 End Class
