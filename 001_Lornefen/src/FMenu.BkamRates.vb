@@ -28,9 +28,9 @@ Partial Public Class FMenu
         If dtt1.Rows(0).Item("DateO") <> chr Then
             bcp()
             app = CreateObject("Excel.Application")
-            ' From here on, any failing Excel call is skipped silently. A sheet cell that was not
-            ' read leaves its array slot as Nothing.
-            On Error Resume Next
+            ' A page that cannot be fetched goes to Erreur, which saves nothing, so CoursJ keeps its
+            ' date and the next click fetches again.
+            On Error GoTo Erreur
             app.Caption = "Mon fichier Excel"
             app.Workbooks.Add()
             app.Worksheets(1).Name = "Feuil1"
@@ -85,6 +85,9 @@ Partial Public Class FMenu
                 .WebDisableRedirections = False
                 .Refresh(BackgroundQuery:=False)
             End With
+            ' From here on, any failing Excel call is skipped silently. A sheet cell that was not
+            ' read leaves its array slot as Nothing.
+            On Error Resume Next
 
             Dim x As Object
             x = app.Worksheets(2).Range("A1").text
@@ -190,8 +193,13 @@ Partial Public Class FMenu
             dta1.Update(dts1, "CoursJ")
             dts1.Clear()
         End If
-        ' The printout opens whether or not rates were refreshed today.
+        ' The printout opens whether the rates were fetched now or earlier today.
         FPrt.Show()
+        Exit Sub
+Erreur:
+        app.DisplayAlerts = False
+        app.Quit()
+        MessageBox.Show(Err.Description)
     End Sub
 
 End Class
