@@ -260,4 +260,24 @@ Public Class RatesTests
             ftp.Kill() : ftp.WaitForExit() : Directory.Delete(dir, True)
         End Try
     End Function
+
+    <Fact>
+    Public Sub BkamWithItsPageUnreachableKeepsCoursJAndItsDate()
+        FreshDatabases()
+        Sql("update CoursJ set C2 = 10.3, DateO = '2000-01-01 00:00:00'")
+        Dim settings = Lornefen.My.MySettings.Default
+        Dim saved = {settings.UrlBcp, settings.UrlBkamBillets, settings.UrlBkamReference}
+        Dim url = "http://127.0.0.1:" & Servers.FreePort() & "/cours.html"
+        Try
+            settings.UrlBcp = url : settings.UrlBkamBillets = url : settings.UrlBkamReference = url
+            Answering(Sub()
+                          Menu().BKAMToolStripMenuItem.PerformClick()
+                          Pump(300)
+                      End Sub)
+        Finally
+            settings.UrlBcp = saved(0) : settings.UrlBkamBillets = saved(1) : settings.UrlBkamReference = saved(2)
+        End Try
+        Assert.Single(Said)
+        Assert.Equal("10.3|2000-01-01", Sql("select printf('%g|%s', C2, date(DateO)) from CoursJ where Code = 'EUR'"))
+    End Sub
 End Class
