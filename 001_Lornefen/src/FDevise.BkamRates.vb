@@ -37,9 +37,9 @@ Partial Public Class FDevise
             bcp()
             Dim oapp As Microsoft.Office.Interop.Excel.Application = CreateObject("Excel.Application")
             Dim entete As Object
-            ' From here to the end of the procedure, a failing statement is skipped and the next
-            ' one runs.
-            On Error Resume Next
+            ' A page that cannot be fetched goes to Erreur, which saves nothing, so CoursJ keeps its
+            ' date and the next click fetches again.
+            On Error GoTo Erreur
             oapp.Caption = "Mon fichier Excel"
             oapp.Workbooks.Add()
             oapp.Worksheets(1).Name = "Feuil1"
@@ -87,6 +87,9 @@ Partial Public Class FDevise
                 .WebDisableRedirections = False
                 .Refresh(BackgroundQuery:=False)
             End With
+            ' From here to the end of the procedure, a failing statement is skipped and the next
+            ' one runs.
+            On Error Resume Next
 
             entete = oapp.Worksheets(2).Range("A1").Text
             entete = entete & "  " & oapp.Worksheets(2).Range("A10").Text
@@ -208,5 +211,10 @@ Partial Public Class FDevise
         FPrt.Show()
         Label1.Visible = False
         Button1.Text = "Cours"
+        Exit Sub
+Erreur:
+        Label1.Visible = False
+        Button1.Text = "Cours"
+        MessageBox.Show(Err.Description)
     End Sub
 End Class
