@@ -10,7 +10,7 @@ Partial Public Class FMenu
     ''' </summary>
     Sub totJrln()
         Dim bvr(4, 16)
-        Dim nord As Integer = 0
+        Dim nord As Double = 0
         ' Both bounds are the same day. The date test below is inclusive at both ends, so only
         ' operations dated xdate are counted.
         xdat1 = xdate
