@@ -232,4 +232,18 @@ Public Class MenuTests
         Assert.Equal("900 1150.5", String.Join(" ", grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("EUR").Value))))
         Forms.FSuivCais.Hide() : m.Hide()
     End Sub
+
+    <Fact>
+    Public Sub TheJournalsCommissionKeepsTheFractionOfTheSalesMargin()
+        FreshDatabases()
+        Slip("Achat", 1, Today, "EUR", 0, 100, 10.95)
+        Slip("Vente", 1, Today, "EUR", 0, 25, 11.05)
+        Dim m = Menu()
+        Answering(Sub()
+                      m.BJournal.PerformClick()
+                      Pump(300)
+                  End Sub, Today.ToString("dd/MM/yyyy"))
+        Assert.Equal("2.50", Sql("select printf('%.2f', Commis) from tmpD where ordre = 0"))
+        Forms.FJournal.Close() : Forms.FtotJ.Close() : m.Hide()
+    End Sub
 End Class
