@@ -247,7 +247,7 @@ dtt1.Rows(j)("DateO") >= xdat1 And dtt1.Rows(j)("DateO") <= xdat2 And xordre <> 
             xcommis = dtt.Rows(i)("VentBnk") * (Xcoursbn - xcoursA)
             If xordre = 6 Or xordre = 7 Or xordre = 8 Then
                 xcoursA = xcoursA / 100
-                xcoursv = xcoursA / 100
+                xcoursv = xcoursv / 100
                 Xcoursbn = Xcoursbn / 100
                 xcommis = xcommis / 100
             End If
