@@ -251,9 +251,7 @@ dtt1.Rows(j)("DateO") >= xdat1 And dtt1.Rows(j)("DateO") <= xdat2 And xordre <> 
                 Xcoursbn = Xcoursbn / 100
                 xcommis = xcommis / 100
             End If
-            ' xmt is Integer, so the sales margin is rounded half-to-even when assigned (12.5
-            ' becomes 12), and rounded again by /= 100.
-            Dim xmt As Integer
+            Dim xmt As Double
             xmt = dtt.Rows(i)("Vente") * (xcoursv - xcoursA)
             If xordre = 6 Or xordre = 7 Or xordre = 8 Then xmt /= 100
             xcommis += xmt
