@@ -203,4 +203,25 @@ Public Class ArchiveTests
         Assert.Equal("A00007|2015-05-04 00:00:00|300|10.95", Sql("select printf('%s|%s|%g|%g', NumBT, DateO, MontantAcheté, CoursAppliqué) from Achat", "2015/ChangeG.mdb"))
         f.Hide() : Forms.FMenu.Hide()
     End Sub
+
+    ''' <summary>The year's euro sale (40 at 11) over 10.96 leaves 1.60 DH; 1000 DKK, rated per 100 units, bought at
+    ''' 150 and sold at 155 leave 0.005, the journal scaling the margin of such a currency down twice by 100.</summary>
+    <Fact>
+    Public Sub APastYearsJournalTotalsTheCommissionOfItsSalesToTheCentime()
+        FreshDatabases()
+        Archive(LastYear)
+        Sql("insert into Achat (NumBorderau, NumBT, DateO, CodeD, Ordre, NatureDevise, MontantAcheté, CoursAppliqué, ContreValDH, Err) values " &
+            "(1, 'A00001', ?, 'EUR', 0, '1 Euro', 100, 10.96, 1096, 0), (2, 'A00002', ?, 'DKK', 6, '100 Couronnes Danoises', 1000, 150, 1500, 0)",
+            LastYear & "/ChangeG.mdb", {LastYear & "-03-10 00:00:00", LastYear & "-03-10 00:00:00"})
+        Sql("insert into Vente (NumBorderau, NumBT, DateO, CodeD, Ordre, NatureDevise, MontantVendu, CoursAppliqué, ContreValDH) " &
+            "values (2, 'V00002', ?, 'DKK', 6, '100 Couronnes Danoises', 1000, 155, 1550)", LastYear & "/ChangeG.mdb", {LastYear & "-03-11 00:00:00"})
+        Dim f = Archi(LastYear)
+        Answering(Sub()
+                      f.BJournal.PerformClick()
+                      Pump(300)
+                  End Sub)
+
+        Assert.Equal("1.600|0.005", Sql("select group_concat(printf('%.3f', Commis), '|') from (select Commis from tmpD where ordre in (0, 6) order by ordre)"))
+        Forms.FJournal23.Close() : f.Hide() : Forms.FMenu.Hide()
+    End Sub
 End Class
