@@ -161,8 +161,9 @@ Public Class FCommisP
             FichTR = Application.StartupPath & "\" & trimestre & ".pdf"
             fich1 = FichTR
             Save(ReportViewer1, fich1)
-            EMail22(FichTR, xEmailC)
-            EMail22(FichTR, XEmailS)
+            ' An address left empty in Defaut is skipped, as on the 20th tick.
+            If xEmailC <> "" Then EMail22(FichTR, xEmailC)
+            If XEmailS <> "" Then EMail22(FichTR, XEmailS)
         End If
         If tm >= 15 Then
             Timer1.Stop()
@@ -220,7 +221,7 @@ Public Class FCommisP
             fich1 = Application.StartupPath & "\" & trimestre & ".pdf"
 
             Save(ReportViewer1, fich1)
-            EMail222(fich1)
+            If XEmailS <> "" Then EMail222(fich1)
         End If
         If tm = 10 Then
 

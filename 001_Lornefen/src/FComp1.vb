@@ -107,10 +107,10 @@ Public Class FComp1
         End If
         If tm = 20 Then
             MsgBox(xEmailC)
-            If Not IsNothing(xEmailC) Then
+            If xEmailC <> "" Then
                 EMail22(fich1, xEmailC)
             End If
-            If Not IsNothing(XEmailS) Then
+            If XEmailS <> "" Then
                 EMail22(fich1, XEmailS)
                 MsgBox("c envoyé")
             End If
