@@ -246,4 +246,27 @@ Public Class MenuTests
         Assert.Equal("2.50", Sql("select printf('%.2f', Commis) from tmpD where ordre = 0"))
         Forms.FJournal.Close() : Forms.FtotJ.Close() : m.Hide()
     End Sub
+
+    ''' <summary>The commissions of a period with no head office's address in Defaut: the report's PDF is written, and no mail is tried.</summary>
+    <Fact>
+    Public Sub CommissionsWithoutAHeadOfficeAddressWriteThePdfWithoutMailing()
+        FreshDatabases()
+        Sql("update Defaut set EmailS = ''")
+        Lornefen.Module1.Defaut()
+        Dim first = New Date(Today.Year, Today.Month, 1)
+        Slip("Achat", 1, first, "EUR", 0, 100, 10.5)
+        Slip("Vente", 1, first, "EUR", 0, 40, 10.9)
+        Lornefen.fich1 = Nothing
+        Dim m = Menu()
+        m.Bcommis.PerformClick()
+        Dim c = Forms.FCommis23
+        c.DT1.Value = first : c.DT2.Value = first.AddMonths(1).AddDays(-1)
+        Answering(Sub()
+                      c.BCommis.PerformClick()
+                      WaitFor(Function() Lornefen.fich1 IsNot Nothing)
+                  End Sub)
+
+        Assert.Contains("Commis = 16 ;", File.ReadAllText(CStr(Lornefen.fich1)))
+        Forms.FCommisP.Hide() : m.Hide()
+    End Sub
 End Class

@@ -181,6 +181,38 @@ Public Class StartTests
         Lornefen.Module1.connect17()
         Answering(Sub() Forms.FInitier.Show())
     End Sub
+
+    ''' <summary>An opening that mails a quarter's commissions, with no accountant's address in Defaut, mails them to the head office.</summary>
+    <QuarterEndedFact>
+    Public Sub AnOpeningWithoutTheAccountantsAddressMailsTheCommissionsToTheHeadOffice()
+        FreshDatabases()
+        Sql("update Defaut set EmailC = ''")
+        Sql("update EMensuel set Valid = 'N' where Mois = ?", values:={3 * ((Month(Today) - 1) \ 3)})
+        Dim mailDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N")), got = Path.Combine(mailDir, "new")
+        Dim webPort = Servers.FreePort(), smtpPort = Servers.FreePort()
+        Dim web = Servers.Serve(webPort, "-m http.server " & webPort & " --bind 127.0.0.1")
+        Dim smtp = Servers.Serve(smtpPort, "-m aiosmtpd -n -l 127.0.0.1:" & smtpPort & " -c aiosmtpd.handlers.Mailbox " & mailDir)
+        Try
+            With Lornefen.My.MySettings.Default
+                .UrlConnexion = "http://127.0.0.1:" & webPort & "/"
+                .FtpEnvoi = "ftp://127.0.0.1:" & Servers.FreePort() & "/"
+                .SmtpServeur = "127.0.0.1" : .SmtpPort = smtpPort : .SmtpSsl = False
+            End With
+            Forms.FCommisP = Nothing
+            Lornefen.Module1.Defaut() ' the addresses, as the start of the program reads them
+            Answering(Sub()
+                          Forms.FInitier.Show()
+                          WaitFor(Function() Directory.Exists(got) AndAlso Directory.GetFiles(got).Any())
+                      End Sub)
+
+            Assert.Contains("To: siege@example.com", File.ReadAllText(Directory.GetFiles(got).First()))
+        Finally
+            web.Kill() : smtp.Kill()
+            If Directory.Exists(mailDir) Then Directory.Delete(mailDir, True)
+            Forms.FCommisP = Nothing
+            Servers.CloseStart()
+        End Try
+    End Sub
 End Class
 
 ''' <summary>A test that runs only in the child process another test starts (for code that ends with `End`).</summary>
