@@ -108,10 +108,10 @@ Public Class FComp1
         If tm = 20 Then
             MsgBox(xEmailC)
             If xEmailC <> "" Then
-                EMail22(fich1, xEmailC)
+                EMail22(fich10, xEmailC)
             End If
             If XEmailS <> "" Then
-                EMail22(fich1, XEmailS)
+                EMail22(fich10, XEmailS)
                 MsgBox("c envoyé")
             End If
             ' The timer is stopped before Dispose so no further tick runs against the disposed
