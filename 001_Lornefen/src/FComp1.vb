@@ -106,6 +106,9 @@ Public Class FComp1
             Save(ReportViewer1, fich10)
         End If
         If tm = 20 Then
+            ' Stopped before the message box, so no tick comes in again at the same count while
+            ' it waits.
+            Timer1.Stop()
             MsgBox(xEmailC)
             If xEmailC <> "" Then
                 EMail22(fich10, xEmailC)
