@@ -46,6 +46,10 @@ Public Class FComp1
         ' This credential replaces the default one set on the line above.
         SmtpClnt.Credentials = New System.Net.NetworkCredential(semail, spass)
         SmtpClnt.Send(smessages)
+        ' Releases the attached PDF, so that the next Save can write it again, and the server's
+        ' connection.
+        atc.Dispose()
+        SmtpClnt.Dispose()
         Me.Hide()
     End Sub
     Sub email22f(ByVal qa)
@@ -83,6 +87,8 @@ Public Class FComp1
             mail.Bcc.Add(New MailAddress(sTo))
             smtp.Send(mail)
             mail.Dispose()
+            atc.Dispose()
+            smtp.Dispose()
 
         Catch ex As ApplicationException
             MessageBox.Show(ex.Message)
