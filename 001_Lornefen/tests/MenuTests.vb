@@ -269,4 +269,38 @@ Public Class MenuTests
         Assert.Contains("Commis = 16 ;", File.ReadAllText(CStr(Lornefen.fich1)))
         Forms.FCommisP.Hide() : m.Hide()
     End Sub
+
+    ''' <summary>FComp1, the commission report kept for the archives, when it mails (EnvCompt): the PDF it has just
+    ''' written under the quarter's name goes to the head office (Defaut has no accountant's address) and is let go once sent.</summary>
+    <Fact>
+    Public Sub TheArchivesCommissionReportMailsItsNewPdfAndLetsItGo()
+        FreshDatabases()
+        Sql("update tmpD set Commis = 16 where ordre = 0")
+        Sql("update Defaut set EmailC = ''")
+        Dim quarter = "Trimestre3-" & (Year(Today) - 1), pdf = Path.Combine(Application.StartupPath, quarter & ".pdf")
+        Dim mailDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N")), got = Path.Combine(mailDir, "new")
+        Dim port = Servers.FreePort()
+        Dim smtp = Servers.Serve(port, "-m aiosmtpd -n -l 127.0.0.1:" & port & " -c aiosmtpd.handlers.Mailbox " & mailDir)
+        Try
+            With Lornefen.My.MySettings.Default
+                .SmtpServeur = "127.0.0.1" : .SmtpPort = port : .SmtpSsl = False
+            End With
+            Lornefen.Module1.Defaut()
+            Lornefen.Module1.EnvCompt = True : Lornefen.Module1.trimestre = quarter
+            Dim f = Forms.FComp1
+            Answering(Sub()
+                          f.Show()
+                          WaitFor(Function() f.IsDisposed)
+                      End Sub)
+
+            Dim mail = File.ReadAllText(Directory.GetFiles(got).Single())
+            Assert.Contains("To: siege@example.com", mail)
+            Assert.Contains("filename=" & quarter & ".pdf", mail)
+            Using New FileStream(pdf, FileMode.Open, FileAccess.Write) ' the next Save can write it again
+            End Using
+        Finally
+            smtp.Kill()
+            If Directory.Exists(mailDir) Then Directory.Delete(mailDir, True)
+        End Try
+    End Sub
 End Class
