@@ -90,8 +90,10 @@ Public Class FCommisP
         Catch ex As Exception
             EnvoiDork = False
         End Try
-        ' Releases the attached PDF, so that the next cycle's Save can write it again.
+        ' Releases the attached PDF, so that the next cycle's Save can write it again, and the
+        ' server's connection.
         att1.Dispose()
+        leserveurSMTP.Dispose()
 
     End Sub
     ''' <summary>
@@ -150,6 +152,7 @@ Public Class FCommisP
                 Timer1.Enabled = False
             End Try
             att1.Dispose()
+            leserveurSMTP.Dispose()
         End If
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
