@@ -3,8 +3,9 @@ Public Class FCommisP
     Dim tm = 0
     Sub Save(ByVal viewer As Microsoft.Reporting.WinForms.ReportViewer, _
   ByVal savePath As String)
-        ' Any render or file error is swallowed here, so the PDF may be missing or stale. EMail22
-        ' then sends nothing, because it only attaches a file that exists.
+        ' A render or file error is skipped here, and the file it leaves (cut to nothing, or the
+        ' earlier PDF) is then removed where it can be, so that no empty or earlier PDF is mailed
+        ' as this one: EMail22 and Timer2_Tick mail only a file that exists.
         On Error Resume Next
         Dim bytes As Byte() = viewer.LocalReport.Render( _
        "PDF", "", Nothing, vbNullString, vbNullString, Nothing, Nothing)
@@ -14,6 +15,7 @@ Public Class FCommisP
         Dim fileStream As New System.IO.FileStream(savePath, IO.FileMode.Create)
         fileStream.Write(bytes, 0, bytes.Length)
         fileStream.Dispose()
+        If Err.Number <> 0 Then IO.File.Delete(savePath)
     End Sub
 
     Private Sub FCommisP_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
@@ -224,7 +226,7 @@ Public Class FCommisP
             fich1 = Application.StartupPath & "\" & trimestre & ".pdf"
 
             Save(ReportViewer1, fich1)
-            If XEmailS <> "" Then EMail222(fich1)
+            If XEmailS <> "" And Dir(fich1) <> "" Then EMail222(fich1)
         End If
         If tm = 10 Then
 
