@@ -303,4 +303,41 @@ Public Class MenuTests
             If Directory.Exists(mailDir) Then Directory.Delete(mailDir, True)
         End Try
     End Sub
+
+    ''' <summary>The commissions of a period whose PDF can't be written (the earlier one held open, as a viewer holds
+    ''' it): no empty or earlier PDF is mailed as the report.</summary>
+    <Fact>
+    Public Sub CommissionsWhosePdfCannotBeWrittenMailNoPdfInItsPlace()
+        FreshDatabases()
+        Dim first = New Date(Today.Year, Today.Month, 1), q = (Today.Month - 1) \ 3 + 1
+        Slip("Achat", 1, first, "EUR", 0, 100, 10.5)
+        Lornefen.Module1.Defaut()
+        Dim pdf = Path.Combine(Application.StartupPath, "Trimestre" & q & "-" & q & "-" & Today.Year & ".pdf")
+        File.WriteAllText(pdf, "%PDF earlier report")
+        Dim mailDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N"))
+        Dim port = Servers.FreePort()
+        Dim smtp = Servers.Serve(port, "-m aiosmtpd -n -l 127.0.0.1:" & port & " -c aiosmtpd.handlers.Mailbox " & mailDir)
+        Try
+            With Lornefen.My.MySettings.Default
+                .SmtpServeur = "127.0.0.1" : .SmtpPort = port : .SmtpSsl = False
+            End With
+            Dim m = Menu()
+            m.Bcommis.PerformClick()
+            Dim c = Forms.FCommis23
+            c.DT1.Value = first : c.DT2.Value = first.AddMonths(1).AddDays(-1)
+            Lornefen.fich1 = Nothing
+            Using New FileStream(pdf, FileMode.Open, FileAccess.Read, FileShare.Read)
+                Answering(Sub()
+                              c.BCommis.PerformClick()
+                              WaitFor(Function() Lornefen.fich1 IsNot Nothing)
+                          End Sub)
+            End Using
+
+            Assert.False(Directory.Exists(Path.Combine(mailDir, "new")) AndAlso Directory.GetFiles(Path.Combine(mailDir, "new")).Any())
+            Forms.FCommisP.Hide() : m.Hide()
+        Finally
+            smtp.Kill()
+            If Directory.Exists(mailDir) Then Directory.Delete(mailDir, True)
+        End Try
+    End Sub
 End Class
