@@ -61,12 +61,8 @@ Public Class MenuTests
         Slip("Vente", 1, first, "EUR", 0, 40, 10.9)
         Slip("Vente", 2, first.AddMonths(-1), "EUR", 0, 60, 11)
         Dim mailDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N"))
-        Dim port = Servers.FreePort()
-        Dim smtp = Servers.Serve(port, "-m aiosmtpd -n -l 127.0.0.1:" & port & " -c aiosmtpd.handlers.Mailbox " & mailDir)
+        Dim smtp = Servers.Mailbox(mailDir)
         Try
-            With Lornefen.My.MySettings.Default
-                .SmtpServeur = "127.0.0.1" : .SmtpPort = port : .SmtpSsl = False
-            End With
             Dim m = Menu()
             m.Bcommis.PerformClick()
             Dim c = Forms.FCommis23
@@ -279,12 +275,8 @@ Public Class MenuTests
         Sql("update Defaut set EmailC = ''")
         Dim quarter = "Trimestre3-" & (Year(Today) - 1), pdf = Path.Combine(Application.StartupPath, quarter & ".pdf")
         Dim mailDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N")), got = Path.Combine(mailDir, "new")
-        Dim port = Servers.FreePort()
-        Dim smtp = Servers.Serve(port, "-m aiosmtpd -n -l 127.0.0.1:" & port & " -c aiosmtpd.handlers.Mailbox " & mailDir)
+        Dim smtp = Servers.Mailbox(mailDir)
         Try
-            With Lornefen.My.MySettings.Default
-                .SmtpServeur = "127.0.0.1" : .SmtpPort = port : .SmtpSsl = False
-            End With
             Lornefen.Module1.Defaut()
             Lornefen.Module1.EnvCompt = True : Lornefen.Module1.trimestre = quarter
             Dim f = Forms.FComp1
@@ -315,12 +307,8 @@ Public Class MenuTests
         Dim pdf = Path.Combine(Application.StartupPath, "Trimestre" & q & "-" & q & "-" & Today.Year & ".pdf")
         File.WriteAllText(pdf, "%PDF earlier report")
         Dim mailDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N"))
-        Dim port = Servers.FreePort()
-        Dim smtp = Servers.Serve(port, "-m aiosmtpd -n -l 127.0.0.1:" & port & " -c aiosmtpd.handlers.Mailbox " & mailDir)
+        Dim smtp = Servers.Mailbox(mailDir)
         Try
-            With Lornefen.My.MySettings.Default
-                .SmtpServeur = "127.0.0.1" : .SmtpPort = port : .SmtpSsl = False
-            End With
             Dim m = Menu()
             m.Bcommis.PerformClick()
             Dim c = Forms.FCommis23

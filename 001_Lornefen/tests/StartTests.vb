@@ -85,14 +85,13 @@ Public Class StartTests
         Dim pdf = Path.Combine(Application.StartupPath, "Trimestre" & q & "-" & Year(Today) & ".pdf")
         Dim mailDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N")), got = Path.Combine(mailDir, "new")
         File.Delete(pdf)
-        Dim webPort = Servers.FreePort(), smtpPort = Servers.FreePort()
+        Dim webPort = Servers.FreePort()
         Dim web = Servers.Serve(webPort, "-m http.server " & webPort & " --bind 127.0.0.1")
-        Dim smtp = Servers.Serve(smtpPort, "-m aiosmtpd -n -l 127.0.0.1:" & smtpPort & " -c aiosmtpd.handlers.Mailbox " & mailDir)
+        Dim smtp = Servers.Mailbox(mailDir)
         Try
             With Lornefen.My.MySettings.Default
                 .UrlConnexion = "http://127.0.0.1:" & webPort & "/"
                 .FtpEnvoi = "ftp://127.0.0.1:" & Servers.FreePort() & "/"
-                .SmtpServeur = "127.0.0.1" : .SmtpPort = smtpPort : .SmtpSsl = False
             End With
             Forms.FCommisP = Nothing
             Lornefen.Module1.connect17()
@@ -189,14 +188,13 @@ Public Class StartTests
         Sql("update Defaut set EmailC = ''")
         Sql("update EMensuel set Valid = 'N' where Mois = ?", values:={3 * ((Month(Today) - 1) \ 3)})
         Dim mailDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N")), got = Path.Combine(mailDir, "new")
-        Dim webPort = Servers.FreePort(), smtpPort = Servers.FreePort()
+        Dim webPort = Servers.FreePort()
         Dim web = Servers.Serve(webPort, "-m http.server " & webPort & " --bind 127.0.0.1")
-        Dim smtp = Servers.Serve(smtpPort, "-m aiosmtpd -n -l 127.0.0.1:" & smtpPort & " -c aiosmtpd.handlers.Mailbox " & mailDir)
+        Dim smtp = Servers.Mailbox(mailDir)
         Try
             With Lornefen.My.MySettings.Default
                 .UrlConnexion = "http://127.0.0.1:" & webPort & "/"
                 .FtpEnvoi = "ftp://127.0.0.1:" & Servers.FreePort() & "/"
-                .SmtpServeur = "127.0.0.1" : .SmtpPort = smtpPort : .SmtpSsl = False
             End With
             Forms.FCommisP = Nothing
             Lornefen.Module1.Defaut() ' the addresses, as the start of the program reads them
@@ -256,6 +254,16 @@ Friend Module Servers
             End Try
         Next
         Throw New Exception("no server on port " & port & ": " & args)
+    End Function
+
+    ''' <summary>Starts an SMTP server on a free port that files each mail under mailDir/new, and points the
+    ''' program's SMTP settings at it.</summary>
+    Function Mailbox(mailDir As String) As Process
+        Dim port = FreePort()
+        With Lornefen.My.MySettings.Default
+            .SmtpServeur = "127.0.0.1" : .SmtpPort = port : .SmtpSsl = False
+        End With
+        Return Serve(port, "-m aiosmtpd -n -l 127.0.0.1:" & port & " -c aiosmtpd.handlers.Mailbox " & mailDir)
     End Function
 
     ''' <summary>Disposes FUtilis, FInitier and FEnvoi (their Load runs again next time) and hides the menu.</summary>
