@@ -191,7 +191,6 @@ Partial Public Class FInitier
                 lineActif = reader.ReadLine()
 
             End While
-            My.Computer.Network.UploadFile("D:\11-00501-0000-0480-14.csv", "ftp://203.0.113.20/" & "G18/" & "D:\11-00501-0000-0480-14.csv")
 
             repDir.Close()
             Return nameFiles

@@ -166,6 +166,19 @@ Public Class RatesTests
         Assert.Equal("EUR;10.85", File.ReadAllText(mine))
     End Sub
 
+    ''' <summary>FInitier's listing of an FTP folder gives the names of its .csv files.</summary>
+    <Fact>
+    Public Sub FInitiersListingOfTheFtpFolderNamesItsCsvFiles()
+        Dim names As String() = Nothing
+        FtpServing(Sub(dir)
+                       File.WriteAllText(Path.Combine(dir, "A-jour.csv"), "EUR;10.95")
+                       File.WriteAllText(Path.Combine(dir, "lisez.txt"), "")
+                       Answering(Sub() names = Lornefen.My.MyProject.Forms.FInitier.GetListNameFiles1(Lornefen.My.MySettings.Default.FtpGRT, "caisse", "secret"))
+                   End Sub)
+        Assert.Equal({"A-jour.csv"}, names)
+        Assert.Empty(Said)
+    End Sub
+
     ''' <summary>Quitter sends the day's files, copies ChangeG.mdb into Sauv and ends the program (`End`), so it
     ''' runs in a child process (QuitChild below).</summary>
     <Fact>
